@@ -1,0 +1,4 @@
+Partial Class frmProfileAdvance
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,31 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class frmProfileAdvance
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    ''' <summary>
+    ''' func starts as Nothing. Any member call through it before it is assigned throws a
+    ''' NullReferenceException.
+    ''' </summary>
+    Public func As CDat.CFunctions
+
+    ''' <summary>
+    ''' FormReady starts as False, the default for a Boolean field. It is Public, so code outside
+    ''' the form can set or read it at any time.
+    ''' </summary>
+    Public FormReady As Boolean
+    ''' <summary>
+    ''' TempUnit starts as 0 until something assigns it.
+    ''' </summary>
+    Public TempUnit As Integer
+
+
+    ''' <summary>
+    ''' ProfData starts as Nothing. Assigning a DataSet here stores a reference, not a copy, so
+    ''' changes made through the form and through the caller's variable reach the same tables.
+    ''' </summary>
+    Public ProfData As DataSet
+
+End Class

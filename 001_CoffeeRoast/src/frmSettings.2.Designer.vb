@@ -1,0 +1,49 @@
+Partial Class frmSettings
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents tabMaximums As System.Windows.Forms.TabPage
+    Friend WithEvents tabDevice As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents lblBean As System.Windows.Forms.Label
+    Friend WithEvents tbBean As System.Windows.Forms.TrackBar
+    Friend WithEvents lblFlue As System.Windows.Forms.Label
+    Friend WithEvents tbFlue As System.Windows.Forms.TrackBar
+    Friend WithEvents fewFlue As System.Windows.Forms.Label
+    Friend WithEvents lblExht As System.Windows.Forms.Label
+    Friend WithEvents tbExht As System.Windows.Forms.TrackBar
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents lblDrum As System.Windows.Forms.Label
+    Friend WithEvents tbDrum As System.Windows.Forms.TrackBar
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lblLoadTemp As System.Windows.Forms.Label
+    Friend WithEvents tbLoadTemp As System.Windows.Forms.TrackBar
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents lblSettings As System.Windows.Forms.Label
+    Friend WithEvents tabCupProp As System.Windows.Forms.TabPage
+    Friend WithEvents lstDesc As System.Windows.Forms.ListBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents txtEdit As System.Windows.Forms.TextBox
+    Friend WithEvents cmdEdit As System.Windows.Forms.Button
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents tabRoasting As System.Windows.Forms.TabPage
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents P1 As System.Windows.Forms.Panel
+    Friend WithEvents fan1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents gas1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents min1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chk1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEnableTemp As System.Windows.Forms.CheckBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents numDelay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents max1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+End Class

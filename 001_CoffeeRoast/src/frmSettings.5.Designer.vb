@@ -1,0 +1,50 @@
+Partial Class frmSettings
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents gas7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents min7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chk7 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents P8 As System.Windows.Forms.Panel
+    Friend WithEvents max8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents fan8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents gas8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents min8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chk8 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents P9 As System.Windows.Forms.Panel
+    Friend WithEvents max9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents fan9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents gas9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents min9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chk9 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents pnlRules_OLD As System.Windows.Forms.Panel
+    Friend WithEvents SBRules As System.Windows.Forms.VScrollBar
+    Friend WithEvents tabGraphs As System.Windows.Forms.TabPage
+    Friend WithEvents lblGraphMin As System.Windows.Forms.Label
+    Friend WithEvents tbGraphMin As System.Windows.Forms.TrackBar
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents lblRoRGraph As System.Windows.Forms.Label
+    Friend WithEvents tbRoRGraph As System.Windows.Forms.TrackBar
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents lblGraphY As System.Windows.Forms.Label
+    Friend WithEvents tbGraphY As System.Windows.Forms.TrackBar
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+End Class

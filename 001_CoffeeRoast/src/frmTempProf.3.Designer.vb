@@ -1,0 +1,53 @@
+Partial Class frmTempProf
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents inst4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents max4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents fan4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents gas4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents min4 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chk4 As System.Windows.Forms.CheckBox
+    Friend WithEvents P2 As System.Windows.Forms.Panel
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents lbl2 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents inst2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents max2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents fan2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents gas2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents min2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chk2 As System.Windows.Forms.CheckBox
+    Friend WithEvents PRules2 As System.Windows.Forms.Panel
+    Friend WithEvents P6 As System.Windows.Forms.Panel
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents inst6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents max6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents fan6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents gas6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents min6 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chk6 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents P7 As System.Windows.Forms.Panel
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents inst7 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents max7 As System.Windows.Forms.NumericUpDown
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmTempSett
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents min8 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chk8 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents P9 As System.Windows.Forms.Panel
+    Friend WithEvents max9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents fan9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents gas9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents min9 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chk9 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents PRules1 As System.Windows.Forms.Panel
+    Friend WithEvents P1 As System.Windows.Forms.Panel
+    Friend WithEvents max1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents fan1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents gas1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents min1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chk1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents P5 As System.Windows.Forms.Panel
+    Friend WithEvents max5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents fan5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents gas5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents min5 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents chk5 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents P2 As System.Windows.Forms.Panel
+    Friend WithEvents max2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents fan2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents gas2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,1730 @@
+Partial Class frmTempSett
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmTempSett))
+        Me.PRules2 = New System.Windows.Forms.Panel()
+        Me.P6 = New System.Windows.Forms.Panel()
+        Me.max6 = New System.Windows.Forms.NumericUpDown()
+        Me.Label46 = New System.Windows.Forms.Label()
+        Me.fan6 = New System.Windows.Forms.NumericUpDown()
+        Me.Label47 = New System.Windows.Forms.Label()
+        Me.Label48 = New System.Windows.Forms.Label()
+        Me.gas6 = New System.Windows.Forms.NumericUpDown()
+        Me.Label49 = New System.Windows.Forms.Label()
+        Me.Label50 = New System.Windows.Forms.Label()
+        Me.min6 = New System.Windows.Forms.NumericUpDown()
+        Me.chk6 = New System.Windows.Forms.CheckBox()
+        Me.Label51 = New System.Windows.Forms.Label()
+        Me.P10 = New System.Windows.Forms.Panel()
+        Me.max10 = New System.Windows.Forms.NumericUpDown()
+        Me.Label52 = New System.Windows.Forms.Label()
+        Me.fan10 = New System.Windows.Forms.NumericUpDown()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.gas10 = New System.Windows.Forms.NumericUpDown()
+        Me.Label55 = New System.Windows.Forms.Label()
+        Me.Label56 = New System.Windows.Forms.Label()
+        Me.min10 = New System.Windows.Forms.NumericUpDown()
+        Me.chk10 = New System.Windows.Forms.CheckBox()
+        Me.Label57 = New System.Windows.Forms.Label()
+        Me.P7 = New System.Windows.Forms.Panel()
+        Me.max7 = New System.Windows.Forms.NumericUpDown()
+        Me.Label58 = New System.Windows.Forms.Label()
+        Me.fan7 = New System.Windows.Forms.NumericUpDown()
+        Me.Label59 = New System.Windows.Forms.Label()
+        Me.Label60 = New System.Windows.Forms.Label()
+        Me.gas7 = New System.Windows.Forms.NumericUpDown()
+        Me.Label61 = New System.Windows.Forms.Label()
+        Me.Label62 = New System.Windows.Forms.Label()
+        Me.min7 = New System.Windows.Forms.NumericUpDown()
+        Me.chk7 = New System.Windows.Forms.CheckBox()
+        Me.Label63 = New System.Windows.Forms.Label()
+        Me.P8 = New System.Windows.Forms.Panel()
+        Me.max8 = New System.Windows.Forms.NumericUpDown()
+        Me.Label64 = New System.Windows.Forms.Label()
+        Me.fan8 = New System.Windows.Forms.NumericUpDown()
+        Me.Label65 = New System.Windows.Forms.Label()
+        Me.Label66 = New System.Windows.Forms.Label()
+        Me.gas8 = New System.Windows.Forms.NumericUpDown()
+        Me.Label67 = New System.Windows.Forms.Label()
+        Me.Label68 = New System.Windows.Forms.Label()
+        Me.min8 = New System.Windows.Forms.NumericUpDown()
+        Me.chk8 = New System.Windows.Forms.CheckBox()
+        Me.Label69 = New System.Windows.Forms.Label()
+        Me.P9 = New System.Windows.Forms.Panel()
+        Me.max9 = New System.Windows.Forms.NumericUpDown()
+        Me.Label70 = New System.Windows.Forms.Label()
+        Me.fan9 = New System.Windows.Forms.NumericUpDown()
+        Me.Label71 = New System.Windows.Forms.Label()
+        Me.Label72 = New System.Windows.Forms.Label()
+        Me.gas9 = New System.Windows.Forms.NumericUpDown()
+        Me.Label73 = New System.Windows.Forms.Label()
+        Me.Label74 = New System.Windows.Forms.Label()
+        Me.min9 = New System.Windows.Forms.NumericUpDown()
+        Me.chk9 = New System.Windows.Forms.CheckBox()
+        Me.Label75 = New System.Windows.Forms.Label()
+        Me.PRules1 = New System.Windows.Forms.Panel()
+        Me.P1 = New System.Windows.Forms.Panel()
+        Me.max1 = New System.Windows.Forms.NumericUpDown()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.fan1 = New System.Windows.Forms.NumericUpDown()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.gas1 = New System.Windows.Forms.NumericUpDown()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.min1 = New System.Windows.Forms.NumericUpDown()
+        Me.chk1 = New System.Windows.Forms.CheckBox()
+        Me.Label78 = New System.Windows.Forms.Label()
+        Me.P5 = New System.Windows.Forms.Panel()
+        Me.max5 = New System.Windows.Forms.NumericUpDown()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.fan5 = New System.Windows.Forms.NumericUpDown()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.Label39 = New System.Windows.Forms.Label()
+        Me.gas5 = New System.Windows.Forms.NumericUpDown()
+        Me.Label40 = New System.Windows.Forms.Label()
+        Me.Label41 = New System.Windows.Forms.Label()
+        Me.min5 = New System.Windows.Forms.NumericUpDown()
+        Me.chk5 = New System.Windows.Forms.CheckBox()
+        Me.Label45 = New System.Windows.Forms.Label()
+        Me.P2 = New System.Windows.Forms.Panel()
+        Me.max2 = New System.Windows.Forms.NumericUpDown()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.fan2 = New System.Windows.Forms.NumericUpDown()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.gas2 = New System.Windows.Forms.NumericUpDown()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.min2 = New System.Windows.Forms.NumericUpDown()
+        Me.chk2 = New System.Windows.Forms.CheckBox()
+        Me.Label42 = New System.Windows.Forms.Label()
+        Me.P3 = New System.Windows.Forms.Panel()
+        Me.max3 = New System.Windows.Forms.NumericUpDown()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.fan3 = New System.Windows.Forms.NumericUpDown()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.gas3 = New System.Windows.Forms.NumericUpDown()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.Label25 = New System.Windows.Forms.Label()
+        Me.min3 = New System.Windows.Forms.NumericUpDown()
+        Me.chk3 = New System.Windows.Forms.CheckBox()
+        Me.Label43 = New System.Windows.Forms.Label()
+        Me.P4 = New System.Windows.Forms.Panel()
+        Me.max4 = New System.Windows.Forms.NumericUpDown()
+        Me.Label26 = New System.Windows.Forms.Label()
+        Me.fan4 = New System.Windows.Forms.NumericUpDown()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.gas4 = New System.Windows.Forms.NumericUpDown()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.min4 = New System.Windows.Forms.NumericUpDown()
+        Me.chk4 = New System.Windows.Forms.CheckBox()
+        Me.Label44 = New System.Windows.Forms.Label()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.numDelay = New System.Windows.Forms.NumericUpDown()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.chkEnableTemp = New System.Windows.Forms.CheckBox()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.cmdUpdate = New CButton.CButton()
+        Me.cmdClose = New CButton.CButton()
+        Me.PRules2.SuspendLayout()
+        Me.P6.SuspendLayout()
+        CType(Me.max6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.fan6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.gas6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.min6, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.P10.SuspendLayout()
+        CType(Me.max10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.fan10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.gas10, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.min10, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.P7.SuspendLayout()
+        CType(Me.max7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.fan7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.gas7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.min7, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.P8.SuspendLayout()
+        CType(Me.max8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.fan8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.gas8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.min8, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.P9.SuspendLayout()
+        CType(Me.max9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.fan9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.gas9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.min9, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.PRules1.SuspendLayout()
+        Me.P1.SuspendLayout()
+        CType(Me.max1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.fan1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.gas1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.min1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.P5.SuspendLayout()
+        CType(Me.max5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.fan5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.gas5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.min5, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.P2.SuspendLayout()
+        CType(Me.max2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.fan2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.gas2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.min2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.P3.SuspendLayout()
+        CType(Me.max3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.fan3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.gas3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.min3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.P4.SuspendLayout()
+        CType(Me.max4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.fan4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.gas4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.min4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.numDelay, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'PRules2
+        '
+        Me.PRules2.Controls.Add(Me.P6)
+        Me.PRules2.Controls.Add(Me.P10)
+        Me.PRules2.Controls.Add(Me.P7)
+        Me.PRules2.Controls.Add(Me.P8)
+        Me.PRules2.Controls.Add(Me.P9)
+        Me.PRules2.Location = New System.Drawing.Point(6, 256)
+        Me.PRules2.Name = "PRules2"
+        Me.PRules2.Size = New System.Drawing.Size(457, 160)
+        Me.PRules2.TabIndex = 91
+        '
+        'P6
+        '
+        Me.P6.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.P6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.P6.Controls.Add(Me.max6)
+        Me.P6.Controls.Add(Me.Label46)
+        Me.P6.Controls.Add(Me.fan6)
+        Me.P6.Controls.Add(Me.Label47)
+        Me.P6.Controls.Add(Me.Label48)
+        Me.P6.Controls.Add(Me.gas6)
+        Me.P6.Controls.Add(Me.Label49)
+        Me.P6.Controls.Add(Me.Label50)
+        Me.P6.Controls.Add(Me.min6)
+        Me.P6.Controls.Add(Me.chk6)
+        Me.P6.Controls.Add(Me.Label51)
+        Me.P6.Location = New System.Drawing.Point(3, 3)
+        Me.P6.Name = "P6"
+        Me.P6.Size = New System.Drawing.Size(448, 28)
+        Me.P6.TabIndex = 25
+        '
+        'max6
+        '
+        Me.max6.Location = New System.Drawing.Point(194, 3)
+        Me.max6.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.max6.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.max6.Name = "max6"
+        Me.max6.Size = New System.Drawing.Size(52, 20)
+        Me.max6.TabIndex = 78
+        Me.max6.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'Label46
+        '
+        Me.Label46.AutoSize = True
+        Me.Label46.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label46.ForeColor = System.Drawing.Color.Black
+        Me.Label46.Location = New System.Drawing.Point(174, 6)
+        Me.Label46.Name = "Label46"
+        Me.Label46.Size = New System.Drawing.Size(17, 15)
+        Me.Label46.TabIndex = 77
+        Me.Label46.Text = "to"
+        '
+        'fan6
+        '
+        Me.fan6.Location = New System.Drawing.Point(388, 2)
+        Me.fan6.Name = "fan6"
+        Me.fan6.Size = New System.Drawing.Size(44, 20)
+        Me.fan6.TabIndex = 75
+        '
+        'Label47
+        '
+        Me.Label47.AutoSize = True
+        Me.Label47.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label47.ForeColor = System.Drawing.Color.Black
+        Me.Label47.Location = New System.Drawing.Point(359, 5)
+        Me.Label47.Name = "Label47"
+        Me.Label47.Size = New System.Drawing.Size(30, 15)
+        Me.Label47.TabIndex = 74
+        Me.Label47.Text = "Fan:"
+        '
+        'Label48
+        '
+        Me.Label48.AutoSize = True
+        Me.Label48.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label48.ForeColor = System.Drawing.Color.Black
+        Me.Label48.Location = New System.Drawing.Point(431, 5)
+        Me.Label48.Name = "Label48"
+        Me.Label48.Size = New System.Drawing.Size(16, 15)
+        Me.Label48.TabIndex = 76
+        Me.Label48.Text = "%"
+        '
+        'gas6
+        '
+        Me.gas6.Location = New System.Drawing.Point(297, 3)
+        Me.gas6.Name = "gas6"
+        Me.gas6.Size = New System.Drawing.Size(44, 20)
+        Me.gas6.TabIndex = 72
+        '
+        'Label49
+        '
+        Me.Label49.AutoSize = True
+        Me.Label49.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label49.ForeColor = System.Drawing.Color.Black
+        Me.Label49.Location = New System.Drawing.Point(267, 6)
+        Me.Label49.Name = "Label49"
+        Me.Label49.Size = New System.Drawing.Size(32, 15)
+        Me.Label49.TabIndex = 71
+        Me.Label49.Text = "Gas:"
+        '
+        'Label50
+        '
+        Me.Label50.AutoSize = True
+        Me.Label50.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label50.ForeColor = System.Drawing.Color.Black
+        Me.Label50.Location = New System.Drawing.Point(341, 6)
+        Me.Label50.Name = "Label50"
+        Me.Label50.Size = New System.Drawing.Size(16, 15)
+        Me.Label50.TabIndex = 73
+        Me.Label50.Text = "%"
+        '
+        'min6
+        '
+        Me.min6.Location = New System.Drawing.Point(119, 3)
+        Me.min6.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.min6.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.min6.Name = "min6"
+        Me.min6.Size = New System.Drawing.Size(52, 20)
+        Me.min6.TabIndex = 25
+        Me.min6.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'chk6
+        '
+        Me.chk6.AutoSize = True
+        Me.chk6.ForeColor = System.Drawing.Color.Black
+        Me.chk6.Location = New System.Drawing.Point(35, 4)
+        Me.chk6.Name = "chk6"
+        Me.chk6.Size = New System.Drawing.Size(81, 18)
+        Me.chk6.TabIndex = 23
+        Me.chk6.Text = "From/To"
+        Me.chk6.UseVisualStyleBackColor = True
+        '
+        'Label51
+        '
+        Me.Label51.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label51.ForeColor = System.Drawing.Color.Navy
+        Me.Label51.Location = New System.Drawing.Point(0, 4)
+        Me.Label51.Name = "Label51"
+        Me.Label51.Size = New System.Drawing.Size(35, 19)
+        Me.Label51.TabIndex = 98
+        Me.Label51.Text = "1"
+        Me.Label51.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'P10
+        '
+        Me.P10.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.P10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.P10.Controls.Add(Me.max10)
+        Me.P10.Controls.Add(Me.Label52)
+        Me.P10.Controls.Add(Me.fan10)
+        Me.P10.Controls.Add(Me.Label53)
+        Me.P10.Controls.Add(Me.Label54)
+        Me.P10.Controls.Add(Me.gas10)
+        Me.P10.Controls.Add(Me.Label55)
+        Me.P10.Controls.Add(Me.Label56)
+        Me.P10.Controls.Add(Me.min10)
+        Me.P10.Controls.Add(Me.chk10)
+        Me.P10.Controls.Add(Me.Label57)
+        Me.P10.Location = New System.Drawing.Point(3, 127)
+        Me.P10.Name = "P10"
+        Me.P10.Size = New System.Drawing.Size(448, 28)
+        Me.P10.TabIndex = 89
+        '
+        'max10
+        '
+        Me.max10.Location = New System.Drawing.Point(194, 3)
+        Me.max10.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.max10.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.max10.Name = "max10"
+        Me.max10.Size = New System.Drawing.Size(52, 20)
+        Me.max10.TabIndex = 78
+        Me.max10.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'Label52
+        '
+        Me.Label52.AutoSize = True
+        Me.Label52.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label52.ForeColor = System.Drawing.Color.Black
+        Me.Label52.Location = New System.Drawing.Point(174, 6)
+        Me.Label52.Name = "Label52"
+        Me.Label52.Size = New System.Drawing.Size(17, 15)
+        Me.Label52.TabIndex = 77
+        Me.Label52.Text = "to"
+        '
+        'fan10
+        '
+        Me.fan10.Location = New System.Drawing.Point(388, 2)
+        Me.fan10.Name = "fan10"
+        Me.fan10.Size = New System.Drawing.Size(44, 20)
+        Me.fan10.TabIndex = 75
+        '
+        'Label53
+        '
+        Me.Label53.AutoSize = True
+        Me.Label53.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label53.ForeColor = System.Drawing.Color.Black
+        Me.Label53.Location = New System.Drawing.Point(359, 5)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(30, 15)
+        Me.Label53.TabIndex = 74
+        Me.Label53.Text = "Fan:"
+        '
+        'Label54
+        '
+        Me.Label54.AutoSize = True
+        Me.Label54.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label54.ForeColor = System.Drawing.Color.Black
+        Me.Label54.Location = New System.Drawing.Point(431, 5)
+        Me.Label54.Name = "Label54"
+        Me.Label54.Size = New System.Drawing.Size(16, 15)
+        Me.Label54.TabIndex = 76
+        Me.Label54.Text = "%"
+        '
+        'gas10
+        '
+        Me.gas10.Location = New System.Drawing.Point(296, 3)
+        Me.gas10.Name = "gas10"
+        Me.gas10.Size = New System.Drawing.Size(44, 20)
+        Me.gas10.TabIndex = 72
+        '
+        'Label55
+        '
+        Me.Label55.AutoSize = True
+        Me.Label55.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label55.ForeColor = System.Drawing.Color.Black
+        Me.Label55.Location = New System.Drawing.Point(267, 6)
+        Me.Label55.Name = "Label55"
+        Me.Label55.Size = New System.Drawing.Size(32, 15)
+        Me.Label55.TabIndex = 71
+        Me.Label55.Text = "Gas:"
+        '
+        'Label56
+        '
+        Me.Label56.AutoSize = True
+        Me.Label56.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label56.ForeColor = System.Drawing.Color.Black
+        Me.Label56.Location = New System.Drawing.Point(341, 6)
+        Me.Label56.Name = "Label56"
+        Me.Label56.Size = New System.Drawing.Size(16, 15)
+        Me.Label56.TabIndex = 73
+        Me.Label56.Text = "%"
+        '
+        'min10
+        '
+        Me.min10.Location = New System.Drawing.Point(119, 3)
+        Me.min10.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.min10.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.min10.Name = "min10"
+        Me.min10.Size = New System.Drawing.Size(52, 20)
+        Me.min10.TabIndex = 25
+        Me.min10.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'chk10
+        '
+        Me.chk10.AutoSize = True
+        Me.chk10.ForeColor = System.Drawing.Color.Black
+        Me.chk10.Location = New System.Drawing.Point(34, 4)
+        Me.chk10.Name = "chk10"
+        Me.chk10.Size = New System.Drawing.Size(81, 18)
+        Me.chk10.TabIndex = 23
+        Me.chk10.Text = "From/To"
+        Me.chk10.UseVisualStyleBackColor = True
+        '
+        'Label57
+        '
+        Me.Label57.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label57.ForeColor = System.Drawing.Color.Navy
+        Me.Label57.Location = New System.Drawing.Point(0, 4)
+        Me.Label57.Name = "Label57"
+        Me.Label57.Size = New System.Drawing.Size(35, 19)
+        Me.Label57.TabIndex = 99
+        Me.Label57.Text = "5"
+        Me.Label57.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'P7
+        '
+        Me.P7.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.P7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.P7.Controls.Add(Me.max7)
+        Me.P7.Controls.Add(Me.Label58)
+        Me.P7.Controls.Add(Me.fan7)
+        Me.P7.Controls.Add(Me.Label59)
+        Me.P7.Controls.Add(Me.Label60)
+        Me.P7.Controls.Add(Me.gas7)
+        Me.P7.Controls.Add(Me.Label61)
+        Me.P7.Controls.Add(Me.Label62)
+        Me.P7.Controls.Add(Me.min7)
+        Me.P7.Controls.Add(Me.chk7)
+        Me.P7.Controls.Add(Me.Label63)
+        Me.P7.Location = New System.Drawing.Point(3, 34)
+        Me.P7.Name = "P7"
+        Me.P7.Size = New System.Drawing.Size(448, 28)
+        Me.P7.TabIndex = 33
+        '
+        'max7
+        '
+        Me.max7.Location = New System.Drawing.Point(194, 3)
+        Me.max7.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.max7.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.max7.Name = "max7"
+        Me.max7.Size = New System.Drawing.Size(52, 20)
+        Me.max7.TabIndex = 78
+        Me.max7.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'Label58
+        '
+        Me.Label58.AutoSize = True
+        Me.Label58.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label58.ForeColor = System.Drawing.Color.Black
+        Me.Label58.Location = New System.Drawing.Point(174, 6)
+        Me.Label58.Name = "Label58"
+        Me.Label58.Size = New System.Drawing.Size(17, 15)
+        Me.Label58.TabIndex = 77
+        Me.Label58.Text = "to"
+        '
+        'fan7
+        '
+        Me.fan7.Location = New System.Drawing.Point(388, 2)
+        Me.fan7.Name = "fan7"
+        Me.fan7.Size = New System.Drawing.Size(44, 20)
+        Me.fan7.TabIndex = 75
+        '
+        'Label59
+        '
+        Me.Label59.AutoSize = True
+        Me.Label59.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label59.ForeColor = System.Drawing.Color.Black
+        Me.Label59.Location = New System.Drawing.Point(359, 5)
+        Me.Label59.Name = "Label59"
+        Me.Label59.Size = New System.Drawing.Size(30, 15)
+        Me.Label59.TabIndex = 74
+        Me.Label59.Text = "Fan:"
+        '
+        'Label60
+        '
+        Me.Label60.AutoSize = True
+        Me.Label60.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label60.ForeColor = System.Drawing.Color.Black
+        Me.Label60.Location = New System.Drawing.Point(431, 5)
+        Me.Label60.Name = "Label60"
+        Me.Label60.Size = New System.Drawing.Size(16, 15)
+        Me.Label60.TabIndex = 76
+        Me.Label60.Text = "%"
+        '
+        'gas7
+        '
+        Me.gas7.Location = New System.Drawing.Point(296, 3)
+        Me.gas7.Name = "gas7"
+        Me.gas7.Size = New System.Drawing.Size(44, 20)
+        Me.gas7.TabIndex = 72
+        '
+        'Label61
+        '
+        Me.Label61.AutoSize = True
+        Me.Label61.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label61.ForeColor = System.Drawing.Color.Black
+        Me.Label61.Location = New System.Drawing.Point(267, 6)
+        Me.Label61.Name = "Label61"
+        Me.Label61.Size = New System.Drawing.Size(32, 15)
+        Me.Label61.TabIndex = 71
+        Me.Label61.Text = "Gas:"
+        '
+        'Label62
+        '
+        Me.Label62.AutoSize = True
+        Me.Label62.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label62.ForeColor = System.Drawing.Color.Black
+        Me.Label62.Location = New System.Drawing.Point(341, 6)
+        Me.Label62.Name = "Label62"
+        Me.Label62.Size = New System.Drawing.Size(16, 15)
+        Me.Label62.TabIndex = 73
+        Me.Label62.Text = "%"
+        '
+        'min7
+        '
+        Me.min7.Location = New System.Drawing.Point(119, 3)
+        Me.min7.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.min7.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.min7.Name = "min7"
+        Me.min7.Size = New System.Drawing.Size(52, 20)
+        Me.min7.TabIndex = 25
+        Me.min7.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'chk7
+        '
+        Me.chk7.AutoSize = True
+        Me.chk7.ForeColor = System.Drawing.Color.Black
+        Me.chk7.Location = New System.Drawing.Point(34, 4)
+        Me.chk7.Name = "chk7"
+        Me.chk7.Size = New System.Drawing.Size(81, 18)
+        Me.chk7.TabIndex = 23
+        Me.chk7.Text = "From/To"
+        Me.chk7.UseVisualStyleBackColor = True
+        '
+        'Label63
+        '
+        Me.Label63.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label63.ForeColor = System.Drawing.Color.Navy
+        Me.Label63.Location = New System.Drawing.Point(0, 4)
+        Me.Label63.Name = "Label63"
+        Me.Label63.Size = New System.Drawing.Size(35, 19)
+        Me.Label63.TabIndex = 99
+        Me.Label63.Text = "2"
+        Me.Label63.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'P8
+        '
+        Me.P8.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.P8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.P8.Controls.Add(Me.max8)
+        Me.P8.Controls.Add(Me.Label64)
+        Me.P8.Controls.Add(Me.fan8)
+        Me.P8.Controls.Add(Me.Label65)
+        Me.P8.Controls.Add(Me.Label66)
+        Me.P8.Controls.Add(Me.gas8)
+        Me.P8.Controls.Add(Me.Label67)
+        Me.P8.Controls.Add(Me.Label68)
+        Me.P8.Controls.Add(Me.min8)
+        Me.P8.Controls.Add(Me.chk8)
+        Me.P8.Controls.Add(Me.Label69)
+        Me.P8.Location = New System.Drawing.Point(3, 65)
+        Me.P8.Name = "P8"
+        Me.P8.Size = New System.Drawing.Size(448, 28)
+        Me.P8.TabIndex = 34
+        '
+        'max8
+        '
+        Me.max8.Location = New System.Drawing.Point(194, 3)
+        Me.max8.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.max8.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.max8.Name = "max8"
+        Me.max8.Size = New System.Drawing.Size(52, 20)
+        Me.max8.TabIndex = 78
+        Me.max8.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'Label64
+        '
+        Me.Label64.AutoSize = True
+        Me.Label64.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label64.ForeColor = System.Drawing.Color.Black
+        Me.Label64.Location = New System.Drawing.Point(174, 6)
+        Me.Label64.Name = "Label64"
+        Me.Label64.Size = New System.Drawing.Size(17, 15)
+        Me.Label64.TabIndex = 77
+        Me.Label64.Text = "to"
+        '
+        'fan8
+        '
+        Me.fan8.Location = New System.Drawing.Point(388, 2)
+        Me.fan8.Name = "fan8"
+        Me.fan8.Size = New System.Drawing.Size(44, 20)
+        Me.fan8.TabIndex = 75
+        '
+        'Label65
+        '
+        Me.Label65.AutoSize = True
+        Me.Label65.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label65.ForeColor = System.Drawing.Color.Black
+        Me.Label65.Location = New System.Drawing.Point(359, 5)
+        Me.Label65.Name = "Label65"
+        Me.Label65.Size = New System.Drawing.Size(30, 15)
+        Me.Label65.TabIndex = 74
+        Me.Label65.Text = "Fan:"
+        '
+        'Label66
+        '
+        Me.Label66.AutoSize = True
+        Me.Label66.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label66.ForeColor = System.Drawing.Color.Black
+        Me.Label66.Location = New System.Drawing.Point(431, 5)
+        Me.Label66.Name = "Label66"
+        Me.Label66.Size = New System.Drawing.Size(16, 15)
+        Me.Label66.TabIndex = 76
+        Me.Label66.Text = "%"
+        '
+        'gas8
+        '
+        Me.gas8.Location = New System.Drawing.Point(296, 3)
+        Me.gas8.Name = "gas8"
+        Me.gas8.Size = New System.Drawing.Size(44, 20)
+        Me.gas8.TabIndex = 72
+        '
+        'Label67
+        '
+        Me.Label67.AutoSize = True
+        Me.Label67.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label67.ForeColor = System.Drawing.Color.Black
+        Me.Label67.Location = New System.Drawing.Point(267, 6)
+        Me.Label67.Name = "Label67"
+        Me.Label67.Size = New System.Drawing.Size(32, 15)
+        Me.Label67.TabIndex = 71
+        Me.Label67.Text = "Gas:"
+        '
+        'Label68
+        '
+        Me.Label68.AutoSize = True
+        Me.Label68.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label68.ForeColor = System.Drawing.Color.Black
+        Me.Label68.Location = New System.Drawing.Point(341, 6)
+        Me.Label68.Name = "Label68"
+        Me.Label68.Size = New System.Drawing.Size(16, 15)
+        Me.Label68.TabIndex = 73
+        Me.Label68.Text = "%"
+        '
+        'min8
+        '
+        Me.min8.Location = New System.Drawing.Point(119, 3)
+        Me.min8.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.min8.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.min8.Name = "min8"
+        Me.min8.Size = New System.Drawing.Size(52, 20)
+        Me.min8.TabIndex = 25
+        Me.min8.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'chk8
+        '
+        Me.chk8.AutoSize = True
+        Me.chk8.ForeColor = System.Drawing.Color.Black
+        Me.chk8.Location = New System.Drawing.Point(34, 4)
+        Me.chk8.Name = "chk8"
+        Me.chk8.Size = New System.Drawing.Size(81, 18)
+        Me.chk8.TabIndex = 23
+        Me.chk8.Text = "From/To"
+        Me.chk8.UseVisualStyleBackColor = True
+        '
+        'Label69
+        '
+        Me.Label69.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label69.ForeColor = System.Drawing.Color.Navy
+        Me.Label69.Location = New System.Drawing.Point(0, 4)
+        Me.Label69.Name = "Label69"
+        Me.Label69.Size = New System.Drawing.Size(35, 19)
+        Me.Label69.TabIndex = 99
+        Me.Label69.Text = "3"
+        Me.Label69.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'P9
+        '
+        Me.P9.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.P9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.P9.Controls.Add(Me.max9)
+        Me.P9.Controls.Add(Me.Label70)
+        Me.P9.Controls.Add(Me.fan9)
+        Me.P9.Controls.Add(Me.Label71)
+        Me.P9.Controls.Add(Me.Label72)
+        Me.P9.Controls.Add(Me.gas9)
+        Me.P9.Controls.Add(Me.Label73)
+        Me.P9.Controls.Add(Me.Label74)
+        Me.P9.Controls.Add(Me.min9)
+        Me.P9.Controls.Add(Me.chk9)
+        Me.P9.Controls.Add(Me.Label75)
+        Me.P9.Location = New System.Drawing.Point(3, 96)
+        Me.P9.Name = "P9"
+        Me.P9.Size = New System.Drawing.Size(448, 28)
+        Me.P9.TabIndex = 35
+        '
+        'max9
+        '
+        Me.max9.Location = New System.Drawing.Point(194, 3)
+        Me.max9.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.max9.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.max9.Name = "max9"
+        Me.max9.Size = New System.Drawing.Size(52, 20)
+        Me.max9.TabIndex = 78
+        Me.max9.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'Label70
+        '
+        Me.Label70.AutoSize = True
+        Me.Label70.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label70.ForeColor = System.Drawing.Color.Black
+        Me.Label70.Location = New System.Drawing.Point(174, 6)
+        Me.Label70.Name = "Label70"
+        Me.Label70.Size = New System.Drawing.Size(17, 15)
+        Me.Label70.TabIndex = 77
+        Me.Label70.Text = "to"
+        '
+        'fan9
+        '
+        Me.fan9.Location = New System.Drawing.Point(388, 2)
+        Me.fan9.Name = "fan9"
+        Me.fan9.Size = New System.Drawing.Size(44, 20)
+        Me.fan9.TabIndex = 75
+        '
+        'Label71
+        '
+        Me.Label71.AutoSize = True
+        Me.Label71.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label71.ForeColor = System.Drawing.Color.Black
+        Me.Label71.Location = New System.Drawing.Point(359, 5)
+        Me.Label71.Name = "Label71"
+        Me.Label71.Size = New System.Drawing.Size(30, 15)
+        Me.Label71.TabIndex = 74
+        Me.Label71.Text = "Fan:"
+        '
+        'Label72
+        '
+        Me.Label72.AutoSize = True
+        Me.Label72.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label72.ForeColor = System.Drawing.Color.Black
+        Me.Label72.Location = New System.Drawing.Point(431, 5)
+        Me.Label72.Name = "Label72"
+        Me.Label72.Size = New System.Drawing.Size(16, 15)
+        Me.Label72.TabIndex = 76
+        Me.Label72.Text = "%"
+        '
+        'gas9
+        '
+        Me.gas9.Location = New System.Drawing.Point(296, 3)
+        Me.gas9.Name = "gas9"
+        Me.gas9.Size = New System.Drawing.Size(44, 20)
+        Me.gas9.TabIndex = 72
+        '
+        'Label73
+        '
+        Me.Label73.AutoSize = True
+        Me.Label73.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label73.ForeColor = System.Drawing.Color.Black
+        Me.Label73.Location = New System.Drawing.Point(267, 6)
+        Me.Label73.Name = "Label73"
+        Me.Label73.Size = New System.Drawing.Size(32, 15)
+        Me.Label73.TabIndex = 71
+        Me.Label73.Text = "Gas:"
+        '
+        'Label74
+        '
+        Me.Label74.AutoSize = True
+        Me.Label74.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label74.ForeColor = System.Drawing.Color.Black
+        Me.Label74.Location = New System.Drawing.Point(341, 6)
+        Me.Label74.Name = "Label74"
+        Me.Label74.Size = New System.Drawing.Size(16, 15)
+        Me.Label74.TabIndex = 73
+        Me.Label74.Text = "%"
+        '
+        'min9
+        '
+        Me.min9.Location = New System.Drawing.Point(119, 3)
+        Me.min9.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.min9.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.min9.Name = "min9"
+        Me.min9.Size = New System.Drawing.Size(52, 20)
+        Me.min9.TabIndex = 25
+        Me.min9.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'chk9
+        '
+        Me.chk9.AutoSize = True
+        Me.chk9.ForeColor = System.Drawing.Color.Black
+        Me.chk9.Location = New System.Drawing.Point(34, 4)
+        Me.chk9.Name = "chk9"
+        Me.chk9.Size = New System.Drawing.Size(81, 18)
+        Me.chk9.TabIndex = 23
+        Me.chk9.Text = "From/To"
+        Me.chk9.UseVisualStyleBackColor = True
+        '
+        'Label75
+        '
+        Me.Label75.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label75.ForeColor = System.Drawing.Color.Navy
+        Me.Label75.Location = New System.Drawing.Point(0, 3)
+        Me.Label75.Name = "Label75"
+        Me.Label75.Size = New System.Drawing.Size(35, 19)
+        Me.Label75.TabIndex = 99
+        Me.Label75.Text = "4"
+        Me.Label75.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'PRules1
+        '
+        Me.PRules1.Controls.Add(Me.P1)
+        Me.PRules1.Controls.Add(Me.P5)
+        Me.PRules1.Controls.Add(Me.P2)
+        Me.PRules1.Controls.Add(Me.P3)
+        Me.PRules1.Controls.Add(Me.P4)
+        Me.PRules1.Location = New System.Drawing.Point(6, 101)
+        Me.PRules1.Name = "PRules1"
+        Me.PRules1.Size = New System.Drawing.Size(457, 159)
+        Me.PRules1.TabIndex = 90
+        '
+        'P1
+        '
+        Me.P1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.P1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.P1.Controls.Add(Me.max1)
+        Me.P1.Controls.Add(Me.Label11)
+        Me.P1.Controls.Add(Me.fan1)
+        Me.P1.Controls.Add(Me.Label17)
+        Me.P1.Controls.Add(Me.Label18)
+        Me.P1.Controls.Add(Me.gas1)
+        Me.P1.Controls.Add(Me.Label19)
+        Me.P1.Controls.Add(Me.Label20)
+        Me.P1.Controls.Add(Me.min1)
+        Me.P1.Controls.Add(Me.chk1)
+        Me.P1.Controls.Add(Me.Label78)
+        Me.P1.Location = New System.Drawing.Point(3, 3)
+        Me.P1.Name = "P1"
+        Me.P1.Size = New System.Drawing.Size(448, 28)
+        Me.P1.TabIndex = 25
+        '
+        'max1
+        '
+        Me.max1.Location = New System.Drawing.Point(194, 3)
+        Me.max1.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.max1.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.max1.Name = "max1"
+        Me.max1.Size = New System.Drawing.Size(52, 20)
+        Me.max1.TabIndex = 78
+        Me.max1.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'Label11
+        '
+        Me.Label11.AutoSize = True
+        Me.Label11.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label11.ForeColor = System.Drawing.Color.Black
+        Me.Label11.Location = New System.Drawing.Point(174, 6)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(17, 15)
+        Me.Label11.TabIndex = 77
+        Me.Label11.Text = "to"
+        '
+        'fan1
+        '
+        Me.fan1.Location = New System.Drawing.Point(388, 2)
+        Me.fan1.Name = "fan1"
+        Me.fan1.Size = New System.Drawing.Size(44, 20)
+        Me.fan1.TabIndex = 75
+        '
+        'Label17
+        '
+        Me.Label17.AutoSize = True
+        Me.Label17.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label17.ForeColor = System.Drawing.Color.Black
+        Me.Label17.Location = New System.Drawing.Point(359, 5)
+        Me.Label17.Name = "Label17"
+        Me.Label17.Size = New System.Drawing.Size(30, 15)
+        Me.Label17.TabIndex = 74
+        Me.Label17.Text = "Fan:"
+        '
+        'Label18
+        '
+        Me.Label18.AutoSize = True
+        Me.Label18.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label18.ForeColor = System.Drawing.Color.Black
+        Me.Label18.Location = New System.Drawing.Point(431, 5)
+        Me.Label18.Name = "Label18"
+        Me.Label18.Size = New System.Drawing.Size(16, 15)
+        Me.Label18.TabIndex = 76
+        Me.Label18.Text = "%"
+        '
+        'gas1
+        '
+        Me.gas1.Location = New System.Drawing.Point(297, 3)
+        Me.gas1.Name = "gas1"
+        Me.gas1.Size = New System.Drawing.Size(44, 20)
+        Me.gas1.TabIndex = 72
+        '
+        'Label19
+        '
+        Me.Label19.AutoSize = True
+        Me.Label19.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label19.ForeColor = System.Drawing.Color.Black
+        Me.Label19.Location = New System.Drawing.Point(267, 6)
+        Me.Label19.Name = "Label19"
+        Me.Label19.Size = New System.Drawing.Size(32, 15)
+        Me.Label19.TabIndex = 71
+        Me.Label19.Text = "Gas:"
+        '
+        'Label20
+        '
+        Me.Label20.AutoSize = True
+        Me.Label20.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label20.ForeColor = System.Drawing.Color.Black
+        Me.Label20.Location = New System.Drawing.Point(341, 6)
+        Me.Label20.Name = "Label20"
+        Me.Label20.Size = New System.Drawing.Size(16, 15)
+        Me.Label20.TabIndex = 73
+        Me.Label20.Text = "%"
+        '
+        'min1
+        '
+        Me.min1.Location = New System.Drawing.Point(119, 3)
+        Me.min1.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.min1.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.min1.Name = "min1"
+        Me.min1.Size = New System.Drawing.Size(52, 20)
+        Me.min1.TabIndex = 25
+        Me.min1.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'chk1
+        '
+        Me.chk1.AutoSize = True
+        Me.chk1.ForeColor = System.Drawing.Color.Black
+        Me.chk1.Location = New System.Drawing.Point(35, 4)
+        Me.chk1.Name = "chk1"
+        Me.chk1.Size = New System.Drawing.Size(81, 18)
+        Me.chk1.TabIndex = 23
+        Me.chk1.Text = "From/To"
+        Me.chk1.UseVisualStyleBackColor = True
+        '
+        'Label78
+        '
+        Me.Label78.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label78.ForeColor = System.Drawing.Color.Navy
+        Me.Label78.Location = New System.Drawing.Point(0, 4)
+        Me.Label78.Name = "Label78"
+        Me.Label78.Size = New System.Drawing.Size(35, 19)
+        Me.Label78.TabIndex = 98
+        Me.Label78.Text = "1"
+        Me.Label78.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'P5
+        '
+        Me.P5.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.P5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.P5.Controls.Add(Me.max5)
+        Me.P5.Controls.Add(Me.Label32)
+        Me.P5.Controls.Add(Me.fan5)
+        Me.P5.Controls.Add(Me.Label37)
+        Me.P5.Controls.Add(Me.Label39)
+        Me.P5.Controls.Add(Me.gas5)
+        Me.P5.Controls.Add(Me.Label40)
+        Me.P5.Controls.Add(Me.Label41)
+        Me.P5.Controls.Add(Me.min5)
+        Me.P5.Controls.Add(Me.chk5)
+        Me.P5.Controls.Add(Me.Label45)
+        Me.P5.Location = New System.Drawing.Point(3, 127)
+        Me.P5.Name = "P5"
+        Me.P5.Size = New System.Drawing.Size(448, 28)
+        Me.P5.TabIndex = 89
+        '
+        'max5
+        '
+        Me.max5.Location = New System.Drawing.Point(194, 3)
+        Me.max5.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.max5.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.max5.Name = "max5"
+        Me.max5.Size = New System.Drawing.Size(52, 20)
+        Me.max5.TabIndex = 78
+        Me.max5.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'Label32
+        '
+        Me.Label32.AutoSize = True
+        Me.Label32.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label32.ForeColor = System.Drawing.Color.Black
+        Me.Label32.Location = New System.Drawing.Point(174, 6)
+        Me.Label32.Name = "Label32"
+        Me.Label32.Size = New System.Drawing.Size(17, 15)
+        Me.Label32.TabIndex = 77
+        Me.Label32.Text = "to"
+        '
+        'fan5
+        '
+        Me.fan5.Location = New System.Drawing.Point(388, 2)
+        Me.fan5.Name = "fan5"
+        Me.fan5.Size = New System.Drawing.Size(44, 20)
+        Me.fan5.TabIndex = 75
+        '
+        'Label37
+        '
+        Me.Label37.AutoSize = True
+        Me.Label37.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label37.ForeColor = System.Drawing.Color.Black
+        Me.Label37.Location = New System.Drawing.Point(359, 5)
+        Me.Label37.Name = "Label37"
+        Me.Label37.Size = New System.Drawing.Size(30, 15)
+        Me.Label37.TabIndex = 74
+        Me.Label37.Text = "Fan:"
+        '
+        'Label39
+        '
+        Me.Label39.AutoSize = True
+        Me.Label39.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label39.ForeColor = System.Drawing.Color.Black
+        Me.Label39.Location = New System.Drawing.Point(431, 5)
+        Me.Label39.Name = "Label39"
+        Me.Label39.Size = New System.Drawing.Size(16, 15)
+        Me.Label39.TabIndex = 76
+        Me.Label39.Text = "%"
+        '
+        'gas5
+        '
+        Me.gas5.Location = New System.Drawing.Point(296, 3)
+        Me.gas5.Name = "gas5"
+        Me.gas5.Size = New System.Drawing.Size(44, 20)
+        Me.gas5.TabIndex = 72
+        '
+        'Label40
+        '
+        Me.Label40.AutoSize = True
+        Me.Label40.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label40.ForeColor = System.Drawing.Color.Black
+        Me.Label40.Location = New System.Drawing.Point(267, 6)
+        Me.Label40.Name = "Label40"
+        Me.Label40.Size = New System.Drawing.Size(32, 15)
+        Me.Label40.TabIndex = 71
+        Me.Label40.Text = "Gas:"
+        '
+        'Label41
+        '
+        Me.Label41.AutoSize = True
+        Me.Label41.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label41.ForeColor = System.Drawing.Color.Black
+        Me.Label41.Location = New System.Drawing.Point(341, 6)
+        Me.Label41.Name = "Label41"
+        Me.Label41.Size = New System.Drawing.Size(16, 15)
+        Me.Label41.TabIndex = 73
+        Me.Label41.Text = "%"
+        '
+        'min5
+        '
+        Me.min5.Location = New System.Drawing.Point(119, 3)
+        Me.min5.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.min5.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.min5.Name = "min5"
+        Me.min5.Size = New System.Drawing.Size(52, 20)
+        Me.min5.TabIndex = 25
+        Me.min5.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'chk5
+        '
+        Me.chk5.AutoSize = True
+        Me.chk5.ForeColor = System.Drawing.Color.Black
+        Me.chk5.Location = New System.Drawing.Point(34, 4)
+        Me.chk5.Name = "chk5"
+        Me.chk5.Size = New System.Drawing.Size(81, 18)
+        Me.chk5.TabIndex = 23
+        Me.chk5.Text = "From/To"
+        Me.chk5.UseVisualStyleBackColor = True
+        '
+        'Label45
+        '
+        Me.Label45.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label45.ForeColor = System.Drawing.Color.Navy
+        Me.Label45.Location = New System.Drawing.Point(0, 4)
+        Me.Label45.Name = "Label45"
+        Me.Label45.Size = New System.Drawing.Size(35, 19)
+        Me.Label45.TabIndex = 99
+        Me.Label45.Text = "5"
+        Me.Label45.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'P2
+        '
+        Me.P2.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.P2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.P2.Controls.Add(Me.max2)
+        Me.P2.Controls.Add(Me.Label12)
+        Me.P2.Controls.Add(Me.fan2)
+        Me.P2.Controls.Add(Me.Label13)
+        Me.P2.Controls.Add(Me.Label14)
+        Me.P2.Controls.Add(Me.gas2)
+        Me.P2.Controls.Add(Me.Label15)
+        Me.P2.Controls.Add(Me.Label16)
+        Me.P2.Controls.Add(Me.min2)
+        Me.P2.Controls.Add(Me.chk2)
+        Me.P2.Controls.Add(Me.Label42)
+        Me.P2.Location = New System.Drawing.Point(3, 34)
+        Me.P2.Name = "P2"
+        Me.P2.Size = New System.Drawing.Size(448, 28)
+        Me.P2.TabIndex = 33
+        '
+        'max2
+        '
+        Me.max2.Location = New System.Drawing.Point(194, 3)
+        Me.max2.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.max2.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.max2.Name = "max2"
+        Me.max2.Size = New System.Drawing.Size(52, 20)
+        Me.max2.TabIndex = 78
+        Me.max2.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'Label12
+        '
+        Me.Label12.AutoSize = True
+        Me.Label12.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label12.ForeColor = System.Drawing.Color.Black
+        Me.Label12.Location = New System.Drawing.Point(174, 6)
+        Me.Label12.Name = "Label12"
+        Me.Label12.Size = New System.Drawing.Size(17, 15)
+        Me.Label12.TabIndex = 77
+        Me.Label12.Text = "to"
+        '
+        'fan2
+        '
+        Me.fan2.Location = New System.Drawing.Point(388, 2)
+        Me.fan2.Name = "fan2"
+        Me.fan2.Size = New System.Drawing.Size(44, 20)
+        Me.fan2.TabIndex = 75
+        '
+        'Label13
+        '
+        Me.Label13.AutoSize = True
+        Me.Label13.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label13.ForeColor = System.Drawing.Color.Black
+        Me.Label13.Location = New System.Drawing.Point(359, 5)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(30, 15)
+        Me.Label13.TabIndex = 74
+        Me.Label13.Text = "Fan:"
+        '
+        'Label14
+        '
+        Me.Label14.AutoSize = True
+        Me.Label14.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label14.ForeColor = System.Drawing.Color.Black
+        Me.Label14.Location = New System.Drawing.Point(431, 5)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(16, 15)
+        Me.Label14.TabIndex = 76
+        Me.Label14.Text = "%"
+        '
+        'gas2
+        '
+        Me.gas2.Location = New System.Drawing.Point(296, 3)
+        Me.gas2.Name = "gas2"
+        Me.gas2.Size = New System.Drawing.Size(44, 20)
+        Me.gas2.TabIndex = 72
+        '
+        'Label15
+        '
+        Me.Label15.AutoSize = True
+        Me.Label15.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label15.ForeColor = System.Drawing.Color.Black
+        Me.Label15.Location = New System.Drawing.Point(267, 6)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(32, 15)
+        Me.Label15.TabIndex = 71
+        Me.Label15.Text = "Gas:"
+        '
+        'Label16
+        '
+        Me.Label16.AutoSize = True
+        Me.Label16.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label16.ForeColor = System.Drawing.Color.Black
+        Me.Label16.Location = New System.Drawing.Point(341, 6)
+        Me.Label16.Name = "Label16"
+        Me.Label16.Size = New System.Drawing.Size(16, 15)
+        Me.Label16.TabIndex = 73
+        Me.Label16.Text = "%"
+        '
+        'min2
+        '
+        Me.min2.Location = New System.Drawing.Point(119, 3)
+        Me.min2.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.min2.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.min2.Name = "min2"
+        Me.min2.Size = New System.Drawing.Size(52, 20)
+        Me.min2.TabIndex = 25
+        Me.min2.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'chk2
+        '
+        Me.chk2.AutoSize = True
+        Me.chk2.ForeColor = System.Drawing.Color.Black
+        Me.chk2.Location = New System.Drawing.Point(34, 4)
+        Me.chk2.Name = "chk2"
+        Me.chk2.Size = New System.Drawing.Size(81, 18)
+        Me.chk2.TabIndex = 23
+        Me.chk2.Text = "From/To"
+        Me.chk2.UseVisualStyleBackColor = True
+        '
+        'Label42
+        '
+        Me.Label42.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label42.ForeColor = System.Drawing.Color.Navy
+        Me.Label42.Location = New System.Drawing.Point(0, 4)
+        Me.Label42.Name = "Label42"
+        Me.Label42.Size = New System.Drawing.Size(35, 19)
+        Me.Label42.TabIndex = 99
+        Me.Label42.Text = "2"
+        Me.Label42.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'P3
+        '
+        Me.P3.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.P3.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.P3.Controls.Add(Me.max3)
+        Me.P3.Controls.Add(Me.Label21)
+        Me.P3.Controls.Add(Me.fan3)
+        Me.P3.Controls.Add(Me.Label22)
+        Me.P3.Controls.Add(Me.Label23)
+        Me.P3.Controls.Add(Me.gas3)
+        Me.P3.Controls.Add(Me.Label24)
+        Me.P3.Controls.Add(Me.Label25)
+        Me.P3.Controls.Add(Me.min3)
+        Me.P3.Controls.Add(Me.chk3)
+        Me.P3.Controls.Add(Me.Label43)
+        Me.P3.Location = New System.Drawing.Point(3, 65)
+        Me.P3.Name = "P3"
+        Me.P3.Size = New System.Drawing.Size(448, 28)
+        Me.P3.TabIndex = 34
+        '
+        'max3
+        '
+        Me.max3.Location = New System.Drawing.Point(194, 3)
+        Me.max3.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.max3.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.max3.Name = "max3"
+        Me.max3.Size = New System.Drawing.Size(52, 20)
+        Me.max3.TabIndex = 78
+        Me.max3.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'Label21
+        '
+        Me.Label21.AutoSize = True
+        Me.Label21.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label21.ForeColor = System.Drawing.Color.Black
+        Me.Label21.Location = New System.Drawing.Point(174, 6)
+        Me.Label21.Name = "Label21"
+        Me.Label21.Size = New System.Drawing.Size(17, 15)
+        Me.Label21.TabIndex = 77
+        Me.Label21.Text = "to"
+        '
+        'fan3
+        '
+        Me.fan3.Location = New System.Drawing.Point(388, 2)
+        Me.fan3.Name = "fan3"
+        Me.fan3.Size = New System.Drawing.Size(44, 20)
+        Me.fan3.TabIndex = 75
+        '
+        'Label22
+        '
+        Me.Label22.AutoSize = True
+        Me.Label22.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label22.ForeColor = System.Drawing.Color.Black
+        Me.Label22.Location = New System.Drawing.Point(359, 5)
+        Me.Label22.Name = "Label22"
+        Me.Label22.Size = New System.Drawing.Size(30, 15)
+        Me.Label22.TabIndex = 74
+        Me.Label22.Text = "Fan:"
+        '
+        'Label23
+        '
+        Me.Label23.AutoSize = True
+        Me.Label23.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label23.ForeColor = System.Drawing.Color.Black
+        Me.Label23.Location = New System.Drawing.Point(431, 5)
+        Me.Label23.Name = "Label23"
+        Me.Label23.Size = New System.Drawing.Size(16, 15)
+        Me.Label23.TabIndex = 76
+        Me.Label23.Text = "%"
+        '
+        'gas3
+        '
+        Me.gas3.Location = New System.Drawing.Point(296, 3)
+        Me.gas3.Name = "gas3"
+        Me.gas3.Size = New System.Drawing.Size(44, 20)
+        Me.gas3.TabIndex = 72
+        '
+        'Label24
+        '
+        Me.Label24.AutoSize = True
+        Me.Label24.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label24.ForeColor = System.Drawing.Color.Black
+        Me.Label24.Location = New System.Drawing.Point(267, 6)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(32, 15)
+        Me.Label24.TabIndex = 71
+        Me.Label24.Text = "Gas:"
+        '
+        'Label25
+        '
+        Me.Label25.AutoSize = True
+        Me.Label25.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label25.ForeColor = System.Drawing.Color.Black
+        Me.Label25.Location = New System.Drawing.Point(341, 6)
+        Me.Label25.Name = "Label25"
+        Me.Label25.Size = New System.Drawing.Size(16, 15)
+        Me.Label25.TabIndex = 73
+        Me.Label25.Text = "%"
+        '
+        'min3
+        '
+        Me.min3.Location = New System.Drawing.Point(119, 3)
+        Me.min3.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.min3.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.min3.Name = "min3"
+        Me.min3.Size = New System.Drawing.Size(52, 20)
+        Me.min3.TabIndex = 25
+        Me.min3.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'chk3
+        '
+        Me.chk3.AutoSize = True
+        Me.chk3.ForeColor = System.Drawing.Color.Black
+        Me.chk3.Location = New System.Drawing.Point(34, 4)
+        Me.chk3.Name = "chk3"
+        Me.chk3.Size = New System.Drawing.Size(81, 18)
+        Me.chk3.TabIndex = 23
+        Me.chk3.Text = "From/To"
+        Me.chk3.UseVisualStyleBackColor = True
+        '
+        'Label43
+        '
+        Me.Label43.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label43.ForeColor = System.Drawing.Color.Navy
+        Me.Label43.Location = New System.Drawing.Point(0, 4)
+        Me.Label43.Name = "Label43"
+        Me.Label43.Size = New System.Drawing.Size(35, 19)
+        Me.Label43.TabIndex = 99
+        Me.Label43.Text = "3"
+        Me.Label43.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'P4
+        '
+        Me.P4.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.P4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.P4.Controls.Add(Me.max4)
+        Me.P4.Controls.Add(Me.Label26)
+        Me.P4.Controls.Add(Me.fan4)
+        Me.P4.Controls.Add(Me.Label27)
+        Me.P4.Controls.Add(Me.Label28)
+        Me.P4.Controls.Add(Me.gas4)
+        Me.P4.Controls.Add(Me.Label29)
+        Me.P4.Controls.Add(Me.Label30)
+        Me.P4.Controls.Add(Me.min4)
+        Me.P4.Controls.Add(Me.chk4)
+        Me.P4.Controls.Add(Me.Label44)
+        Me.P4.Location = New System.Drawing.Point(3, 96)
+        Me.P4.Name = "P4"
+        Me.P4.Size = New System.Drawing.Size(448, 28)
+        Me.P4.TabIndex = 35
+        '
+        'max4
+        '
+        Me.max4.Location = New System.Drawing.Point(194, 3)
+        Me.max4.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.max4.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.max4.Name = "max4"
+        Me.max4.Size = New System.Drawing.Size(52, 20)
+        Me.max4.TabIndex = 78
+        Me.max4.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'Label26
+        '
+        Me.Label26.AutoSize = True
+        Me.Label26.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label26.ForeColor = System.Drawing.Color.Black
+        Me.Label26.Location = New System.Drawing.Point(174, 6)
+        Me.Label26.Name = "Label26"
+        Me.Label26.Size = New System.Drawing.Size(17, 15)
+        Me.Label26.TabIndex = 77
+        Me.Label26.Text = "to"
+        '
+        'fan4
+        '
+        Me.fan4.Location = New System.Drawing.Point(388, 2)
+        Me.fan4.Name = "fan4"
+        Me.fan4.Size = New System.Drawing.Size(44, 20)
+        Me.fan4.TabIndex = 75
+        '
+        'Label27
+        '
+        Me.Label27.AutoSize = True
+        Me.Label27.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label27.ForeColor = System.Drawing.Color.Black
+        Me.Label27.Location = New System.Drawing.Point(359, 5)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(30, 15)
+        Me.Label27.TabIndex = 74
+        Me.Label27.Text = "Fan:"
+        '
+        'Label28
+        '
+        Me.Label28.AutoSize = True
+        Me.Label28.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label28.ForeColor = System.Drawing.Color.Black
+        Me.Label28.Location = New System.Drawing.Point(431, 5)
+        Me.Label28.Name = "Label28"
+        Me.Label28.Size = New System.Drawing.Size(16, 15)
+        Me.Label28.TabIndex = 76
+        Me.Label28.Text = "%"
+        '
+        'gas4
+        '
+        Me.gas4.Location = New System.Drawing.Point(296, 3)
+        Me.gas4.Name = "gas4"
+        Me.gas4.Size = New System.Drawing.Size(44, 20)
+        Me.gas4.TabIndex = 72
+        '
+        'Label29
+        '
+        Me.Label29.AutoSize = True
+        Me.Label29.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label29.ForeColor = System.Drawing.Color.Black
+        Me.Label29.Location = New System.Drawing.Point(267, 6)
+        Me.Label29.Name = "Label29"
+        Me.Label29.Size = New System.Drawing.Size(32, 15)
+        Me.Label29.TabIndex = 71
+        Me.Label29.Text = "Gas:"
+        '
+        'Label30
+        '
+        Me.Label30.AutoSize = True
+        Me.Label30.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label30.ForeColor = System.Drawing.Color.Black
+        Me.Label30.Location = New System.Drawing.Point(341, 6)
+        Me.Label30.Name = "Label30"
+        Me.Label30.Size = New System.Drawing.Size(16, 15)
+        Me.Label30.TabIndex = 73
+        Me.Label30.Text = "%"
+        '
+        'min4
+        '
+        Me.min4.Location = New System.Drawing.Point(119, 3)
+        Me.min4.Maximum = New Decimal(New Integer() {400, 0, 0, 0})
+        Me.min4.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.min4.Name = "min4"
+        Me.min4.Size = New System.Drawing.Size(52, 20)
+        Me.min4.TabIndex = 25
+        Me.min4.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        '
+        'chk4
+        '
+        Me.chk4.AutoSize = True
+        Me.chk4.ForeColor = System.Drawing.Color.Black
+        Me.chk4.Location = New System.Drawing.Point(34, 4)
+        Me.chk4.Name = "chk4"
+        Me.chk4.Size = New System.Drawing.Size(81, 18)
+        Me.chk4.TabIndex = 23
+        Me.chk4.Text = "From/To"
+        Me.chk4.UseVisualStyleBackColor = True
+        '
+        'Label44
+        '
+        Me.Label44.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label44.ForeColor = System.Drawing.Color.Navy
+        Me.Label44.Location = New System.Drawing.Point(0, 3)
+        Me.Label44.Name = "Label44"
+        Me.Label44.Size = New System.Drawing.Size(35, 19)
+        Me.Label44.TabIndex = 99
+        Me.Label44.Text = "4"
+        Me.Label44.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'Panel1
+        '
+        Me.Panel1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.Panel1.Location = New System.Drawing.Point(9, 424)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(27, 23)
+        Me.Panel1.TabIndex = 93
+        '
+        'Label1
+        '
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(36, 428)
+        Me.Label1.Name = "Label1"
+        Me.Label1.Size = New System.Drawing.Size(107, 14)
+        Me.Label1.TabIndex = 94
+        Me.Label1.Text = "Temp. Correction"
+        '
+        'Label36
+        '
+        Me.Label36.AutoSize = True
+        Me.Label36.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label36.ForeColor = System.Drawing.Color.Black
+        Me.Label36.Location = New System.Drawing.Point(245, 78)
+        Me.Label36.Name = "Label36"
+        Me.Label36.Size = New System.Drawing.Size(55, 14)
+        Me.Label36.TabIndex = 100
+        Me.Label36.Text = "seconds."
+        '
+        'numDelay
+        '
+        Me.numDelay.Location = New System.Drawing.Point(193, 75)
+        Me.numDelay.Maximum = New Decimal(New Integer() {600, 0, 0, 0})
+        Me.numDelay.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.numDelay.Name = "numDelay"
+        Me.numDelay.Size = New System.Drawing.Size(52, 20)
+        Me.numDelay.TabIndex = 99
+        Me.numDelay.Value = New Decimal(New Integer() {30, 0, 0, 0})
+        '
+        'Label35
+        '
+        Me.Label35.AutoSize = True
+        Me.Label35.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label35.ForeColor = System.Drawing.Color.Maroon
+        Me.Label35.Location = New System.Drawing.Point(14, 78)
+        Me.Label35.Name = "Label35"
+        Me.Label35.Size = New System.Drawing.Size(177, 14)
+        Me.Label35.TabIndex = 98
+        Me.Label35.Text = "Wait how many seconds before,"
+        '
+        'chkEnableTemp
+        '
+        Me.chkEnableTemp.AutoSize = True
+        Me.chkEnableTemp.ForeColor = System.Drawing.Color.Black
+        Me.chkEnableTemp.Location = New System.Drawing.Point(17, 52)
+        Me.chkEnableTemp.Name = "chkEnableTemp"
+        Me.chkEnableTemp.Size = New System.Drawing.Size(179, 18)
+        Me.chkEnableTemp.TabIndex = 97
+        Me.chkEnableTemp.Text = "Enable Auto Temperature."
+        Me.chkEnableTemp.UseVisualStyleBackColor = True
+        '
+        'Label10
+        '
+        Me.Label10.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label10.ForeColor = System.Drawing.Color.DimGray
+        Me.Label10.Location = New System.Drawing.Point(12, 18)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(425, 31)
+        Me.Label10.TabIndex = 96
+        Me.Label10.Text = resources.GetString("Label10.Text")
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label9.ForeColor = System.Drawing.Color.Navy
+        Me.Label9.Location = New System.Drawing.Point(14, 4)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(123, 15)
+        Me.Label9.TabIndex = 95
+        Me.Label9.Text = "Temp. Rule Criterias"
+        '
+        'cmdUpdate
+        '
+        Me.cmdUpdate.BackColor = System.Drawing.Color.White
+        Me.cmdUpdate.ButtonTheme = CButton.CButton.Themes.practice
+        Me.cmdUpdate.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdUpdate.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.cmdUpdate.Location = New System.Drawing.Point(279, 422)
+        Me.cmdUpdate.Name = "cmdUpdate"
+        Me.cmdUpdate.Size = New System.Drawing.Size(86, 29)
+        Me.cmdUpdate.TabIndex = 92
+        Me.cmdUpdate.Text = "UPDATE"
+        Me.cmdUpdate.ThemeColor = System.Drawing.Color.FromArgb(CType(CType(18, Byte), Integer), CType(CType(60, Byte), Integer), CType(CType(146, Byte), Integer))
+        '
+        'cmdClose
+        '
+        Me.cmdClose.BackColor = System.Drawing.Color.White
+        Me.cmdClose.ButtonTheme = CButton.CButton.Themes.practice
+        Me.cmdClose.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdClose.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+        Me.cmdClose.Location = New System.Drawing.Point(371, 422)
+        Me.cmdClose.Name = "cmdClose"
+        Me.cmdClose.Size = New System.Drawing.Size(86, 29)
+        Me.cmdClose.TabIndex = 91
+        Me.cmdClose.Text = "CLOSE"
+        Me.cmdClose.ThemeColor = System.Drawing.Color.FromArgb(CType(CType(18, Byte), Integer), CType(CType(60, Byte), Integer), CType(CType(146, Byte), Integer))
+        '
+        'frmTempSett
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 14.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.White
+        Me.ClientSize = New System.Drawing.Size(463, 456)
+        Me.Controls.Add(Me.Label36)
+        Me.Controls.Add(Me.numDelay)
+        Me.Controls.Add(Me.Label35)
+        Me.Controls.Add(Me.chkEnableTemp)
+        Me.Controls.Add(Me.Label10)
+        Me.Controls.Add(Me.Label9)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.Panel1)
+        Me.Controls.Add(Me.PRules2)
+        Me.Controls.Add(Me.PRules1)
+        Me.Controls.Add(Me.cmdUpdate)
+        Me.Controls.Add(Me.cmdClose)
+        Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.MaximumSize = New System.Drawing.Size(479, 495)
+        Me.Name = "frmTempSett"
+        Me.Text = "Control Rule Settings"
+        Me.TopMost = True
+        Me.PRules2.ResumeLayout(False)
+        Me.P6.ResumeLayout(False)
+        Me.P6.PerformLayout()
+        CType(Me.max6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.fan6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gas6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.min6, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.P10.ResumeLayout(False)
+        Me.P10.PerformLayout()
+        CType(Me.max10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.fan10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gas10, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.min10, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.P7.ResumeLayout(False)
+        Me.P7.PerformLayout()
+        CType(Me.max7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.fan7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gas7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.min7, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.P8.ResumeLayout(False)
+        Me.P8.PerformLayout()
+        CType(Me.max8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.fan8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gas8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.min8, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.P9.ResumeLayout(False)
+        Me.P9.PerformLayout()
+        CType(Me.max9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.fan9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gas9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.min9, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PRules1.ResumeLayout(False)
+        Me.P1.ResumeLayout(False)
+        Me.P1.PerformLayout()
+        CType(Me.max1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.fan1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gas1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.min1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.P5.ResumeLayout(False)
+        Me.P5.PerformLayout()
+        CType(Me.max5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.fan5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gas5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.min5, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.P2.ResumeLayout(False)
+        Me.P2.PerformLayout()
+        CType(Me.max2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.fan2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gas2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.min2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.P3.ResumeLayout(False)
+        Me.P3.PerformLayout()
+        CType(Me.max3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.fan3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gas3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.min3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.P4.ResumeLayout(False)
+        Me.P4.PerformLayout()
+        CType(Me.max4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.fan4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.gas4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.min4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.numDelay, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+End Class
