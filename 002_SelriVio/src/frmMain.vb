@@ -84,7 +84,7 @@ Public Class frmMain
             End If
         End If
         HTTP.DownloadURLitems.Clear()
-        Dim strr As New StreamReader(BootLoader & "temp.ini")
+        Dim strr As New StreamReader(Application.StartupPath & "\temp.ini")
 
 
         Dim arrayline As String()
@@ -93,8 +93,8 @@ Public Class frmMain
         strr.Dispose()
         LastFirmVercode = CDbl(arrayline(0))
         Application.DoEvents()
-        If File.Exists(BootLoader & "temp.ini") Then
-            File.Delete(BootLoader & "temp.ini")
+        If File.Exists(Application.StartupPath & "\temp.ini") Then
+            File.Delete(Application.StartupPath & "\temp.ini")
         End If
         If LastFirmVercode = PrevFirmVercode Then
             lblResponse.Text = "Already UptoDate!"

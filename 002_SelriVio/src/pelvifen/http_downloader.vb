@@ -152,6 +152,7 @@ Public Class http_downloader
                 BytesDownloaded = 0
 
                 FileWrite.Close()
+                HttpResponse.Close()
 
 
             Catch ex As Exception

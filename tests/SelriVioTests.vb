@@ -1,0 +1,95 @@
+Imports System.Text
+Imports SelriVio
+
+''' <summary>The firmware updater's jobs, run through its main form as the program starts it.</summary>
+<Collection("Forms")>
+Public Class SelriVioTests
+    Implements IDisposable
+
+    Private ReadOnly Dir As String = Application.StartupPath
+    Private ReadOnly Server As New FileServer
+
+    Public Sub New()
+        Directory.CreateDirectory(Path.Combine(Dir, "temp"))
+        File.Delete(Path.Combine(Dir, "FlexUpd.exe"))
+    End Sub
+
+    Private Sub WriteIni(url1 As String, url2 As String, version As String)
+        File.WriteAllText(Path.Combine(Dir, "FlexUpd.exe.ini"), url1 & vbCr & url2 & vbCr & version)
+    End Sub
+
+    Private Sub Serve(tempIni As String, ParamArray files As String())
+        Server.Files("temp.ini") = Encoding.ASCII.GetBytes(tempIni)
+        For Each f In files
+            Server.Files(f) = Encoding.ASCII.GetBytes("image of " & f)
+        Next
+    End Sub
+
+    ''' <summary>Starts the program's main form and returns its status line when the check ends.</summary>
+    Private Function RunCheck(answers As Dialogs) As String
+        Dim f = SelriVio.My.MyProject.Forms.frmMain
+        Using answers
+            f.Show()
+        End Using
+        Dim result = f.lblResponse.Text
+        f.tmrSplash.Enabled = False
+        f.Dispose()
+        Return result
+    End Function
+
+    <Fact>
+    Public Sub SameVersionIsAlreadyUpToDate()
+        WriteIni(Server.Url, Server.Url, "1.4")
+        Serve("1.4*notes*fw.bin")
+        Assert.Equal("Already UptoDate!", RunCheck(New Dialogs()))
+    End Sub
+
+    <Fact>
+    Public Sub BothAddressesFailingIsAConnectionError()
+        WriteIni("http://127.0.0.1:1/", "http://127.0.0.1:1/", "1.3")
+        Assert.Equal("Connection Error 1404.. Try again later!", RunCheck(New Dialogs()))
+    End Sub
+
+    <Fact>
+    Public Sub FallsBackToTheSecondAddressAndDownloadsANewerFirmware()
+        WriteIni("http://127.0.0.1:1/", Server.Url, "1.3")
+        Serve("1.4*notes*fw.bin*fw2.hex", "fw.bin", "fw2.hex")
+        File.Delete(Path.Combine(Dir, "fw.bin"))
+        Dim answers As New Dialogs("Yes")
+        Assert.Equal("Update Completed! restarting please wait!.", RunCheck(answers))
+        Assert.Equal("image of fw.bin", File.ReadAllText(Path.Combine(Dir, "fw.bin")))
+        Assert.True(File.Exists(Path.Combine(Dir, "fw2.hex")))
+    End Sub
+
+    <Fact>
+    Public Sub CancelDuringTheCheck()
+        WriteIni(Server.Url, Server.Url, "1.3")
+        Serve("1.4*notes*" & New String("x"c, 200000))
+        Server.ChunkDelayMs = 20
+        Dim f = SelriVio.My.MyProject.Forms.frmMain
+        Dim clicker As New Timer With {.Interval = 300}
+        AddHandler clicker.Tick, Sub()
+                                     clicker.Stop()
+                                     f.cmdCancel.PerformClick()
+                                 End Sub
+        clicker.Start()
+        Assert.Equal("Connection Cancelled!", RunCheck(New Dialogs()))
+    End Sub
+
+    <Fact>
+    Public Sub AcceptingTheEulaStoresTheFlagAndGoesOnToTheCheck()
+        File.WriteAllText(Path.Combine(Dir, "FlexUpd.exe"), String.Join(vbCr, Enumerable.Repeat("#", 19)) & vbCr & "1" & vbCr & "#")
+        WriteIni(Server.Url, Server.Url, "1.4")
+        Serve("1.4*notes")
+        Dim answers As New Dialogs("frmEULA.cmdYes", "OK", "OK")
+        Assert.Equal("Already UptoDate!", RunCheck(answers))
+        Assert.Contains(answers.Messages, Function(m) m.StartsWith("Error - Unable to install driver properly"))
+        Assert.DoesNotContain(vbCr, File.ReadAllText(Path.Combine(Dir, "FlexUpd.exe")))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Server.Dispose()
+        File.Delete(Path.Combine(Dir, "FlexUpd.exe"))
+        File.Delete(Path.Combine(Dir, "FlexUpd.exe.ini"))
+    End Sub
+End Class
