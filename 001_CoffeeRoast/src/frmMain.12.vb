@@ -17,20 +17,20 @@ Partial Public Class frmMain
 
         ' The caption of cmdStart holds the roast state: the start caption begins a roast, 41350
         ' stops it, and 1790 ends the cool-down that a stop can leave running.
-        If cmdStart.Text = EncodedStrings.Get(40160) Then
+        If cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40160) Then
 
-            cmd1stCrack.Text = EncodedStrings.Get(40138)
-            cmd2ndCrack.Text = EncodedStrings.Get(40090)
+            cmd1stCrack.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40138)
+            cmd2ndCrack.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40090)
 
-            lblDevTimeCrack1.Text = EncodedStrings.Get(1916)
-            lblDevTimeCrack2.Text = EncodedStrings.Get(1916)
-            lblDevTimeRoast1.Text = EncodedStrings.Get(1916)
-            lblDevTimeRoast2.Text = EncodedStrings.Get(1916)
+            lblDevTimeCrack1.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1916)
+            lblDevTimeCrack2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1916)
+            lblDevTimeRoast1.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1916)
+            lblDevTimeRoast2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1916)
 
             RoastSeconds = 0
             RoastTicks = 0
-            Graph.Series(EncodedStrings.Get(17482)).Points.Clear()
-            GraphP.Series(EncodedStrings.Get(17482)).Points.Clear()
+            Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(17482)).Points.Clear()
+            GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(17482)).Points.Clear()
             HasCracked1 = False
             HasCracked2 = False
 
@@ -40,7 +40,7 @@ Partial Public Class frmMain
             If CurrAutoProf <> 0 Then
                 AutoTomanual = False
                 Currstate = ChipProp.StartingAutoRun
-                ConfigTimeOut(EncodedStrings.Get(40838) & Func.PadInteger(CurrAutoProf) & EncodedStrings.Get(3994))
+                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40838) & Func.PadInteger(CurrAutoProf) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                 SendData(CommandSent)
             ElseIf Homebrew = True Then
                 Dim x As New frmHomeBrew
@@ -57,9 +57,9 @@ Partial Public Class frmMain
                     x.tbGas.Value = DefGas
                     x.tbFan.Value = DefFan
                     x.tbDSP.Value = DefDSpeed
-                    x.lblGasFlow.Text = DefGas & EncodedStrings.Get(1338)
-                    x.lblFanFlow.Text = DefFan & EncodedStrings.Get(1338)
-                    x.lblDSP.Text = DefDSpeed & EncodedStrings.Get(1338)
+                    x.lblGasFlow.Text = DefGas & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1338)
+                    x.lblFanFlow.Text = DefFan & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1338)
+                    x.lblDSP.Text = DefDSpeed & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1338)
                     x.ShowDialog()
 
 
@@ -98,14 +98,14 @@ Partial Public Class frmMain
                 ' Only load temperatures from 35 to 270 inclusive are accepted; 34 or 271 shows
                 ' the warning and starts nothing.
                 If x.HomeLoad > 270 Or x.HomeLoad < 35 Then
-                    MsgBox(EncodedStrings.Get(46886), MsgBoxStyle.Exclamation, EncodedStrings.Get(46994))
+                    MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46886), MsgBoxStyle.Exclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46994))
                     Exit Sub
                 End If
 
                 ' When the machine is not at the main menu, one command is sent and 500 ms pass
                 ' before the start command.
                 If ChipState <> ChipProp.MainMenu Then
-                    SendData(EncodedStrings.Get(21552))
+                    SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                     Thread.Sleep(500)
                 End If
 
@@ -118,14 +118,14 @@ Partial Public Class frmMain
                 End If
 
                 Currstate = ChipProp.StartingManualRoast
-                ConfigTimeOut(EncodedStrings.Get(42554))
+                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42554))
                 SendData(CommandSent)
                 Thread.Sleep(500)
                 x.Dispose()
 
             Else
                 If ChipState <> ChipProp.MainMenu Then
-                    SendData(EncodedStrings.Get(21552))
+                    SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                     Thread.Sleep(500)
                 End If
 
@@ -138,9 +138,9 @@ Partial Public Class frmMain
                     NexuX = CurrLoadTemp
                 End If
 
-                If MsgBox(EncodedStrings.Get(47056) & Func.Deg(NexuX, True, False, 2, False), MsgBoxStyle.YesNo + MsgBoxStyle.Question, EncodedStrings.Get(24654)) = MsgBoxResult.Yes Then
+                If MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(47056) & Func.Deg(NexuX, True, False, 2, False), MsgBoxStyle.YesNo + MsgBoxStyle.Question, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(24654)) = MsgBoxResult.Yes Then
                     Currstate = ChipProp.StartingManualRoast
-                    ConfigTimeOut(EncodedStrings.Get(42554))
+                    ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42554))
                     SendData(CommandSent)
                     PauseR = True
                 Else
@@ -152,7 +152,7 @@ Partial Public Class frmMain
             ' Reached only when one of the three start paths has sent its start command.
             PrepareRoast()
             ResetGraph(False, False)
-            cmdStart.Text = EncodedStrings.Get(41350)
+            cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41350)
 
 
             cmdProfiles.Enabled = False
@@ -165,9 +165,9 @@ Partial Public Class frmMain
             ' to allow stopping and marking the crack.
             cmdStart.Enabled = True
             cmd1stCrack.Enabled = True
-            lblStatus2.Text = EncodedStrings.Get(47278)
+            lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(47278)
             Me.Refresh()
-        ElseIf cmdStart.Text = EncodedStrings.Get(41350) Then
+        ElseIf cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41350) Then
             PauseR = False
 
             frmTempSett.Close()
@@ -179,14 +179,14 @@ Partial Public Class frmMain
             If Not isPhantom Then
                 ' Without the phantom flag, stopping needs the operator's confirmation; No leaves
                 ' the roast running.
-                If MsgBox(EncodedStrings.Get(47322), MsgBoxStyle.YesNo + MsgBoxStyle.Question, EncodedStrings.Get(47434)) = MsgBoxResult.No Then GoTo exitg
+                If MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(47322), MsgBoxStyle.YesNo + MsgBoxStyle.Question, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(47434)) = MsgBoxResult.No Then GoTo exitg
             End If
 
             DefaultGasFan()
             cmd1stCrack.Enabled = False
             cmd2ndCrack.Enabled = False
-            cmd1stCrack.Text = EncodedStrings.Get(40138)
-            cmd2ndCrack.Text = EncodedStrings.Get(40090)
+            cmd1stCrack.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40138)
+            cmd2ndCrack.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40090)
 
             If Currstate = ChipProp.ManualRoast Then
 
@@ -212,7 +212,7 @@ Partial Public Class frmMain
                     If T.Choice = 1 Then
                         Currstate = ChipProp.Waiting
 
-                        ConfigTimeOut(EncodedStrings.Get(47458))
+                        ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(47458))
                         SendData(CommandSent)
                         Roasting = False
                         If Not isPhantom Then
@@ -230,11 +230,11 @@ Partial Public Class frmMain
                         Currstate = ChipProp.Waiting
                         Roasting = False
                         KillRoast = True
-                        ConfigTimeOut(EncodedStrings.Get(21552))
+                        ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                         SendData(CommandSent)
                     End If
 
-                    If MsgBox(EncodedStrings.Get(47466) & Func.IntToLetter(CurrProfile) & EncodedStrings.Get(47638), MsgBoxStyle.YesNo + MsgBoxStyle.Question, EncodedStrings.Get(40036)) _
+                    If MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(47466) & Func.IntToLetter(CurrProfile) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(47638), MsgBoxStyle.YesNo + MsgBoxStyle.Question, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40036)) _
                     = MsgBoxResult.Yes Then
                         SaveProfileSettings()
                     End If
@@ -243,7 +243,7 @@ Partial Public Class frmMain
                     cmdEditProfile.Enabled = True
                     Currstate = ChipProp.Waiting
                     Roasting = False
-                    ConfigTimeOut(EncodedStrings.Get(21552))
+                    ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                     SendData(CommandSent)
                 Else
 
@@ -251,21 +251,21 @@ Partial Public Class frmMain
                     Currstate = ChipProp.Waiting
                     Roasting = False
                     KillRoast = True
-                    ConfigTimeOut(EncodedStrings.Get(21552))
+                    ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                     SendData(CommandSent)
-                    If MsgBox(EncodedStrings.Get(47646) & Func.IntToLetter(CurrProfile) & EncodedStrings.Get(47638), MsgBoxStyle.YesNo + MsgBoxStyle.Question, EncodedStrings.Get(40036)) = MsgBoxResult.Yes Then
+                    If MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(47646) & Func.IntToLetter(CurrProfile) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(47638), MsgBoxStyle.YesNo + MsgBoxStyle.Question, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40036)) = MsgBoxResult.Yes Then
                         SaveProfileSettings()
                     End If
                 End If
             ElseIf Currstate = ChipProp.AutoRun Then
 
                 Currstate = ChipProp.Waiting
-                ConfigTimeOut(EncodedStrings.Get(21552))
+                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                 SendData(CommandSent)
 
 
                 ' Yes drops the auto profile so the next start uses manual temperature control.
-                If MsgBox(EncodedStrings.Get(47824), MsgBoxStyle.YesNo + MsgBoxStyle.Question, EncodedStrings.Get(48034)) = MsgBoxResult.Yes Then
+                If MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(47824), MsgBoxStyle.YesNo + MsgBoxStyle.Question, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48034)) = MsgBoxResult.Yes Then
 
 
                     CurrAutoProf = 0
@@ -275,22 +275,22 @@ Partial Public Class frmMain
                     SetupTempControl()
                 End If
             ElseIf Currstate = ChipProp.HybridMode Then
-                MsgBox(EncodedStrings.Get(48064) & Func.IntToLetter(CurrProfile) & EncodedStrings.Get(48136), MsgBoxStyle.Information, EncodedStrings.Get(48244))
+                MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48064) & Func.IntToLetter(CurrProfile) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48136), MsgBoxStyle.Information, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48244))
                 Roasting = False
                 Currstate = ChipProp.Waiting
                 SetRoastControls(False)
                 cmdStart.Enabled = True
                 cmdEditProfile.Enabled = True
-                ConfigTimeOut(EncodedStrings.Get(21552))
+                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                 SendData(CommandSent)
             ElseIf Currstate = ChipProp.AutoPreHeat Or Currstate = ChipProp.ManualPreHeat Then
                 Currstate = ChipProp.Waiting
-                ConfigTimeOut(EncodedStrings.Get(21552))
+                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                 SendData(CommandSent)
             Else
                 SetRoastControls(False)
                 cmdStart.Enabled = True
-                ConfigTimeOut(EncodedStrings.Get(21552))
+                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                 SendData(CommandSent)
             End If
 
@@ -299,30 +299,30 @@ Partial Public Class frmMain
             ' ended through the 1790 caption.
             If IsStopping = False Then
                 Currstate = ChipProp.Waiting
-                lblStatus2.Text = EncodedStrings.Get(48288)
+                lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48288)
                 CurrDumpTemp = lblBeanTemp.Text
                 cmdProfiles.Enabled = True
                 cmdSettings.Enabled = True
 
                 cmdMyAcount.Enabled = True
-                cmdStart.Text = EncodedStrings.Get(40160)
+                cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40160)
                 ModeControl().Enabled = True
             Else
                 Currstate = ChipProp.Waiting
-                lblStatus2.Text = EncodedStrings.Get(48320)
+                lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48320)
                 CurrDumpTemp = lblBeanTemp.Text
                 cmdProfiles.Enabled = False
                 cmdSettings.Enabled = False
 
                 cmdMyAcount.Enabled = False
-                cmdStart.Text = EncodedStrings.Get(1790)
+                cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1790)
                 ModeControl().Enabled = True
             End If
 
-        ElseIf cmdStart.Text = EncodedStrings.Get(1790) Then
+        ElseIf cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1790) Then
             ' Only Yes sets ForceStop and sends a command; No just restores the start caption and
             ' buttons and sends nothing.
-            If MsgBox(EncodedStrings.Get(48392), MsgBoxStyle.YesNo + MsgBoxStyle.Question, EncodedStrings.Get(48694)) = MsgBoxResult.Yes Then
+            If MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48392), MsgBoxStyle.YesNo + MsgBoxStyle.Question, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48694)) = MsgBoxResult.Yes Then
                 CoolDownActive = False
                 CoolDownPending = False
                 cmdSettings.Enabled = True
@@ -330,20 +330,20 @@ Partial Public Class frmMain
 
                 cmdMyAcount.Enabled = True
                 Currstate = ChipProp.Waiting
-                lblStatus2.Text = EncodedStrings.Get(48752)
+                lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48752)
                 ForceStop = True
 
 
-                ConfigTimeOut(EncodedStrings.Get(48788))
+                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48788))
                 SendData(CommandSent)
                 cmdProfiles.Enabled = True
                 cmdSettings.Enabled = True
 
                 cmdMyAcount.Enabled = True
-                cmdStart.Text = EncodedStrings.Get(40160)
+                cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40160)
                 ModeControl().Enabled = True
             Else
-                cmdStart.Text = EncodedStrings.Get(40160)
+                cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40160)
                 cmdProfiles.Enabled = True
                 cmdSettings.Enabled = True
 
@@ -390,7 +390,7 @@ exitg:
             SetupTempControl()
 
         Else
-            MsgBox(EncodedStrings.Get(48796), MsgBoxStyle.Exclamation, EncodedStrings.Get(48950))
+            MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48796), MsgBoxStyle.Exclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48950))
         End If
     End Sub
 End Class

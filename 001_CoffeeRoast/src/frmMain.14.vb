@@ -27,19 +27,19 @@ Partial Public Class frmMain
                     ' Either condition alone stops the rules for this pass. RuleChangeInt is left
                     ' as it was, so the next rule entered is compared against the last rule shown.
                     If Roasting = False Or ControlReady = False Then
-                        lblTempcontrol.Text = LNG.CLng(15696)
+                        lblTempcontrol.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15696)
                         RunningRule = False
                         Exit Sub
                     End If
 
                     'Roasting so run temp rules
                     Dim tmp As Integer = BeanTempval
-                    Dim strTmpRule = LNG.CLng(782) & " : " & LNG.Group(9) & " : "
+                    Dim strTmpRule = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(782) & " : " & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9) & " : "
                     Dim modified As Boolean = False
                     ' A pause shows the same message as not roasting and also clears RunningRule.
                     ' It is checked before any rule can send a command.
                     If PauseTemp = True Then
-                        lblTempcontrol.Text = LNG.CLng(15696)
+                        lblTempcontrol.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15696)
                         RunningRule = False
                         Exit Sub
                     End If
@@ -50,7 +50,7 @@ Partial Public Class frmMain
                     lblTempcontrol.Text = ""
                     modified = False
 
-                    lblTempcontrol.Text = LNG.CLng(15664)
+                    lblTempcontrol.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15664)
                     'Rule 1
                     If Use1 = 1 Then
                         ' Min is inclusive and Max is exclusive. With Min 150 and Max 180, 150
@@ -65,7 +65,7 @@ Partial Public Class frmMain
                                 PlayNotice()
                                 RuleChangeInt = 1
                             End If
-                            lblTempcontrol.Text = strTmpRule & LNG.CLng(9743) & Deg(Min1.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max1.ToString, True, , 2)
+                            lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9743) & Deg(Min1.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max1.ToString, True, , 2)
                             modified = True
 
 
@@ -84,7 +84,7 @@ Partial Public Class frmMain
                                 ' level in AutoFanval with DoFanAftergas set. The Homebrew path
                                 ' sets both sliders directly.
                                 If Homebrew = False Then
-                                    ConfigTimeOut(LNG.CLng(11288) & PadInteger(Gas1) & LNG.CLng(3994))
+                                    ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas1) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                     SendData(CommandSent)
                                 Else
                                     tbGas.Value = Gas1
@@ -105,7 +105,7 @@ Partial Public Class frmMain
                                 PlayNotice()
                                 RuleChangeInt = 2
                             End If
-                            lblTempcontrol.Text = strTmpRule & LNG.CLng(9938) & Deg(Min2.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max2.ToString, True, , 2)
+                            lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9938) & Deg(Min2.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max2.ToString, True, , 2)
                             modified = True
 
                             AutoFanval = Fan2
@@ -114,7 +114,7 @@ Partial Public Class frmMain
                                 AutoFanval = Fan2
                                 DoFanAftergas = True
                                 If Homebrew = False Then
-                                    SendData(LNG.CLng(11288) & PadInteger(Gas2) & LNG.CLng(3994))
+                                    SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 Else
                                     tbGas.Value = Gas2
                                     tbFan.Value = Fan2
@@ -131,7 +131,7 @@ Partial Public Class frmMain
                                 PlayNotice()
                                 RuleChangeInt = 3
                             End If
-                            lblTempcontrol.Text = strTmpRule & LNG.CLng(9948) & Deg(Min3.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max3.ToString, True, , 2)
+                            lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9948) & Deg(Min3.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max3.ToString, True, , 2)
                             modified = True
 
                             AutoFanval = Fan3
@@ -140,7 +140,7 @@ Partial Public Class frmMain
                                 AutoFanval = Fan3
                                 DoFanAftergas = True
                                 If Homebrew = False Then
-                                    SendData(LNG.CLng(11288) & PadInteger(Gas3) & LNG.CLng(3994))
+                                    SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas3) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 Else
                                     tbGas.Value = Gas3
                                     tbFan.Value = Fan3
@@ -158,7 +158,7 @@ Partial Public Class frmMain
                                 PlayNotice()
                                 RuleChangeInt = 4
                             End If
-                            lblTempcontrol.Text = strTmpRule & LNG.CLng(9958) & Deg(Min4.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max4.ToString, True, , 2)
+                            lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9958) & Deg(Min4.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max4.ToString, True, , 2)
                             modified = True
                             AutoFanval = Fan4
                             DoFanAftergas = True
@@ -166,7 +166,7 @@ Partial Public Class frmMain
                                 AutoFanval = Fan4
                                 DoFanAftergas = True
                                 If Homebrew = False Then
-                                    SendData(LNG.CLng(11288) & PadInteger(Gas4) & LNG.CLng(3994))
+                                    SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas4) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 Else
                                     tbGas.Value = Gas4
                                     tbFan.Value = Fan4
@@ -184,7 +184,7 @@ Partial Public Class frmMain
                                 PlayNotice()
                                 RuleChangeInt = 5
                             End If
-                            lblTempcontrol.Text = strTmpRule & LNG.CLng(9968) & Deg(Min5.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max5.ToString, True, , 2)
+                            lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9968) & Deg(Min5.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max5.ToString, True, , 2)
                             modified = True
                             AutoFanval = Fan5
                             DoFanAftergas = True
@@ -192,7 +192,7 @@ Partial Public Class frmMain
                                 AutoFanval = Fan5
                                 DoFanAftergas = True
                                 If Homebrew = False Then
-                                    SendData(LNG.CLng(11288) & PadInteger(Gas5) & LNG.CLng(3994))
+                                    SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas5) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 Else
                                     tbGas.Value = Gas5
                                     tbFan.Value = Fan5
@@ -210,7 +210,7 @@ Partial Public Class frmMain
                                 PlayNotice()
                                 RuleChangeInt = 6
                             End If
-                            lblTempcontrol.Text = strTmpRule & LNG.CLng(9978) & Deg(Min6.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max6.ToString, True, , 2)
+                            lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9978) & Deg(Min6.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max6.ToString, True, , 2)
                             modified = True
                             AutoFanval = Fan6
                             DoFanAftergas = True
@@ -218,7 +218,7 @@ Partial Public Class frmMain
                                 AutoFanval = Fan6
                                 DoFanAftergas = True
                                 If Homebrew = False Then
-                                    SendData(LNG.CLng(11288) & PadInteger(Gas6) & LNG.CLng(3994))
+                                    SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas6) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 Else
                                     tbGas.Value = Gas6
                                     tbFan.Value = Fan6
@@ -236,7 +236,7 @@ Partial Public Class frmMain
                                 PlayNotice()
                                 RuleChangeInt = 7
                             End If
-                            lblTempcontrol.Text = strTmpRule & LNG.CLng(9988) & Deg(Min7.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max7.ToString, True, , 2)
+                            lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9988) & Deg(Min7.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max7.ToString, True, , 2)
                             modified = True
                             AutoFanval = Fan7
                             DoFanAftergas = True
@@ -244,7 +244,7 @@ Partial Public Class frmMain
                                 AutoFanval = Fan7
                                 DoFanAftergas = True
                                 If Homebrew = False Then
-                                    SendData(LNG.CLng(11288) & PadInteger(Gas7) & LNG.CLng(3994))
+                                    SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas7) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 Else
                                     tbGas.Value = Gas7
                                     tbFan.Value = Fan7
@@ -262,7 +262,7 @@ Partial Public Class frmMain
                                 PlayNotice()
                                 RuleChangeInt = 8
                             End If
-                            lblTempcontrol.Text = strTmpRule & LNG.CLng(9743) & Deg(Min8.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max8.ToString, True, , 2)
+                            lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9743) & Deg(Min8.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max8.ToString, True, , 2)
                             modified = True
                             AutoFanval = Fan8
                             DoFanAftergas = True
@@ -270,7 +270,7 @@ Partial Public Class frmMain
                                 AutoFanval = Fan8
                                 DoFanAftergas = True
                                 If Homebrew = False Then
-                                    SendData(LNG.CLng(11288) & PadInteger(Gas8) & LNG.CLng(3994))
+                                    SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas8) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 Else
                                     tbGas.Value = Gas8
                                     tbFan.Value = Fan8
@@ -287,7 +287,7 @@ Partial Public Class frmMain
                                 PlayNotice()
                                 RuleChangeInt = 9
                             End If
-                            lblTempcontrol.Text = strTmpRule & LNG.CLng(9998) & Deg(Min9.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max9.ToString, True, , 2)
+                            lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9998) & Deg(Min9.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max9.ToString, True, , 2)
                             modified = True
                             AutoFanval = Fan9
                             DoFanAftergas = True
@@ -295,7 +295,7 @@ Partial Public Class frmMain
                                 AutoFanval = Fan9
                                 DoFanAftergas = True
                                 If Homebrew = False Then
-                                    SendData(LNG.CLng(11288) & PadInteger(Gas9) & LNG.CLng(3994))
+                                    SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas9) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 Else
                                     tbGas.Value = Gas9
                                     tbFan.Value = Fan9
@@ -313,7 +313,7 @@ Partial Public Class frmMain
                                 PlayNotice()
                                 RuleChangeInt = 10
                             End If
-                            lblTempcontrol.Text = strTmpRule & LNG.CLng(9999) & Deg(Min10.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max10.ToString, True, , 2)
+                            lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9999) & Deg(Min10.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max10.ToString, True, , 2)
                             modified = True
                             AutoFanval = Fan10
                             DoFanAftergas = True
@@ -321,7 +321,7 @@ Partial Public Class frmMain
                                 AutoFanval = Fan10
                                 DoFanAftergas = True
                                 If Homebrew = False Then
-                                    SendData(LNG.CLng(11288) & PadInteger(Gas10) & LNG.CLng(3994))
+                                    SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas10) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 Else
                                     tbGas.Value = Gas10
                                     tbFan.Value = Fan10
@@ -343,7 +343,7 @@ Partial Public Class frmMain
 
                 Else
                     'Wait for temperture control to stabilise
-                    lblTempcontrol.Text = LNG.CLng(4790) & " " & CStr(TempDelay - Itr)
+                    lblTempcontrol.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4790) & " " & CStr(TempDelay - Itr)
                     lblStopRules.Visible = False
                     RunningRule = False
                 End If
@@ -363,13 +363,13 @@ Partial Public Class frmMain
             ' A pause exits before any entry flags or skip counts change, so time spent paused
             ' inside a range does not count as a new entry.
             If PauseTemp = True Then
-                lblTempcontrol.Text = LNG.CLng(15696)
+                lblTempcontrol.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15696)
                 RunningRule = False
                 Exit Sub
             End If
 
-            lblTempcontrol.Text = LNG.CLng(5282)
-            Dim strTmpRule = LNG.CLng(782) & " : " & LNG.Group(9) & " "
+            lblTempcontrol.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(5282)
+            Dim strTmpRule = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(782) & " : " & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9) & " "
             Dim modified As Boolean = False
             ' Every rule in this branch compares against this one reading, so all ten see the same
             ' temperature within a pass.
@@ -404,7 +404,7 @@ Partial Public Class frmMain
                     ' cinst, so counts build up over all entries.
                     If cinst1 >= Ignore1 Then
                         modified = True
-                        lblTempcontrol.Text = strTmpRule & LNG.CLng(9743) & Deg(Min1.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max1.ToString, True, , 2)
+                        lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9743) & Deg(Min1.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max1.ToString, True, , 2)
 
                         ' Only a gas mismatch triggers this block. On the roaster path the gas
                         ' command is sent and the pass ends at once, so only one command goes out
@@ -413,7 +413,7 @@ Partial Public Class frmMain
                             AutoFanval = Fan1
                             DoFanAftergas = True
                             If Homebrew = False Then
-                                SendData(LNG.CLng(11288) & PadInteger(Gas1) & LNG.CLng(3994))
+                                SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas1) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 ' The jump skips every later rule for this pass. Their entry
                                 ' flags, counts, notices and out-of-range resets are not updated
                                 ' until a pass that gets past this rule.
@@ -433,7 +433,7 @@ Partial Public Class frmMain
                             If Homebrew = False Then
                                 ' Unlike the gas command, the fan command goes through
                                 ' ConfigTimeOut and is then sent as CommandSent.
-                                ConfigTimeOut(LNG.CLng(4000) & PadInteger(Fan1) & LNG.CLng(3994))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4000) & PadInteger(Fan1) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 SendData(CommandSent)
                             Else
                                 ' The Homebrew path sets both sliders here too. After the gas
@@ -449,7 +449,7 @@ Partial Public Class frmMain
                         ' is not shown while a rule is being skipped. It shows the entries so far
                         ' and the number needed.
                         modified = True
-                        lblTempcontrol.Text = LNG.CLng(15704) & CStr(cinst1) & LNG.CLng(23576) & CStr(Ignore1)
+                        lblTempcontrol.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15704) & CStr(cinst1) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23576) & CStr(Ignore1)
 
                     End If
 
@@ -472,13 +472,13 @@ Partial Public Class frmMain
                     End If
                     If cinst2 >= Ignore2 Then
                         modified = True
-                        lblTempcontrol.Text = strTmpRule & LNG.CLng(9938) & Deg(Min2.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max2.ToString, True, , 2)
+                        lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9938) & Deg(Min2.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max2.ToString, True, , 2)
 
                         If tbGas.Value <> Gas2 Then
                             AutoFanval = Fan2
                             DoFanAftergas = True
                             If Homebrew = False Then
-                                SendData(LNG.CLng(11288) & PadInteger(Gas2) & LNG.CLng(3994))
+                                SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 GoTo RulesDone
                             Else
                                 tbGas.Value = Gas2
@@ -490,7 +490,7 @@ Partial Public Class frmMain
                             AutoFanval = Fan2
                             DoFanAftergas = True
                             If Homebrew = False Then
-                                ConfigTimeOut(LNG.CLng(4000) & PadInteger(Fan2) & LNG.CLng(3994))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4000) & PadInteger(Fan2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 SendData(CommandSent)
                             Else
                                 tbGas.Value = Gas2
@@ -500,7 +500,7 @@ Partial Public Class frmMain
                         End If
                     Else
                         modified = True
-                        lblTempcontrol.Text = LNG.CLng(15768) & CStr(cinst2) & LNG.CLng(23576) & CStr(Ignore2)
+                        lblTempcontrol.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15768) & CStr(cinst2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23576) & CStr(Ignore2)
 
                     End If
 
@@ -521,13 +521,13 @@ Partial Public Class frmMain
                     End If
                     If cinst3 >= Ignore3 Then
                         modified = True
-                        lblTempcontrol.Text = strTmpRule & LNG.CLng(9948) & Deg(Min3.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max3.ToString, True, , 2)
+                        lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9948) & Deg(Min3.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max3.ToString, True, , 2)
 
                         If tbGas.Value <> Gas3 Then
                             AutoFanval = Fan3
                             DoFanAftergas = True
                             If Homebrew = False Then
-                                SendData(LNG.CLng(11288) & PadInteger(Gas3) & LNG.CLng(3994))
+                                SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas3) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 GoTo RulesDone
                             Else
                                 tbGas.Value = Gas3
@@ -539,7 +539,7 @@ Partial Public Class frmMain
                             AutoFanval = Fan3
                             DoFanAftergas = True
                             If Homebrew = False Then
-                                ConfigTimeOut(LNG.CLng(4000) & PadInteger(Fan3) & LNG.CLng(3994))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4000) & PadInteger(Fan3) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 SendData(CommandSent)
                             Else
                                 tbGas.Value = Gas3
@@ -549,7 +549,7 @@ Partial Public Class frmMain
                         End If
                     Else
                         modified = True
-                        lblTempcontrol.Text = LNG.CLng(15772) & CStr(cinst3) & LNG.CLng(23576) & CStr(Ignore3)
+                        lblTempcontrol.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15772) & CStr(cinst3) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23576) & CStr(Ignore3)
 
                     End If
 
@@ -571,13 +571,13 @@ Partial Public Class frmMain
                     If cinst4 >= Ignore4 Then
 
                         modified = True
-                        lblTempcontrol.Text = strTmpRule & LNG.CLng(9958) & Deg(Min4.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max4.ToString, True, , 2)
+                        lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9958) & Deg(Min4.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max4.ToString, True, , 2)
 
                         If tbGas.Value <> Gas4 Then
                             AutoFanval = Fan4
                             DoFanAftergas = True
                             If Homebrew = False Then
-                                SendData(LNG.CLng(11288) & PadInteger(Gas4) & LNG.CLng(3994))
+                                SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas4) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 GoTo RulesDone
                             Else
                                 tbGas.Value = Gas4
@@ -589,7 +589,7 @@ Partial Public Class frmMain
                             AutoFanval = Fan4
                             DoFanAftergas = True
                             If Homebrew = False Then
-                                ConfigTimeOut(LNG.CLng(4000) & PadInteger(Fan4) & LNG.CLng(3994))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4000) & PadInteger(Fan4) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 SendData(CommandSent)
                             Else
                                 tbGas.Value = Gas4
@@ -599,7 +599,7 @@ Partial Public Class frmMain
                         End If
                     Else
                         modified = True
-                        lblTempcontrol.Text = LNG.CLng(15780) & CStr(cinst4) & LNG.CLng(23576) & CStr(Ignore4)
+                        lblTempcontrol.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15780) & CStr(cinst4) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23576) & CStr(Ignore4)
 
                     End If
 
@@ -621,13 +621,13 @@ Partial Public Class frmMain
                     If cinst5 >= Ignore5 Then
 
                         modified = True
-                        lblTempcontrol.Text = strTmpRule & LNG.CLng(9968) & Deg(Min5.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max5.ToString, True, , 2)
+                        lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9968) & Deg(Min5.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max5.ToString, True, , 2)
 
                         If tbGas.Value <> Gas5 Then
                             AutoFanval = Fan5
                             DoFanAftergas = True
                             If Homebrew = False Then
-                                SendData(LNG.CLng(11288) & PadInteger(Gas5) & LNG.CLng(3994))
+                                SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas5) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 GoTo RulesDone
                             Else
                                 tbGas.Value = Gas5
@@ -639,7 +639,7 @@ Partial Public Class frmMain
                             AutoFanval = Fan5
                             DoFanAftergas = True
                             If Homebrew = False Then
-                                ConfigTimeOut(LNG.CLng(4000) & PadInteger(Fan5) & LNG.CLng(3994))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4000) & PadInteger(Fan5) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 SendData(CommandSent)
                             Else
                                 tbGas.Value = Gas5
@@ -649,7 +649,7 @@ Partial Public Class frmMain
                         End If
                     Else
                         modified = True
-                        lblTempcontrol.Text = LNG.CLng(15788) & CStr(cinst5) & LNG.CLng(23576) & CStr(Ignore5)
+                        lblTempcontrol.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15788) & CStr(cinst5) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23576) & CStr(Ignore5)
 
                     End If
 
@@ -670,13 +670,13 @@ Partial Public Class frmMain
                     End If
                     If cinst6 >= Ignore6 Then
                         modified = True
-                        lblTempcontrol.Text = strTmpRule & LNG.CLng(9978) & Deg(Min6.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max6.ToString, True, , 2)
+                        lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9978) & Deg(Min6.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max6.ToString, True, , 2)
 
                         If tbGas.Value <> Gas6 Then
                             AutoFanval = Fan6
                             DoFanAftergas = True
                             If Homebrew = False Then
-                                SendData(LNG.CLng(11288) & PadInteger(Gas6) & LNG.CLng(3994))
+                                SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas6) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 GoTo RulesDone
                             Else
                                 tbGas.Value = Gas6
@@ -688,7 +688,7 @@ Partial Public Class frmMain
                             AutoFanval = Fan6
                             DoFanAftergas = True
                             If Homebrew = False Then
-                                ConfigTimeOut(LNG.CLng(4000) & PadInteger(Fan6) & LNG.CLng(3994))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4000) & PadInteger(Fan6) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 SendData(CommandSent)
                             Else
                                 tbGas.Value = Gas6
@@ -698,7 +698,7 @@ Partial Public Class frmMain
                         End If
                     Else
                         modified = True
-                        lblTempcontrol.Text = LNG.CLng(15796) & CStr(cinst6) & LNG.CLng(23576) & CStr(Ignore6)
+                        lblTempcontrol.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15796) & CStr(cinst6) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23576) & CStr(Ignore6)
 
                     End If
 
@@ -719,13 +719,13 @@ Partial Public Class frmMain
                     End If
                     If cinst7 >= Ignore7 Then
                         modified = True
-                        lblTempcontrol.Text = strTmpRule & LNG.CLng(9988) & Deg(Min7.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max7.ToString, True, , 2)
+                        lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9988) & Deg(Min7.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max7.ToString, True, , 2)
 
                         If tbGas.Value <> Gas7 Then
                             AutoFanval = Fan7
                             DoFanAftergas = True
                             If Homebrew = False Then
-                                SendData(LNG.CLng(11288) & PadInteger(Gas7) & LNG.CLng(3994))
+                                SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas7) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 GoTo RulesDone
                             Else
                                 tbGas.Value = Gas7
@@ -737,7 +737,7 @@ Partial Public Class frmMain
                             AutoFanval = Fan7
                             DoFanAftergas = True
                             If Homebrew = False Then
-                                ConfigTimeOut(LNG.CLng(4000) & PadInteger(Fan7) & LNG.CLng(3994))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4000) & PadInteger(Fan7) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 SendData(CommandSent)
                             Else
                                 tbGas.Value = Gas7
@@ -747,7 +747,7 @@ Partial Public Class frmMain
                         End If
                     Else
                         modified = True
-                        lblTempcontrol.Text = LNG.CLng(15812) & CStr(cinst7) & LNG.CLng(23576) & CStr(Ignore7)
+                        lblTempcontrol.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15812) & CStr(cinst7) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23576) & CStr(Ignore7)
 
                     End If
 
@@ -769,13 +769,13 @@ Partial Public Class frmMain
                     End If
                     If cinst8 >= Ignore8 Then
                         modified = True
-                        lblTempcontrol.Text = strTmpRule & LNG.CLng(15824) & Deg(Min8.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max8.ToString, True, , 2)
+                        lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15824) & Deg(Min8.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max8.ToString, True, , 2)
 
                         If tbGas.Value <> Gas8 Then
                             AutoFanval = Fan8
                             DoFanAftergas = True
                             If Homebrew = False Then
-                                SendData(LNG.CLng(11288) & PadInteger(Gas8) & LNG.CLng(3994))
+                                SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas8) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 GoTo RulesDone
                             Else
                                 tbGas.Value = Gas8
@@ -787,7 +787,7 @@ Partial Public Class frmMain
                             AutoFanval = Fan8
                             DoFanAftergas = True
                             If Homebrew = False Then
-                                ConfigTimeOut(LNG.CLng(4000) & PadInteger(Fan8) & LNG.CLng(3994))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4000) & PadInteger(Fan8) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 SendData(CommandSent)
                             Else
                                 tbGas.Value = Gas8
@@ -797,7 +797,7 @@ Partial Public Class frmMain
                         End If
                     Else
                         modified = True
-                        lblTempcontrol.Text = LNG.CLng(15838) & CStr(cinst8) & LNG.CLng(23576) & CStr(Ignore8)
+                        lblTempcontrol.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15838) & CStr(cinst8) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23576) & CStr(Ignore8)
 
                     End If
 
@@ -818,13 +818,13 @@ Partial Public Class frmMain
                     End If
                     If cinst9 >= Ignore9 Then
                         modified = True
-                        lblTempcontrol.Text = strTmpRule & LNG.CLng(9998) & Deg(Min9.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max9.ToString, True, , 2)
+                        lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9998) & Deg(Min9.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max9.ToString, True, , 2)
 
                         If tbGas.Value <> Gas9 Then
                             AutoFanval = Fan9
                             DoFanAftergas = True
                             If Homebrew = False Then
-                                SendData(LNG.CLng(11288) & PadInteger(Gas9) & LNG.CLng(3994))
+                                SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas9) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 GoTo RulesDone
                             Else
                                 tbGas.Value = Gas9
@@ -836,7 +836,7 @@ Partial Public Class frmMain
                             AutoFanval = Fan9
                             DoFanAftergas = True
                             If Homebrew = False Then
-                                ConfigTimeOut(LNG.CLng(4000) & PadInteger(Fan9) & LNG.CLng(3994))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4000) & PadInteger(Fan9) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 SendData(CommandSent)
                             Else
                                 tbGas.Value = Gas9
@@ -846,7 +846,7 @@ Partial Public Class frmMain
                         End If
                     Else
                         modified = True
-                        lblTempcontrol.Text = LNG.CLng(15854) & CStr(cinst9) & LNG.CLng(23576) & CStr(Ignore9)
+                        lblTempcontrol.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15854) & CStr(cinst9) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23576) & CStr(Ignore9)
 
                     End If
 
@@ -867,13 +867,13 @@ Partial Public Class frmMain
                     End If
                     If cinst10 >= Ignore10 Then
                         modified = True
-                        lblTempcontrol.Text = strTmpRule & LNG.CLng(9999) & Deg(Min10.ToString, True, , 2) & LNG.CLng(23602) & Deg(Max10.ToString, True, , 2)
+                        lblTempcontrol.Text = strTmpRule & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9999) & Deg(Min10.ToString, True, , 2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23602) & Deg(Max10.ToString, True, , 2)
 
                         If tbGas.Value <> Gas10 Then
                             AutoFanval = Fan10
                             DoFanAftergas = True
                             If Homebrew = False Then
-                                SendData(LNG.CLng(11288) & PadInteger(Gas10) & LNG.CLng(3994))
+                                SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(11288) & PadInteger(Gas10) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 GoTo RulesDone
                             Else
                                 tbGas.Value = Gas10
@@ -885,7 +885,7 @@ Partial Public Class frmMain
                             AutoFanval = Fan10
                             DoFanAftergas = True
                             If Homebrew = False Then
-                                ConfigTimeOut(LNG.CLng(4000) & PadInteger(Fan10) & LNG.CLng(3994))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4000) & PadInteger(Fan10) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 SendData(CommandSent)
                             Else
                                 tbGas.Value = Gas10
@@ -895,7 +895,7 @@ Partial Public Class frmMain
                         End If
                     Else
                         modified = True
-                        lblTempcontrol.Text = LNG.CLng(15870) & CStr(cinst10) & LNG.CLng(23576) & CStr(Ignore10)
+                        lblTempcontrol.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15870) & CStr(cinst10) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(23576) & CStr(Ignore10)
 
                     End If
 
@@ -910,7 +910,7 @@ RulesDone:
             ' In profile mode a pass with no match shows a message instead of the empty label used
             ' without a profile.
             If modified = False Then
-                lblTempcontrol.Text = LNG.CLng(15912)
+                lblTempcontrol.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15912)
                 UpdateRuleWindow(-1)
             Else
                 ' This is the last rule that reached the notice check, whether it was applied or

@@ -42,7 +42,7 @@ Partial Public Class frmMain
 
             ' Until at least one terminator has arrived, the whole buffer is held for the next
             ' chunk and nothing is dispatched.
-            If Not rcvdStr.Contains(StringTable.Lookup(3994)) Then
+            If Not rcvdStr.Contains(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994)) Then
                 ProcessedStr = rcvdStr
                 Exit Sub
             End If
@@ -52,12 +52,12 @@ Partial Public Class frmMain
             ' this chunk are dropped.
             If Not FoundDevice Then
 
-                If rcvdStr.Substring(0, 8) = StringTable.Lookup(40714) Then
+                If rcvdStr.Substring(0, 8) = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40714) Then
 
                     ' Fields 1 and 2 of the identification line are passed to Device_Connect. The
                     ' second branch sets Homebrew before connecting, while this one clears it
                     ' after.
-                    Dim RS As String() = Split(rcvdStr, StringTable.Lookup(30106))
+                    Dim RS As String() = Split(rcvdStr, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(30106))
 
                     Device_Connect(True, RS(1), RS(2), False, False)
 
@@ -68,9 +68,9 @@ Partial Public Class frmMain
                     AppS.RoasterType = 1
                     AppS.UpdateSettings()
 
-                ElseIf rcvdStr.Substring(0, 8) = StringTable.Lookup(40734) Then
+                ElseIf rcvdStr.Substring(0, 8) = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40734) Then
 
-                    Dim RS As String() = Split(rcvdStr, StringTable.Lookup(30106))
+                    Dim RS As String() = Split(rcvdStr, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(30106))
 
                     Homebrew = True
 
@@ -89,7 +89,7 @@ Partial Public Class frmMain
 
             End If
 
-            Dim RcvdString As String() = Split(rcvdStr, StringTable.Lookup(3994))
+            Dim RcvdString As String() = Split(rcvdStr, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
             ' The last element is whatever follows the final terminator, and it is empty when the
             ' buffer ended exactly on one. It is kept in ProcessedStr so that a line cut across
             ' two serial chunks is joined back together on the next call. For example,
@@ -109,7 +109,7 @@ Partial Public Class frmMain
 
                 ' Fields are split on the field separator. Field 0 is the tag that selects which
                 ' Case below handles the line.
-                Dim SplitString As String() = Split(RcvdString(RcvdData), StringTable.Lookup(30106))
+                Dim SplitString As String() = Split(RcvdString(RcvdData), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(30106))
 
                 ' Any incoming line clears NoDataFlag unless a data request is still pending.
                 If Not AwaitingData Then
@@ -122,7 +122,7 @@ Partial Public Class frmMain
                     ' ambient, 2 humidity, 3 to 6 drum, bean, exhaust and flue, 7 to 10 rate of
                     ' change, 15 roast counter, 17 profile, 19 and 20 passed to LV, 21 gas, 22
                     ' fan, 23 control lock, 24 to 27 delta, and 28 to 36 Phantom-only values.
-                    Case StringTable.Lookup(31960), StringTable.Lookup(31966), StringTable.Lookup(31972)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(31960), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(31966), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(31972)
                         AwaitingData = False
 
                         ' A line with too few fields is replaced by the last complete data line,
@@ -131,13 +131,13 @@ Partial Public Class frmMain
                         ' LastDataLine is only ever overwritten by a complete line.
                         If isPhantom Then 'Just make sure we got all the data
                             If SplitString.Count < 37 Then
-                                SplitString = Split(LastDataLine, StringTable.Lookup(30106))
+                                SplitString = Split(LastDataLine, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(30106))
                             Else
                                 LastDataLine = RcvdString(RcvdData)
                             End If
                         Else 'Non Phantom
                             If SplitString.Count < 25 Then
-                                SplitString = Split(LastDataLine, StringTable.Lookup(30106))
+                                SplitString = Split(LastDataLine, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(30106))
                             Else
                                 LastDataLine = RcvdString(RcvdData)
                             End If
@@ -168,32 +168,32 @@ Partial Public Class frmMain
                                 Case 0, 1, 255 'Writing
 
                                     cmdCoolingCycle.ThemeColor = Color.FromArgb(118, 129, 201)
-                                    cmdCoolingCycle.Text = StringTable.Lookup(40934) & ConvertToTime(TM)
+                                    cmdCoolingCycle.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40934) & ConvertToTime(TM)
 
                                     cmdDestoning.ThemeColor = Color.FromArgb(118, 129, 201)
-                                    cmdDestoning.Text = StringTable.Lookup(40968) & ConvertToTime(BV)
+                                    cmdDestoning.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40968) & ConvertToTime(BV)
                                     lblStatus2.Text = ""
 
                                 Case 2 'BeanDump
                                     cmdCoolingCycle.ThemeColor = Color.LawnGreen
-                                    cmdCoolingCycle.Text = StringTable.Lookup(40934) & ConvertToTime(CX)
-                                    lblStatus2.Text = StringTable.Lookup(40994)
+                                    cmdCoolingCycle.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40934) & ConvertToTime(CX)
+                                    lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40994)
 
                                 Case 3 'Dumping beans
                                     cmdCoolingCycle.ThemeColor = Color.FromArgb(118, 129, 201)
-                                    cmdCoolingCycle.Text = StringTable.Lookup(40934) & ConvertToTime(TM)
+                                    cmdCoolingCycle.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40934) & ConvertToTime(TM)
 
                                     cmdDestoning.ThemeColor = Color.FromArgb(118, 129, 201)
-                                    cmdDestoning.Text = StringTable.Lookup(40968) & ConvertToTime(BV)
+                                    cmdDestoning.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40968) & ConvertToTime(BV)
 
-                                    lblStatus2.Text = StringTable.Lookup(41046)
+                                    lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41046)
 
                                 ' During destoning the button shows Tz, while the idle text shows
                                 ' BV.
                                 Case 4 'Destoning
-                                    cmdDestoning.Text = StringTable.Lookup(41094) & ConvertToTime(Tz)
+                                    cmdDestoning.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41094) & ConvertToTime(Tz)
                                     cmdDestoning.ThemeColor = Color.LawnGreen
-                                    lblStatus2.Text = StringTable.Lookup(41132)
+                                    lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41132)
                             End Select
 
                             Dp = CleanInt(SplitString(33))
@@ -221,7 +221,7 @@ Partial Public Class frmMain
 
                         'RX DATA
                         lblAmbient.Text = Deg(CInt(SplitString(1)), True, False, 2, False)
-                        lblHumidity.Text = CInt(SplitString(2)).ToString & StringTable.Lookup(1338)
+                        lblHumidity.Text = CInt(SplitString(2)).ToString & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1338)
 
                         ' Readings of zero or below are ignored for drum, bean and flue, while
                         ' exhaust also accepts zero. A stored value of 0 counts as "no reading
@@ -319,7 +319,7 @@ Partial Public Class frmMain
                                         End If
                                         Me.Refresh()
                                         Roasting = False
-                                        cmdStart.Text = StringTable.Lookup(40160)
+                                        cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40160)
                                         HotButtonpic(False)
                                         cmdStart.Enabled = True
                                         cmdProfiles.Enabled = True
@@ -331,27 +331,27 @@ Partial Public Class frmMain
                                         ' the flag is cleared.
                                         If CheckInFan Then
                                             CheckInFan = False
-                                            ConfigTimeOut(StringTable.Lookup(41188))
+                                            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41188))
                                             SendData(CommandSent)
                                         End If
                                     End If
 
 
                                 Case ChipProp.AutoPreHeat
-                                    lblStatus2.Text = StringTable.Lookup(41196)
+                                    lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41196)
                                     Currstate = ChipProp.AutoPreHeat
 
                                     RXAutoPreheatData()
 
                                 Case ChipProp.ManualPreHeat
-                                    lblStatus2.Text = StringTable.Lookup(41276)
+                                    lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41276)
                                     Currstate = ChipProp.ManualPreHeat
 
                                     RXAutoPreheatData()
 
                                 Case ChipProp.ManualRoast
                                     If Not Roasting Then 'Make sure we're done initializing before we set done on the button
-                                        If cmdStart.Text = StringTable.Lookup(41350) Then
+                                        If cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41350) Then
                                             lblLoadbeansNow.Visible = True
                                             ' DoEvents repaints the label at once. It can also run
                                             ' other queued messages, including another marshalled
@@ -386,7 +386,7 @@ Partial Public Class frmMain
                                     If Currstate = ChipProp.AutoRun Then
                                         If Not AutoTomanual Then
 
-                                            Dim Result As MsgBoxResult = MsgBox(StringTable.Lookup(41362), MsgBoxStyle.Question + MsgBoxStyle.YesNo, StringTable.Lookup(41616))
+                                            Dim Result As MsgBoxResult = MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41362), MsgBoxStyle.Question + MsgBoxStyle.YesNo, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41616))
 
                                             If Result = MsgBoxResult.Yes Then
                                                 Currstate = ChipProp.HybridMode
@@ -397,18 +397,18 @@ Partial Public Class frmMain
                                                         lblStopRules.Visible = True
                                                     End If
                                                 End If
-                                                lblStatus2.Text = StringTable.Lookup(41668)
+                                                lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41668)
                                                 cmd1stCrack.Enabled = True
                                             Else
                                                 Currstate = ChipProp.Waiting
-                                                ConfigTimeOut(StringTable.Lookup(21552))
+                                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                                                 SendData(CommandSent)
                                                 ' Continue For skips the rest of this line, so
                                                 ' temperatures and labels are not refreshed for it.
                                                 Continue For
                                             End If
                                         Else
-                                            lblStatus2.Text = StringTable.Lookup(41732)
+                                            lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41732)
                                         End If
                                     End If
 
@@ -416,14 +416,14 @@ Partial Public Class frmMain
                                 Case ChipProp.AutoRun
                                     ' The status text names the automatic profile as a letter from
                                     ' IntToLetter.
-                                    lblStatus2.Text = StringTable.Lookup(41782) & IntToLetter(CurrAutoProf) & StringTable.Lookup(41804)
+                                    lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41782) & IntToLetter(CurrAutoProf) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41804)
                                     If Not Roasting Then 'Make sure we're done initializing before we set done on the button
-                                        If cmdStart.Text = StringTable.Lookup(41350) Then
+                                        If cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41350) Then
                                             lblLoadbeansNow.Visible = True
                                         Else
                                             lblLoadbeansNow.Visible = False
                                         End If
-                                        cmdStart.Text = StringTable.Lookup(41350)
+                                        cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41350)
                                         HotButtonpic(False)
                                         cmdStart.Enabled = True
                                         cmd1stCrack.Enabled = True
@@ -456,9 +456,9 @@ Partial Public Class frmMain
                                     ' When Tz equals BV, the cooling times TM and CX are shown;
                                     ' otherwise the destoning times BV and Tz are shown.
                                     If Tz = BV Then
-                                        lblStatus2.Text = StringTable.Lookup(41862) & ConvertToTime(TM) & StringTable.Lookup(33850) & ConvertToTime(CX)
+                                        lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41862) & ConvertToTime(TM) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33850) & ConvertToTime(CX)
                                     Else
-                                        lblStatus2.Text = StringTable.Lookup(41928) & ConvertToTime(BV) & StringTable.Lookup(33850) & ConvertToTime(Tz)
+                                        lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41928) & ConvertToTime(BV) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33850) & ConvertToTime(Tz)
                                     End If
                             End Select
 
@@ -473,11 +473,11 @@ Partial Public Class frmMain
                                         Currstate = ChipProp.AutoRun
                                         Roasting = True
 
-                                        lblStatus2.Text = StringTable.Lookup(41992)
+                                        lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41992)
 
                                     Case ChipProp.ManualPreHeat
                                         lblLoadbeansNow.Visible = False
-                                        lblStatus2.Text = StringTable.Lookup(41732)
+                                        lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41732)
                                         Roasting = True
                                         ' This pause blocks the UI thread for half a second before
                                         ' the default gas and fan are sent.
@@ -493,13 +493,13 @@ Partial Public Class frmMain
                                             ChipState = ChipProp.ManualPreHeat Or ChipState = ChipProp.AutoPreHeat Then
 
                                             lblLoadbeansNow.Visible = False
-                                            Dim Result As MsgBoxResult = MsgBox(StringTable.Lookup(42048), MsgBoxStyle.Question + MsgBoxStyle.YesNo, StringTable.Lookup(42248))
+                                            Dim Result As MsgBoxResult = MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42048), MsgBoxStyle.Question + MsgBoxStyle.YesNo, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42248))
 
                                             If Result = MsgBoxResult.Yes Then
                                                 Roasting = False
-                                                lblStatus2.Text = StringTable.Lookup(42286)
+                                                lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42286)
                                                 Currstate = ChipProp.Waiting
-                                                ConfigTimeOut(StringTable.Lookup(21552))
+                                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                                                 SendData(CommandSent)
                                             Else
 
@@ -513,7 +513,7 @@ Partial Public Class frmMain
                                                 DoingTempSpeed = CInt(CleanInt(SplitString(15)))
 
                                                 Currstate = ChipState
-                                                cmdStart.Text = StringTable.Lookup(41350)
+                                                cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41350)
                                             End If
                                         End If
 
@@ -534,8 +534,8 @@ Partial Public Class frmMain
                             ' idle is sent the return command again on every data line.
                             If Homebrew Then
                                 If Not Roasting Then
-                                    If ChipState <> ChipProp.MainMenu And cmdStart.Text = StringTable.Lookup(40160) Then
-                                        ConfigTimeOut(StringTable.Lookup(21552))
+                                    If ChipState <> ChipProp.MainMenu And cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40160) Then
+                                        ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                                         SendData(CommandSent)
                                     End If
                                 End If
@@ -611,11 +611,11 @@ Partial Public Class frmMain
                         ' Field 23 is 0 when control is available. Any other value is shown in the
                         ' label and locks the controls.
                         If CleanInt(SplitString(23)) = 0 Then
-                            lblControl.Text = StringTable.Lookup(42340)
+                            lblControl.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42340)
                             EnableControl(True) 'Remove ContLock
                             ControlReady = True
                         Else
-                            lblControl.Text = StringTable.Lookup(42374) & CleanInt(SplitString(23)) & StringTable.Lookup(42412)
+                            lblControl.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42374) & CleanInt(SplitString(23)) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42412)
                             lblControl.Image = Me.ilControlImg.Images(1)
                             EnableControl(False)
                             ControlReady = False
@@ -636,7 +636,7 @@ Partial Public Class frmMain
                         LM(CInt(LastBeanTemp), CInt(LastDrumTemp), CInt(LastExhtTemp), CInt(Lastflue), CInt(FanSpeed), CInt(GasAmount), 0, CInt(cChange), CInt(dChange), CInt(eChange), CInt(FChange), cDeltaC, dDeltaC, eDeltaC, FDeltaC, CInt(Cn))
 
 
-                    Case StringTable.Lookup(40754) 'Get Max temp range
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40754) 'Get Max temp range
                         ' CommandSent is cleared whenever the reply to the pending command
                         ' arrives.
                         CommandSent = ""
@@ -646,7 +646,7 @@ Partial Public Class frmMain
                         AbMaxExht = CInt(CleanInt(SplitString(3)))
                         AbMaxFlue = CInt(CleanInt(SplitString(4)))
 
-                    Case StringTable.Lookup(40760)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40760)
                         CommandSent = ""
                         ResendCode = True
 
@@ -655,7 +655,7 @@ Partial Public Class frmMain
                         If ApplyTemps Then 'Apply user settings back to chip
 
                             ApplyTemps = False
-                            ConfigTimeOut(StringTable.Lookup(40766) & PadInteger(MaxBean) & StringTable.Lookup(3994))
+                            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40766) & PadInteger(MaxBean) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                             SendData(CommandSent)
                             Exit Select
                         End If
@@ -665,10 +665,10 @@ Partial Public Class frmMain
                         If Currstate = ChipProp.StartingManualRoast Then
                             CurrProfile = CInt(CleanInt(SplitString(1)))
                             If Not UseProfLoadTemp Then
-                                ConfigTimeOut(StringTable.Lookup(40790) & PadInteger(CurrLoadTemp) & StringTable.Lookup(3994))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40790) & PadInteger(CurrLoadTemp) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 SendData(CommandSent)
                             Else
-                                ConfigTimeOut(StringTable.Lookup(40790) & PadInteger(ProfLoadTemp) & StringTable.Lookup(3994))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40790) & PadInteger(ProfLoadTemp) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 SendData(CommandSent)
                             End If
 
@@ -679,46 +679,46 @@ Partial Public Class frmMain
                             End
                         End If
 
-                    Case StringTable.Lookup(40766)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40766)
                         ' The 500 ms pauses between chain steps block the UI thread and the serial
                         ' reader.
                         Thread.Sleep(500)
                         CommandSent = ""
-                        ConfigTimeOut(StringTable.Lookup(40772) & PadInteger(MaxDrum) & StringTable.Lookup(3994))
+                        ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40772) & PadInteger(MaxDrum) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                         SendData(CommandSent)
 
-                    Case StringTable.Lookup(40772)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40772)
                         Thread.Sleep(500)
                         CommandSent = ""
-                        ConfigTimeOut(StringTable.Lookup(40778) & PadInteger(MaxExht) & StringTable.Lookup(3994))
+                        ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40778) & PadInteger(MaxExht) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                         SendData(CommandSent)
 
-                    Case StringTable.Lookup(40778)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40778)
                         Thread.Sleep(500)
                         CommandSent = ""
-                        ConfigTimeOut(StringTable.Lookup(40784) & PadInteger(MaxFlue) & StringTable.Lookup(3994))
+                        ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40784) & PadInteger(MaxFlue) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                         SendData(CommandSent)
 
-                    Case StringTable.Lookup(40784)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40784)
                         Thread.Sleep(500)
                         CommandSent = ""
-                        ConfigTimeOut(StringTable.Lookup(40790) & PadInteger(CurrLoadTemp) & StringTable.Lookup(3994))
+                        ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40790) & PadInteger(CurrLoadTemp) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                         SendData(CommandSent)
 
                     ' After the load temperature is accepted, a Phantom machine is sent the dump
                     ' temperature for a manual roast, or the start command after 1.5 s for an
                     ' automatic roast. Other machines are sent default gas and fan, the start
                     ' command, or nothing.
-                    Case StringTable.Lookup(40790)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40790)
                         CommandSent = ""
                         ResendCode = True
                         If isPhantom Then
                             If Currstate = ChipProp.StartingManualRoast Then
-                                ConfigTimeOut(StringTable.Lookup(40796) & PadInteger(TargetDumpTemp) & StringTable.Lookup(3994))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40796) & PadInteger(TargetDumpTemp) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 SendData(CommandSent)
                             ElseIf Currstate = ChipProp.StartingAutoRun Then
                                 Thread.Sleep(1500)
-                                ConfigTimeOut(StringTable.Lookup(42432))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42432))
                                 SendData(CommandSent)
                             End If
                         Else
@@ -730,20 +730,20 @@ Partial Public Class frmMain
                                 ElseIf FoundCurrent Then
                                     FoundCurrent = False
                                 Else
-                                    ConfigTimeOut(StringTable.Lookup(42440))
+                                    ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42440))
                                     SendData(CommandSent)
                                     Exit Select
                                 End If
                             ElseIf Currstate = ChipProp.StartingAutoRun Then
                                 Thread.Sleep(1500)
-                                ConfigTimeOut(StringTable.Lookup(42432))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42432))
                                 SendData(CommandSent)
                             Else
                                 PauseR = False
                             End If
                         End If
 
-                    Case StringTable.Lookup(40796)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40796)
                         Thread.Sleep(377)
                         CommandSent = ""
                         ResendCode = True
@@ -764,11 +764,11 @@ Partial Public Class frmMain
                             End If
 
                             If Not DefaultGasFanSC Then
-                                ConfigTimeOut(StringTable.Lookup(42440))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42440))
                                 SendData(CommandSent)
                                 Exit Select
                             Else
-                                ConfigTimeOut(StringTable.Lookup(3988) & PadInteger(DefGas) & StringTable.Lookup(3994))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3988) & PadInteger(DefGas) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 SendData(CommandSent)
                                 Exit Select
                             End If
@@ -776,32 +776,32 @@ Partial Public Class frmMain
 
                         ElseIf Currstate = ChipProp.StartingAutoRun Then
                             Thread.Sleep(1500)
-                            ConfigTimeOut(StringTable.Lookup(42432))
+                            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42432))
                             SendData(CommandSent)
                             Exit Select
                         End If
 
                         ' When the start button already shows the running text and the machine is
                         ' not in manual roast, the start command is repeated.
-                        If cmdStart.Text = StringTable.Lookup(41350) And Not ChipState = ChipProp.ManualRoast Then
-                            ConfigTimeOut(StringTable.Lookup(42440))
+                        If cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41350) And Not ChipState = ChipProp.ManualRoast Then
+                            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42440))
                             SendData(CommandSent)
                         End If
 
                     ' While a profile is being read, the header is parsed and the body is
                     ' requested for the same profile number. Phantom and other machines use
                     ' different request commands.
-                    Case StringTable.Lookup(40802)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40802)
                         CommandSent = ""
 
                         If Currstate = ChipProp.ReadingProfile Then
                             ProfileHeaderVal = CInt(ParseProfileHeader(CurrProfile, RcvdString(RcvdData)))
 
                             If isPhantom Then
-                                ConfigTimeOut(StringTable.Lookup(40892) & PadInteger(CurrProfile) & StringTable.Lookup(3994))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40892) & PadInteger(CurrProfile) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 SendData(CommandSent)
                             Else
-                                ConfigTimeOut(StringTable.Lookup(40886) & PadInteger(CurrProfile) & StringTable.Lookup(3994))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40886) & PadInteger(CurrProfile) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 SendData(CommandSent)
                             End If
                             Exit Select
@@ -813,17 +813,17 @@ Partial Public Class frmMain
 
                     ' This reply always resets the start button to its idle text and then acts on
                     ' the current state.
-                    Case StringTable.Lookup(40808)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40808)
                         CommandSent = ""
                         KillRoast = False
                         lblLoadbeansNow.Visible = False
-                        cmdStart.Text = StringTable.Lookup(40160)
+                        cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40160)
 
                         Select Case Currstate
                             Case ChipProp.ReadingProfile
                                 Thread.Sleep(100)
 
-                                ConfigTimeOut(StringTable.Lookup(42448))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42448))
                                 SendData(CommandSent)
                             ' Beginning a profile write moves to WritingProfile and sends the
                             ' profile number. Its reply continues with time, then load
@@ -831,7 +831,7 @@ Partial Public Class frmMain
                             Case ChipProp.BeginProfileWrite
                                 Currstate = ChipProp.WritingProfile
 
-                                ConfigTimeOut(StringTable.Lookup(40856) & PadInteger(ProfileWriteNum) & StringTable.Lookup(3994))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40856) & PadInteger(ProfileWriteNum) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 SendData(CommandSent)
                             Case ChipProp.Waiting
                                 lblStatus2.Text = ""
@@ -840,13 +840,13 @@ Partial Public Class frmMain
                                 cmdSettings.Enabled = True
                                 cmdProfiles.Enabled = True
                                 cmdMyAcount.Enabled = True
-                                lblStatus2.Text = StringTable.Lookup(42456)
+                                lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42456)
 
                                 If Roasting Then
                                     Roasting = False
 
                                     HotButtonpic(False)
-                                    cmdStart.Text = StringTable.Lookup(40160)
+                                    cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40160)
                                     cmdStart.Enabled = True
                                     cmdEditProfile.Enabled = True
 
@@ -859,13 +859,13 @@ Partial Public Class frmMain
                                 cmdSettings.Enabled = True
                                 cmdProfiles.Enabled = True
                                 cmdMyAcount.Enabled = True
-                                lblStatus2.Text = StringTable.Lookup(42456)
+                                lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42456)
 
                                 If Roasting Then
                                     Roasting = False
 
                                     HotButtonpic(False)
-                                    cmdStart.Text = StringTable.Lookup(40160)
+                                    cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40160)
                                     cmdStart.Enabled = True
 
                                 End If
@@ -875,13 +875,13 @@ Partial Public Class frmMain
                         ' A pending calibration step is sent only after this reply.
                         If iUnderOverCalibration Then
                             iUnderOverCalibration = False
-                            ConfigTimeOut(StringTable.Lookup(42504))
+                            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42504))
                             SendData(CommandSent)
                         End If
 
                     ' With defaults in use, a Phantom machine continues with drum speed, while
                     ' other machines go straight to the start command.
-                    Case StringTable.Lookup(4000)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4000)
                         CommandSent = ""
                         cmdSetfan.Enabled = True
                         RetryFan = -1
@@ -889,18 +889,18 @@ Partial Public Class frmMain
                         If DefaultGasFanSC Then
                             If Not isPhantom Then
                                 DefaultGasFanSC = False
-                                ConfigTimeOut(StringTable.Lookup(42440))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42440))
                                 SendData(CommandSent)
                                 Exit Select
                             End If
 
                             If UseProfLoadTemp Then
-                                ConfigTimeOut(StringTable.Lookup(4006) & PadInteger(DefDSpeed) & StringTable.Lookup(3994))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4006) & PadInteger(DefDSpeed) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 SendData(CommandSent)
                                 Exit Select
                             End If
 
-                            ConfigTimeOut(StringTable.Lookup(4006) & PadInteger(DefDSpeed) & StringTable.Lookup(3994))
+                            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4006) & PadInteger(DefDSpeed) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                             SendData(CommandSent)
                             Exit Select
                         End If
@@ -908,42 +908,42 @@ Partial Public Class frmMain
                         ' On standard machines, the start command follows the fan reply only when
                         ' both the button and the status show the expected texts.
                         If Not isPhantom And Not Homebrew Then
-                            If cmdStart.Text = StringTable.Lookup(41350) And lblStatus2.Text = StringTable.Lookup(42512) Then
-                                ConfigTimeOut(StringTable.Lookup(42554))
+                            If cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41350) And lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42512) Then
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42554))
                                 SendData(CommandSent)
                             End If
                         End If
 
                     ' The two mix values are sent one after the other; the second is sent when the
                     ' first is acknowledged.
-                    Case StringTable.Lookup(40814)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40814)
 
-                        ConfigTimeOut(StringTable.Lookup(40820) & PadInteger(Mix1) & StringTable.Lookup(3994))
+                        ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40820) & PadInteger(Mix1) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                         SendData(CommandSent)
 
-                    Case StringTable.Lookup(40820)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40820)
                         CommandSent = ""
 
-                    Case StringTable.Lookup(40826)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40826)
 
-                        ConfigTimeOut(StringTable.Lookup(40832) & PadInteger(Mix2) & StringTable.Lookup(3994))
+                        ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40832) & PadInteger(Mix2) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                         SendData(CommandSent)
 
-                    Case StringTable.Lookup(40832)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40832)
                         CommandSent = ""
 
-                    Case StringTable.Lookup(4006)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4006)
                         CommandSent = ""
 
                         ' The drum speed reply ends the defaults chain by clearing the flag and
                         ' sending the start command.
                         If DefaultGasFanSC Then
                             DefaultGasFanSC = False
-                            ConfigTimeOut(StringTable.Lookup(42440))
+                            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42440))
                             SendData(CommandSent)
                         End If
 
-                    Case StringTable.Lookup(40838)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40838)
                         CommandSent = ""
 
                         Thread.Sleep(400)
@@ -951,12 +951,12 @@ Partial Public Class frmMain
                         ' During an automatic start, this reply is followed by the profile load
                         ' temperature, and the 40790 handler then sends the start command.
                         If Currstate = ChipProp.StartingAutoRun Then
-                            ConfigTimeOut(StringTable.Lookup(40790) & PadInteger(ProfLoadTemp) & StringTable.Lookup(3994))
+                            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40790) & PadInteger(ProfLoadTemp) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                             SendData(CommandSent)
                         End If
 
 
-                    Case StringTable.Lookup(40844)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40844)
                         Thread.Sleep(1500)
 
 
@@ -971,7 +971,7 @@ Partial Public Class frmMain
                         PauseR = False
 
 
-                    Case StringTable.Lookup(40850)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40850)
 
                         PauseR = False
                         CommandSent = ""
@@ -996,7 +996,7 @@ Partial Public Class frmMain
                         cmdEditProfile.Enabled = False
 
 
-                    Case StringTable.Lookup(40856)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40856)
                         CommandSent = ""
 
                         XferTimeoutCount = 0
@@ -1004,36 +1004,36 @@ Partial Public Class frmMain
                         ' During a profile write the next value is the profile time. Otherwise
                         ' EditProfTime selects which field receives Editval.
                         If Currstate = ChipProp.WritingProfile Then
-                            ConfigTimeOut(StringTable.Lookup(40862) & PadInteger(ProfWriteTime) & StringTable.Lookup(3994))
+                            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40862) & PadInteger(ProfWriteTime) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                             SendData(CommandSent)
                             Exit Select
                         ElseIf EditProfTime Then
-                            ConfigTimeOut(StringTable.Lookup(40862) & PadInteger(Editval) & StringTable.Lookup(3994))
+                            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40862) & PadInteger(Editval) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                             SendData(CommandSent)
                             Exit Select
                         Else
-                            ConfigTimeOut(StringTable.Lookup(40868) & PadInteger(Editval) & StringTable.Lookup(3994))
+                            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40868) & PadInteger(Editval) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                             SendData(CommandSent)
                             Exit Select
 
                         End If
 
-                    Case StringTable.Lookup(40862)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40862)
                         CommandSent = ""
 
                         XferTimeoutCount = 0
 
                         Thread.Sleep(400)
                         If Currstate = ChipProp.WritingProfile Then
-                            ConfigTimeOut(StringTable.Lookup(40868) & PadInteger(ProfLoadTemp) & StringTable.Lookup(3994))
+                            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40868) & PadInteger(ProfLoadTemp) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                             SendData(CommandSent)
                             Exit Select
-                        ElseIf Editval = StringTable.Lookup(42562) Then
+                        ElseIf Editval = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42562) Then
                             If frmRoasterProfiles.Visible Then
                                 Editval = 0
-                                frmRoasterProfiles.lblStatus.Text = StringTable.Lookup(42574)
+                                frmRoasterProfiles.lblStatus.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42574)
 
-                                ConfigTimeOut(StringTable.Lookup(42448))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42448))
                                 SendData(CommandSent)
                                 Exit Select
                             Else
@@ -1045,7 +1045,7 @@ Partial Public Class frmMain
                             Exit Select
                         End If
 
-                    Case StringTable.Lookup(40868)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40868)
                         CommandSent = ""
 
                         XferTimeoutCount = 0
@@ -1062,14 +1062,14 @@ Partial Public Class frmMain
                             Exit Select
                         End If
 
-                    Case StringTable.Lookup(40874)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40874)
 
                         If Currstate = ChipProp.WritingProfile Then
                             tmrWriteProf.Enabled = True
                         End If
                         WritePuA50 = 0
 
-                    Case StringTable.Lookup(40880)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40880)
                         CommandSent = ""
 
                         If Currstate = ChipProp.WritingProfile Then
@@ -1078,15 +1078,15 @@ Partial Public Class frmMain
                         WritePuA50 = 0
 
 
-                    Case StringTable.Lookup(40886)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40886)
                         CommandSent = ""
                         RxProfile(RcvdString(RcvdData))
 
-                    Case StringTable.Lookup(40892)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40892)
                         CommandSent = ""
                         RxProfileNEW(RcvdString(RcvdData))
 
-                    Case StringTable.Lookup(3988)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3988)
                         cmdSetGas.Enabled = True
                         RetryGas = -1
 
@@ -1098,12 +1098,12 @@ Partial Public Class frmMain
                             If DoFanAftergas Then
                                 If proftempControl Then 'If Profile rules use the rule for PRE and AUTO temp wahile loading
 
-                                    ConfigTimeOut(StringTable.Lookup(4000) & PadInteger(AutoFanval) & StringTable.Lookup(3994))
+                                    ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4000) & PadInteger(AutoFanval) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                     SendData(CommandSent)
 
                                 ElseIf tbFan.Value <> AutoFanval Then
 
-                                    ConfigTimeOut(StringTable.Lookup(4000) & PadInteger(AutoFanval) & StringTable.Lookup(3994))
+                                    ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4000) & PadInteger(AutoFanval) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                     SendData(CommandSent)
                                     Application.DoEvents()
 
@@ -1115,38 +1115,38 @@ Partial Public Class frmMain
 
 
                         If DefaultGasFanSC Then
-                            ConfigTimeOut(StringTable.Lookup(4000) & PadInteger(AutoFanval) & StringTable.Lookup(3994))
+                            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4000) & PadInteger(AutoFanval) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                             SendData(CommandSent)
                             Exit Select
 
                         ElseIf Not isPhantom And Not Homebrew Then
 
-                            If cmdStart.Text = StringTable.Lookup(41350) And lblStatus2.Text = StringTable.Lookup(42636) Then
-                                ConfigTimeOut(StringTable.Lookup(4000) & PadInteger(AutoFanval) & StringTable.Lookup(3994))
+                            If cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(41350) And lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42636) Then
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4000) & PadInteger(AutoFanval) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                 SendData(CommandSent)
                                 Exit Select
                             End If
                         End If
 
-                    Case StringTable.Lookup(40898)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40898)
                         CommandSent = ""
                         ' A forced stop sends its follow-up command only after this reply.
                         If ForceStop Then
-                            ConfigTimeOut(StringTable.Lookup(21624))
+                            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21624))
                             SendData(CommandSent)
                         End If
 
-                    Case StringTable.Lookup(40904)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40904)
                         CommandSent = ""
 
-                    Case StringTable.Lookup(40910)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40910)
                         CommandSent = ""
 
-                    Case StringTable.Lookup(40916)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40916)
                         CommandSent = ""
 
                         If ForceStop Then
-                            ConfigTimeOut(StringTable.Lookup(21552))
+                            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                             SendData(CommandSent)
 
                         End If
@@ -1154,72 +1154,72 @@ Partial Public Class frmMain
                         ' command was sent.
                         ForceStop = False
 
-                    Case StringTable.Lookup(40922)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40922)
                         CommandSent = ""
 
                         cmdCoolerEvac.Enabled = True
-                        MsgBox(StringTable.Lookup(42678), MsgBoxStyle.Exclamation, StringTable.Lookup(43128))
+                        MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42678), MsgBoxStyle.Exclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(43128))
 
                     ' Field 1 names the command this reply refers to. The output buffer is cleared
                     ' first, so queued bytes are not sent after it.
-                    Case StringTable.Lookup(40928)
+                    Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40928)
                         Port.ClearOutputBuffer()
                         PauseR = False
                         Select Case SplitString(1)
 
-                            Case StringTable.Lookup(40832)
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40832)
                                 CommandSent = ""
 
-                            Case StringTable.Lookup(40922)
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40922)
                                 CommandSent = ""
                                 cmdCoolerEvac.Enabled = True
 
-                            Case StringTable.Lookup(31960), StringTable.Lookup(31966), StringTable.Lookup(31972)
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(31960), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(31966), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(31972)
                                 AwaitingData = False
 
                             ' Any of the four range settings ends the settings chain with a fixed
                             ' command instead of moving to the next step.
-                            Case StringTable.Lookup(40766)
-                                ConfigTimeOut(StringTable.Lookup(21552))
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40766)
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                                 SendData(CommandSent)
 
-                            Case StringTable.Lookup(40772)
-                                ConfigTimeOut(StringTable.Lookup(21552))
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40772)
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                                 SendData(CommandSent)
 
-                            Case StringTable.Lookup(40778)
-                                ConfigTimeOut(StringTable.Lookup(21552))
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40778)
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                                 SendData(CommandSent)
 
-                            Case StringTable.Lookup(40784)
-                                ConfigTimeOut(StringTable.Lookup(21552))
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40784)
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                                 SendData(CommandSent)
 
-                            Case StringTable.Lookup(40796)
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40796)
                                 CommandSent = ""
 
                             ' An automatic start that fails here unlocks the menus and returns to
                             ' Waiting.
-                            Case StringTable.Lookup(40838)
-                                MsgBox(StringTable.Lookup(43168), MsgBoxStyle.Exclamation, StringTable.Lookup(43358))
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40838)
+                                MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(43168), MsgBoxStyle.Exclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(43358))
                                 cmdProfiles.Enabled = True
                                 cmdSettings.Enabled = True
                                 cmdMyAcount.Enabled = True
-                                ConfigTimeOut(StringTable.Lookup(21552))
+                                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                                 SendData(CommandSent)
                                 Currstate = ChipProp.Waiting
 
-                            Case StringTable.Lookup(40886)
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40886)
                                 If frmProfiles.Visible Then
                                     frmProfiles.PB.Visible = False
                                 End If
 
-                                frmProfiles.lblStatus1.Text = StringTable.Lookup(43396)
+                                frmProfiles.lblStatus1.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(43396)
                                 Currstate = ChipProp.Waiting
                                 frmProfiles.EnableButtons(True)
                                 frmProfiles.ProfileXfer = False
 
-                            Case StringTable.Lookup(40874), StringTable.Lookup(40880)
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40874), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40880)
 
                                 ' A profile write is complete once WritePuA50 reaches
                                 ' ProfLineCount. Until then the counter advances and the line
@@ -1229,11 +1229,11 @@ Partial Public Class frmMain
                                     If frmProfiles.Visible Then
                                         frmProfiles.PB.Visible = False
                                     End If
-                                    frmProfiles.lblStatus1.Text = StringTable.Lookup(43506)
+                                    frmProfiles.lblStatus1.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(43506)
                                     Currstate = ChipProp.Waiting
                                     frmProfiles.EnableButtons(True)
                                     frmProfiles.ProfileXfer = False
-                                    ConfigTimeOut(StringTable.Lookup(21552))
+                                    ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                                     SendData(CommandSent)
                                     Exit Select
                                 Else
@@ -1250,14 +1250,14 @@ Partial Public Class frmMain
 
                             ' During a profile write, a reply for the time or load temperature
                             ' step ends the write and re-enables the profile buttons.
-                            Case StringTable.Lookup(40862)
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40862)
 
                                 If Currstate = ChipProp.WritingProfile Then
                                     If frmProfiles.Visible Then
                                         frmProfiles.PB.Visible = False
                                     End If
                                     Currstate = ChipProp.Waiting
-                                    frmProfiles.lblStatus1.Text = StringTable.Lookup(43506)
+                                    frmProfiles.lblStatus1.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(43506)
                                     Currstate = ChipProp.Waiting
                                     frmProfiles.EnableButtons(True)
                                     frmProfiles.ProfileXfer = False
@@ -1267,14 +1267,14 @@ Partial Public Class frmMain
                                 End If
 
 
-                            Case StringTable.Lookup(40868)
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40868)
 
                                 If Currstate = ChipProp.WritingProfile Then
                                     If frmProfiles.Visible Then
                                         frmProfiles.PB.Visible = False
                                     End If
                                     Currstate = ChipProp.Waiting
-                                    frmProfiles.lblStatus1.Text = StringTable.Lookup(43506)
+                                    frmProfiles.lblStatus1.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(43506)
                                     Currstate = ChipProp.Waiting
                                     frmProfiles.EnableButtons(True)
                                     frmProfiles.ProfileXfer = False
@@ -1283,7 +1283,7 @@ Partial Public Class frmMain
                                     Exit Select
                                 End If
 
-                            Case StringTable.Lookup(3988)  'SETGAS ACK
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3988)  'SETGAS ACK
 
                                 ' While a fan command is still to follow, the gas reply leaves
                                 ' CommandSent and the button state unchanged.
@@ -1298,7 +1298,7 @@ Partial Public Class frmMain
                                 End If
 
 
-                            Case StringTable.Lookup(4000) 'SETFAN ACK
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4000) 'SETFAN ACK
                                 CommandSent = ""
                                 cmdSetfan.Enabled = True
                                 RetryFan = -1
@@ -1312,13 +1312,13 @@ Partial Public Class frmMain
                                         ' With profile rules active, the profile's drum speed is
                                         ' sent.
                                         If proftempControl And AutoDspeedval <> 0 Then
-                                            ConfigTimeOut(StringTable.Lookup(4006) & PadInteger(AutoDspeedval) & StringTable.Lookup(3994))
+                                            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4006) & PadInteger(AutoDspeedval) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                             SendData(CommandSent)
                                             Exit Select
 
                                         ElseIf tbDrumSpeed.Value <> AutoDspeedval Then
 
-                                            ConfigTimeOut(StringTable.Lookup(4006) & PadInteger(DefDSpeed) & StringTable.Lookup(3994))
+                                            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4006) & PadInteger(DefDSpeed) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                                             SendData(CommandSent)
                                             Application.DoEvents()
                                             Exit Select
@@ -1331,33 +1331,33 @@ Partial Public Class frmMain
                                 End If
 
 
-                            Case StringTable.Lookup(40820), StringTable.Lookup(40814)
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40820), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40814)
                                 CommandSent = ""
 
-                            Case StringTable.Lookup(40826)
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40826)
                                 CommandSent = ""
 
-                            Case StringTable.Lookup(4006)
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4006)
                                 If isPhantom Then
                                     CommandSent = ""
                                 End If
 
-                            Case StringTable.Lookup(40802)
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40802)
 
                             ' During a manual start, this reply is followed by the start command
                             ' instead of being cleared.
-                            Case StringTable.Lookup(40850)
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40850)
                                 If Currstate = ChipProp.StartingManualRoast Then
-                                    ConfigTimeOut(StringTable.Lookup(42554))
+                                    ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42554))
                                     SendData(CommandSent)
                                 Else
                                     CommandSent = ""
                                 End If
 
-                            Case StringTable.Lookup(40904)
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40904)
                                 CommandSent = ""
 
-                            Case StringTable.Lookup(40910), StringTable.Lookup(40916)
+                            Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40910), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40916)
                                 CommandSent = ""
 
                         End Select

@@ -33,12 +33,12 @@ Partial Public Class frmMain
                     ' isPhantom takes precedence over SupportsDelta when choosing the reset
                     ' command.
                     If isPhantom Then
-                        SendData(StringPool.Table.Lookup(46224))
+                        SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46224))
                     Else
                         If Not SupportsDelta Then
-                            SendData(StringPool.Table.Lookup(46232))
+                            SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46232))
                         Else
-                            SendData(StringPool.Table.Lookup(46240))
+                            SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46240))
                         End If
                     End If
 
@@ -62,11 +62,11 @@ Partial Public Class frmMain
         ' In the auto states, a slider change first asks whether to switch to manual. If the
         ' operator declines, no command is sent and GasEdit stays True.
         If Currstate = ChipProp.AutoPreHeat Or Currstate = ChipProp.AutoRun Then
-            If MsgBox(StringPool.Table.Lookup(3570), MsgBoxStyle.YesNo + MsgBoxStyle.Question, StringPool.Table.Lookup(3944)) = MsgBoxResult.Yes Then
+            If MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3570), MsgBoxStyle.YesNo + MsgBoxStyle.Question, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3944)) = MsgBoxResult.Yes Then
                 AutoTomanual = True
 
                 CurrProfile = CurrAutoProf
-                ConfigTimeOut(StringPool.Table.Lookup(3980))
+                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3980))
                 SendData(CommandSent)
 
                 ' Blocks the UI thread for 500 ms between the switch-to-manual command and the gas
@@ -83,7 +83,7 @@ Partial Public Class frmMain
 
             DoFanAftergas = False
             DoDspeedAfterFan = False
-            ConfigTimeOut(StringPool.Table.Lookup(3988) & Func.PadInteger(tbGas.Value) & StringPool.Table.Lookup(3994))
+            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3988) & Func.PadInteger(tbGas.Value) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
 
             SendData(CommandSent)
             GasEdit = False
@@ -93,7 +93,7 @@ JumpOut:
 
     Private Sub tbGas_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbGas.Scroll
 
-        lblGasFlow.Text = tbGas.Value & StringPool.Table.Lookup(1338)
+        lblGasFlow.Text = tbGas.Value & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1338)
 
     End Sub
 
@@ -105,11 +105,11 @@ JumpOut:
         ' Same switch-to-manual prompt as the gas slider. Declining skips the fan command and
         ' leaves FanEdit True.
         If Currstate = ChipProp.AutoPreHeat Or Currstate = ChipProp.AutoRun Then
-            If MsgBox(StringPool.Table.Lookup(3570), MsgBoxStyle.YesNo + MsgBoxStyle.Question, StringPool.Table.Lookup(3944)) = MsgBoxResult.Yes Then
+            If MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3570), MsgBoxStyle.YesNo + MsgBoxStyle.Question, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3944)) = MsgBoxResult.Yes Then
                 AutoTomanual = True
 
                 CurrProfile = CurrAutoProf
-                ConfigTimeOut(StringPool.Table.Lookup(3980))
+                ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3980))
                 SendData(CommandSent)
 
                 Thread.Sleep(500)
@@ -121,7 +121,7 @@ JumpOut:
         ' The fan command is skipped in Homebrew mode, and FanEdit then stays True.
         If Not Homebrew Then
 
-            ConfigTimeOut(StringPool.Table.Lookup(4000) & Func.PadInteger(tbFan.Value) & StringPool.Table.Lookup(3994))
+            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(4000) & Func.PadInteger(tbFan.Value) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
 
             SendData(CommandSent)
             FanEdit = False
@@ -131,7 +131,7 @@ JumpOut:
 
     Private Sub tbFan_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbFan.Scroll
 
-        lblFanFlow.Text = tbFan.Value & StringPool.Table.Lookup(1338)
+        lblFanFlow.Text = tbFan.Value & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1338)
 
 
     End Sub
@@ -150,13 +150,13 @@ JumpOut:
     Private Sub StartStopTimer()
         ' Restarts the elapsed count from zero and clears the averaging state on the graph form.
         StateTime = 0
-        lblTimer.Text = StringPool.Table.Lookup(38650)
+        lblTimer.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(38650)
         frmGraph.ResetAvgModeValues()
 
     End Sub
 
     Private Sub tbGas_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbGas.ValueChanged
-        lblGasFlow.Text = tbGas.Value & StringPool.Table.Lookup(1338)
+        lblGasFlow.Text = tbGas.Value & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1338)
         ' Mirrors the value to the second view. That view's slider must accept the same range, or
         ' the assignment throws.
         frmBigView.tbGas.Value = tbGas.Value
@@ -164,7 +164,7 @@ JumpOut:
 
     Private Sub tbFan_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbFan.ValueChanged
 
-        lblFanFlow.Text = tbFan.Value & StringPool.Table.Lookup(1338)
+        lblFanFlow.Text = tbFan.Value & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1338)
         frmBigView.tbFan.Value = tbFan.Value
 
 
@@ -176,19 +176,19 @@ JumpOut:
             Try
                 ' The pixel is clamped to 0..size-1 before conversion. If a conversion throws, the
                 ' value stays 0.
-                Yvalue = Math.Round(Graph.ChartAreas(StringPool.Table.Lookup(16956)).AxisY.PixelPositionToValue(Math.Max(Math.Min(e.Y, Graph.Size.Height - 1), 0)), 0)
-                Xvalue = Math.Round(Graph.ChartAreas(StringPool.Table.Lookup(16956)).AxisX.PixelPositionToValue(Math.Max(Math.Min(e.X, Graph.Size.Width - 1), 0)), 6)
+                Yvalue = Math.Round(Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.PixelPositionToValue(Math.Max(Math.Min(e.Y, Graph.Size.Height - 1), 0)), 0)
+                Xvalue = Math.Round(Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.PixelPositionToValue(Math.Max(Math.Min(e.X, Graph.Size.Width - 1), 0)), 6)
             Catch
             End Try
             Dim YvalueP, XvalueP As Double
             Try
-                YvalueP = Math.Round(GraphP.ChartAreas(StringPool.Table.Lookup(16956)).AxisY.PixelPositionToValue(Math.Max(Math.Min(e.Y, GraphP.Size.Height - 1), 0)), 0)
-                XvalueP = Math.Round(GraphP.ChartAreas(StringPool.Table.Lookup(16956)).AxisX.PixelPositionToValue(Math.Max(Math.Min(e.X, GraphP.Size.Width - 1), 0)), 6)
+                YvalueP = Math.Round(GraphP.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.PixelPositionToValue(Math.Max(Math.Min(e.Y, GraphP.Size.Height - 1), 0)), 0)
+                XvalueP = Math.Round(GraphP.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.PixelPositionToValue(Math.Max(Math.Min(e.X, GraphP.Size.Width - 1), 0)), 6)
             Catch
             End Try
             Dim xval As String
             Dim yvla As String
-            If sender.Name = StringPool.Table.Lookup(16886) Then
+            If sender.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16886) Then
                 xval = Xvalue
                 yvla = Yvalue
             Else
@@ -205,14 +205,14 @@ JumpOut:
                 ' Chart X values are minutes and tpoint is in seconds, so 3.5 min becomes 210 s.
                 ' The cursor is clamped to the last point of this series, so a note can't be
                 ' placed past the newest reading.
-                Dim xend As Integer = Graph.Series(StringPool.Table.Lookup(17916)).Points((Graph.Series(StringPool.Table.Lookup(17916)).Points.Count - 1)).XValue * 60
+                Dim xend As Integer = Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(17916)).Points((Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(17916)).Points.Count - 1)).XValue * 60
                 If tpoint > xend Then
                     tpoint = xend
-                    Graph.Series(StringPool.Table.Lookup(18206)).Points(0).XValue = xend / 60
-                    GraphP.Series(StringPool.Table.Lookup(18206)).Points(0).XValue = xend / 60
+                    Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18206)).Points(0).XValue = xend / 60
+                    GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18206)).Points(0).XValue = xend / 60
                 Else
-                    Graph.Series(StringPool.Table.Lookup(18206)).Points(0).XValue = xval
-                    GraphP.Series(StringPool.Table.Lookup(18206)).Points(0).XValue = xval
+                    Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18206)).Points(0).XValue = xval
+                    GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18206)).Points(0).XValue = xval
                 End If
 
                 Graph.Invalidate()
@@ -227,51 +227,51 @@ JumpOut:
 
             Dim s As String = Func.Deg(0, True, True, 2, False)
             Select Case result.Series.Name
-                Case StringPool.Table.Lookup(39818)
-                    message = StringPool.Table.Lookup(46248)
-                    s = StringPool.Table.Lookup(1338)
-                Case StringPool.Table.Lookup(39830)
-                    message = StringPool.Table.Lookup(46268)
-                    s = StringPool.Table.Lookup(1338)
-                Case StringPool.Table.Lookup(39802)
-                    message = StringPool.Table.Lookup(46288)
-                    s = StringPool.Table.Lookup(1338)
-                Case StringPool.Table.Lookup(17052)
+                Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(39818)
+                    message = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46248)
+                    s = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1338)
+                Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(39830)
+                    message = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46268)
+                    s = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1338)
+                Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(39802)
+                    message = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46288)
+                    s = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1338)
+                Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(17052)
                     message = ""
-                Case StringPool.Table.Lookup(17126)
+                Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(17126)
                     message = ""
-                Case StringPool.Table.Lookup(17008)
+                Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(17008)
                     message = ""
-                Case StringPool.Table.Lookup(17030)
+                Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(17030)
                     message = ""
-                Case StringPool.Table.Lookup(18192)
-                    message = StringPool.Table.Lookup(46312)
-                Case StringPool.Table.Lookup(18080)
-                    message = StringPool.Table.Lookup(46312)
-                Case StringPool.Table.Lookup(39774)
-                    message = StringPool.Table.Lookup(46332)
-                    s = StringPool.Table.Lookup(1338)
-                Case StringPool.Table.Lookup(39788)
-                    message = StringPool.Table.Lookup(46368)
-                    s = StringPool.Table.Lookup(1338)
-                Case StringPool.Table.Lookup(39756)
-                    message = StringPool.Table.Lookup(46404)
-                    s = StringPool.Table.Lookup(1338)
-                Case StringPool.Table.Lookup(17482)
+                Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)
+                    message = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46312)
+                Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18080)
+                    message = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46312)
+                Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(39774)
+                    message = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46332)
+                    s = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1338)
+                Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(39788)
+                    message = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46368)
+                    s = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1338)
+                Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(39756)
+                    message = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46404)
+                    s = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1338)
+                Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(17482)
                     message = ""
-                Case StringPool.Table.Lookup(17110)
+                Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(17110)
                     message = ""
                 Case Else
-                    message = Replace(result.Series.Name, StringPool.Table.Lookup(46444), StringPool.Table.Lookup(46450)) & StringPool.Table.Lookup(46472)
+                    message = Replace(result.Series.Name, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46444), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46450)) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46472)
 
             End Select
             If message <> "" Then
                 ' These messages show only the time. All others also show the Y value followed by
                 ' unit s.
-                If message = StringPool.Table.Lookup(46486) Or message = StringPool.Table.Lookup(46312) Then
-                    lblCurrentPlotPoint.Text = message & StringPool.Table.Lookup(33842) & Func.ConvertToTime(result.Object.XValue * 60)
+                If message = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46486) Or message = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46312) Then
+                    lblCurrentPlotPoint.Text = message & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33842) & Func.ConvertToTime(result.Object.XValue * 60)
                 Else
-                    lblCurrentPlotPoint.Text = message & StringPool.Table.Lookup(33842) & Func.ConvertToTime(result.Object.XValue * 60) & StringPool.Table.Lookup(33850) & result.Object.YValues(0).ToString & s
+                    lblCurrentPlotPoint.Text = message & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33842) & Func.ConvertToTime(result.Object.XValue * 60) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33850) & result.Object.YValues(0).ToString & s
                 End If
 
             Else
@@ -284,16 +284,16 @@ JumpOut:
         If chkAddNote.Checked Then
             ' A click within 15 s of an existing note opens that note for editing or removal.
             ' Otherwise a new note is created at tpoint.
-            Dim indx As Integer = FindMatchingPoint(tpoint, StringPool.Table.Lookup(18192), 15)
+            Dim indx As Integer = FindMatchingPoint(tpoint, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192), 15)
             If indx <> -1 Then
                 Dim ff As New frmRoastNotes
                 With ff
-                    .lblTime.Text = Func.ConvertToTime((Graph.Series(StringPool.Table.Lookup(18192)).Points(indx).XValue) * 60)
-                    .Text = StringPool.Table.Lookup(46546)
+                    .lblTime.Text = Func.ConvertToTime((Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points(indx).XValue) * 60)
+                    .Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46546)
                     ' The tooltip always holds the note text. The label is set only while opNotes
                     ' is checked, so editing reads from the tooltip.
-                    .txtNote.Text = Graph.Series(StringPool.Table.Lookup(18192)).Points(indx).ToolTip
-                    .cmdOK.Text = StringPool.Table.Lookup(46568)
+                    .txtNote.Text = Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points(indx).ToolTip
+                    .cmdOK.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46568)
                     .cmdRemove.Visible = True
                     .ShowDialog()
                     If .IsOK Then
@@ -301,13 +301,13 @@ JumpOut:
                             ' indx was found on Graph, so removing the same index from GraphP
                             ' relies on both note series holding the same points in the same
                             ' order.
-                            Graph.Series(StringPool.Table.Lookup(18192)).Points.RemoveAt(indx)
-                            GraphP.Series(StringPool.Table.Lookup(18192)).Points.RemoveAt(indx)
+                            Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.RemoveAt(indx)
+                            GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.RemoveAt(indx)
                         Else
                             If opNotes.Checked Then
-                                Graph.Series(StringPool.Table.Lookup(18192)).Points(indx).Label = .Notedata
+                                Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points(indx).Label = .Notedata
                             End If
-                            Graph.Series(StringPool.Table.Lookup(18192)).Points(indx).ToolTip = .Notedata
+                            Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points(indx).ToolTip = .Notedata
 
                         End If
                     End If
@@ -317,8 +317,8 @@ JumpOut:
                 Dim ff As New frmRoastNotes
                 With ff
                     .lblTime.Text = Func.ConvertToTime(tpoint)
-                    .Text = StringPool.Table.Lookup(46312)
-                    .cmdOK.Text = StringPool.Table.Lookup(46312)
+                    .Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46312)
+                    .cmdOK.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46312)
                     .cmdRemove.Visible = False
                     .ShowDialog()
                     If .IsOK Then
@@ -326,15 +326,15 @@ JumpOut:
                         ff1.XValue = tpoint / 60
                         ' New notes sit at the top of the Y axis, whatever the temperature is at
                         ' that time.
-                        ff1.YValues(0) = Graph.ChartAreas(StringPool.Table.Lookup(16956)).AxisY.Maximum
+                        ff1.YValues(0) = Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum
                         If opNotes.Checked Then
                             ff1.Label = .Notedata
                         End If
                         ff1.ToolTip = .Notedata
                         ' The same point goes into both series so that their indexes stay aligned
                         ' for the later edit and remove.
-                        Graph.Series(StringPool.Table.Lookup(18192)).Points.Add(ff1)
-                        GraphP.Series(StringPool.Table.Lookup(18192)).Points.Add(ff1)
+                        Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.Add(ff1)
+                        GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.Add(ff1)
                     End If
                 End With
                 ff.Dispose()
@@ -350,9 +350,9 @@ JumpOut:
     ''' </summary>
     Private Function FindMatchingPoint(ByVal val As Integer, ByVal series As String, ByVal offset As Integer) As Integer
         Dim xval As Double = 0
-        If Graph.Series(StringPool.Table.Lookup(18192)).Points.Count > 0 Then
-            For i As Integer = 0 To Graph.Series(StringPool.Table.Lookup(18192)).Points.Count - 1
-                xval = Graph.Series(StringPool.Table.Lookup(18192)).Points(i).XValue * 60
+        If Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.Count > 0 Then
+            For i As Integer = 0 To Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.Count - 1
+                xval = Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points(i).XValue * 60
                 If Math.Abs(xval - val) < offset Or Math.Abs(val - xval) < offset Then
                     Return i
                 End If

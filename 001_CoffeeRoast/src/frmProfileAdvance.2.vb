@@ -37,10 +37,10 @@ Partial Public Class frmProfileAdvance
         ' text instead of readings.
         If frmMain.FoundDevice Then
             ' update the ambient temperature label
-            lblCurrentAmbients.Text = gs(55662) + frmMain.lblAmbient.Text + gs(55702) + frmMain.lblHumidity.Text + gs(55714)
+            lblCurrentAmbients.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(55662) + frmMain.lblAmbient.Text + Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(55702) + frmMain.lblHumidity.Text + Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(55714)
             cmdRunProfile.Enabled = True
         Else
-            lblCurrentAmbients.Text = gs(55736)
+            lblCurrentAmbients.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(55736)
             cmdRunProfile.Enabled = False
         End If
         ' Runs in both cases, after the label and button are set.

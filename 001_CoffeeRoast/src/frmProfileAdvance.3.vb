@@ -18,7 +18,7 @@ Partial Public Class frmProfileAdvance
         'Temp
         Select Case My.Forms.frmMain.tempUnit
             Case 0
-                tempUni = StringResources.StringTable.Lookup(52704)
+                tempUni = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(52704)
                 ' All ten steps get the same bounds in both their min and max fields.
                 min1.Minimum = 0
                 min2.Minimum = 0
@@ -61,7 +61,7 @@ Partial Public Class frmProfileAdvance
                 max9.Maximum = 400
                 max10.Maximum = 400
             Case 1
-                tempUni = StringResources.StringTable.Lookup(55826)
+                tempUni = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(55826)
                 min1.Minimum = 34
                 min2.Minimum = 34
                 min3.Minimum = 34
@@ -107,7 +107,7 @@ Partial Public Class frmProfileAdvance
             ' Kelvin changes only the labels; the ranges keep whatever the previously selected
             ' unit set.
             Case 2
-                tempUni = StringResources.StringTable.Lookup(55850)
+                tempUni = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(55850)
         End Select
         chk1.Text = tempUni
         chk2.Text = tempUni

@@ -21,12 +21,12 @@ Partial Public Class frmProfileAdvance
         ' 210 and 200. This runs before the row comparisons, so a row with bad bounds is never
         ' compared with the others and the user sees only this warning.
         If Minval >= Maxval Then
-            MsgBox(Language.GetVlaue(265), vbExclamation, Language.GetVlaue(266))
+            MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(265), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(266))
             Return False
         End If
         ' This text is fetched once and put in front of every row-specific message below. The
         ' bounds warning above does not use it.
-        Dim strcaption As String = Language.GetVlaue(267)
+        Dim strcaption As String = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(267)
         ' Chkval picks the row under test, and that row is left out of its own case so it is never
         ' compared with itself. A Chkval outside 1 to 10 matches no case and reaches Return True
         ' after only the bounds check. An eleventh row would need a new case here and a check for
@@ -43,374 +43,374 @@ Partial Public Class frmProfileAdvance
                     ' The message index follows the row being named, not the row under test. Row 1
                     ' uses 278, row 2 uses 268, and rows 3 to 10 use 270 to 277. A given row uses
                     ' the same index in every case, and all these warnings share 269 as the title.
-                    MsgBox(strcaption & Language.GetVlaue(268), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(268), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min3.Value, max3.Value, chk3) Then
-                    MsgBox(strcaption & Language.GetVlaue(270), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(270), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min4.Value, max4.Value, chk4) Then
-                    MsgBox(strcaption & Language.GetVlaue(271), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(271), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min5.Value, max5.Value, chk5) Then
-                    MsgBox(strcaption & Language.GetVlaue(272), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(272), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min6.Value, max6.Value, chk6) Then
-                    MsgBox(strcaption & Language.GetVlaue(273), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(273), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min7.Value, max7.Value, chk7) Then
-                    MsgBox(strcaption & Language.GetVlaue(274), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(274), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min8.Value, max8.Value, chk8) Then
-                    MsgBox(strcaption & Language.GetVlaue(275), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(275), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min9.Value, max9.Value, chk9) Then
-                    MsgBox(strcaption & Language.GetVlaue(276), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(276), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min10.Value, max10.Value, chk10) Then
-                    MsgBox(strcaption & Language.GetVlaue(277), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(277), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
             ' Each remaining case repeats the case 1 pattern with its own row left out. For
             ' example, case 2 checks rows 1 and 3 to 10.
             Case 2
                 If IsInRange(Minval, Maxval, min1.Value, max1.Value, chk1) Then
-                    MsgBox(strcaption & Language.GetVlaue(278), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(278), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min3.Value, max3.Value, chk3) Then
-                    MsgBox(strcaption & Language.GetVlaue(270), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(270), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min4.Value, max4.Value, chk4) Then
-                    MsgBox(strcaption & Language.GetVlaue(271), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(271), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min5.Value, max5.Value, chk5) Then
-                    MsgBox(strcaption & Language.GetVlaue(272), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(272), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min6.Value, max6.Value, chk6) Then
-                    MsgBox(strcaption & Language.GetVlaue(273), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(273), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min7.Value, max7.Value, chk7) Then
-                    MsgBox(strcaption & Language.GetVlaue(274), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(274), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min8.Value, max8.Value, chk8) Then
-                    MsgBox(strcaption & Language.GetVlaue(275), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(275), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min9.Value, max9.Value, chk9) Then
-                    MsgBox(strcaption & Language.GetVlaue(276), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(276), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min10.Value, max10.Value, chk10) Then
-                    MsgBox(strcaption & Language.GetVlaue(277), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(277), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
             Case 3
                 If IsInRange(Minval, Maxval, min1.Value, max1.Value, chk1) Then
-                    MsgBox(strcaption & Language.GetVlaue(278), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(278), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min2.Value, max2.Value, chk2) Then
-                    MsgBox(strcaption & Language.GetVlaue(268), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(268), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min4.Value, max4.Value, chk4) Then
-                    MsgBox(strcaption & Language.GetVlaue(271), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(271), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min5.Value, max5.Value, chk5) Then
-                    MsgBox(strcaption & Language.GetVlaue(272), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(272), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min6.Value, max6.Value, chk6) Then
-                    MsgBox(strcaption & Language.GetVlaue(273), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(273), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min7.Value, max7.Value, chk7) Then
-                    MsgBox(strcaption & Language.GetVlaue(274), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(274), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min8.Value, max8.Value, chk8) Then
-                    MsgBox(strcaption & Language.GetVlaue(275), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(275), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min9.Value, max9.Value, chk9) Then
-                    MsgBox(strcaption & Language.GetVlaue(276), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(276), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min10.Value, max10.Value, chk10) Then
-                    MsgBox(strcaption & Language.GetVlaue(277), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(277), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
             Case 4
                 If IsInRange(Minval, Maxval, min1.Value, max1.Value, chk1) Then
-                    MsgBox(strcaption & Language.GetVlaue(278), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(278), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min2.Value, max2.Value, chk2) Then
-                    MsgBox(strcaption & Language.GetVlaue(268), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(268), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min3.Value, max3.Value, chk3) Then
-                    MsgBox(strcaption & Language.GetVlaue(270), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(270), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min5.Value, max5.Value, chk5) Then
-                    MsgBox(strcaption & Language.GetVlaue(272), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(272), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min6.Value, max6.Value, chk6) Then
-                    MsgBox(strcaption & Language.GetVlaue(273), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(273), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min7.Value, max7.Value, chk7) Then
-                    MsgBox(strcaption & Language.GetVlaue(274), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(274), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min8.Value, max8.Value, chk8) Then
-                    MsgBox(strcaption & Language.GetVlaue(275), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(275), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min9.Value, max9.Value, chk9) Then
-                    MsgBox(strcaption & Language.GetVlaue(276), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(276), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min10.Value, max10.Value, chk10) Then
-                    MsgBox(strcaption & Language.GetVlaue(277), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(277), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
             Case 5
                 If IsInRange(Minval, Maxval, min1.Value, max1.Value, chk1) Then
-                    MsgBox(strcaption & Language.GetVlaue(278), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(278), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min2.Value, max2.Value, chk2) Then
-                    MsgBox(strcaption & Language.GetVlaue(268), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(268), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min3.Value, max3.Value, chk3) Then
-                    MsgBox(strcaption & Language.GetVlaue(270), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(270), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min4.Value, max4.Value, chk4) Then
-                    MsgBox(strcaption & Language.GetVlaue(271), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(271), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min6.Value, max6.Value, chk6) Then
-                    MsgBox(strcaption & Language.GetVlaue(273), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(273), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min7.Value, max7.Value, chk7) Then
-                    MsgBox(strcaption & Language.GetVlaue(274), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(274), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min8.Value, max8.Value, chk8) Then
-                    MsgBox(strcaption & Language.GetVlaue(275), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(275), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min9.Value, max9.Value, chk9) Then
-                    MsgBox(strcaption & Language.GetVlaue(276), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(276), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min10.Value, max10.Value, chk10) Then
-                    MsgBox(strcaption & Language.GetVlaue(277), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(277), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
             Case 6
                 If IsInRange(Minval, Maxval, min1.Value, max1.Value, chk1) Then
-                    MsgBox(strcaption & Language.GetVlaue(278), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(278), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min2.Value, max2.Value, chk2) Then
-                    MsgBox(strcaption & Language.GetVlaue(268), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(268), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min3.Value, max3.Value, chk3) Then
-                    MsgBox(strcaption & Language.GetVlaue(270), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(270), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min4.Value, max4.Value, chk4) Then
-                    MsgBox(strcaption & Language.GetVlaue(271), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(271), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min5.Value, max5.Value, chk5) Then
-                    MsgBox(strcaption & Language.GetVlaue(272), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(272), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min7.Value, max7.Value, chk7) Then
-                    MsgBox(strcaption & Language.GetVlaue(274), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(274), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min8.Value, max8.Value, chk8) Then
-                    MsgBox(strcaption & Language.GetVlaue(275), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(275), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min9.Value, max9.Value, chk9) Then
-                    MsgBox(strcaption & Language.GetVlaue(276), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(276), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min10.Value, max10.Value, chk10) Then
-                    MsgBox(strcaption & Language.GetVlaue(277), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(277), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
             Case 7
                 If IsInRange(Minval, Maxval, min1.Value, max1.Value, chk1) Then
-                    MsgBox(strcaption & Language.GetVlaue(278), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(278), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min2.Value, max2.Value, chk2) Then
-                    MsgBox(strcaption & Language.GetVlaue(268), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(268), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min3.Value, max3.Value, chk3) Then
-                    MsgBox(strcaption & Language.GetVlaue(270), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(270), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min4.Value, max4.Value, chk4) Then
-                    MsgBox(strcaption & Language.GetVlaue(271), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(271), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min5.Value, max5.Value, chk5) Then
-                    MsgBox(strcaption & Language.GetVlaue(272), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(272), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min6.Value, max6.Value, chk6) Then
-                    MsgBox(strcaption & Language.GetVlaue(273), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(273), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min8.Value, max8.Value, chk8) Then
-                    MsgBox(strcaption & Language.GetVlaue(275), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(275), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min9.Value, max9.Value, chk9) Then
-                    MsgBox(strcaption & Language.GetVlaue(276), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(276), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min10.Value, max10.Value, chk10) Then
-                    MsgBox(strcaption & Language.GetVlaue(277), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(277), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
             Case 8
                 If IsInRange(Minval, Maxval, min1.Value, max1.Value, chk1) Then
-                    MsgBox(strcaption & Language.GetVlaue(278), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(278), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min2.Value, max2.Value, chk2) Then
-                    MsgBox(strcaption & Language.GetVlaue(268), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(268), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min3.Value, max3.Value, chk3) Then
-                    MsgBox(strcaption & Language.GetVlaue(270), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(270), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min4.Value, max4.Value, chk4) Then
-                    MsgBox(strcaption & Language.GetVlaue(271), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(271), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min5.Value, max5.Value, chk5) Then
-                    MsgBox(strcaption & Language.GetVlaue(272), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(272), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min6.Value, max6.Value, chk6) Then
-                    MsgBox(strcaption & Language.GetVlaue(273), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(273), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min7.Value, max7.Value, chk7) Then
-                    MsgBox(strcaption & Language.GetVlaue(274), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(274), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min9.Value, max9.Value, chk9) Then
-                    MsgBox(strcaption & Language.GetVlaue(276), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(276), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min10.Value, max10.Value, chk10) Then
-                    MsgBox(strcaption & Language.GetVlaue(277), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(277), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
             Case 9
                 If IsInRange(Minval, Maxval, min1.Value, max1.Value, chk1) Then
-                    MsgBox(strcaption & Language.GetVlaue(278), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(278), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min2.Value, max2.Value, chk2) Then
-                    MsgBox(strcaption & Language.GetVlaue(268), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(268), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min3.Value, max3.Value, chk3) Then
-                    MsgBox(strcaption & Language.GetVlaue(270), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(270), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min4.Value, max4.Value, chk4) Then
-                    MsgBox(strcaption & Language.GetVlaue(271), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(271), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min5.Value, max5.Value, chk5) Then
-                    MsgBox(strcaption & Language.GetVlaue(272), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(272), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min6.Value, max6.Value, chk6) Then
-                    MsgBox(strcaption & Language.GetVlaue(273), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(273), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min7.Value, max7.Value, chk7) Then
-                    MsgBox(strcaption & Language.GetVlaue(274), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(274), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min8.Value, max8.Value, chk8) Then
-                    MsgBox(strcaption & Language.GetVlaue(275), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(275), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min10.Value, max10.Value, chk10) Then
-                    MsgBox(strcaption & Language.GetVlaue(277), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(277), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
             Case 10
                 If IsInRange(Minval, Maxval, min1.Value, max1.Value, chk1) Then
-                    MsgBox(strcaption & Language.GetVlaue(278), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(278), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min2.Value, max2.Value, chk2) Then
-                    MsgBox(strcaption & Language.GetVlaue(268), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(268), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min3.Value, max3.Value, chk3) Then
-                    MsgBox(strcaption & Language.GetVlaue(270), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(270), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min4.Value, max4.Value, chk4) Then
-                    MsgBox(strcaption & Language.GetVlaue(271), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(271), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min5.Value, max5.Value, chk5) Then
-                    MsgBox(strcaption & Language.GetVlaue(272), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(272), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min6.Value, max6.Value, chk6) Then
-                    MsgBox(strcaption & Language.GetVlaue(273), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(273), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min7.Value, max7.Value, chk7) Then
-                    MsgBox(strcaption & Language.GetVlaue(274), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(274), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min8.Value, max8.Value, chk8) Then
-                    MsgBox(strcaption & Language.GetVlaue(275), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(275), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
                 If IsInRange(Minval, Maxval, min9.Value, max9.Value, chk9) Then
-                    MsgBox(strcaption & Language.GetVlaue(276), vbExclamation, Language.GetVlaue(269))
+                    MsgBox(strcaption & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(276), vbExclamation, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(269))
                     Return False
                 End If
         End Select

@@ -21,7 +21,7 @@ Partial Public Class frmProfileAdvance
         Dim isOK As Boolean = False
 
         f.IsEdit = False
-        f.Text = locRM.GetString("tAddNewRule")
+        f.Text = modLanguages.ResourceMngr.GetString("tAddNewRule")
 
         With f
             ' ShowDialog is modal, so the dialog's values are read only after the user closes it.
@@ -48,7 +48,7 @@ Partial Public Class frmProfileAdvance
             toT = lstRules.Items(i).SubItems(2).Text.Substring(0, lstRules.Items(i).SubItems(2).Text.Length - 2)
 
             If isInRange(fromTemp, toTemp, fromT, toT, en) = True Then
-                MsgBox(locRM.GetString("tFromTemp") & fromT & func.Deg(0, True, True, 2, False) & locRM.GetString("tToTemp2") & toT & func.Deg(0, True, True, 2, False), MsgBoxStyle.Exclamation, locRM.GetString("tProfilesRangeError"))
+                MsgBox(modLanguages.ResourceMngr.GetString("tFromTemp") & fromT & func.Deg(0, True, True, 2, False) & modLanguages.ResourceMngr.GetString("tToTemp2") & toT & func.Deg(0, True, True, 2, False), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("tProfilesRangeError"))
                 Exit Sub
             End If
         Next
@@ -58,16 +58,16 @@ Partial Public Class frmProfileAdvance
             ' Only 1 marks a rule enabled. Any other value leaves the cell empty, which
             ' cmdEditRule reads back as disabled.
             If isEn = 1 Then
-                isEnabled = locRM.GetString("tWordYes")
+                isEnabled = modLanguages.ResourceMngr.GetString("tWordYes")
             End If
 
             With lstRules.Items.Add(isEnabled)
                 .Text = isEnabled
                 .SubItems.Add(fromTemp & frmMain.Func.Deg(0, True, True, 2, False))
                 .SubItems.Add(toTemp & frmMain.Func.Deg(0, True, True, 2, False))
-                .SubItems.Add(gas & " " & locRM.GetString("tPercent"))
-                .SubItems.Add(fan & " " & locRM.GetString("tPercent"))
-                .SubItems.Add(drspeed & " " & locRM.GetString("tPercent"))
+                .SubItems.Add(gas & " " & modLanguages.ResourceMngr.GetString("tPercent"))
+                .SubItems.Add(fan & " " & modLanguages.ResourceMngr.GetString("tPercent"))
+                .SubItems.Add(drspeed & " " & modLanguages.ResourceMngr.GetString("tPercent"))
                 .SubItems.Add(inst)
             End With
         End If
@@ -86,7 +86,7 @@ Partial Public Class frmProfileAdvance
 
     Private Sub cmdEditRule_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdEditRule.Click
         If lstRules.SelectedItems.Count = 0 Then
-            MsgBox(locRM.GetString("tSelectRuleToEdit"), MsgBoxStyle.Exclamation, locRM.GetString("tWarning"))
+            MsgBox(modLanguages.ResourceMngr.GetString("tSelectRuleToEdit"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("tWarning"))
             Exit Sub
         End If
 
@@ -114,7 +114,7 @@ Partial Public Class frmProfileAdvance
         Dim isOK As Boolean
         With f
             .IsEdit = True
-            .Text = locRM.GetString("tEditRule")
+            .Text = modLanguages.ResourceMngr.GetString("tEditRule")
             If isen = 1 Then
                 .chkEnabled.IsOn = True
             Else
@@ -153,7 +153,7 @@ Partial Public Class frmProfileAdvance
                     fromT = lstRules.Items(i).SubItems(1).Text.Substring(0, lstRules.Items(i).SubItems(1).Text.Length - 2)
                     toT = lstRules.Items(i).SubItems(2).Text.Substring(0, lstRules.Items(i).SubItems(2).Text.Length - 2)
                     If isInRange(ft, tt, fromT, toT, en) = True Then
-                        MsgBox(locRM.GetString("tFromTemp") & fromT & func.Deg(0, True, True, 2, False) & locRM.GetString("tToTemp2") & toT & func.Deg(0, True, True, 2, False), MsgBoxStyle.Exclamation, locRM.GetString("tProfilesRangeError"))
+                        MsgBox(modLanguages.ResourceMngr.GetString("tFromTemp") & fromT & func.Deg(0, True, True, 2, False) & modLanguages.ResourceMngr.GetString("tToTemp2") & toT & func.Deg(0, True, True, 2, False), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("tProfilesRangeError"))
                         Exit Sub
                     End If
                 End If
@@ -161,16 +161,16 @@ Partial Public Class frmProfileAdvance
 
             Dim enabledText As String = ""
             If isen2 = 1 Then
-                enabledText = locRM.GetString("tWordYes")
+                enabledText = modLanguages.ResourceMngr.GetString("tWordYes")
             End If
 
             With lstRules.SelectedItems(0)
                 .Text = enabledText
                 .SubItems(1).Text = ft & frmMain.Func.Deg(0, True, True, 2, False)
                 .SubItems(2).Text = tt & frmMain.Func.Deg(0, True, True, 2, False)
-                .SubItems(3).Text = g & " " & locRM.GetString("tPercent")
-                .SubItems(4).Text = fn & " " & locRM.GetString("tFan")
-                .SubItems(5).Text = ds & " " & locRM.GetString("tPercent")
+                .SubItems(3).Text = g & " " & modLanguages.ResourceMngr.GetString("tPercent")
+                .SubItems(4).Text = fn & " " & modLanguages.ResourceMngr.GetString("tFan")
+                .SubItems(5).Text = ds & " " & modLanguages.ResourceMngr.GetString("tPercent")
                 .SubItems(6).Text = ins
             End With
         End If
@@ -180,7 +180,7 @@ Partial Public Class frmProfileAdvance
 
     Private Sub LockMultiRule_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LockMultiRule.Click
         ' The registration page opens only when the user answers Yes.
-        If MsgBox(locRM.GetString("tUnlockProfAdvInfo"), MsgBoxStyle.Information + MsgBoxStyle.YesNo, locRM.GetString("tInformation")) = MsgBoxResult.Yes Then
+        If MsgBox(modLanguages.ResourceMngr.GetString("tUnlockProfAdvInfo"), MsgBoxStyle.Information + MsgBoxStyle.YesNo, modLanguages.ResourceMngr.GetString("tInformation")) = MsgBoxResult.Yes Then
             Process.Start("http://www.vendor.example/registration")
         End If
     End Sub

@@ -17,49 +17,49 @@ Partial Public Class frmProfileComparer
 
         ' first we use standerd procedures to set up series
         Dim MySeriesDrumFilterOFF As Series = GraphDrum.Series.Add(ProfName)
-        MySeriesDrumFilterOFF.ChartArea = GetString(16956)
+        MySeriesDrumFilterOFF.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         MySeriesDrumFilterOFF.ChartType = DataVisualization.Charting.SeriesChartType.Spline
         MySeriesDrumFilterOFF.LegendText = ProfName
         MySeriesDrumFilterOFF.IsVisibleInLegend = True
 
         Dim MySeriesBeanFilterOFF As Series = GraphBean.Series.Add(ProfName)
-        MySeriesBeanFilterOFF.ChartArea = GetString(16956)
+        MySeriesBeanFilterOFF.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         MySeriesBeanFilterOFF.ChartType = DataVisualization.Charting.SeriesChartType.Spline
         MySeriesBeanFilterOFF.LegendText = ProfName
         MySeriesBeanFilterOFF.IsVisibleInLegend = True
 
         Dim MySeriesExhaustFilterOFF As Series = GraphExhaust.Series.Add(ProfName)
-        MySeriesExhaustFilterOFF.ChartArea = GetString(16956)
+        MySeriesExhaustFilterOFF.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         MySeriesExhaustFilterOFF.ChartType = DataVisualization.Charting.SeriesChartType.Spline
         MySeriesExhaustFilterOFF.LegendText = ProfName
         MySeriesExhaustFilterOFF.IsVisibleInLegend = True
 
         Dim MySeriesFlueFilterOFF As Series = GraphFlue.Series.Add(ProfName)
-        MySeriesFlueFilterOFF.ChartArea = GetString(16956)
+        MySeriesFlueFilterOFF.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         MySeriesFlueFilterOFF.ChartType = DataVisualization.Charting.SeriesChartType.Spline
         MySeriesFlueFilterOFF.LegendText = ProfName
         MySeriesFlueFilterOFF.IsVisibleInLegend = True
 
         Dim MySeriesGasFilterOFF As Series = GraphGas.Series.Add(ProfName)
-        MySeriesGasFilterOFF.ChartArea = GetString(16956)
+        MySeriesGasFilterOFF.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         MySeriesGasFilterOFF.ChartType = DataVisualization.Charting.SeriesChartType.Spline
         MySeriesGasFilterOFF.LegendText = ProfName
         MySeriesGasFilterOFF.IsVisibleInLegend = True
 
         Dim MySeriesFanFilterOFF As Series = GraphFan.Series.Add(ProfName)
-        MySeriesFanFilterOFF.ChartArea = GetString(16956)
+        MySeriesFanFilterOFF.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         MySeriesFanFilterOFF.ChartType = DataVisualization.Charting.SeriesChartType.Spline
         MySeriesFanFilterOFF.LegendText = ProfName
         MySeriesFanFilterOFF.IsVisibleInLegend = True
 
         Dim MySeriesDrumSpeedFilterOFF As Series = GraphDrumSpeed.Series.Add(ProfName)
-        MySeriesDrumSpeedFilterOFF.ChartArea = GetString(16956)
+        MySeriesDrumSpeedFilterOFF.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         MySeriesDrumSpeedFilterOFF.ChartType = DataVisualization.Charting.SeriesChartType.Spline
         MySeriesDrumSpeedFilterOFF.LegendText = ProfName
         MySeriesDrumSpeedFilterOFF.IsVisibleInLegend = True
 
         Dim MySeriesRoR As Series = GraphRoR.Series.Add(ProfName)
-        MySeriesRoR.ChartArea = GetString(16956)
+        MySeriesRoR.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         MySeriesRoR.ChartType = DataVisualization.Charting.SeriesChartType.Spline
         MySeriesRoR.LegendText = ProfName
         MySeriesRoR.IsVisibleInLegend = True
@@ -73,26 +73,26 @@ Partial Public Class frmProfileComparer
         Dim MySum As Double
         ' Loops over the rows of the first table but indexes the second table by the same i. The
         ' second table needs at least as many rows, or Rows(i) throws.
-        For i = 0 To ProfileData.Tables(GetString(33290)).Rows.Count - 1 ' standerd profile
+        For i = 0 To ProfileData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1 ' standerd profile
             'start sectors
-            Dim sSec As String = ProfileData.Tables(GetString(33290)).Rows(i).Item(0).ToString 'time
-            Dim sBT As String = ProfileData.Tables(GetString(33890)).Rows(i).Item(0).ToString 'Bean 
-            Dim sDT As String = ProfileData.Tables(GetString(33890)).Rows(i).Item(1).ToString 'Drum
-            Dim [sET] As String = ProfileData.Tables(GetString(33890)).Rows(i).Item(2).ToString 'Exhaust 
-            Dim sFT As String = ProfileData.Tables(GetString(33890)).Rows(i).Item(3).ToString 'Flue 
-            Dim sFan As String = ProfileData.Tables(GetString(33890)).Rows(i).Item(5).ToString 'fan
-            Dim sGas As String = ProfileData.Tables(GetString(33890)).Rows(i).Item(4).ToString 'gas
-            Dim sDRor As String = ProfileData.Tables(GetString(33890)).Rows(i).Item(8).ToString 'ror
+            Dim sSec As String = ProfileData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(i).Item(0).ToString 'time
+            Dim sBT As String = ProfileData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(0).ToString 'Bean 
+            Dim sDT As String = ProfileData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(1).ToString 'Drum
+            Dim [sET] As String = ProfileData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(2).ToString 'Exhaust 
+            Dim sFT As String = ProfileData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(3).ToString 'Flue 
+            Dim sFan As String = ProfileData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(5).ToString 'fan
+            Dim sGas As String = ProfileData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(4).ToString 'gas
+            Dim sDRor As String = ProfileData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(8).ToString 'ror
             ' Empty RoR cells become "0" so CDbl does not fail. These zeros still count toward the
             ' average and the mode.
             If sDRor = "" Then sDRor = 0
-            Dim sDRorDelta As String = ProfileData.Tables(GetString(33890)).Rows(i).Item(12).ToString 'ror Delta
+            Dim sDRorDelta As String = ProfileData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(12).ToString 'ror Delta
             If sDRorDelta = "" Then sDRorDelta = 0
             Dim sDSpeed As String 'drum speed
             ' Any failure reading column 16, such as a table with fewer columns, plots drum speed
             ' as 0.
             Try
-                sDSpeed = ProfileData.Tables(GetString(33890)).Rows(i).Item(16).ToString 'drum speed
+                sDSpeed = ProfileData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(16).ToString 'drum speed
             Catch
                 sDSpeed = 0
             End Try
@@ -135,49 +135,49 @@ Partial Public Class frmProfileComparer
             DrumPoint.YValues(0) = -1000
             DrumPoint.Tag = frmMain.Func.Deg(CDbl(sDT))
             If opDrum.Checked Then DrumPoint.YValues(0) = DrumPoint.Tag
-            GraphMixed.Series(GetString(19328) & ProfName).Points.Add(DrumPoint)
+            GraphMixed.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19328) & ProfName).Points.Add(DrumPoint)
 
             Dim BeanPoint As New DataVisualization.Charting.DataPoint
             BeanPoint.XValue = CDbl(sSec)
             BeanPoint.YValues(0) = -1000
             BeanPoint.Tag = frmMain.Func.Deg(CDbl(sBT))
             If opBean.Checked Then BeanPoint.YValues(0) = BeanPoint.Tag
-            GraphMixed.Series(GetString(19364) & ProfName).Points.Add(BeanPoint)
+            GraphMixed.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19364) & ProfName).Points.Add(BeanPoint)
 
             Dim ExhtPoint As New DataVisualization.Charting.DataPoint
             ExhtPoint.XValue = CDbl(sSec)
             ExhtPoint.YValues(0) = -1000
             ExhtPoint.Tag = frmMain.Func.Deg(CDbl([sET]))
             If opExht.Checked Then ExhtPoint.YValues(0) = ExhtPoint.Tag
-            GraphMixed.Series(GetString(19400) & ProfName).Points.Add(ExhtPoint)
+            GraphMixed.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19400) & ProfName).Points.Add(ExhtPoint)
 
             Dim FluePoint As New DataVisualization.Charting.DataPoint
             FluePoint.XValue = CDbl(sSec)
             FluePoint.YValues(0) = -1000
             FluePoint.Tag = frmMain.Func.Deg(CDbl(sFT))
             If opFlue.Checked Then FluePoint.YValues(0) = FluePoint.Tag
-            GraphMixed.Series(GetString(19436) & ProfName).Points.Add(FluePoint)
+            GraphMixed.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19436) & ProfName).Points.Add(FluePoint)
 
             Dim GasPoint As New DataVisualization.Charting.DataPoint
             GasPoint.XValue = CDbl(sSec)
             GasPoint.YValues(0) = -1000
             GasPoint.Tag = CDbl(sGas)
             If opGas.Checked Then GasPoint.YValues(0) = GasPoint.Tag
-            GraphMixedP.Series(GetString(19472) & ProfName).Points.Add(GasPoint)
+            GraphMixedP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19472) & ProfName).Points.Add(GasPoint)
 
             Dim FanPoint As New DataVisualization.Charting.DataPoint
             FanPoint.XValue = CDbl(sSec)
             FanPoint.YValues(0) = -1000
             FanPoint.Tag = frmMain.Func.Deg(CDbl(sFan))
             If opFan.Checked Then FanPoint.YValues(0) = FanPoint.Tag
-            GraphMixedP.Series(GetString(19504) & ProfName).Points.Add(FanPoint)
+            GraphMixedP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19504) & ProfName).Points.Add(FanPoint)
 
             Dim DspeedPoint As New DataVisualization.Charting.DataPoint
             DspeedPoint.XValue = CDbl(sSec)
             DspeedPoint.YValues(0) = -1000
             DspeedPoint.Tag = frmMain.Func.Deg(CDbl(sDSpeed))
             If opDSpeed.Checked Then DspeedPoint.YValues(0) = DspeedPoint.Tag
-            GraphMixedP.Series(GetString(19536) & ProfName).Points.Add(DspeedPoint)
+            GraphMixedP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19536) & ProfName).Points.Add(DspeedPoint)
 
             Dim RorPoint As New DataVisualization.Charting.DataPoint
             RorPoint.XValue = CDbl(sSec)
@@ -189,7 +189,7 @@ Partial Public Class frmProfileComparer
             End If
 
             If opRoR.Checked Then RorPoint.YValues(0) = RorPoint.Tag
-            GraphMixed.Series(GetString(19572) & ProfName).Points.Add(RorPoint)
+            GraphMixed.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19572) & ProfName).Points.Add(RorPoint)
 
             ' The sum and mode list use the raw column values, before Deg and before any smoothing
             ' of GraphRoR.
@@ -206,28 +206,28 @@ Partial Public Class frmProfileComparer
         Next
         ' The axis grows by one step at most per call. For example, with Maximum 15 the test is
         ' Count - 1 > 900, so 902 points raise it to 16.
-        If GraphDrum.Series(ProfName).Points.Count - 1 > (GraphDrum.ChartAreas(GetString(16956)).AxisX.Maximum * 60) Then
+        If GraphDrum.Series(ProfName).Points.Count - 1 > (GraphDrum.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum * 60) Then
             Dim mval As Integer
-            GraphDrum.ChartAreas(GetString(16956)).AxisX.Maximum += 1
+            GraphDrum.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum += 1
             ' mval is an Integer, so a fractional maximum is rounded when copied. Only the six
             ' charts below follow the drum chart. RoR and the mixed charts keep their own maximum.
-            mval = GraphDrum.ChartAreas(GetString(16956)).AxisX.Maximum
-            GraphBean.ChartAreas(GetString(16956)).AxisX.Maximum = mval
-            GraphExhaust.ChartAreas(GetString(16956)).AxisX.Maximum = mval
-            GraphFlue.ChartAreas(GetString(16956)).AxisX.Maximum = mval
-            GraphGas.ChartAreas(GetString(16956)).AxisX.Maximum = mval
-            GraphFan.ChartAreas(GetString(16956)).AxisX.Maximum = mval
-            GraphDrumSpeed.ChartAreas(GetString(16956)).AxisX.Maximum = mval
+            mval = GraphDrum.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum
+            GraphBean.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum = mval
+            GraphExhaust.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum = mval
+            GraphFlue.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum = mval
+            GraphGas.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum = mval
+            GraphFan.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum = mval
+            GraphDrumSpeed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum = mval
         End If
 
         'Calc RoR
         frmMain.Func.SmoothGraph(GraphRoR, frmMain.RoRSensitivity, ProfName)
         ' Runs after every point is on GraphRoR.
-        frmMain.Func.TrendGraphFromDataSet(ProfileData, GraphRoR, GetString(33290), GetString(33890), 0, 8, GetString(64), 10, _
+        frmMain.Func.TrendGraphFromDataSet(ProfileData, GraphRoR, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890), 0, 8, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(64), 10, _
                                            False, frmMain.RoRSensitivity, frmMain.useDelta, 0)
         Dim mCount As Integer
         'Get no of samples
-        mCount = ProfileData.Tables(GetString(33290)).Rows.Count
+        mCount = ProfileData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count
 
         ' The mean is over every row, including empty cells read as 0. For example, a sum of 180
         ' over 20 rows gives 9.0. Zero rows gives 0/0, which is NaN in Double.
@@ -252,60 +252,60 @@ Partial Public Class frmProfileComparer
     ''' </summary>
     Private Sub DefineSeriesForMixedChart(ByVal ProfName As String, ByVal ProfNo As Integer)
 
-        Dim MySeriesMixedDrum As Series = GraphMixed.Series.Add(GetString(19328) & ProfName)
-        MySeriesMixedDrum.ChartArea = GetString(16956)
+        Dim MySeriesMixedDrum As Series = GraphMixed.Series.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19328) & ProfName)
+        MySeriesMixedDrum.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         MySeriesMixedDrum.Tag = ProfName
         MySeriesMixedDrum.ChartType = DataVisualization.Charting.SeriesChartType.Spline
-        MySeriesMixedDrum.LegendText = GetString(19346) & ProfName
+        MySeriesMixedDrum.LegendText = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19346) & ProfName
         MySeriesMixedDrum.IsVisibleInLegend = True
 
-        Dim MySeriesMixedBean As Series = GraphMixed.Series.Add(GetString(19364) & ProfName)
-        MySeriesMixedBean.ChartArea = GetString(16956)
+        Dim MySeriesMixedBean As Series = GraphMixed.Series.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19364) & ProfName)
+        MySeriesMixedBean.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         MySeriesMixedBean.Tag = ProfName
         MySeriesMixedBean.ChartType = DataVisualization.Charting.SeriesChartType.Spline
-        MySeriesMixedBean.LegendText = GetString(19382) & ProfName
+        MySeriesMixedBean.LegendText = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19382) & ProfName
         MySeriesMixedBean.IsVisibleInLegend = True
 
-        Dim MySeriesMixedExht As Series = GraphMixed.Series.Add(GetString(19400) & ProfName)
-        MySeriesMixedExht.ChartArea = GetString(16956)
+        Dim MySeriesMixedExht As Series = GraphMixed.Series.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19400) & ProfName)
+        MySeriesMixedExht.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         MySeriesMixedExht.Tag = ProfName
         MySeriesMixedExht.ChartType = DataVisualization.Charting.SeriesChartType.Spline
-        MySeriesMixedExht.LegendText = GetString(19418) & ProfName
+        MySeriesMixedExht.LegendText = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19418) & ProfName
         MySeriesMixedExht.IsVisibleInLegend = True
 
-        Dim MySeriesMixedFlue As Series = GraphMixed.Series.Add(GetString(19436) & ProfName)
-        MySeriesMixedFlue.ChartArea = GetString(16956)
+        Dim MySeriesMixedFlue As Series = GraphMixed.Series.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19436) & ProfName)
+        MySeriesMixedFlue.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         MySeriesMixedFlue.Tag = ProfName
         MySeriesMixedFlue.ChartType = DataVisualization.Charting.SeriesChartType.Spline
-        MySeriesMixedFlue.LegendText = GetString(19454) & ProfName
+        MySeriesMixedFlue.LegendText = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19454) & ProfName
         MySeriesMixedFlue.IsVisibleInLegend = True
 
-        Dim MySeriesMixedGas As Series = GraphMixedP.Series.Add(GetString(19472) & ProfName)
-        MySeriesMixedGas.ChartArea = GetString(16956)
+        Dim MySeriesMixedGas As Series = GraphMixedP.Series.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19472) & ProfName)
+        MySeriesMixedGas.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         MySeriesMixedGas.Tag = ProfName
         MySeriesMixedGas.ChartType = DataVisualization.Charting.SeriesChartType.Spline
-        MySeriesMixedGas.LegendText = GetString(19488) & ProfName
+        MySeriesMixedGas.LegendText = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19488) & ProfName
         MySeriesMixedGas.IsVisibleInLegend = True
 
-        Dim MySeriesMixedFan As Series = GraphMixedP.Series.Add(GetString(19504) & ProfName)
-        MySeriesMixedFan.ChartArea = GetString(16956)
+        Dim MySeriesMixedFan As Series = GraphMixedP.Series.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19504) & ProfName)
+        MySeriesMixedFan.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         MySeriesMixedFan.Tag = ProfName
         MySeriesMixedFan.ChartType = DataVisualization.Charting.SeriesChartType.Spline
-        MySeriesMixedFan.LegendText = GetString(19520) & ProfName
+        MySeriesMixedFan.LegendText = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19520) & ProfName
         MySeriesMixedFan.IsVisibleInLegend = True
 
-        Dim MySeriesMixedDspeed As Series = GraphMixedP.Series.Add(GetString(19536) & ProfName)
-        MySeriesMixedDspeed.ChartArea = GetString(16956)
+        Dim MySeriesMixedDspeed As Series = GraphMixedP.Series.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19536) & ProfName)
+        MySeriesMixedDspeed.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         MySeriesMixedDspeed.Tag = ProfName
         MySeriesMixedDspeed.ChartType = DataVisualization.Charting.SeriesChartType.Spline
-        MySeriesMixedDspeed.LegendText = GetString(19552) & ProfName
+        MySeriesMixedDspeed.LegendText = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19552) & ProfName
         MySeriesMixedDspeed.IsVisibleInLegend = True
 
-        Dim MySeriesMixedRor As Series = GraphMixed.Series.Add(GetString(19572) & ProfName)
-        MySeriesMixedRor.ChartArea = GetString(16956)
+        Dim MySeriesMixedRor As Series = GraphMixed.Series.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19572) & ProfName)
+        MySeriesMixedRor.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         MySeriesMixedRor.Tag = ProfName
         MySeriesMixedRor.ChartType = DataVisualization.Charting.SeriesChartType.Spline
-        MySeriesMixedRor.LegendText = GetString(19588) & ProfName
+        MySeriesMixedRor.LegendText = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19588) & ProfName
         ' Sits on the secondary axis so its scale stays apart from the temperatures that share
         ' this chart.
         MySeriesMixedRor.YAxisType = DataVisualization.Charting.AxisType.Secondary

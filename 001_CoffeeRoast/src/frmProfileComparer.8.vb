@@ -18,7 +18,7 @@ Partial Public Class frmProfileComparer
                 ' matching series of every profile being compared. If a name drops that prefix,
                 ' its series stops toggling. If one label is the prefix of another, both kinds
                 ' toggle together.
-                If GraphMixed.Series(k).Name.StartsWith(Lang("FLUE_TEMP")) Then
+                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("FLUE_TEMP")) Then
                     For pp = 0 To GraphMixed.Series(k).Points.Count - 1
                         ' CDbl(Tag) puts back the value saved when the chart was filled. This
                         ' converts Tag, so it must hold a number or numeric text, or an exception
@@ -29,7 +29,7 @@ Partial Public Class frmProfileComparer
             Next
         Else
             For k = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(k).Name.StartsWith(Lang("FLUE_TEMP")) Then
+                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("FLUE_TEMP")) Then
                     For pp = 0 To GraphMixed.Series(k).Points.Count - 1
                         ' A point is hidden by moving it to -1000. This works only while -1000
                         ' stays outside the Y range the chart shows.
@@ -45,7 +45,7 @@ Partial Public Class frmProfileComparer
     Private Sub opGas_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opGas.CheckedChanged
         If opGas.Checked Then
             For k = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(k).Name.StartsWith(Lang("GAS_LEVEL")) Then
+                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("GAS_LEVEL")) Then
                     For pp = 0 To GraphMixed.Series(k).Points.Count - 1
                         GraphMixed.Series(k).Points(pp).YValues(0) = CDbl(GraphMixed.Series(k).Points(pp).Tag)
                     Next
@@ -53,7 +53,7 @@ Partial Public Class frmProfileComparer
             Next
         Else
             For k = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(k).Name.StartsWith(Lang("GAS_LEVEL")) Then
+                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("GAS_LEVEL")) Then
                     For pp = 0 To GraphMixed.Series(k).Points.Count - 1
                         GraphMixed.Series(k).Points(pp).YValues(0) = -1000
                     Next
@@ -66,7 +66,7 @@ Partial Public Class frmProfileComparer
     Private Sub opFan_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles opFan.CheckedChanged
         If opFan.Checked Then
             For k = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(k).Name.StartsWith(Lang("FAN_SPEED")) Then
+                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("FAN_SPEED")) Then
                     For pp = 0 To GraphMixed.Series(k).Points.Count - 1
                         GraphMixed.Series(k).Points(pp).YValues(0) = CDbl(GraphMixed.Series(k).Points(pp).Tag)
                     Next
@@ -74,7 +74,7 @@ Partial Public Class frmProfileComparer
             Next
         Else
             For k = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(k).Name.StartsWith(Lang("FAN_SPEED")) Then
+                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("FAN_SPEED")) Then
                     For pp = 0 To GraphMixed.Series(k).Points.Count - 1
                         GraphMixed.Series(k).Points(pp).YValues(0) = -1000
                     Next
@@ -87,7 +87,7 @@ Partial Public Class frmProfileComparer
     Private Sub opDSpeed_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opDSpeed.CheckedChanged
         If opDSpeed.Checked Then
             For k = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(k).Name.StartsWith(Lang("DRUM_SPEED")) Then
+                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("DRUM_SPEED")) Then
                     For pp = 0 To GraphMixed.Series(k).Points.Count - 1
                         GraphMixed.Series(k).Points(pp).YValues(0) = CDbl(GraphMixed.Series(k).Points(pp).Tag)
                     Next
@@ -95,7 +95,7 @@ Partial Public Class frmProfileComparer
             Next
         Else
             For k = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(k).Name.StartsWith(Lang("DRUM_SPEED")) Then
+                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("DRUM_SPEED")) Then
                     For pp = 0 To GraphMixed.Series(k).Points.Count - 1
                         GraphMixed.Series(k).Points(pp).YValues(0) = -1000
                     Next
@@ -109,7 +109,7 @@ Partial Public Class frmProfileComparer
         If opRoR.Checked Then
             For k = 0 To GraphMixed.Series.Count - 1
                 ' Rate-of-rise series are found by the "DTR" label key, not by a "ROR" key.
-                If GraphMixed.Series(k).Name.StartsWith(Lang("DTR")) Then
+                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("DTR")) Then
                     For pp = 0 To GraphMixed.Series(k).Points.Count - 1
                         GraphMixed.Series(k).Points(pp).YValues(0) = CDbl(GraphMixed.Series(k).Points(pp).Tag)
                     Next
@@ -117,7 +117,7 @@ Partial Public Class frmProfileComparer
             Next
         Else
             For k = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(k).Name.StartsWith(Lang("DTR")) Then
+                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("DTR")) Then
                     For pp = 0 To GraphMixed.Series(k).Points.Count - 1
                         GraphMixed.Series(k).Points(pp).YValues(0) = -1000
                     Next

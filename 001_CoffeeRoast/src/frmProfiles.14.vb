@@ -11,7 +11,7 @@ Partial Public Class frmProfiles
         Else
             ' With no selection this returns before anything is loaded or reset, so the current
             ' comparison stays on the charts.
-            If cmbCompare.SelectedIndex < 0 Then MsgBox(rm.GetString("msg_ProfileToCompare"), vbExclamation) : Exit Sub
+            If cmbCompare.SelectedIndex < 0 Then MsgBox(modLanguages.ResourceMngr.GetString("msg_ProfileToCompare"), vbExclamation) : Exit Sub
             Dim profileId As Integer = UpWuMwisPR.Item(cmbCompare.SelectedIndex)
             Comparedata = ProfileData.LoadProfile(profileId)
             CompareProfile = profileId
@@ -184,8 +184,8 @@ Partial Public Class frmProfiles
         If S0Kus1TlKI = False Then CompareProfile = 0
         Notestr1 = ""
         ResetGraph(True)
-        lblDevTimeC1.Text = rm.GetString("msg_Crack")
-        lblDevTimeC2.Text = rm.GetString("msg_Turn")
+        lblDevTimeC1.Text = modLanguages.ResourceMngr.GetString("msg_Crack")
+        lblDevTimeC2.Text = modLanguages.ResourceMngr.GetString("msg_Turn")
 
     End Sub
 
@@ -204,12 +204,12 @@ Partial Public Class frmProfiles
         ResetGraph(False)
         If frmMain.FoundDevice = True And frmMain.Homebrew = False Then
 
-            If MsgBox(rm.GetString("msg_RoasteryDeleteProfile"), MsgBoxStyle.Question + MsgBoxStyle.YesNo, rm.GetString("msg_DeleteProfile")) = MsgBoxResult.Yes Then
+            If MsgBox(modLanguages.ResourceMngr.GetString("msg_RoasteryDeleteProfile"), MsgBoxStyle.Question + MsgBoxStyle.YesNo, modLanguages.ResourceMngr.GetString("msg_DeleteProfile")) = MsgBoxResult.Yes Then
                 frmMain.EditProfTime = True
                 frmMain.Editval = 42562
                 ' The device copy is not removed. Its name is set to 'None', and the column name
                 ' comes from the resources.
-                frmMain.SendData("UPDATE NamesTable SET " & rm.GetString("lbl_profname") & "='None' WHERE rowid='" & rnum & "' ")
+                frmMain.SendData("UPDATE NamesTable SET " & modLanguages.ResourceMngr.GetString("lbl_profname") & "='None' WHERE rowid='" & rnum & "' ")
             End If
         End If
 

@@ -28,17 +28,17 @@ Partial Public Class frmProfiles
             ' A blank name stops the save and re-enables the update button so the user can try
             ' again.
             If txtProfName.Text = "" Then
-                MsgBox(Trans(1059), MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Trans(104))
+                MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1059), MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(104))
                 cmdUpdate.Enabled = True
                 Exit Sub
             End If
-            If txtProfName.Text = Trans(50) Then
-                MsgBox(Trans(1060), MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Trans(104))
+            If txtProfName.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(50) Then
+                MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1060), MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(104))
                 Exit Sub
             End If
             ' An empty Data table means no recorded curve, so saving it needs an explicit Yes.
             If Profdata.Tables("Data").Rows.Count = 0 Then
-                If MsgBox(Trans(1061), MsgBoxStyle.Question + MsgBoxStyle.YesNo, Trans(16)) <> MsgBoxResult.Yes Then Exit Sub
+                If MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1061), MsgBoxStyle.Question + MsgBoxStyle.YesNo, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16)) <> MsgBoxResult.Yes Then Exit Sub
             End If
         End If
 
@@ -62,7 +62,7 @@ Partial Public Class frmProfiles
             ProfileData.UpdateProfile(ProfNumber, txtProfName.Text, txtBatchSize.Value, lblProfTime.Text, LoadTemp, DumpTemp, lblAmbientTemp.Text, lblHumidity.Text, CupDetails, AdvancedEdit, Profdata, AgtronData, getSelectedOutputType, rules, frmMain.tempUnit, CuppingData, ProfileCupData, ExtraDataStr)
         End If
 
-        If SupressMsgs = False Then MsgBox(Trans(1062), MsgBoxStyle.OkOnly + MsgBoxStyle.Information, Trans(1063))
+        If SupressMsgs = False Then MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1062), MsgBoxStyle.OkOnly + MsgBoxStyle.Information, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1063))
         ' Captured before LoadProfileNames because refilling the combo loses its selection; it is
         ' restored right after.
         Dim Selected As Integer = cmbProfiles.SelectedIndex
@@ -78,7 +78,7 @@ Partial Public Class frmProfiles
             If Selected <= 26 Then
                 ' 32 + 4 is a question icon with Yes and No buttons; with messages suppressed the
                 ' profile is never sent from here.
-                If SupressMsgs = False Then If MsgBox(Trans(1064), 32 + 4, Trans(1065)) = vbYes Then UpdateRoasterProfile()
+                If SupressMsgs = False Then If MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1064), 32 + 4, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1065)) = vbYes Then UpdateRoasterProfile()
             End If
             cmdRoasterProfiles.Enabled = True
             cmdAutoRun.Enabled = True
@@ -108,23 +108,23 @@ Partial Public Class frmProfiles
                 ' Stored values are already in the unit-0 scale and are plotted as they are; any
                 ' other unit passes through Func.Deg first.
                 If frmMain.tempUnit = 0 Then
-                    Graph.Series(Trans(381)).Points.AddXY(CDbl(RecX), CDbl(RecY))
+                    Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(381)).Points.AddXY(CDbl(RecX), CDbl(RecY))
                 Else
-                    Graph.Series(Trans(381)).Points.AddXY(CDbl(RecX), Func.Deg(CDbl(RecY), False, False, 2, False))
+                    Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(381)).Points.AddXY(CDbl(RecX), Func.Deg(CDbl(RecY), False, False, 2, False))
                 End If
             Next
             For i As Integer = 0 To Comparedata.Tables("Data").Rows.Count - 1
                 Dim RecX As String = Comparedata.Tables("Data").Rows(i).Item(0).ToString()
                 Dim RecY As String = Comparedata.Tables("Profile").Rows(i).Item(0).ToString()
                 If frmMain.tempUnit = 0 Then
-                    Graph.Series(Trans(383)).Points.AddXY(CDbl(RecX), CDbl(RecY))
+                    Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(383)).Points.AddXY(CDbl(RecX), CDbl(RecY))
                 Else
-                    Graph.Series(Trans(383)).Points.AddXY(CDbl(RecX), Func.Deg(CDbl(RecY), False, False, 2, False))
+                    Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(383)).Points.AddXY(CDbl(RecX), Func.Deg(CDbl(RecY), False, False, 2, False))
                 End If
             Next
         Else
-            Graph.Series(Trans(381)).Points.Clear()
-            Graph.Series(Trans(383)).Points.Clear()
+            Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(381)).Points.Clear()
+            Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(383)).Points.Clear()
         End If
     End Sub
     Private Sub Checksdrum(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opDrum.CheckedChanged
@@ -136,9 +136,9 @@ Partial Public Class frmProfiles
                 Dim RecY As String = Profdata.Tables("Profile").Rows(i).Item(1).ToString()
 
                 If frmMain.tempUnit = 0 Then
-                    Graph.Series(Trans(385)).Points.AddXY(CDbl(RecX), CDbl(RecY))
+                    Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(385)).Points.AddXY(CDbl(RecX), CDbl(RecY))
                 Else
-                    Graph.Series(Trans(385)).Points.AddXY(CDbl(RecX), Func.Deg(CDbl(RecY), False, False, 2, False))
+                    Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(385)).Points.AddXY(CDbl(RecX), Func.Deg(CDbl(RecY), False, False, 2, False))
                 End If
 
 
@@ -147,14 +147,14 @@ Partial Public Class frmProfiles
                 Dim RecX As String = Comparedata.Tables("Data").Rows(i).Item(0).ToString()
                 Dim RecY As String = Comparedata.Tables("Profile").Rows(i).Item(1).ToString()
                 If frmMain.tempUnit = 0 Then
-                    Graph.Series(Trans(387)).Points.AddXY(CDbl(RecX), CDbl(RecY))
+                    Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(387)).Points.AddXY(CDbl(RecX), CDbl(RecY))
                 Else
-                    Graph.Series(Trans(387)).Points.AddXY(CDbl(RecX), Func.Deg(CDbl(RecY), False, False, 2, False))
+                    Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(387)).Points.AddXY(CDbl(RecX), Func.Deg(CDbl(RecY), False, False, 2, False))
                 End If
             Next
         Else
-            Graph.Series(Trans(385)).Points.Clear()
-            Graph.Series(Trans(387)).Points.Clear()
+            Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(385)).Points.Clear()
+            Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(387)).Points.Clear()
         End If
     End Sub
     Private Sub Checksexht(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opExht.CheckedChanged
@@ -165,9 +165,9 @@ Partial Public Class frmProfiles
                 Dim RecX As String = Profdata.Tables("Data").Rows(i).Item(0).ToString()
                 Dim RecY As String = Profdata.Tables("Profile").Rows(i).Item(2).ToString()
                 If frmMain.tempUnit = 0 Then
-                    Graph.Series(Trans(386)).Points.AddXY(CDbl(RecX), CDbl(RecY))
+                    Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(386)).Points.AddXY(CDbl(RecX), CDbl(RecY))
                 Else
-                    Graph.Series(Trans(386)).Points.AddXY(CDbl(RecX), Func.Deg(CDbl(RecY), False, False, 2, False))
+                    Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(386)).Points.AddXY(CDbl(RecX), Func.Deg(CDbl(RecY), False, False, 2, False))
                 End If
             Next
             For i As Integer = 0 To Comparedata.Tables("Data").Rows.Count - 1
@@ -175,14 +175,14 @@ Partial Public Class frmProfiles
                 Dim RecX As String = Comparedata.Tables("Data").Rows(i).Item(0).ToString()
                 Dim RecY As String = Comparedata.Tables("Profile").Rows(i).Item(2).ToString()
                 If frmMain.tempUnit = 0 Then
-                    Graph.Series(Trans(388)).Points.AddXY(CDbl(RecX), CDbl(RecY))
+                    Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(388)).Points.AddXY(CDbl(RecX), CDbl(RecY))
                 Else
-                    Graph.Series(Trans(388)).Points.AddXY(CDbl(RecX), Func.Deg(CDbl(RecY), False, False, 2, False))
+                    Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(388)).Points.AddXY(CDbl(RecX), Func.Deg(CDbl(RecY), False, False, 2, False))
                 End If
             Next
         Else
-            Graph.Series(Trans(386)).Points.Clear()
-            Graph.Series(Trans(388)).Points.Clear()
+            Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(386)).Points.Clear()
+            Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(388)).Points.Clear()
         End If
     End Sub
     Private Sub Checksflue(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opFlue.CheckedChanged
@@ -193,23 +193,23 @@ Partial Public Class frmProfiles
                 Dim RecX As String = Profdata.Tables("Data").Rows(i).Item(0).ToString()
                 Dim RecY As String = Profdata.Tables("Profile").Rows(i).Item(3).ToString()
                 If frmMain.tempUnit = 0 Then
-                    Graph.Series(Trans(382)).Points.AddXY(CDbl(RecX), CDbl(RecY))
+                    Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(382)).Points.AddXY(CDbl(RecX), CDbl(RecY))
                 Else
-                    Graph.Series(Trans(382)).Points.AddXY(CDbl(RecX), Func.Deg(CDbl(RecY), False, False, 2, False))
+                    Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(382)).Points.AddXY(CDbl(RecX), Func.Deg(CDbl(RecY), False, False, 2, False))
                 End If
             Next
             For i As Integer = 0 To Comparedata.Tables("Data").Rows.Count - 1
                 Dim RecX As String = Comparedata.Tables("Data").Rows(i).Item(0).ToString()
                 Dim RecY As String = Comparedata.Tables("Profile").Rows(i).Item(3).ToString()
                 If frmMain.tempUnit = 0 Then
-                    Graph.Series(Trans(384)).Points.AddXY(CDbl(RecX), CDbl(RecY))
+                    Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(384)).Points.AddXY(CDbl(RecX), CDbl(RecY))
                 Else
-                    Graph.Series(Trans(384)).Points.AddXY(CDbl(RecX), Func.Deg(CDbl(RecY), False, False, 2, False))
+                    Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(384)).Points.AddXY(CDbl(RecX), Func.Deg(CDbl(RecY), False, False, 2, False))
                 End If
             Next
         Else
-            Graph.Series(Trans(382)).Points.Clear()
-            Graph.Series(Trans(384)).Points.Clear()
+            Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(382)).Points.Clear()
+            Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(384)).Points.Clear()
         End If
 
     End Sub
@@ -224,16 +224,16 @@ Partial Public Class frmProfiles
             For i As Integer = 0 To Profdata.Tables("Data").Rows.Count - 1
                 Dim RecX As String = Profdata.Tables("Data").Rows(i).Item(0).ToString()
                 Dim RecY As String = Profdata.Tables("Profile").Rows(i).Item(4).ToString()
-                GraphP.Series(Trans(819)).Points.AddXY(CDbl(RecX), CDbl(RecY))
+                GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(819)).Points.AddXY(CDbl(RecX), CDbl(RecY))
             Next
             For i As Integer = 0 To Comparedata.Tables("Data").Rows.Count - 1
                 Dim RecX As String = Comparedata.Tables("Data").Rows(i).Item(0).ToString()
                 Dim RecY As String = Comparedata.Tables("Profile").Rows(i).Item(4).ToString()
-                GraphP.Series(Trans(785)).Points.AddXY(CDbl(RecX), CDbl(RecY))
+                GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(785)).Points.AddXY(CDbl(RecX), CDbl(RecY))
             Next
         Else
-            GraphP.Series(Trans(819)).Points.Clear()
-            GraphP.Series(Trans(785)).Points.Clear()
+            GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(819)).Points.Clear()
+            GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(785)).Points.Clear()
         End If
     End Sub
     Private Sub ChecksFan(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opFan.CheckedChanged
@@ -243,17 +243,17 @@ Partial Public Class frmProfiles
             For i As Integer = 0 To Profdata.Tables("Data").Rows.Count - 1
                 Dim RecX As String = Profdata.Tables("Data").Rows(i).Item(0).ToString()
                 Dim RecY As String = Profdata.Tables("Profile").Rows(i).Item(5).ToString()
-                GraphP.Series(Trans(821)).Points.AddXY(CDbl(RecX), CDbl(RecY))
+                GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(821)).Points.AddXY(CDbl(RecX), CDbl(RecY))
             Next
             For i As Integer = 0 To Comparedata.Tables("Data").Rows.Count - 1
 
                 Dim RecX As String = Comparedata.Tables("Data").Rows(i).Item(0).ToString()
                 Dim RecY As String = Comparedata.Tables("Profile").Rows(i).Item(5).ToString()
-                GraphP.Series(Trans(787)).Points.AddXY(CDbl(RecX), CDbl(RecY))
+                GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(787)).Points.AddXY(CDbl(RecX), CDbl(RecY))
             Next
         Else
-            GraphP.Series(Trans(821)).Points.Clear()
-            GraphP.Series(Trans(787)).Points.Clear()
+            GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(821)).Points.Clear()
+            GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(787)).Points.Clear()
         End If
     End Sub
 #End Region

@@ -39,11 +39,11 @@ Partial Class frmRoasterProfiles
         'LstProfiles
         '
         Me.LstProfiles.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader1, Me.ColumnHeader2, Me.ColumnHeader3})
-        Me.LstProfiles.Font = New System.Drawing.Font(My.Resources.ft.MonoFont(452), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.LstProfiles.Font = New System.Drawing.Font(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(452), 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LstProfiles.FullRowSelect = True
         Me.LstProfiles.HeaderStyle = System.Windows.Forms.ColumnHeaderStyle.Nonclickable
         Me.LstProfiles.Location = New System.Drawing.Point(2, 3)
-        Me.LstProfiles.Name = My.Resources.ft.MonoFont(6176)
+        Me.LstProfiles.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(6176)
         Me.LstProfiles.Size = New System.Drawing.Size(269, 353)
         Me.LstProfiles.SmallImageList = Me.imList
         Me.LstProfiles.TabIndex = 0
@@ -52,85 +52,85 @@ Partial Class frmRoasterProfiles
         '
         'ColumnHeader1
         '
-        Me.ColumnHeader1.Text = My.Resources.ft.MonoFont(3994)
+        Me.ColumnHeader1.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994)
         Me.ColumnHeader1.Width = 38
         '
         'ColumnHeader2
         '
-        Me.ColumnHeader2.Text = My.Resources.ft.MonoFont(70896)
+        Me.ColumnHeader2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(70896)
         Me.ColumnHeader2.Width = 103
         '
         'ColumnHeader3
         '
-        Me.ColumnHeader3.Text = My.Resources.ft.MonoFont(6238)
+        Me.ColumnHeader3.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(6238)
         Me.ColumnHeader3.Width = 91
         '
         'imList
         '
-        Me.imList.ImageStream = CType(resources.GetObject(My.Resources.ft.MonoFont(28696)), System.Windows.Forms.ImageListStreamer)
+        Me.imList.ImageStream = CType(resources.GetObject(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(28696)), System.Windows.Forms.ImageListStreamer)
         Me.imList.TransparentColor = System.Drawing.Color.Transparent
-        Me.imList.Images.SetKeyName(0, My.Resources.ft.MonoFont(9648))
-        Me.imList.Images.SetKeyName(1, My.Resources.ft.MonoFont(39418))
+        Me.imList.Images.SetKeyName(0, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(9648))
+        Me.imList.Images.SetKeyName(1, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(39418))
         '
         'lblStatus
         '
         Me.lblStatus.AutoSize = True
         Me.lblStatus.Location = New System.Drawing.Point(3, 361)
-        Me.lblStatus.Name = My.Resources.ft.MonoFont(6074)
+        Me.lblStatus.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(6074)
         Me.lblStatus.Size = New System.Drawing.Size(247, 15)
         Me.lblStatus.TabIndex = 11
-        Me.lblStatus.Text = My.Resources.ft.MonoFont(70924)
+        Me.lblStatus.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(70924)
         '
         'cmdClose
         '
         Me.cmdClose.BackColor = System.Drawing.Color.White
         Me.cmdClose.ButtonTheme = CButton.CButton.Themes.Simple
-        Me.cmdClose.Font = New System.Drawing.Font(My.Resources.ft.MonoFont(452), 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdClose.Font = New System.Drawing.Font(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(452), 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdClose.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.cmdClose.Location = New System.Drawing.Point(277, 336)
-        Me.cmdClose.Name = My.Resources.ft.MonoFont(6690)
+        Me.cmdClose.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(6690)
         Me.cmdClose.Size = New System.Drawing.Size(122, 41)
         Me.cmdClose.TabIndex = 88
-        Me.cmdClose.Text = My.Resources.ft.MonoFont(638)
+        Me.cmdClose.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(638)
         Me.cmdClose.ThemeColor = System.Drawing.Color.FromArgb(CType(CType(18, Byte), Integer), CType(CType(60, Byte), Integer), CType(CType(146, Byte), Integer))
         '
         'cmdDownload
         '
         Me.cmdDownload.BackColor = System.Drawing.Color.White
         Me.cmdDownload.ButtonTheme = CButton.CButton.Themes.Simple
-        Me.cmdDownload.Font = New System.Drawing.Font(My.Resources.ft.MonoFont(452), 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdDownload.Font = New System.Drawing.Font(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(452), 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdDownload.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.cmdDownload.Location = New System.Drawing.Point(277, 98)
-        Me.cmdDownload.Name = My.Resources.ft.MonoFont(71016)
+        Me.cmdDownload.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(71016)
         Me.cmdDownload.Size = New System.Drawing.Size(122, 41)
         Me.cmdDownload.TabIndex = 87
-        Me.cmdDownload.Text = My.Resources.ft.MonoFont(71042)
+        Me.cmdDownload.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(71042)
         Me.cmdDownload.ThemeColor = System.Drawing.Color.FromArgb(CType(CType(18, Byte), Integer), CType(CType(60, Byte), Integer), CType(CType(146, Byte), Integer))
         '
         'cmdDelete
         '
         Me.cmdDelete.BackColor = System.Drawing.Color.White
         Me.cmdDelete.ButtonTheme = CButton.CButton.Themes.Simple
-        Me.cmdDelete.Font = New System.Drawing.Font(My.Resources.ft.MonoFont(452), 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdDelete.Font = New System.Drawing.Font(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(452), 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdDelete.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.cmdDelete.Location = New System.Drawing.Point(277, 51)
-        Me.cmdDelete.Name = My.Resources.ft.MonoFont(6440)
+        Me.cmdDelete.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(6440)
         Me.cmdDelete.Size = New System.Drawing.Size(122, 41)
         Me.cmdDelete.TabIndex = 86
-        Me.cmdDelete.Text = My.Resources.ft.MonoFont(71062)
+        Me.cmdDelete.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(71062)
         Me.cmdDelete.ThemeColor = System.Drawing.Color.FromArgb(CType(CType(18, Byte), Integer), CType(CType(60, Byte), Integer), CType(CType(146, Byte), Integer))
         '
         'cmdRefresh
         '
         Me.cmdRefresh.BackColor = System.Drawing.Color.White
         Me.cmdRefresh.ButtonTheme = CButton.CButton.Themes.Simple
-        Me.cmdRefresh.Font = New System.Drawing.Font(My.Resources.ft.MonoFont(452), 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmdRefresh.Font = New System.Drawing.Font(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(452), 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmdRefresh.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
         Me.cmdRefresh.Location = New System.Drawing.Point(277, 4)
-        Me.cmdRefresh.Name = My.Resources.ft.MonoFont(6648)
+        Me.cmdRefresh.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(6648)
         Me.cmdRefresh.Size = New System.Drawing.Size(122, 41)
         Me.cmdRefresh.TabIndex = 85
-        Me.cmdRefresh.Text = My.Resources.ft.MonoFont(6672)
+        Me.cmdRefresh.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(6672)
         Me.cmdRefresh.ThemeColor = System.Drawing.Color.FromArgb(CType(CType(18, Byte), Integer), CType(CType(60, Byte), Integer), CType(CType(146, Byte), Integer))
         '
         'frmRoasterProfiles
@@ -145,13 +145,13 @@ Partial Class frmRoasterProfiles
         Me.Controls.Add(Me.cmdRefresh)
         Me.Controls.Add(Me.lblStatus)
         Me.Controls.Add(Me.LstProfiles)
-        Me.Font = New System.Drawing.Font(My.Resources.ft.MonoFont(452), 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Font = New System.Drawing.Font(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(452), 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
-        Me.Icon = CType(resources.GetObject(My.Resources.ft.MonoFont(784)), System.Drawing.Icon)
+        Me.Icon = CType(resources.GetObject(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(784)), System.Drawing.Icon)
         Me.MaximizeBox = False
-        Me.Name = My.Resources.ft.MonoFont(71078)
+        Me.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(71078)
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = My.Resources.ft.MonoFont(71118)
+        Me.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(71118)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -150,7 +150,7 @@ Partial Public Class frmTempProf
 
         ' The values are already copied into frmMain before this prompt. Answering No keeps them
         ' in frmMain and only skips SavetoProfile.
-        If MsgBox(Language.GetString(81990), MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question, Language.GetString(82434)) = MsgBoxResult.Yes Then
+        If MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(81990), MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(82434)) = MsgBoxResult.Yes Then
             SavetoProfile()
         End If
 
