@@ -12,11 +12,11 @@ Public Class frmHomeBrew
     Public HomeDSP As Integer = -2
 
     Private Sub tbFan_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbFan.Scroll
-        lblFanFlow.Text = tbFan.Value & STR_LITER_PER_M
+        lblFanFlow.Text = tbFan.Value & My.Resources.Strings.STR_LITRES_PER_MINUTE
     End Sub
 
     Private Sub tbGas_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbGas.Scroll
-        lblGasFlow.Text = tbGas.Value & STR_LITER_PER_M
+        lblGasFlow.Text = tbGas.Value & My.Resources.Strings.STR_LITRES_PER_MINUTE
     End Sub
 
     Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
@@ -53,6 +53,6 @@ Public Class frmHomeBrew
     End Sub
 
     Private Sub tbDSP_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbDSP.Scroll
-        lblDSP.Text = Me.tbDSP.Value & STR_LITER_PER_M
+        lblDSP.Text = Me.tbDSP.Value & My.Resources.Strings.STR_LITRES_PER_MINUTE
     End Sub
 End Class
