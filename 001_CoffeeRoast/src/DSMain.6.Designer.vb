@@ -7,90 +7,62 @@ Partial Public Class DSMain
     Partial Public Class DTTableDataDataTable
         Inherits Global.System.Data.TypedTableBase(Of DTTableDataRow)
         
-        Private OT3n61NivJ As Global.System.Data.DataColumn
-        
-        Private QNvnFkOovJ As Global.System.Data.DataColumn
-        
-        Private giVnsp3LfJ As Global.System.Data.DataColumn
-        
-        Private jE4nop6EtM As Global.System.Data.DataColumn
-        
-        Private UbXnd3SWEB As Global.System.Data.DataColumn
-        
-        Private KPpnbUM9rU As Global.System.Data.DataColumn
-        
-        Private w7Xn80JLuc As Global.System.Data.DataColumn
-        
-        Private vdCnKs21Ws As Global.System.Data.DataColumn
-        
-        Private hjonwarcSD As Global.System.Data.DataColumn
-        
-        Private pn0ny7r5rx As Global.System.Data.DataColumn
-        
-        Private QmCnusY0FF As Global.System.Data.DataColumn
-        
-        Private dOInLy1ERq As Global.System.Data.DataColumn
-        
-        Private w5RnNZcKVf As Global.System.Data.DataColumn
-        
-        Private WUnn5jmsAp As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub InitVars()
-            Me.OT3n61NivJ = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(64670))
-            Me.QNvnFkOovJ = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15380))
-            Me.giVnsp3LfJ = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86242))
-            Me.jE4nop6EtM = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15408))
-            Me.UbXnd3SWEB = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15426))
-            Me.KPpnbUM9rU = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15442))
-            Me.w7Xn80JLuc = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86252))
-            Me.vdCnKs21Ws = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15482))
-            Me.hjonwarcSD = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15510))
-            Me.pn0ny7r5rx = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15528))
-            Me.QmCnusY0FF = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15554))
-            Me.dOInLy1ERq = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15578))
-            Me.w5RnNZcKVf = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86280))
-            Me.WUnn5jmsAp = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86316))
+            Me._Coffee__ColumnField = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(64670))
+            Me._Blend__ColumnField = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15380))
+            Me.KGsColumnField = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86242))
+            Me.CountryColumnField = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15408))
+            Me.EstateColumnField = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15426))
+            Me.VarietyColumnField = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15442))
+            Me.Harvest_DateColumnField = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86252))
+            Me.CertificatesColumnField = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15482))
+            Me.ProcessColumnField = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15510))
+            Me.Screen_SizeColumnField = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15528))
+            Me._Moisture__ColumnField = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15554))
+            Me.DensityColumnField = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15578))
+            Me.Broker_cup_scoreColumnField = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86280))
+            Me.Roaster_cup_scoreColumnField = MyBase.Columns(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86316))
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Private Sub InitClass()
-            Me.OT3n61NivJ = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(64670), GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.OT3n61NivJ.ExtendedProperties.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86354), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86418))
-            Me.OT3n61NivJ.ExtendedProperties.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86452), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(64670))
-            MyBase.Columns.Add(Me.OT3n61NivJ)
-            Me.QNvnFkOovJ = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15380), GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.QNvnFkOovJ.ExtendedProperties.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86354), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86504))
-            Me.QNvnFkOovJ.ExtendedProperties.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86452), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15380))
-            MyBase.Columns.Add(Me.QNvnFkOovJ)
-            Me.giVnsp3LfJ = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86242), GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.giVnsp3LfJ)
-            Me.jE4nop6EtM = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15408), GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.jE4nop6EtM)
-            Me.UbXnd3SWEB = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15426), GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.UbXnd3SWEB)
-            Me.KPpnbUM9rU = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15442), GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.KPpnbUM9rU)
-            Me.w7Xn80JLuc = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86252), GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.w7Xn80JLuc)
-            Me.vdCnKs21Ws = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15482), GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.vdCnKs21Ws)
-            Me.hjonwarcSD = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15510), GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.hjonwarcSD)
-            Me.pn0ny7r5rx = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15528), GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.pn0ny7r5rx)
-            Me.QmCnusY0FF = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15554), GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            Me.QmCnusY0FF.ExtendedProperties.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86354), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86536))
-            Me.QmCnusY0FF.ExtendedProperties.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86452), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15554))
-            MyBase.Columns.Add(Me.QmCnusY0FF)
-            Me.dOInLy1ERq = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15578), GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.dOInLy1ERq)
-            Me.w5RnNZcKVf = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86280), GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.w5RnNZcKVf)
-            Me.WUnn5jmsAp = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86316), GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.WUnn5jmsAp)
+            Me._Coffee__ColumnField = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(64670), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._Coffee__ColumnField.ExtendedProperties.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86354), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86418))
+            Me._Coffee__ColumnField.ExtendedProperties.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86452), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(64670))
+            MyBase.Columns.Add(Me._Coffee__ColumnField)
+            Me._Blend__ColumnField = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15380), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._Blend__ColumnField.ExtendedProperties.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86354), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86504))
+            Me._Blend__ColumnField.ExtendedProperties.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86452), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15380))
+            MyBase.Columns.Add(Me._Blend__ColumnField)
+            Me.KGsColumnField = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86242), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.KGsColumnField)
+            Me.CountryColumnField = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15408), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.CountryColumnField)
+            Me.EstateColumnField = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15426), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.EstateColumnField)
+            Me.VarietyColumnField = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15442), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.VarietyColumnField)
+            Me.Harvest_DateColumnField = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86252), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.Harvest_DateColumnField)
+            Me.CertificatesColumnField = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15482), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.CertificatesColumnField)
+            Me.ProcessColumnField = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15510), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.ProcessColumnField)
+            Me.Screen_SizeColumnField = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15528), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.Screen_SizeColumnField)
+            Me._Moisture__ColumnField = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15554), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._Moisture__ColumnField.ExtendedProperties.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86354), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86536))
+            Me._Moisture__ColumnField.ExtendedProperties.Add(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86452), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15554))
+            MyBase.Columns.Add(Me._Moisture__ColumnField)
+            Me.DensityColumnField = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(15578), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.DensityColumnField)
+            Me.Broker_cup_scoreColumnField = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86280), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.Broker_cup_scoreColumnField)
+            Me.Roaster_cup_scoreColumnField = New Global.System.Data.DataColumn(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(86316), GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.Roaster_cup_scoreColumnField)
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _

@@ -43,8 +43,8 @@ Partial Public Class DSMain
         If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
             ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
-            If (Not (ds.Tables("DTMain")) Is Nothing) Then
-                MyBase.Tables.Add(New DTMainDataTable(ds.Tables("DTMain")))
+            If (Not (ds.Tables("ProfileRow")) Is Nothing) Then
+                MyBase.Tables.Add(New DTMainDataTable(ds.Tables("ProfileRow")))
             End If
             If (Not (ds.Tables("DTTableData")) Is Nothing) Then
                 MyBase.Tables.Add(New DTTableDataDataTable(ds.Tables("DTTableData")))
@@ -153,8 +153,8 @@ Partial Public Class DSMain
             Me.Reset
             Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
             ds.ReadXml(reader)
-            If (Not (ds.Tables("DTMain")) Is Nothing) Then
-                MyBase.Tables.Add(New DTMainDataTable(ds.Tables("DTMain")))
+            If (Not (ds.Tables("ProfileRow")) Is Nothing) Then
+                MyBase.Tables.Add(New DTMainDataTable(ds.Tables("ProfileRow")))
             End If
             If (Not (ds.Tables("DTTableData")) Is Nothing) Then
                 MyBase.Tables.Add(New DTTableDataDataTable(ds.Tables("DTTableData")))
@@ -191,7 +191,7 @@ Partial Public Class DSMain
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Friend Overloads Sub InitVars(ByVal initTable As Boolean)
-        Me.tableDTMain = CType(MyBase.Tables("DTMain"),DTMainDataTable)
+        Me.tableDTMain = CType(MyBase.Tables("ProfileRow"),DTMainDataTable)
         If (initTable = true) Then
             If (Not (Me.tableDTMain) Is Nothing) Then
                 Me.tableDTMain.InitVars
@@ -589,83 +589,11 @@ Partial Public Class DSMain
         
         Private column146 As Global.System.Data.DataColumn
         
-        Private column147 As Global.System.Data.DataColumn
-        
-        Private column148 As Global.System.Data.DataColumn
-        
-        Private column149 As Global.System.Data.DataColumn
-        
-        Private column150 As Global.System.Data.DataColumn
-        
-        Private column151 As Global.System.Data.DataColumn
-        
-        Private column152 As Global.System.Data.DataColumn
-        
-        Private column153 As Global.System.Data.DataColumn
-        
-        Private column154 As Global.System.Data.DataColumn
-        
-        Private column155 As Global.System.Data.DataColumn
-        
-        Private column156 As Global.System.Data.DataColumn
-        
-        Private column157 As Global.System.Data.DataColumn
-        
-        Private column158 As Global.System.Data.DataColumn
-        
-        Private column159 As Global.System.Data.DataColumn
-        
-        Private column160 As Global.System.Data.DataColumn
-        
-        Private column161 As Global.System.Data.DataColumn
-        
-        Private column162 As Global.System.Data.DataColumn
-        
-        Private column163 As Global.System.Data.DataColumn
-        
-        Private column164 As Global.System.Data.DataColumn
-        
-        Private column165 As Global.System.Data.DataColumn
-        
-        Private column166 As Global.System.Data.DataColumn
-        
-        Private column167 As Global.System.Data.DataColumn
-        
-        Private column168 As Global.System.Data.DataColumn
-        
-        Private column169 As Global.System.Data.DataColumn
-        
-        Private column170 As Global.System.Data.DataColumn
-        
-        Private column171 As Global.System.Data.DataColumn
-        
-        Private column172 As Global.System.Data.DataColumn
-        
-        Private column173 As Global.System.Data.DataColumn
-        
-        Private column174 As Global.System.Data.DataColumn
-        
-        Private column175 As Global.System.Data.DataColumn
-        
-        Private column176 As Global.System.Data.DataColumn
-        
-        Private column177 As Global.System.Data.DataColumn
-        
-        Private column178 As Global.System.Data.DataColumn
-        
-        Private column179 As Global.System.Data.DataColumn
-        
-        Private column180 As Global.System.Data.DataColumn
-        
-        Private column181 As Global.System.Data.DataColumn
-        
-        Private column182 As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "DTMain"
+            Me.TableName = "ProfileRow"
             Me.BeginInit
             Me.InitClass
             Me.EndInit
