@@ -221,7 +221,7 @@ Namespace Global.CSTrackBar
             End Using
             If SliderImage IsNot Nothing Then g.DrawImage(SliderImage, r)
             If FloatValue Then
-                TextRenderer.DrawText(g, ValueAdjusted.ToString(ValueStrFormat), FloatValueFont, r, FloatValueFontColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPadding)
+                TextRenderer.DrawText(g, ValueAdjusted.ToString(ValueStrFormat), FloatValueFont, r, FloatValueFontColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.NoPadding)
             End If
 
             If ShowFocus AndAlso Me.Focused Then ControlPaint.DrawFocusRectangle(g, Me.ClientRectangle)
