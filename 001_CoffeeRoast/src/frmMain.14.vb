@@ -1,3 +1,4 @@
+Imports CDat.CFunctions
 Partial Public Class frmMain
     Inherits Form
 

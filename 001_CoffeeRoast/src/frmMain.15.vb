@@ -1,3 +1,4 @@
+Imports CDat.CFunctions
 Imports System.Windows.Forms.DataVisualization.Charting
 Imports System.Security.Permissions
 Imports Microsoft.Win32

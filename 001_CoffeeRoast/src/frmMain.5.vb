@@ -1,3 +1,4 @@
+Imports CDat.CFunctions
 Imports System.Media
 Imports ZylSoft.Serial
 Imports System.Net.Mail

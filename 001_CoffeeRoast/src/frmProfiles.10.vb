@@ -1,3 +1,4 @@
+Imports CDat.CFunctions
 Partial Public Class frmProfiles
     Inherits System.Windows.Forms.Form
 
