@@ -17,7 +17,7 @@ Partial Public Class frmMain
 #Region "PRO SWEET VALIDATION"
     Partial Public Class Validation
         Public LicenseFilePath As String = ""
-        Public WebserviceUrl As String = "http://licensing.example/LicenseService/LicenseValidator.asmx"
+        Public WebserviceUrl As String = If(Environment.GetEnvironmentVariable("WEBSERVICE_URL"), "http://licensing.example/LicenseService/LicenseValidator.asmx")
         Public proSweet As Boolean = False
         Public InventorySweet As Boolean = False
         Public LabSweet As Boolean = False
@@ -232,7 +232,7 @@ Partial Public Class frmMain
                 Dim parameters(1) As String
                 parameters(0) = Email
                 parameters(1) = Password
-                res = CallWebService(WebserviceUrl, ws_namespace, Method, parameters)
+                res = CallWebService(WebserviceUrl, "WProfileData", Method, parameters)
             Catch ex As Exception
                 MsgBox(ex.InnerException.Message)
             End Try
@@ -267,7 +267,7 @@ Partial Public Class frmMain
                 Const ws_namespace As String = "http://tempuri.org/"
                 Dim parameters(0) As String
                 parameters(0) = Email
-                Dim res As String = CallWebService(WebserviceUrl, ws_namespace, Method, parameters)
+                Dim res As String = CallWebService(WebserviceUrl, "WProfileData", Method, parameters)
                 If res = "Success" Then
                     Return True
                 Else
@@ -286,7 +286,7 @@ Partial Public Class frmMain
                 parameters(1) = pass
                 Dim res As System.Data.DataTable
 
-                res = CallWebService(WebserviceUrl, ws_namespace, Method, parameters)
+                res = CallWebService(WebserviceUrl, "WProfileData", Method, parameters)
 
                 Return res
             Catch ex As Exception
@@ -302,7 +302,7 @@ Partial Public Class frmMain
                 parameters(0) = Email
                 parameters(1) = SecCode
                 parameters(2) = NewP
-                Dim res As String = CallWebService(WebserviceUrl, ws_namespace, Method, parameters)
+                Dim res As String = CallWebService(WebserviceUrl, "WProfileData", Method, parameters)
                 Return res
             Catch ex As Exception
                 MsgBox("Error changing Password: " + ex.InnerException.Message)
@@ -316,7 +316,7 @@ Partial Public Class frmMain
                 parameters(0) = Username
                 parameters(1) = OldPW
                 parameters(2) = NewPW
-                Dim res As String = CallWebService(WebserviceUrl, ws_namespace, Method, parameters)
+                Dim res As String = CallWebService(WebserviceUrl, "WProfileData", Method, parameters)
                 Return res
             Catch ex As Exception
                 MsgBox("Error changing Password: " + ex.InnerException.Message)
@@ -331,7 +331,7 @@ Partial Public Class frmMain
                 parameters(1) = Password
                 parameters(2) = ProfileID
                 Dim res As System.Data.DataTable
-                res = CallWebService(WebserviceUrl, ws_namespace, Method, parameters)
+                res = CallWebService(WebserviceUrl, "WProfileData", Method, parameters)
                 Return res
             Catch ex As Exception
                 Select Case ex.Message
