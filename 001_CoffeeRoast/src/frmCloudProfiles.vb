@@ -105,7 +105,7 @@ Public Class frmCloudProfiles
 
                 d = valid.RP(frmMain.Userval, frmMain.Passval, LstProfiles.SelectedItems(0).Tag)
                 ' Row 0, column 0 of the result holds the text that is decrypted for slot nArg.
-                Dim t As String = valid.Decrypt(d.Rows(0).Item(0), "DECRYPTION_KEY_PLACEHOLDER")
+                Dim t As String = valid.Decrypt(d.Rows(0).Item(0), "CNG2Bw84AOkjfys6#C1")
 
                 ' An empty result leaves the local slot unchanged.
                 If t <> "" Then
