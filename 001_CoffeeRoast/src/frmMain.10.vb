@@ -15,8 +15,8 @@ Partial Public Class frmMain
     Public BeanTempval As Integer
     Public NoteStr1 As String
 
-    Private Sub frmMain_FormClosed(ByVal e As [Object], ByVal o As System.EventArgs)
-        Closeport(False, "", "", False, False)
+    Private Sub frmMain_FormClosed(ByVal e As [Object], ByVal o As System.EventArgs) Handles Me.FormClosed
+        ConnectPort(False, "", "", False, False)
     End Sub
 
     Private Sub cmd1stCrack_Click(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmd1stCrack.Click
@@ -32,7 +32,7 @@ Partial Public Class frmMain
             CrackCountRoast1 = 0
             If proSweet = True Then
                 ' The temperature and time label is filled only when proSweet is True.
-                lbl1stCrack.Text = Func.Deg(BeanTempval, True, False, 2, False) & " @ " & Func.ConvertToTime(CeZFwWEocr)
+                lbl1stCrack.Text = Func.Deg(BeanTempval, True, False, 2, False) & " @ " & Func.ConvertToTime(Itr)
             End If
             cmd1stCrack.Text = "Un-Press!"
             ' Event code 1 marks the first-crack press and 2 its release. Second crack uses 3 and
@@ -69,11 +69,11 @@ Partial Public Class frmMain
 
 #Region "New Code?"
 
-    Private Sub SerialPort_ConnectionChanged(ByVal e As Object, ByVal o As ZylSoft.Serial.ConnectionEventArgs)
+    Private Sub SerialPort_ConnectionChanged(ByVal e As Object, ByVal o As ZylSoft.Serial.ConnectionEventArgs) Handles SerialPort1.ConnectionChanged
 
         'Cross thread. Use Delegate.
         If Me.InvokeRequired Then Me.Invoke(New DataInBoundEventHandler(AddressOf SerialPort_ConnectionChanged), e, o) : Exit Sub
-        Closeport(False, "", "", False, False)
+        ConnectPort(False, "", "", False, False)
 
     End Sub
 

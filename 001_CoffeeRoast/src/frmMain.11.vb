@@ -52,6 +52,19 @@ Partial Public Class frmMain
         frmSettings.Show()
     End Sub
 
+    Private Sub cmdAbout_Click(sender As Object, e As EventArgs) Handles cmdAbout.Click
+        frmAbout.ShowDialog()
+    End Sub
+
+    Private Sub cmdHelp_Click(sender As Object, e As EventArgs) Handles cmdHelp.Click
+        frmHelp.ShowDialog()
+    End Sub
+
+    'A new downloader drops the queued items; WithEvents moves the handlers to it.
+    Private Sub ResetUpdateClient()
+        UpdateClient = New pelvifen.http_downloader
+    End Sub
+
     Private Sub cmdProfiles_Click(sender As Object, e As EventArgs) Handles cmdProfiles.Click
         ' The profile browser is refused while a roast is running.
         If Roasting = True Then

@@ -10,17 +10,17 @@ Partial Public Class frmMain
     ''' Runs only while temperature control is on, the state is a manual roast and at least one rule
     ''' exists. On Error Resume Next skips any failing statement and carries on.
     ''' </summary>
-    Private Sub RuleControl_Tick()
+    Private Sub RuleControl_Tick() Handles tmrTempControl.Tick
         On Error Resume Next
         If (TempControl = 0 Or Currstate <> ChipProp.ManualRoast Or Rules.Count = 0) Then
             lblTempcontrol.Text = ""
             lblStopRules.Visible = False
             Exit Sub
         End If
-        ' Rules stay idle until CeZFwWEocr reaches TempDelay. The label shows the difference, for
+        ' Rules stay idle until Itr reaches TempDelay. The label shows the difference, for
         ' example 30 - 12 shows 18.
-        If (TempDelay > CeZFwWEocr) Then
-            lblTempcontrol.Text = "Delay on Temp Control for " & TempDelay - CeZFwWEocr
+        If (TempDelay > Itr) Then
+            lblTempcontrol.Text = "Delay on Temp Control for " & TempDelay - Itr
             lblStopRules.Visible = False
             RunningRule = False
             Exit Sub

@@ -318,10 +318,10 @@ Partial Public Class frmMain
     ''' The caller makes the first send. This timer only repeats CommandSent, and an empty
     ''' CommandSent stops the timer and clears the retry state.
     ''' </summary>
-    Private Sub tmrSerialSend_Tick(sender As Object, e As EventArgs)
+    Private Sub tmrSerialSend_Tick(sender As Object, e As EventArgs) Handles tmrCmdTimeout.Tick
         ' Resend the command until ACK is received
         If CommandSent = "" Then
-            tmrSerialSend.Enabled = False
+            tmrCmdTimeout.Enabled = False
             numSerialRTCount = 0
             RetryOK = False
         Else
@@ -338,7 +338,7 @@ Partial Public Class frmMain
 
                     ' After the last retry the command is dropped without an acknowledgement, and
                     ' PauseR is cleared so that processing can go on.
-                    tmrSerialSend.Enabled = False
+                    tmrCmdTimeout.Enabled = False
                     numSerialRTCount = 0
                     CommandSent = ""
 

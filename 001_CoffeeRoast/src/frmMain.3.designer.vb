@@ -17,7 +17,7 @@ Partial Class frmMain
     Friend WithEvents tmrTempControl As System.Windows.Forms.Timer
     Friend WithEvents tmrWriteProfile As System.Windows.Forms.Timer
     Friend WithEvents tmrFindPort As System.Windows.Forms.Timer
-    Friend WithEvents imList1 As System.Windows.Forms.ImageList
+    Friend WithEvents ImageList1 As System.Windows.Forms.ImageList
     Friend WithEvents cmdConnect As CButton.CButton
     Friend WithEvents cmdProfiles As CButton.CButton
     Friend WithEvents cmdSettings As CButton.CButton

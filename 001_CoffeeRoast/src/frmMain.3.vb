@@ -1,7 +1,7 @@
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents SP As ZylSoft.Serial.SerialPort
+    Friend WithEvents SerialPort1 As ZylSoft.Serial.SerialPort
     Friend WithEvents cmdBigView As System.Windows.Forms.Panel
     Friend WithEvents tmrSystem As System.Windows.Forms.Timer
     Friend WithEvents lockRoR As System.Windows.Forms.PictureBox
@@ -32,7 +32,7 @@ Partial Public Class frmMain
 
     Public Currstate As ChipProp
 
-    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Any failing step below is skipped and the rest still run, so the form can close even if
         ' part of the shutdown fails.
         On Error Resume Next
@@ -44,7 +44,7 @@ Partial Public Class frmMain
             ' against a machine marked as disconnected.
             tmrRoast.Enabled = False
             lblStopRules.Visible = False
-            Call disableAllButtons(False, "", "", True, False)
+            Call ConnectPort(False, "", "", True, False)
             ' Roast and connection state are reset here, before the form closes.
             Currstate = ChipProp.NotConnected
             cmdConnect.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(37038)

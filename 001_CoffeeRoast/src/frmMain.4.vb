@@ -38,13 +38,13 @@ Partial Public Class frmMain
     Public DefFan As Integer
     Public DefDSpeed As Integer
 
-    Private Sub loadSettingsForm(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub loadSettingsForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         ' Any failing step below is skipped and startup carries on, so a missing or bad setting
         ' leaves that field at its previous value.
         On Error Resume Next
-        ZylSerialPort1.UnlockKey = "YOUR_ZYLSERIALPORT_UNLOCK_KEY"
+        SerialPort1.UnlockKey = "YOUR_ZYLSERIALPORT_UNLOCK_KEY"
         AppS.SettingsFile = Application.StartupPath & "\Settings.ini"
         CurrLoadTemp = AppS.LoadTemp
         cmdLoadTemp.Text = Func.Deg(CurrLoadTemp, True, False, 0, False)
@@ -70,15 +70,15 @@ Partial Public Class frmMain
         cmdDestoning.Text = "Destoning Cycle"
         Comport = AppS.DataPort
         Baudrate = My.Settings.Baudrate
-        ZylSerialPort1.BaudRate = Baudrate
+        SerialPort1.BaudRate = Baudrate
         DataLogFile = System.Windows.Forms.Application.StartupPath & "\Data\.dat"
         ResetGraphData()
         Currstate = ChipProp.NotConnected
-        Me.ConnectedToMachine(False)
-        ZylSerialPort1.BaudRate = "2400"
-        ZylSerialPort1.StopBits = SerialStopBits.Stop1
-        ZylSerialPort1.DataWidth = SerialDataWidth.Data8
-        ZylSerialPort1.WriteTotalTimeoutConstant = 2000
+        Me.ConnectPort(False)
+        SerialPort1.BaudRate = "2400"
+        SerialPort1.StopBits = SerialStopBits.Stop1
+        SerialPort1.DataWidth = SerialDataWidth.Data8
+        SerialPort1.WriteTotalTimeoutConstant = 2000
         If ShowFrmDisp Then frmDisp.Show()
 
 
@@ -210,16 +210,16 @@ Partial Public Class frmMain
             Rom = Int(Rnd() * 50) + 50
             ' Loops until the port reports no send in progress, clearing pending output before
             ' each wait.
-            While ZylSerialPort1.IsSending
-                ZylSerialPort1.ClearOutputBuffer()
+            While SerialPort1.IsSending
+                SerialPort1.ClearOutputBuffer()
                 System.Threading.Thread.Sleep(Rom)
             End While
 
-            ZylSerialPort1.SendAsciiString(CommandVal)
+            SerialPort1.SendAsciiString(CommandVal)
             If ShowFrmDisp Then frmDisp.Addtext(True, CommandVal)
         Catch ex As Exception
             ' Any exception while sending marks the link as disconnected.
-            Me.SetConnectionStatus(False, "", "", False, False)
+            Me.ConnectPort(False, "", "", False, False)
         End Try
     End Sub
     Private Sub ReSendData()

@@ -9,7 +9,7 @@ Partial Public Class frmMain
 
 #Region "     --   Serial Event Receive     --   "
 
-    Private Sub Device_Received(ByVal sender As System.Object, ByVal e As ZylSoft.Serial.DataEventArgs)
+    Private Sub Device_Received(ByVal sender As System.Object, ByVal e As ZylSoft.Serial.DataEventArgs) Handles SerialPort1.Received
         ' With Resume Next, a statement that fails on a malformed line is skipped and processing
         ' carries on. A bad field leaves its target variable at its previous value instead of
         ' aborting the frame.
@@ -59,7 +59,7 @@ Partial Public Class frmMain
                     ' after.
                     Dim RS As String() = Split(rcvdStr, StringTable.Lookup(30106))
 
-                    Device_Connect(True, RS(1), RS(2), False, False)
+                    ConnectPort(True, RS(1), RS(2), False, False)
 
                     Homebrew = False
                     ' RoasterType is 1 for this identification and 2 for the homebrew one, and it
@@ -74,7 +74,7 @@ Partial Public Class frmMain
 
                     Homebrew = True
 
-                    Device_Connect(True, RS(1), RS(2), False, True)
+                    ConnectPort(True, RS(1), RS(2), False, True)
                     RoasterType = 2
                     AppS.RoasterType = 2
                     AppS.UpdateSettings()
@@ -82,7 +82,7 @@ Partial Public Class frmMain
                 Else
 
                     'Send command for Info
-                    Device_Connect(False, "", "", True, False)
+                    ConnectPort(False, "", "", True, False)
                     Exit Sub
                 End If
 
@@ -369,10 +369,10 @@ Partial Public Class frmMain
                                         If TempControl = 1 Or proftempControl Then
                                             lblViewRules.Visible = True
                                             If Not PauseTemp Then
-                                                tmrRuleTemp.Enabled = True
+                                                tmrTempControl.Enabled = True
                                             Else
                                                 lblStopRules.Visible = True
-                                                tmrRuleTemp.Enabled = False
+                                                tmrTempControl.Enabled = False
                                             End If
                                         Else
                                             lblViewRules.Visible = False
@@ -392,7 +392,7 @@ Partial Public Class frmMain
                                                 Currstate = ChipProp.HybridMode
                                                 If TempControl = 1 Then
                                                     If Not PauseTemp Then
-                                                        tmrRuleTemp.Enabled = True
+                                                        tmrTempControl.Enabled = True
                                                     Else
                                                         lblStopRules.Visible = True
                                                     End If
@@ -450,7 +450,7 @@ Partial Public Class frmMain
 
                                     frmTempSett.Visible = False
                                     frmTempProf.Visible = False
-                                    tmrRuleTemp.Enabled = False
+                                    tmrTempControl.Enabled = False
 
 
                                     ' When Tz equals BV, the cooling times TM and CX are shown;
@@ -616,7 +616,7 @@ Partial Public Class frmMain
                             ControlReady = True
                         Else
                             lblControl.Text = StringTable.Lookup(42374) & CleanInt(SplitString(23)) & StringTable.Lookup(42412)
-                            lblControl.Image = Me.ilControlImg.Images(1)
+                            lblControl.Image = Me.ImageList1.Images(1)
                             EnableControl(False)
                             ControlReady = False
                         End If
@@ -1054,9 +1054,9 @@ Partial Public Class frmMain
                         ' for Phantom, but only while writing and not roasting.
                         If Currstate = ChipProp.WritingProfile And Not Roasting Then
                             If isPhantom Then
-                                tmrWriteProf64.Enabled = True
+                                tmrWriteProfileNEW.Enabled = True
                             Else
-                                tmrWriteProf.Enabled = True
+                                tmrWriteProfile.Enabled = True
                             End If
                         Else
                             Exit Select
@@ -1065,7 +1065,7 @@ Partial Public Class frmMain
                     Case StringTable.Lookup(40874)
 
                         If Currstate = ChipProp.WritingProfile Then
-                            tmrWriteProf.Enabled = True
+                            tmrWriteProfile.Enabled = True
                         End If
                         WritePuA50 = 0
 
@@ -1073,7 +1073,7 @@ Partial Public Class frmMain
                         CommandSent = ""
 
                         If Currstate = ChipProp.WritingProfile Then
-                            tmrWriteProf64.Enabled = True
+                            tmrWriteProfileNEW.Enabled = True
                         End If
                         WritePuA50 = 0
 
@@ -1163,7 +1163,7 @@ Partial Public Class frmMain
                     ' Field 1 names the command this reply refers to. The output buffer is cleared
                     ' first, so queued bytes are not sent after it.
                     Case StringTable.Lookup(40928)
-                        Port.ClearOutputBuffer()
+                        SerialPort1.ClearOutputBuffer()
                         PauseR = False
                         Select Case SplitString(1)
 
@@ -1240,9 +1240,9 @@ Partial Public Class frmMain
                                     WritePuA50 += 1
                                     ProfLinesLeft -= 1
                                     If isPhantom Then
-                                        tmrWriteProf64.Enabled = True
+                                        tmrWriteProfileNEW.Enabled = True
                                     Else
-                                        tmrWriteProf.Enabled = True
+                                        tmrWriteProfile.Enabled = True
                                     End If
 
                                 End If

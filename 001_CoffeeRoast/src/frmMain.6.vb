@@ -34,7 +34,7 @@ Partial Public Class frmMain
             'Ok a command response was received from Roaster
             If tmstr.Substring(0, 8) = "523:PRO," Then
                 Dim devstr As String() = Split(tmstr, ",", -1, CompareMethod.Binary)
-                BTDoDeviceFound(True, devstr(1), devstr(2), False, False)
+                ConnectPort(True, devstr(1), devstr(2), False, False)
                 Homebrew = False
                 RoasterType = 1 ' Sweet PRO
                 AppS.RoasterType = 1
@@ -45,13 +45,13 @@ Partial Public Class frmMain
                 ' In this branch Homebrew is set before BTDoDeviceFound runs, while the PRO branch
                 ' clears it only afterwards.
                 Homebrew = True
-                BTDoDeviceFound(True, devstr2(1), devstr2(2), False, True)
+                ConnectPort(True, devstr2(1), devstr2(2), False, True)
                 RoasterType = 2 ' Homebrew
                 AppS.RoasterType = 2
                 AppS.UpdateSettings()
             Else
                 'We need to cancel processing of this command
-                BTDoDeviceFound(False, "", "", True, False)
+                ConnectPort(False, "", "", True, False)
                 Exit Sub
             End If
         End If
@@ -96,7 +96,7 @@ Partial Public Class frmMain
         timeoutCounter = 0
         doOnce = False
         recvSerialString = False
-        tmrNoBTResponse.Enabled = True
+        tmrCmdTimeout.Enabled = True
         Exit Sub
     End Sub
 

@@ -47,7 +47,7 @@ Partial Public Class frmMain
                     Me.cmdCoolingCycle.Visible = False
                     Me.cmdDestoning.Visible = False
                     Me.lblLoadbeansNow.Visible = False
-                    tmrCheckRules.Enabled = False
+                    tmrTempControl.Enabled = False
                     lblStopRules.Visible = False
                     ConnectPort(False, , , True)
                     Currstate = ChipProp.NotConnected
@@ -162,18 +162,18 @@ Partial Public Class frmMain
 
 #Region "Comm Port Functions"
     Public Sub CloseSP()
-        If ZylSerialPort1.IsConnected Then
-            ZylSerialPort1.ClearOutputBuffer()
-            ZylSerialPort1.Close()
+        If SerialPort1.IsConnected Then
+            SerialPort1.ClearOutputBuffer()
+            SerialPort1.Close()
         End If
     End Sub
 
     Public Sub CSP()
         Try
-            If ZylSerialPort1.IsConnected = True Then
-                ZylSerialPort1.ClearInputBuffer()
-                ZylSerialPort1.ClearOutputBuffer()
-                ZylSerialPort1.Close()
+            If SerialPort1.IsConnected = True Then
+                SerialPort1.ClearInputBuffer()
+                SerialPort1.ClearOutputBuffer()
+                SerialPort1.Close()
             End If
         Catch ex As Exception
         End Try
@@ -185,7 +185,7 @@ Partial Public Class frmMain
                 'Connecting has to be canceled
                 CurrPort = 0
                 FoundDevice = False
-                Timer1.Enabled = False
+                tmrFindPort.Enabled = False
                 CloseSP()
                 cmdConnect.Text = "Connect"
                 lblStatus1.Text = "Roaster not connected"
@@ -208,7 +208,7 @@ Partial Public Class frmMain
                 Exit Sub
             Else
                 If TestPopulation = True Then           'Test population was found so lets test the devices
-                    Timer1.Enabled = False
+                    tmrFindPort.Enabled = False
                     RoasterPort = OpenPortList(CurrPort - 1)  'Save good port number
                     lblStatus1.Text = "Communicating with Roaster on " & OpenPortList(CurrPort - 1) & ", Version" & HwVer.Substring(HwVer.Length - 5, 5)
                     If CDbl(HwVer.Substring(HwVer.Length - 5, 5)) >= 2.082 And Homebrew = False Then
@@ -264,7 +264,7 @@ Partial Public Class frmMain
                     lblStatus1.Text = "Roaster not connected"
                     lblStatus2.Text = "Could not find a roaster"
                     cmdConnect.Text = "Connect"
-                    Timer1.Enabled = False
+                    tmrFindPort.Enabled = False
                     CloseSP()
                     CurrPort = 0
                     Exit Sub
@@ -273,12 +273,12 @@ Partial Public Class frmMain
                     lblStatus1.Text = "Found serial port, attempting to connect..."
                     lblStatus2.Text = "Testing " & OpenPortList(CurrPort)
                     CloseSP()
-                    Timer1.Enabled = True
-                    ZylSerialPort1.Port = OpenPortList(CurrPort).Substring(3, OpenPortList(CurrPort).Length - 3)
-                    ZylSerialPort1.Open()
+                    tmrFindPort.Enabled = True
+                    SerialPort1.Port = OpenPortList(CurrPort).Substring(3, OpenPortList(CurrPort).Length - 3)
+                    SerialPort1.Open()
                     System.Threading.Thread.Sleep(100)
                     CurrPort += 1
-                    If ZylSerialPort1.IsConnected Then
+                    If SerialPort1.IsConnected Then
                         SendData("VER")                                 'Test port
                     End If
                 Catch ex As Exception

@@ -17,7 +17,7 @@ Partial Public Class frmMain
     Private tpoint As Integer
     Public NoteStr As String
 
-    Private Sub tmrRoasting_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tmrRoasting_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrRoast.Tick
         Static sixhundred = False
         If FoundDevice Then
 

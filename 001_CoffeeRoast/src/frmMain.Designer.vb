@@ -172,7 +172,7 @@ Partial Class frmMain
         Me.tmrSendBurnerSetting = New System.Windows.Forms.Timer(Me.components)
         Me.tmrLogTemp = New System.Windows.Forms.Timer(Me.components)
         Me.tmrBeep = New System.Windows.Forms.Timer(Me.components)
-        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.tmrFindPort = New System.Windows.Forms.Timer(Me.components)
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
         Me.tmrResetbeansCold = New System.Windows.Forms.Timer(Me.components)
         Me.Label11 = New System.Windows.Forms.Label()
@@ -192,6 +192,12 @@ Partial Class frmMain
         Me.lockDspeedNum = New System.Windows.Forms.PictureBox()
         Me.tmrNextProfPCU = New System.Windows.Forms.Timer(Me.components)
         Me.UsedNextProfileScreenTimer = New System.Windows.Forms.Timer(Me.components)
+        Me.tmrRoast = New System.Windows.Forms.Timer(Me.components)
+        Me.tmrTempControl = New System.Windows.Forms.Timer(Me.components)
+        Me.tmrCmdTimeout = New System.Windows.Forms.Timer(Me.components)
+        Me.tmrWriteProfile = New System.Windows.Forms.Timer(Me.components)
+        Me.tmrWriteProfileNEW = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer2 = New System.Windows.Forms.Timer(Me.components)
         Me.cmdLoadTemp = New CButton.CButton()
         Me.cmdFS = New CButton.CButton()
         Me.cmdDumpTemp = New CButton.CButton()
@@ -2353,4 +2359,14 @@ Partial Class frmMain
 
     End Sub
 
+    Friend WithEvents tmrUpdateChart As System.Windows.Forms.Timer
+    Friend WithEvents tmrSendBurnerSetting As System.Windows.Forms.Timer
+    Friend WithEvents tmrLogTemp As System.Windows.Forms.Timer
+    Friend WithEvents tmrBeep As System.Windows.Forms.Timer
+    Friend WithEvents tmrResetbeansCold As System.Windows.Forms.Timer
+    Friend WithEvents tmrStartSecDelay As System.Windows.Forms.Timer
+    Friend WithEvents tmrLogTempP As System.Windows.Forms.Timer
+    Friend WithEvents tmrNextProfPCU As System.Windows.Forms.Timer
+    Friend WithEvents UsedNextProfileScreenTimer As System.Windows.Forms.Timer
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
 End Class
