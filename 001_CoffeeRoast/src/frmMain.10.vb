@@ -37,10 +37,10 @@ Partial Public Class frmMain
             cmd1stCrack.Text = "Un-Press!"
             ' Event code 1 marks the first-crack press and 2 its release. Second crack uses 3 and
             ' 4.
-            SaveProfileEvent(0, 0, 0, 0, 0, 0, 1, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000)
+            AddtoGraphData(0, 0, 0, 0, 0, 0, 1, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000)
         Else
             cmd1stCrack.Text = "1st Crack"
-            SaveProfileEvent(0, 0, 0, 0, 0, 0, 2, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000)
+            AddtoGraphData(0, 0, 0, 0, 0, 0, 2, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000)
             cmd1stCrack.Enabled = False
             cmd2ndCrack.Enabled = True
         End If
@@ -58,11 +58,11 @@ Partial Public Class frmMain
             ' T3bFNkLyQ8 is True only between the 2nd-crack press and its release.
             T3bFNkLyQ8 = True
             cmd2ndCrack.Text = "Un-Press!"
-            SaveProfileEvent(0, 0, 0, 0, 0, 0, 3, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000)
+            AddtoGraphData(0, 0, 0, 0, 0, 0, 3, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000)
         Else
             T3bFNkLyQ8 = False
             cmd2ndCrack.Text = "2nd Crack"
-            SaveProfileEvent(0, 0, 0, 0, 0, 0, 4, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000)
+            AddtoGraphData(0, 0, 0, 0, 0, 0, 4, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000)
             cmd2ndCrack.Enabled = False
         End If
     End Sub
@@ -72,7 +72,7 @@ Partial Public Class frmMain
     Private Sub SerialPort_ConnectionChanged(ByVal e As Object, ByVal o As ZylSoft.Serial.ConnectionEventArgs) Handles SerialPort1.ConnectionChanged
 
         'Cross thread. Use Delegate.
-        If Me.InvokeRequired Then Me.Invoke(New DataInBoundEventHandler(AddressOf SerialPort_ConnectionChanged), e, o) : Exit Sub
+        If Me.InvokeRequired Then Me.Invoke(New ConnectionChangedCallback(AddressOf SerialPort_ConnectionChanged), e, o) : Exit Sub
         ConnectPort(False, "", "", False, False)
 
     End Sub

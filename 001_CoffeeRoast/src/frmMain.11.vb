@@ -72,8 +72,8 @@ Partial Public Class frmMain
             Exit Sub
         End If
         Me.Enabled = False
-        ' CoolingLoop is stopped while the profile window is open.
-        CoolingLoop.Enabled = False
+        ' tmrRoast is stopped while the profile window is open.
+        tmrRoast.Enabled = False
         frmProfiles.Show()
     End Sub
     Private Sub cmdEditProfile_Click(sender As Object, e As EventArgs) Handles cmdEditProfile.Click
@@ -113,7 +113,7 @@ Partial Public Class frmMain
         ' temperature text and Substring on empty combo text.
         On Error Resume Next
         Me.Enabled = False
-        CoolingLoop.Enabled = False
+        tmrRoast.Enabled = False
         ' The profile form is closed and shown again so it starts fresh. DoEvents lets the close
         ' and show finish before its controls are set.
         frmProfiles.Close()
@@ -165,7 +165,7 @@ Partial Public Class frmMain
     Private Sub LoadLocalProfToEditor()
         On Error Resume Next
         Me.Enabled = False
-        CoolingLoop.Enabled = False
+        tmrRoast.Enabled = False
 
         frmProfiles.Close()
         Application.DoEvents()

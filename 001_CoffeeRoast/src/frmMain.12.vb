@@ -306,7 +306,7 @@ Partial Public Class frmMain
 
                 cmdMyAcount.Enabled = True
                 cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40160)
-                ModeControl().Enabled = True
+                tmrRoast.Enabled = True
             Else
                 Currstate = ChipProp.Waiting
                 lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48320)
@@ -316,7 +316,7 @@ Partial Public Class frmMain
 
                 cmdMyAcount.Enabled = False
                 cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1790)
-                ModeControl().Enabled = True
+                tmrRoast.Enabled = True
             End If
 
         ElseIf cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1790) Then
@@ -341,7 +341,7 @@ Partial Public Class frmMain
 
                 cmdMyAcount.Enabled = True
                 cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40160)
-                ModeControl().Enabled = True
+                tmrRoast.Enabled = True
             Else
                 cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40160)
                 cmdProfiles.Enabled = True

@@ -223,6 +223,10 @@ Partial Public Class frmMain
                 Return CheckLicense(CredFile)
             End If
         End Function
+        'The license lines the server returned replace the stored ones.
+        Private Sub RecreateCredentialsFile(ByVal CredFile As String, ByVal Contents As String)
+            File.WriteAllText(CredFile, Contents)
+        End Sub
         Private Function ValidateCredentials(ByVal Email As String, ByVal Password As String) As String
             Dim res As String
             Try
@@ -359,6 +363,12 @@ Partial Public Class frmMain
         End If
     End Sub
 #Region "Chart Maximizer"
+    'The chart under the mouse takes two thirds of the split.
+    Private Sub MaximizeChart(ByVal sender As Object, ByVal e As MouseEventArgs)
+        Dim Big As Integer = SCMain.Height * 2 \ 3
+        SCMain.SplitterDistance = If(sender Is Graph, Big, SCMain.Height - Big)
+    End Sub
+
     Private Sub Graph_MouseMove(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Graph.MouseMove
         MaximizeChart(sender, e)
     End Sub

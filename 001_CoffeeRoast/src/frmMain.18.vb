@@ -229,6 +229,12 @@ Partial Public Class frmMain
     ''' Values are implicit from 0 in declaration order, so inserting a member shifts every later
     ''' value.
     ''' </summary>
+    ' The values of tempUnit (AppS.TemperatureUnit), as CDat.Temp numbers them.
+    Public Enum TemperatureUnit
+        Celsius = CDat.Temp.Celsius
+        Fahrenheit = CDat.Temp.farenheit
+    End Enum
+
     Enum ChipProp
         NotConnected
         JustConnected

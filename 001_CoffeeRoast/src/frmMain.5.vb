@@ -20,7 +20,7 @@ Partial Public Class frmMain
             ' Invoke is synchronous. The serial thread waits while the UI thread runs this
             ' handler, so chunks are handled in arrival order. Every Thread.Sleep further down
             ' also stalls both the UI and the serial reader.
-            Me.Invoke(New DataReceived(AddressOf Device_Received), New Object() {sender, e})
+            Me.Invoke(New DataReceivedCallback(AddressOf Device_Received), New Object() {sender, e})
         Else
 
             ' Static locals keep their values between calls. Because every call is marshalled onto
@@ -634,7 +634,7 @@ Partial Public Class frmMain
                         End If
 
                         ' The seventh argument is always 0 here.
-                        LM(CInt(LastBeanTemp), CInt(LastDrumTemp), CInt(LastExhtTemp), CInt(Lastflue), CInt(FanSpeed), CInt(GasAmount), 0, CInt(cChange), CInt(dChange), CInt(eChange), CInt(FChange), cDeltaC, dDeltaC, eDeltaC, FDeltaC, CInt(Cn))
+                        AddtoGraphData(CInt(LastBeanTemp), CInt(LastDrumTemp), CInt(LastExhtTemp), CInt(Lastflue), CInt(FanSpeed), CInt(GasAmount), 0, CInt(cChange), CInt(dChange), CInt(eChange), CInt(FChange), cDeltaC, dDeltaC, eDeltaC, FDeltaC, CInt(Cn))
 
 
                     Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40754) 'Get Max temp range

@@ -179,7 +179,7 @@ Partial Public Class frmMain
         tbGas.Enabled = True
         tbFan.Enabled = True
         tbDrumSpeed.Enabled = True
-        btnReset.Enabled = False
+        cmdReset.Enabled = False
         nstransfer = False
     End Sub
 

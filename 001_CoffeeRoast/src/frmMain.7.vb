@@ -27,6 +27,43 @@ Partial Public Class frmMain
     Public CrackCountRoast2 As Double
     Public HasCracked1 As Boolean
     Public HasCracked2 As Boolean
+
+    ' Chart area and series names as the designers create them: Graph and GraphP
+    ' (frmMain.Designer.vb) and frmGraph.graphBCPM (frmGraph.Designer.vb). R and historical
+    ' series hold the loaded profile.
+    Const GST_MAIN As String = "Default"
+    Const GST_BEANS As String = "Burner2"
+    Const GST_DRUM As String = "Drum2"
+    Const GST_HEATER As String = "Exht2"
+    Const GST_GAS As String = "Flue2"
+    Const GST_ROR As String = "BeanTemp2"
+    Const GST_RORDS As String = "Power"
+    Const GST_BEANSR As String = "BurnerHistorical"
+    Const GST_DRUMR As String = "DrumHistorical"
+    Const GST_HEATERR As String = "ExhtHistorical"
+    Const GST_GASR As String = "FlueHistorical"
+    Const GST_DROR As String = "BeanTempHistorical"
+    Const GST_GASP As String = "GasPercent"
+    Const GST_FAN As String = "FanPercent"
+    Const GST_DSP As String = "DrumSpeed"
+    Const GST_GASPR As String = "GasHistorical"
+    Const GST_FANR As String = "FanHistorical"
+    Const GST_DSPR As String = "DrumSpeedHistorical"
+    Const GST_DEVC1 As String = "FillBTChart"
+    Const GST_DEVC2 As String = "FillETChart"
+    Const GST_DEVC1D As String = "FillBTChart2"
+    Const GST_DEVC2D As String = "FillETChart2"
+    Const GST_BEANSM As String = "TurningPoint"
+    Const GST_GASM As String = "FirstCrack"
+    Const GST_BEANS2 As String = "BeanTemp"
+    Const GST_GAS2 As String = "FlueTemp"
+    Const GST_BEANSP As String = "ExhtTemp"
+    Const GST_GASP2 As String = "DrumTemp"
+    Const GST_RORDS2 As String = "BeanRoR"
+    Const GST_BEANS2R As String = "BeanCompare"
+    Const GST_GAS2R As String = "FlueCompare"
+    Const GST_BEANSPR As String = "ExhtCompare"
+    Const GST_GASP2R As String = "DrumCompare"
 #End Region
 
 #Region "Graph"
@@ -290,6 +327,44 @@ Partial Public Class frmMain
         ChangeGraphMinTime(MinGraph)
         ChangeGraphMinY(MinGraphY)
         ChangeRoRY(RoRGraphMinPos, RoRGraphMinNeg)
+    End Sub
+
+    ' The time axis of Graph, GraphP and frmGraph shows Duration minutes, or as many as the bean
+    ' series already holds at one point a second.
+    Public Sub ChangeGraphMinTime(ByVal Duration As Integer)
+        Dim MinVal As Integer = Math.Ceiling(Graph.Series(GST_BEANS).Points.Count / 60)
+        If MinVal > Duration Then Duration = MinVal
+        Graph.ChartAreas(GST_MAIN).AxisX.Maximum = Duration
+        GraphP.ChartAreas(GST_MAIN).AxisX.Maximum = Duration
+        frmGraph.graphBCPM.ChartAreas(0).AxisX.Maximum = Duration
+    End Sub
+
+    ' Yvalue is in Celsius; Fahrenheit starts the axis at 32 and steps 90 (50 Celsius).
+    Public Sub ChangeGraphMinY(ByVal Yvalue As Integer)
+        With Graph.ChartAreas(GST_MAIN).AxisY
+            If tempUnit = TemperatureUnit.Fahrenheit Then
+                .Minimum = 32
+                .Maximum = CInt(Func.Deg(Yvalue, False, False, 0, False))
+                .LabelStyle.Format = "#,##0"
+                .Interval = 90
+            Else
+                .Minimum = 0
+                .Maximum = Yvalue
+                .LabelStyle.Format = "##0"
+                .Interval = 50
+            End If
+            frmGraph.graphBCPM.ChartAreas(0).AxisY.LabelStyle.Format = .LabelStyle.Format
+        End With
+    End Sub
+
+    ' The rate-of-rise axis (Graph's second Y axis) runs from -Negval to Posval.
+    Public Sub ChangeRoRY(ByVal Posval As Integer, ByVal Negval As Integer)
+        With Graph.ChartAreas(GST_MAIN).AxisY2
+            .Minimum = Func.Deg(-Negval, False, False, 0, False)
+            .Maximum = Func.Deg(Posval, False, False, 0, False)
+            .LabelStyle.Format = If(tempUnit = TemperatureUnit.Fahrenheit, "#,##0", "##0")
+            .Interval = If(tempUnit = TemperatureUnit.Fahrenheit, 9, 10)
+        End With
     End Sub
 
     Sub ResetGraphData()

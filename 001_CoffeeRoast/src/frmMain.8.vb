@@ -179,6 +179,11 @@ Partial Public Class frmMain
         End Try
     End Sub
 
+    'A port that has not answered by the next tick is left for the next one in OpenPortList.
+    Private Sub tmrFindPort_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrFindPort.Tick
+        ConnectPort(False)
+    End Sub
+
     Private Sub ConnectPort(ByVal TestPopulation As Boolean, Optional ByVal HwVer As String = "", Optional ByVal FwVer As String = "", Optional ByVal ClosePort As Boolean = False, Optional ByVal ErrorClose As Boolean = False)
         Try
             If ClosePort Then
@@ -274,7 +279,7 @@ Partial Public Class frmMain
                     lblStatus2.Text = "Testing " & OpenPortList(CurrPort)
                     CloseSP()
                     tmrFindPort.Enabled = True
-                    SerialPort1.Port = OpenPortList(CurrPort).Substring(3, OpenPortList(CurrPort).Length - 3)
+                    SerialPort1.Port = If(OpenPortList(CurrPort).StartsWith("COM"), OpenPortList(CurrPort).Substring(3, OpenPortList(CurrPort).Length - 3), OpenPortList(CurrPort))
                     SerialPort1.Open()
                     System.Threading.Thread.Sleep(100)
                     CurrPort += 1

@@ -173,6 +173,7 @@ Partial Class frmMain
         Me.tmrLogTemp = New System.Windows.Forms.Timer(Me.components)
         Me.tmrBeep = New System.Windows.Forms.Timer(Me.components)
         Me.tmrFindPort = New System.Windows.Forms.Timer(Me.components)
+        Me.tmrFindPort.Interval = 3000
         Me.ImageList1 = New System.Windows.Forms.ImageList(Me.components)
         Me.tmrResetbeansCold = New System.Windows.Forms.Timer(Me.components)
         Me.Label11 = New System.Windows.Forms.Label()
