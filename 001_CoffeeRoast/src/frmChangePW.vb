@@ -27,7 +27,7 @@ Public Class frmChangePW
 
         Dim validate As New frmMain.Validation
         Dim tmp As String
-        tmp = validate.CP(Global.AppCore.Account.Session.frmMain.Userval, txtOldPW.Text, txtNewPW.Text)
+        tmp = validate.CP(frmMain.Userval, txtOldPW.Text, txtNewPW.Text)
         Select Case tmp
             Case "False"
 
@@ -43,7 +43,7 @@ Public Class frmChangePW
 
 
             Case "True"
-                Global.AppCore.Account.Session.frmMain.Passval = txtNewPW.Text
+                frmMain.Passval = txtNewPW.Text
                 If My.Settings.rememberpw = True Then
                     My.Settings.passval = txtNewPW.Text
                 End If

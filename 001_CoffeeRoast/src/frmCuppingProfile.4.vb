@@ -185,7 +185,7 @@ Partial Public Class frmCuppingProfile
 
 		With frmMain
 			Select Case .tempUnit
-				Case frmMain.TemperatureUnit.Celsius
+				Case CDat.Temp.Celsius
 					With Graph
 						.ChartAreas("0").AxisY2.Minimum = Func.Deg(NegVal_POS, False, False, 0, False)
 						.ChartAreas("0").AxisY2.Maximum = Func.Deg(Posval, False, False, 0, False)
@@ -198,7 +198,7 @@ Partial Public Class frmCuppingProfile
 						.ChartAreas("0").AxisY.LabelStyle.Format = "##0"
 						.ChartAreas("0").AxisY.Interval = 10
 					End With
-				Case frmMain.TemperatureUnit.Fahrenheit
+				Case CDat.Temp.farenheit
 					With Graph
 						.ChartAreas("0").AxisY2.Minimum = Func.Deg(NegVal_POS, False, False, 0, False)
 						.ChartAreas("0").AxisY2.Maximum = Func.Deg(Posval, False, False, 0, False)
@@ -219,7 +219,7 @@ Partial Public Class frmCuppingProfile
 	Public Sub ChangeGraphMinY(ByVal Yvalue As Integer)
 		With frmMain
 			Select Case .tempUnit
-				Case frmMain.TemperatureUnit.Celsius
+				Case CDat.Temp.Celsius
 					Graph.ChartAreas("0").AxisY.Minimum = 0
 					Graph.ChartAreas("0").AxisY.Maximum = Yvalue
 					Graph.ChartAreas("0").AxisY.LabelStyle.Format = "##0"
@@ -228,7 +228,7 @@ Partial Public Class frmCuppingProfile
 					' This sets the label format on frmGraph's chart, not on this form's
 					' graphBCPM.
 					frmGraph.graphBCPM.ChartAreas("0").AxisY.LabelStyle.Format = "##0"
-				Case frmMain.TemperatureUnit.Fahrenheit
+				Case CDat.Temp.farenheit
 					' Fahrenheit starts the axis at 32, the equivalent of 0 °C. The 90-degree
 					' interval matches the 50-degree Celsius step, because 50 × 1.8 = 90.
 					Graph.ChartAreas("0").AxisY.Minimum = 32

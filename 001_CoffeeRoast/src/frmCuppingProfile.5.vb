@@ -34,10 +34,10 @@ Partial Public Class frmCuppingProfile
         End With
         ' The table replaces the profile's cupping data as a whole, so removed sessions are
         ' dropped when the profile is saved.
-        frmMain.frmProfiles.CuppingData = newDT
+        frmProfiles.CuppingData = newDT
         ' ProfNo must be set before this form is used, because it picks the profile that gets
         ' updated.
-        frmMain.frmProfiles.UpdateLocalProfile(True, ProfNo, frmMain.frmProfiles.txtProfName.Text)
+        frmProfiles.UpdateLocalProfile(True, ProfNo, frmProfiles.txtProfName.Text)
         Me.Close()
     End Sub
 

@@ -4,13 +4,13 @@ Partial Public Class frmProfileAdvance
     ''' <summary>
     ''' Re-enables frmProfiles only while it is visible, so a hidden frmProfiles stays as it is.
     ''' </summary>
-    Private Sub OnFrmClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub OnFrmClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         If frmProfiles.Visible Then
             frmProfiles.Enabled = True
         End If
     End Sub
 
-    Private Sub frmProfileAdvance_VisibleChanged(sender As Object, e As EventArgs)
+    Private Sub frmProfileAdvance_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         ' proSweet picks one of two layouts: the editable rule list with Add, Edit and Remove, or
         ' the fixed PRules panel with the lock icon and notice. Each branch sets all seven
         ' controls, so nothing from the other layout is left showing.

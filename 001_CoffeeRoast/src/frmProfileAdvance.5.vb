@@ -358,7 +358,7 @@ Partial Public Class frmProfileAdvance
     End Sub
 
     Private Sub cmdApply_Click(sender As Object, e As EventArgs) Handles cmdApply.Click
-        ApplySettings()
+        ApplyRules()
     End Sub
 
 

@@ -134,13 +134,13 @@ Partial Public Class frmProfileAdvance
         frmMain.CurrAutoProf = 0
         ' Defaults come from the first point of each graph series. If a series has no points, this
         ' line is skipped and the previous default stays.
-        frmMain.DefGas = CInt(GraphP.Series(g.InstGas).Points(0).YValues(0))
-        frmMain.DefFan = CInt(GraphP.Series(g.InstFan).Points(0).YValues(0))
-        frmMain.DefDSpeed = CInt(GraphP.Series(g.InstDSpeed).Points(0).YValues(0))
+        frmMain.DefGas = CInt(GraphP.Series(gasTempCol).Points(0).YValues(0))
+        frmMain.DefFan = CInt(GraphP.Series(fanSpeedCol).Points(0).YValues(0))
+        frmMain.DefDSpeed = CInt(GraphP.Series(attr1Col).Points(0).YValues(0))
         frmMain.UseDef = True
         ' SaveProfile always runs. Writing back to the profile happens only when the user answers
         ' Yes.
-        SaveProfile()
+        frmMain.SaveProfileSettings()
         Dim result As MsgBoxResult = MsgBox("Save to the Profile?", _
         MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Save Profile")
 

@@ -47,7 +47,7 @@ Partial Public Class frmProfileAdvance
             fromT = lstRules.Items(i).SubItems(1).Text.Substring(0, lstRules.Items(i).SubItems(1).Text.Length - 2)
             toT = lstRules.Items(i).SubItems(2).Text.Substring(0, lstRules.Items(i).SubItems(2).Text.Length - 2)
 
-            If isInRange(fromTemp, toTemp, fromT, toT, en) = True Then
+            If IsInRangeText(fromTemp, toTemp, fromT, toT, en) = True Then
                 MsgBox(modLanguages.ResourceMngr.GetString("tFromTemp") & fromT & func.Deg(0, True, True, 2, False) & modLanguages.ResourceMngr.GetString("tToTemp2") & toT & func.Deg(0, True, True, 2, False), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("tProfilesRangeError"))
                 Exit Sub
             End If
@@ -152,7 +152,7 @@ Partial Public Class frmProfileAdvance
                     en = lstRules.Items(i).Text
                     fromT = lstRules.Items(i).SubItems(1).Text.Substring(0, lstRules.Items(i).SubItems(1).Text.Length - 2)
                     toT = lstRules.Items(i).SubItems(2).Text.Substring(0, lstRules.Items(i).SubItems(2).Text.Length - 2)
-                    If isInRange(ft, tt, fromT, toT, en) = True Then
+                    If IsInRangeText(ft, tt, fromT, toT, en) = True Then
                         MsgBox(modLanguages.ResourceMngr.GetString("tFromTemp") & fromT & func.Deg(0, True, True, 2, False) & modLanguages.ResourceMngr.GetString("tToTemp2") & toT & func.Deg(0, True, True, 2, False), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("tProfilesRangeError"))
                         Exit Sub
                     End If

@@ -28,4 +28,8 @@ Partial Public Class frmProfileAdvance
     ''' </summary>
     Public ProfData As DataSet
 
+    ' The series the rules read (the recorded bean curve in Graph) and write (gas, fan and the
+    ' extra setting in GraphP), as FillGraph fills them.
+    Private Const graphCol As String = "BT", gasTempCol As String = "GasE", fanSpeedCol As String = "FanE", attr1Col As String = "DT"
+
 End Class

@@ -23,6 +23,8 @@ Partial Class frmProfileComparer
     Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
     Friend WithEvents lblCurrPlotBean As System.Windows.Forms.Label
     Friend WithEvents chkZoomBean As System.Windows.Forms.CheckBox
     Friend WithEvents GraphBean As System.Windows.Forms.DataVisualization.Charting.Chart

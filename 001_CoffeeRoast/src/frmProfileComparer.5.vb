@@ -223,7 +223,7 @@ Partial Public Class frmProfileComparer
         'Calc RoR
         frmMain.Func.SmoothGraph(GraphRoR, frmMain.RoRSensitivity, ProfName)
         ' Runs after every point is on GraphRoR.
-        frmMain.Func.TrendGraphFromDataSet(ProfileData, GraphRoR, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890), 0, 8, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(64), 10, _
+        frmMain.Func.TrendGraphFromDataSet(ProfileData.Tables(0).DataSet, GraphRoR, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290), Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890), 0, 8, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(64), 10, _
                                            False, frmMain.RoRSensitivity, frmMain.useDelta, 0)
         Dim mCount As Integer
         'Get no of samples

@@ -184,7 +184,7 @@ Partial Public Class frmProfileComparer
     ''' control added to this list must be a Chart, or the DirectCast fails.
     ''' </summary>
     Private Sub GraphBean_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles GraphBean.MouseMove, GraphExhaust.MouseMove, GraphFlue.MouseMove, GraphGas.MouseMove, GraphFan.MouseMove, GraphDrum.MouseMove, GraphRoR.MouseMove, GraphMixed.MouseMove, GraphMixedP.MouseMove
-        ProcessChartMouseMove(DirectCast(sender, Chart), e)
+        GraphPlotMouseMove(DirectCast(sender, Chart), e)
     End Sub
 
 End Class

@@ -40,6 +40,9 @@ Partial Public Class frmProfileComparer
     ''' The Profiler instance is created with the form itself, before the constructor body runs.
     ''' </summary>
     Public ProfileData As New Profiler
+    ' The warning when Remove finds no profile chosen, titled with the program's name and version.
+    Private ReadOnly strNoSelectProf As String = "No profile is selected."
+    Private ReadOnly strAppnameVersion As String = Application.ProductName & " " & Application.ProductVersion
     ''' <summary>
     ''' DS_Comp is not created here and stays Nothing until code assigns it, so it must be checked
     ''' before use.

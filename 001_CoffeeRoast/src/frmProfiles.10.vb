@@ -255,7 +255,7 @@ Partial Public Class frmProfiles
         End If
 
         ' Notes are copied on every path that gets this far, just before the form closes.
-        frmMain.NoteStr1 = Notes()
+        frmMain.NoteStr1 = Getnotedata()
 
         Me.Close()
 

@@ -3,7 +3,6 @@ Imports System.Windows.Forms.DataVisualization.Charting
 Partial Class frmProfiles
     Inherits System.Windows.Forms.Form
 
-    Private txBufrTLgl As Integer
     ''' <summary>
     ''' Set by CrackEnd, in seconds: first crack start, first crack end, second crack start, second
     ''' crack end.
@@ -13,13 +12,9 @@ Partial Class frmProfiles
     Private ryRuHNlf9T As Integer
     Private z20uGooUTI As Integer
     ''' <summary>
-    ''' Cut-off time in seconds for shortening a profile. -1 means none is chosen.
+    ''' The table of readings: bean temperature first, the crack flags in columns 6 and 7.
     ''' </summary>
-    Private Bgiu6R1h5I As Integer
-    ''' <summary>
-    ''' Clicked chart time in seconds, used to place or find a note.
-    ''' </summary>
-    Private fOjuFI8EKb As Integer
+    Private Const ProfTable As String = "Profile"
 
     Public Function CrackStart(ByVal CrackNo As Integer, Optional ByVal RetStr As Boolean = True, Optional ByVal CompareGraph As Boolean = False) As String
         Dim p As Integer
@@ -185,7 +180,7 @@ Partial Class frmProfiles
 
         frmMain.Currstate = frmMain.ChipProp.ReadingProfile
         frmMain.CurrProfile = CurrProfile
-        frmMain.ConfigTimeOut(Timers.di9NWP4M13)
+        frmMain.ConfigTimeOut("PPRDF")
         frmMain.SendData("PPRDF")
     End Sub
 
@@ -250,13 +245,13 @@ Partial Class frmProfiles
 
 #Region "Mouse Events"
     Private Sub GraphP_MouseDoubleClick(ByVal sender As Chart, ByVal e As System.Windows.Forms.MouseEventArgs)
-        txBufrTLgl = -30
+        BufTimeEdit = -30
         If chkAdjustTime.Checked = True Then
-            If Bgiu6R1h5I = -1 Then
+            If TmAdjust = -1 Then
                 Exit Sub
             Else
                 chkAdjustTime.Checked = False
-                If MsgBox("All Graph Datapoints before " & lblProfTime.Text & vbNewLine & " will be deleted. Proceed?" & vbNewLine & " Cuttoff is " & Func.ConvertToTime(Bgiu6R1h5I), MsgBoxStyle.Question Or MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNo, "Shorten Profile") = MsgBoxResult.Yes Then
+                If MsgBox("All Graph Datapoints before " & lblProfTime.Text & vbNewLine & " will be deleted. Proceed?" & vbNewLine & " Cuttoff is " & Func.ConvertToTime(TmAdjust), MsgBoxStyle.Question Or MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNo, "Shorten Profile") = MsgBoxResult.Yes Then
 
                     ' Rows are deleted from the last one back toward the cut-off row, in both
                     ' tables together, so the two tables keep matching row indices. For example,
@@ -264,18 +259,18 @@ Partial Class frmProfiles
                     ' rows 0 to 450 stay.
                     Dim LastPos As Integer = Profdata.Tables(1).Rows.Count - 1
                     ' The cut-off is held in seconds, and the chart X axis is in minutes.
-                    Dim CurrdatPos As Integer = I2dK9SKeRC("Edit", Bgiu6R1h5I / 60, Graph)
+                    Dim CurrdatPos As Integer = GetIndexForPoint("Edit", TmAdjust / 60, Graph)
                     Dim Total As Integer = Math.Abs(LastPos - CurrdatPos)
                     For i As Integer = 0 To Total - 1
                         Profdata.Tables(1).Rows(LastPos - i).Delete()
                         Profdata.Tables(ProfTable).Rows(LastPos - i).Delete()
                     Next
-                    lblProfTime.Text = Func.ConvertToTime(Bgiu6R1h5I)
+                    lblProfTime.Text = Func.ConvertToTime(TmAdjust)
                     ResetGraph(False)
                     ' Lets the cleared chart repaint before the shorter profile is loaded.
                     Application.DoEvents()
                     LoadGraph()
-                    loadNotesFromString(NoteStr, Graph, GraphP, False, Bgiu6R1h5I)
+                    loadNotesFromString(NoteStr, Graph, GraphP, False, TmAdjust)
                     NoteStr = Getnotedata()
                 End If
                 ' Development times are recomputed whether or not the cut was made.
@@ -290,7 +285,7 @@ Partial Class frmProfiles
 
         If chkAddNote.Checked = True Then
             Dim IsSelectionMade As Integer
-            IsSelectionMade = FoundSelectedPoint(fOjuFI8EKb, "Note", 15)
+            IsSelectionMade = FoundSelectedPoint(NoteTime, "Note", 15)
             If IsSelectionMade <> -1 Then
                 Dim CC As New frmRoastNotes
                 With CC
@@ -321,14 +316,14 @@ Partial Class frmProfiles
             Else
                 Dim DD As New frmRoastNotes
                 With DD
-                    .lblTime.Text = Func.ConvertToTime(fOjuFI8EKb)
+                    .lblTime.Text = Func.ConvertToTime(NoteTime)
                     .Text = "Notes"
                     .cmdOK.Text = "Notes"
                     .cmdRemove.Visible = False
                     .ShowDialog()
                     If .IsOK = True Then
                         Dim DP As New DataPoint
-                        DP.XValue = (fOjuFI8EKb / 60)
+                        DP.XValue = (NoteTime / 60)
                         ' Placed at the top of the Y axis so the marker sits above the curves.
                         DP.YValues(0) = Graph.ChartAreas("Curve").AxisY.Maximum
                         ' The text shows on the chart only while opNotes is checked. The tooltip

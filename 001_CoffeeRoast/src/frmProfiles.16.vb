@@ -73,7 +73,7 @@ Partial Public Class frmProfiles
         Else
             opNotes.Enabled = True
             ' The table needs at least 31 rows, because row 30 receives the value.
-            Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(56550)).Rows(30).Item(0) = kANKVF12py()
+            Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(56550)).Rows(30).Item(0) = Getnotedata()
             Graph.Cursor = Cursors.Default
             Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18206)).Points.RemoveAt(0)
             GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18206)).Points.RemoveAt(0)
@@ -187,19 +187,19 @@ Partial Public Class frmProfiles
 
     Private Sub Graph_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Graph.MouseMove
         ' Both charts share the same mouse handlers, and sender is cast to Chart.
-        LKwKc2eaAJ(CType(sender, Chart), e)
+        ChartMouseClick(CType(sender, Chart), e)
     End Sub
 
     Private Sub Graph_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Graph.MouseUp
-        OkHKJTxfQt(CType(sender, Chart), e)
+        GraphP_MouseDoubleClick(CType(sender, Chart), e)
     End Sub
 
     Private Sub GraphP_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles GraphP.MouseMove
-        LKwKc2eaAJ(CType(sender, Chart), e)
+        ChartMouseClick(CType(sender, Chart), e)
     End Sub
 
     Private Sub GraphP_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles GraphP.MouseUp
-        OkHKJTxfQt(CType(sender, Chart), e)
+        GraphP_MouseDoubleClick(CType(sender, Chart), e)
     End Sub
 
 

@@ -11,7 +11,7 @@ Partial Public Class frmProfiles
 #End Region
 
 #Region "Form Events"
-    Private Sub frmProfiles_Closed(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmProfiles_Closed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.FormClosed
         verified = True
     End Sub
 
@@ -19,7 +19,7 @@ Partial Public Class frmProfiles
     ''' Closing during a profile transfer asks for confirmation unless UpdatingAdvancedprofiles is
     ''' set. Otherwise the window closes without asking.
     ''' </summary>
-    Private Sub frmProfiles_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub frmProfiles_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Not ProfileXfer Then
             ProfileXfer = False
         Else
@@ -52,7 +52,7 @@ Partial Public Class frmProfiles
 
 #Region "Form Load Process"
 
-    Private Sub Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         LoadEvent()
     End Sub
 

@@ -14,6 +14,13 @@ Partial Public Class frmProfiles
     Dim KVUutclnDl As Boolean
 
 #Region " Profile Data Handling "
+    ''' <summary>The output the visual edit works on, saved with the profile: 0 gas, 1 fan, 2 drum speed.</summary>
+    Private Function getSelectedOutputType() As Integer
+        If radFan.Checked Then Return 1
+        If radRPM.Checked Then Return 2
+        Return 0
+    End Function
+
     ' ****************************************************
     ' Profile Data Handling
     ' ****************************************************
