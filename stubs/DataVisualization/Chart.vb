@@ -150,9 +150,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 grid.Color = Color.FromArgb(90, grid.Color)
                 If ax.IsX AndAlso ax.CustomLabels.Count > 0 Then
                     For Each cl As CustomLabel In ax.CustomLabels
-                        Dim x As Single = ax.ValueToPixel((cl.FromPosition + cl.ToPosition) / 2)
-                        Dim sz As SizeF = g.MeasureString(cl.Text, font)
-                        g.DrawString(cl.Text, font, lb, x - sz.Width / 2, plot.Bottom + 4)
+                        DrawXLabel(g, cl.Text, ax, lb, ax.ValueToPixel((cl.FromPosition + cl.ToPosition) / 2), plot.Bottom + 4)
                     Next
                 Else
                     Dim v As Double = Math.Ceiling(low / st - 0.000001) * st
@@ -163,7 +161,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                             Dim x As Single = ax.ValueToPixel(v)
                             If ax.MajorGrid.Enabled Then g.DrawLine(grid, x, plot.Top, x, plot.Bottom)
                             g.DrawLine(tick, x, plot.Bottom, x, plot.Bottom + 4)
-                            If ax.LabelStyle.Enabled Then g.DrawString(txt, font, lb, x - sz.Width / 2, plot.Bottom + 4)
+                            If ax.LabelStyle.Enabled Then DrawXLabel(g, txt, ax, lb, x, plot.Bottom + 4)
                         Else
                             Dim y As Single = ax.ValueToPixel(v)
                             If ax.MajorGrid.Enabled Then g.DrawLine(grid, plot.Left, y, plot.Right, y)
@@ -197,6 +195,20 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             End Using
         End Sub
 
+        ''' <summary>An X label centred under x, or, with an angle, turned by it from x on.</summary>
+        Private Shared Sub DrawXLabel(ByVal g As Graphics, ByVal txt As String, ByVal ax As Axis, ByVal b As Brush, ByVal x As Single, ByVal y As Single)
+            Dim font As Font = ax.LabelStyle.Font
+            If ax.LabelStyle.Angle = 0 Then
+                g.DrawString(txt, font, b, x - g.MeasureString(txt, font).Width / 2, y)
+                Return
+            End If
+            Dim state As Drawing2D.GraphicsState = g.Save()
+            g.TranslateTransform(x, y)
+            g.RotateTransform(ax.LabelStyle.Angle)
+            g.DrawString(txt, font, b, 0, 0)
+            g.Restore(state)
+        End Sub
+
         Private Sub DrawSeries(ByVal g As Graphics, ByVal area As ChartArea, ByVal s As Series, ByVal plot As RectangleF)
             Dim c As Color = SeriesColor(s)
             Dim pts As PointF() = PointsOnScreen(area, s)
@@ -215,10 +227,11 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                         End Using
                     End If
                 Case SeriesChartType.Column
+                    Dim w As Single = ColumnWidth(area, s, pts)
                     For i As Integer = 0 To pts.Length - 1
                         Dim pc As Color = If(s.Points(i).Color.IsEmpty, c, s.Points(i).Color)
                         Using b As New SolidBrush(pc)
-                            g.FillRectangle(b, pts(i).X - 2, Math.Min(pts(i).Y, baseY), 4, Math.Abs(baseY - pts(i).Y))
+                            g.FillRectangle(b, pts(i).X - w / 2, Math.Min(pts(i).Y, baseY), w, Math.Abs(baseY - pts(i).Y))
                         End Using
                     Next
                 Case Else
@@ -237,6 +250,23 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 Next
             End Using
         End Sub
+
+        ''' <summary>A column's width: the series' PointWidth (custom property, 0.8 when not set) of the
+        ''' nearest distance between two of its points, or of one X unit when it has one point.</summary>
+        Private Shared Function ColumnWidth(ByVal area As ChartArea, ByVal s As Series, ByVal pts As PointF()) As Single
+            Dim pointWidth As Single = 0.8
+            For Each prop As String In s.CustomProperties.Split(","c)
+                Dim kv As String() = prop.Split("="c)
+                If kv.Length = 2 AndAlso kv(0).Trim() = "PointWidth" Then Single.TryParse(kv(1).Trim(), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, pointWidth)
+            Next
+            Dim unit As Single = Single.MaxValue
+            For i As Integer = 1 To pts.Length - 1
+                Dim d As Single = Math.Abs(pts(i).X - pts(i - 1).X)
+                If d > 0 Then unit = Math.Min(unit, d)
+            Next
+            If unit = Single.MaxValue Then unit = Math.Abs(area.AxisX.ValueToPixel(1) - area.AxisX.ValueToPixel(0))
+            Return Math.Max(unit * pointWidth, 2)
+        End Function
 
         ''' <summary>A radar area: one spoke a point, each series a closed polygon, the spoke's
         ''' length the value over the Y axis' range.</summary>

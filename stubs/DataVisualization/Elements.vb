@@ -145,7 +145,9 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Dim r As RectangleF = AreaRectangle()
             If Not InnerPlotPosition.Auto Then Return InnerPlotPosition.Within(r)
             Dim right As Single = If(AxisY2.IsShown(), 45, 15)
-            Return New RectangleF(r.X + 45, r.Y + 10, Math.Max(r.Width - 45 - right, 1), Math.Max(r.Height - 35, 1))
+            ' Turned X labels take up to a quarter of the area's height.
+            Dim bottom As Single = If(AxisX.LabelStyle.Angle = 0, 35, Math.Max(r.Height / 4, 35))
+            Return New RectangleF(r.X + 45, r.Y + 10, Math.Max(r.Width - 45 - right, 1), Math.Max(r.Height - 10 - bottom, 1))
         End Function
     End Class
 
