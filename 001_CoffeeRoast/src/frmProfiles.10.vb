@@ -260,4 +260,10 @@ Partial Public Class frmProfiles
         Me.Close()
 
     End Sub
+
+    'Deviation: works out the loaded profile's crack and roast deviation times.
+    Private Sub AdvRoastRoR()
+        DoDevTimesEndCrack(False)
+        DoDevTimesEndRoast(False)
+    End Sub
 End Class
