@@ -27,13 +27,13 @@ Partial Class frmSettings
     Friend WithEvents cmdEditRule As CButton.CButton
     Friend WithEvents cmdAddRule As CButton.CButton
     Friend WithEvents lstRules As System.Windows.Forms.ListView
-    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ColumnHeader7 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
-    Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colActive As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colRuleName As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colIfTemp As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colThen As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colAnd As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colThenSelect As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colFrom As System.Windows.Forms.ColumnHeader
     Friend WithEvents Label88 As System.Windows.Forms.Label
     Friend WithEvents cmbMaxAction As System.Windows.Forms.ComboBox
     Friend WithEvents lblMultiRule As System.Windows.Forms.Label

@@ -51,4 +51,7 @@ Partial Public Class frmSettings
 
     Private bResetRoasterAtApply As Boolean
 
+    ''' <summary>True once Load has shown the saved values; until then IsInRange checks nothing.</summary>
+    Private Settings_Profiles As Boolean
+
 End Class

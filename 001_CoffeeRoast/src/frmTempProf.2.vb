@@ -6,7 +6,7 @@ Partial Public Class frmTempProf
     ''' instance and its control values stay alive for the next Show. Otherwise the close goes
     ''' ahead.
     ''' </summary>
-    Private Sub Form6_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form6_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If keepOpen = True Then
             e.Cancel = True
             Me.Hide()

@@ -36,395 +36,395 @@ Partial Public Class frmTempProf
                 ' candidate is compared with whatever is currently on screen. Where a Value
                 ' carries a fraction, Convert.ToInt32 rounds to the nearest integer, with halves
                 ' going to the even side: 199.5 becomes 200 and 200.5 also becomes 200. Any use of
-                ' the phase's checkbox is left to IsPhaseOverlapping; this method does not read it
+                ' the phase's checkbox is left to IsRangeOverlapping; this method does not read it
                 ' itself.
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min2.Value), Convert.ToInt32(max2.Value), chk2) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min2.Value), Convert.ToInt32(max2.Value), chk2) Then
                     ' The warning is the shared prefix followed by a per-phase text. It is shown
                     ' here before returning, so a False result has already been explained to the
                     ' user.
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSecondPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min3.Value), Convert.ToInt32(max3.Value), chk3) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min3.Value), Convert.ToInt32(max3.Value), chk3) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoThirdPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min4.Value), Convert.ToInt32(max4.Value), chk4) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min4.Value), Convert.ToInt32(max4.Value), chk4) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoFouthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min5.Value), Convert.ToInt32(max5.Value), chk5) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min5.Value), Convert.ToInt32(max5.Value), chk5) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoFifthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min6.Value), Convert.ToInt32(max6.Value), chk6) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min6.Value), Convert.ToInt32(max6.Value), chk6) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSixthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min7.Value), Convert.ToInt32(max7.Value), chk7) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min7.Value), Convert.ToInt32(max7.Value), chk7) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSeventhPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min8.Value), Convert.ToInt32(max8.Value), chk8) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min8.Value), Convert.ToInt32(max8.Value), chk8) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoEigthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min9.Value), Convert.ToInt32(max9.Value), chk9) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min9.Value), Convert.ToInt32(max9.Value), chk9) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoNineteenthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min10.Value), Convert.ToInt32(max10.Value), chk10) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min10.Value), Convert.ToInt32(max10.Value), chk10) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoTenthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
 
             ' Phase 2 leaves out its own index and tests phase 1, then phases 3 to 10.
             Case = 2
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min1.Value), Convert.ToInt32(max1.Value), chk1) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min1.Value), Convert.ToInt32(max1.Value), chk1) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("SecondtoFirstPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min3.Value), Convert.ToInt32(max3.Value), chk3) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min3.Value), Convert.ToInt32(max3.Value), chk3) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoThirdPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min4.Value), Convert.ToInt32(max4.Value), chk4) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min4.Value), Convert.ToInt32(max4.Value), chk4) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoFouthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min5.Value), Convert.ToInt32(max5.Value), chk5) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min5.Value), Convert.ToInt32(max5.Value), chk5) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoFifthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min6.Value), Convert.ToInt32(max6.Value), chk6) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min6.Value), Convert.ToInt32(max6.Value), chk6) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSixthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min7.Value), Convert.ToInt32(max7.Value), chk7) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min7.Value), Convert.ToInt32(max7.Value), chk7) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSeventhPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min8.Value), Convert.ToInt32(max8.Value), chk8) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min8.Value), Convert.ToInt32(max8.Value), chk8) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoEigthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min9.Value), Convert.ToInt32(max9.Value), chk9) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min9.Value), Convert.ToInt32(max9.Value), chk9) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoNineteenthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min10.Value), Convert.ToInt32(max10.Value), chk10) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min10.Value), Convert.ToInt32(max10.Value), chk10) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoTenthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
 
             ' Phase 3 leaves out its own index and tests phases 1 and 2, then 4 to 10.
             Case = 3
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min1.Value), Convert.ToInt32(max1.Value), chk1) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min1.Value), Convert.ToInt32(max1.Value), chk1) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("SecondtoFirstPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min2.Value), Convert.ToInt32(max2.Value), chk2) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min2.Value), Convert.ToInt32(max2.Value), chk2) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSecondPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min4.Value), Convert.ToInt32(max4.Value), chk4) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min4.Value), Convert.ToInt32(max4.Value), chk4) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoFouthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min5.Value), Convert.ToInt32(max5.Value), chk5) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min5.Value), Convert.ToInt32(max5.Value), chk5) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoFifthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min6.Value), Convert.ToInt32(max6.Value), chk6) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min6.Value), Convert.ToInt32(max6.Value), chk6) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSixthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min7.Value), Convert.ToInt32(max7.Value), chk7) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min7.Value), Convert.ToInt32(max7.Value), chk7) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSeventhPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min8.Value), Convert.ToInt32(max8.Value), chk8) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min8.Value), Convert.ToInt32(max8.Value), chk8) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoEigthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min9.Value), Convert.ToInt32(max9.Value), chk9) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min9.Value), Convert.ToInt32(max9.Value), chk9) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoNineteenthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min10.Value), Convert.ToInt32(max10.Value), chk10) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min10.Value), Convert.ToInt32(max10.Value), chk10) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoTenthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
 
             ' Phase 4 leaves out its own index and tests phases 1 to 3, then 5 to 10.
             Case = 4
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min1.Value), Convert.ToInt32(max1.Value), chk1) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min1.Value), Convert.ToInt32(max1.Value), chk1) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("SecondtoFirstPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min2.Value), Convert.ToInt32(max2.Value), chk2) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min2.Value), Convert.ToInt32(max2.Value), chk2) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSecondPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min3.Value), Convert.ToInt32(max3.Value), chk3) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min3.Value), Convert.ToInt32(max3.Value), chk3) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoThirdPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min5.Value), Convert.ToInt32(max5.Value), chk5) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min5.Value), Convert.ToInt32(max5.Value), chk5) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoFifthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min6.Value), Convert.ToInt32(max6.Value), chk6) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min6.Value), Convert.ToInt32(max6.Value), chk6) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSixthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min7.Value), Convert.ToInt32(max7.Value), chk7) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min7.Value), Convert.ToInt32(max7.Value), chk7) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSeventhPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min8.Value), Convert.ToInt32(max8.Value), chk8) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min8.Value), Convert.ToInt32(max8.Value), chk8) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoEigthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min9.Value), Convert.ToInt32(max9.Value), chk9) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min9.Value), Convert.ToInt32(max9.Value), chk9) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoNineteenthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min10.Value), Convert.ToInt32(max10.Value), chk10) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min10.Value), Convert.ToInt32(max10.Value), chk10) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoTenthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
 
             ' Phase 5 leaves out its own index and tests phases 1 to 4, then 6 to 10.
             Case = 5
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min1.Value), Convert.ToInt32(max1.Value), chk1) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min1.Value), Convert.ToInt32(max1.Value), chk1) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("SecondtoFirstPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min2.Value), Convert.ToInt32(max2.Value), chk2) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min2.Value), Convert.ToInt32(max2.Value), chk2) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSecondPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min3.Value), Convert.ToInt32(max3.Value), chk3) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min3.Value), Convert.ToInt32(max3.Value), chk3) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoThirdPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min4.Value), Convert.ToInt32(max4.Value), chk4) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min4.Value), Convert.ToInt32(max4.Value), chk4) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoFouthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min6.Value), Convert.ToInt32(max6.Value), chk6) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min6.Value), Convert.ToInt32(max6.Value), chk6) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSixthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min7.Value), Convert.ToInt32(max7.Value), chk7) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min7.Value), Convert.ToInt32(max7.Value), chk7) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSeventhPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min8.Value), Convert.ToInt32(max8.Value), chk8) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min8.Value), Convert.ToInt32(max8.Value), chk8) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoEigthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min9.Value), Convert.ToInt32(max9.Value), chk9) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min9.Value), Convert.ToInt32(max9.Value), chk9) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoNineteenthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min10.Value), Convert.ToInt32(max10.Value), chk10) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min10.Value), Convert.ToInt32(max10.Value), chk10) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoTenthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
 
             ' Phase 6 leaves out its own index and tests phases 1 to 5, then 7 to 10.
             Case = 6
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min1.Value), Convert.ToInt32(max1.Value), chk1) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min1.Value), Convert.ToInt32(max1.Value), chk1) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("SecondtoFirstPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min2.Value), Convert.ToInt32(max2.Value), chk2) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min2.Value), Convert.ToInt32(max2.Value), chk2) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSecondPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min3.Value), Convert.ToInt32(max3.Value), chk3) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min3.Value), Convert.ToInt32(max3.Value), chk3) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoThirdPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min4.Value), Convert.ToInt32(max4.Value), chk4) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min4.Value), Convert.ToInt32(max4.Value), chk4) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoFouthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min5.Value), Convert.ToInt32(max5.Value), chk5) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min5.Value), Convert.ToInt32(max5.Value), chk5) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoFifthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min7.Value), Convert.ToInt32(max7.Value), chk7) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min7.Value), Convert.ToInt32(max7.Value), chk7) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSeventhPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min8.Value), Convert.ToInt32(max8.Value), chk8) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min8.Value), Convert.ToInt32(max8.Value), chk8) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoEigthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min9.Value), Convert.ToInt32(max9.Value), chk9) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min9.Value), Convert.ToInt32(max9.Value), chk9) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoNineteenthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min10.Value), Convert.ToInt32(max10.Value), chk10) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min10.Value), Convert.ToInt32(max10.Value), chk10) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoTenthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
 
             ' Phase 7 leaves out its own index and tests phases 1 to 6, then 8 to 10.
             Case = 7
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min1.Value), Convert.ToInt32(max1.Value), chk1) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min1.Value), Convert.ToInt32(max1.Value), chk1) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("SecondtoFirstPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min2.Value), Convert.ToInt32(max2.Value), chk2) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min2.Value), Convert.ToInt32(max2.Value), chk2) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSecondPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min3.Value), Convert.ToInt32(max3.Value), chk3) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min3.Value), Convert.ToInt32(max3.Value), chk3) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoThirdPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min4.Value), Convert.ToInt32(max4.Value), chk4) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min4.Value), Convert.ToInt32(max4.Value), chk4) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoFouthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min5.Value), Convert.ToInt32(max5.Value), chk5) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min5.Value), Convert.ToInt32(max5.Value), chk5) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoFifthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min6.Value), Convert.ToInt32(max6.Value), chk6) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min6.Value), Convert.ToInt32(max6.Value), chk6) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSixthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min8.Value), Convert.ToInt32(max8.Value), chk8) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min8.Value), Convert.ToInt32(max8.Value), chk8) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoEigthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min9.Value), Convert.ToInt32(max9.Value), chk9) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min9.Value), Convert.ToInt32(max9.Value), chk9) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoNineteenthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min10.Value), Convert.ToInt32(max10.Value), chk10) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min10.Value), Convert.ToInt32(max10.Value), chk10) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoTenthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
 
             ' Phase 8 leaves out its own index and tests phases 1 to 7, then 9 and 10.
             Case = 8
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min1.Value), Convert.ToInt32(max1.Value), chk1) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min1.Value), Convert.ToInt32(max1.Value), chk1) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("SecondtoFirstPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min2.Value), Convert.ToInt32(max2.Value), chk2) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min2.Value), Convert.ToInt32(max2.Value), chk2) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSecondPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min3.Value), Convert.ToInt32(max3.Value), chk3) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min3.Value), Convert.ToInt32(max3.Value), chk3) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoThirdPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min4.Value), Convert.ToInt32(max4.Value), chk4) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min4.Value), Convert.ToInt32(max4.Value), chk4) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoFouthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min5.Value), Convert.ToInt32(max5.Value), chk5) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min5.Value), Convert.ToInt32(max5.Value), chk5) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoFifthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min6.Value), Convert.ToInt32(max6.Value), chk6) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min6.Value), Convert.ToInt32(max6.Value), chk6) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSixthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min7.Value), Convert.ToInt32(max7.Value), chk7) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min7.Value), Convert.ToInt32(max7.Value), chk7) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSeventhPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min9.Value), Convert.ToInt32(max9.Value), chk9) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min9.Value), Convert.ToInt32(max9.Value), chk9) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoNineteenthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min10.Value), Convert.ToInt32(max10.Value), chk10) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min10.Value), Convert.ToInt32(max10.Value), chk10) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoTenthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
 
             ' Phase 9 leaves out its own index and tests phases 1 to 8, then 10.
             Case = 9
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min1.Value), Convert.ToInt32(max1.Value), chk1) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min1.Value), Convert.ToInt32(max1.Value), chk1) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("SecondtoFirstPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min2.Value), Convert.ToInt32(max2.Value), chk2) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min2.Value), Convert.ToInt32(max2.Value), chk2) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSecondPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min3.Value), Convert.ToInt32(max3.Value), chk3) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min3.Value), Convert.ToInt32(max3.Value), chk3) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoThirdPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min4.Value), Convert.ToInt32(max4.Value), chk4) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min4.Value), Convert.ToInt32(max4.Value), chk4) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoFouthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min5.Value), Convert.ToInt32(max5.Value), chk5) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min5.Value), Convert.ToInt32(max5.Value), chk5) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoFifthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min6.Value), Convert.ToInt32(max6.Value), chk6) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min6.Value), Convert.ToInt32(max6.Value), chk6) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSixthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min7.Value), Convert.ToInt32(max7.Value), chk7) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min7.Value), Convert.ToInt32(max7.Value), chk7) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSeventhPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min8.Value), Convert.ToInt32(max8.Value), chk8) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min8.Value), Convert.ToInt32(max8.Value), chk8) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoEigthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min10.Value), Convert.ToInt32(max10.Value), chk10) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min10.Value), Convert.ToInt32(max10.Value), chk10) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoTenthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
 
             ' Phase 10 is the last, so it tests phases 1 to 9 and has no later phase to check.
             Case = 10
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min1.Value), Convert.ToInt32(max1.Value), chk1) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min1.Value), Convert.ToInt32(max1.Value), chk1) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("SecondtoFirstPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min2.Value), Convert.ToInt32(max2.Value), chk2) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min2.Value), Convert.ToInt32(max2.Value), chk2) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSecondPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min3.Value), Convert.ToInt32(max3.Value), chk3) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min3.Value), Convert.ToInt32(max3.Value), chk3) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoThirdPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min4.Value), Convert.ToInt32(max4.Value), chk4) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min4.Value), Convert.ToInt32(max4.Value), chk4) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoFouthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min5.Value), Convert.ToInt32(max5.Value), chk5) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min5.Value), Convert.ToInt32(max5.Value), chk5) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoFifthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min6.Value), Convert.ToInt32(max6.Value), chk6) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min6.Value), Convert.ToInt32(max6.Value), chk6) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSixthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min7.Value), Convert.ToInt32(max7.Value), chk7) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min7.Value), Convert.ToInt32(max7.Value), chk7) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoSeventhPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min8.Value), Convert.ToInt32(max8.Value), chk8) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min8.Value), Convert.ToInt32(max8.Value), chk8) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoEigthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If
-                If IsPhaseOverlapping(Minval, Maxval, Convert.ToInt32(min9.Value), Convert.ToInt32(max9.Value), chk9) Then
+                If IsRangeOverlapping(Minval, Maxval, Convert.ToInt32(min9.Value), Convert.ToInt32(max9.Value), chk9) Then
                     MsgBox(prefStr & modLanguages.ResourceMngr.GetString("FirsttoNineteenthPhase"), MsgBoxStyle.Exclamation, modLanguages.ResourceMngr.GetString("InnentemperaturEingabeFehler"))
                     Return False
                 End If

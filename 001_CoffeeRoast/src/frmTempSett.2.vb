@@ -2,7 +2,7 @@ Imports CSet
 Partial Public Class frmTempSett
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmTempSett_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub frmTempSett_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Cancelling the close and hiding keeps this instance and its control values alive, so
         ' showing it again restores the same entries. When keepOpen is False the close goes ahead
         ' and the form is disposed.
@@ -14,7 +14,7 @@ Partial Public Class frmTempSett
         End If
     End Sub
 
-    Private Sub frmTempSett_Load(sender As Object, e As EventArgs)
+    Private Sub frmTempSett_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' AppS is never created here, so the caller must assign it before the form loads or this
         ' line throws. Using StartupPath ties the settings file to the executable's folder,
         ' whatever the current working directory is.

@@ -114,6 +114,13 @@ Partial Public Class frmTempSett
     ''' </summary>
     Public IsLoaded As Boolean = False
 
+    ''' <summary>The units as frmMain.tempUnit holds them, named for UpdatetempVals.</summary>
+    Public Enum cbTempUnit
+        CelsiusUnit = CDat.Temp.Celsius
+        FahrenheitUnit = CDat.Temp.farenheit
+        KelvinUnit = CDat.Temp.reaumo
+    End Enum
+
     ''' <summary>
     ''' Starts True on every new instance, and nothing in this class reads or changes it.
     ''' </summary>

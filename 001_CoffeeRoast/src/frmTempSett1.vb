@@ -5,6 +5,8 @@ Public Class frmTempSett1
     Public AppS As New CSet.CSettings
     Public CloseRequest As Boolean = False
     Private Func As New CDat.CFunctions
+    Private Const strProfileAdjustTitle As String = "Profile rules"
+    Private Const strProfileAdjustWarning As String = "These rules belong to the running profile. Save them to the profile too?"
 
     Private Sub cmdUpdate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdUpdate.Click
         If frmMain.proftempControl = True Then
