@@ -90,7 +90,7 @@ Partial Public Class frmMain
                     '--Compile proxy client
                     Dim provider As CodeDom.Compiler.CodeDomProvider = CodeDom.Compiler.CodeDomProvider.CreateProvider("VB")
 
-                    Dim compileParameter As New CodeDom.Compiler.CompilerParameters(New String() {"System.dll", "System.XSLT", _
+                    Dim compileParameter As New CodeDom.Compiler.CompilerParameters(New String() {"System.dll", _
                                                                                                      "System.Web.Services.dll", "System.Xml.dll", _
                                                                                                      "System.Data.dll"})
                     compileParameter.GenerateInMemory = True
