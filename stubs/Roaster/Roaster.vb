@@ -11,6 +11,7 @@
 Imports System.Globalization
 Imports System.Text
 Imports System.Text.RegularExpressions
+Imports System.Diagnostics
 Imports System.Threading
 Imports CF = CDat.CFunctions
 
@@ -56,6 +57,8 @@ Module Program
     Private Locked As Boolean, DumpTempReached As Integer
     Private ReadOnly Doors As Boolean() = {False, False, False}
     Private EvacLeft As Integer
+    ' Readings are sent from the first identification on.
+    Private Streaming As Boolean, NextReading As Long
     Private ReadOnly Slots As New SortedDictionary(Of Integer, Slot)
     Private CurProfile, WriteSlot As Integer, NewWrite As Boolean
 
@@ -74,11 +77,18 @@ Module Program
         Console.WriteLine("Roaster on " & args(0) & ": " & If(Homebrew, "homebrew", "roaster") & " " & Version.ToString("0.000", Inv))
         Dim reader As New Thread(Sub() ReadLoop(input)) With {.IsBackground = True}
         reader.Start()
+        Dim clock As Stopwatch = Stopwatch.StartNew, nextTick As Long = 1000
         Do
-            Thread.Sleep(1000)
+            Thread.Sleep(50)
             SyncLock Gate
-                Tick()
-                Send(Telemetry())
+                If clock.ElapsedMilliseconds >= nextTick Then
+                    nextTick += 1000
+                    Tick()
+                    If Streaming AndAlso clock.ElapsedMilliseconds >= NextReading Then Send(Telemetry())
+                End If
+                ' An identification starts the readings a full second later, so that its answer
+                ' is the first line the program reads after opening the port.
+                If NextReading < 0 Then NextReading = clock.ElapsedMilliseconds + 1000
             End SyncLock
         Loop
     End Sub
@@ -234,6 +244,7 @@ Module Program
             If m.Success Then
                 Select Case m.Value
                     Case "VER"
+                        Streaming = True : NextReading = -1
                         Send(H(If(Homebrew, 40734, 40714)) & H(30106) & "HW" & Version.ToString("0.000", Inv) & H(30106) & Firmware)
                     Case "Rule" : Send(40754, MaxBean, MaxDrum, MaxExht, MaxFlue)
                     Case "S0" : StopRoast() : Send(40808)

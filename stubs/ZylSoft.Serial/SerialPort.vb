@@ -136,6 +136,10 @@ Namespace ZylSoft.Serial
         Public Sub New()
         End Sub
 
+        <Runtime.InteropServices.DllImport("libc")>
+        Private Shared Function tcflush(ByVal fd As Integer, ByVal queue As Integer) As Integer
+        End Function
+
         Public Sub New(ByVal container As IContainer)
             container.Add(Me)
         End Sub
@@ -174,6 +178,8 @@ Namespace ZylSoft.Serial
                 ' A pseudo-terminal refuses the line settings; its path reads and writes as a file.
                 ' Reading and writing get a stream each: Mono's FileStream shares one buffer for both.
                 s = New FileStream(Name, FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1)
+                ' What the device sent while the port was closed is dropped, as a closed port drops it.
+                tcflush(CType(s, FileStream).SafeFileHandle.DangerousGetHandle.ToInt32, 0)
                 m_Out = New FileStream(Name, FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 1)
             End Try
             m_Stream = s
