@@ -49,17 +49,17 @@ Partial Public Class frmProfileAdvance
     ''' </summary>
     Public Sub FillGraph()
         ResetGraph()
-        For r As Integer = 0 To ProfData.Tables("Times").Rows.Count - 1
-            Dim Timer As String = ProfData.Tables("Times").Rows(r).Item(0).ToString
-            Dim BT As String = ProfData.Tables("Profile").Rows(r).Item(0).ToString
-            Dim GasT As String = ProfData.Tables("Profile").Rows(r).Item(1).ToString
-            Dim HT As String = ProfData.Tables("Profile").Rows(r).Item(2).ToString
-            Dim FanT As String = ProfData.Tables("Profile").Rows(r).Item(3).ToString
-            Dim ET As String = ProfData.Tables("Profile").Rows(r).Item(5).ToString
-            Dim HumidT As String = ProfData.Tables("Profile").Rows(r).Item(4).ToString
-            Dim ROR As String = ProfData.Tables("Profile").Rows(r).Item(16).ToString
-            Dim Temp1 As String = ProfData.Tables("Profile").Rows(r).Item(6).ToString
-            Dim Temp2 As String = ProfData.Tables("Profile").Rows(r).Item(7).ToString
+        For r As Integer = 0 To ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
+            Dim Timer As String = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(r).Item(0).ToString
+            Dim BT As String = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(r).Item(0).ToString
+            Dim GasT As String = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(r).Item(1).ToString
+            Dim HT As String = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(r).Item(2).ToString
+            Dim FanT As String = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(r).Item(3).ToString
+            Dim ET As String = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(r).Item(5).ToString
+            Dim HumidT As String = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(r).Item(4).ToString
+            Dim ROR As String = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(r).Item(16).ToString
+            Dim Temp1 As String = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(r).Item(6).ToString
+            Dim Temp2 As String = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(r).Item(7).ToString
 
             GraphP.Series("GasE").Points.AddXY(CDbl(Timer), frmProfiles.Func.Deg(CDbl(HumidT), False, False, 2, False))
             GraphP.Series("FanE").Points.AddXY(CDbl(Timer), frmProfiles.Func.Deg(CDbl(ET), False, False, 2, False))

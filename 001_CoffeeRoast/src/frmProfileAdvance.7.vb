@@ -22,33 +22,33 @@ Partial Public Class frmProfileAdvance
         DryDrum = 0
 
         frmMain.ResetGraph(True, False)
-        For x As Integer = 0 To ProfData.Tables("Data").Rows.Count - 1
-            V1 = ProfData.Tables("Data").Rows(x)(0).ToString
+        For x As Integer = 0 To ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
+            V1 = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(x)(0).ToString
             ' Profile rows are read with the Data row index, so Profile needs at least as many
             ' rows as Data.
-            V2 = ProfData.Tables("Profile").Rows(x)(0).ToString
-            V3 = ProfData.Tables("Profile").Rows(x)(1).ToString
-            V4 = ProfData.Tables("Profile").Rows(x)(2).ToString
-            V5 = ProfData.Tables("Profile").Rows(x)(3).ToString
-            V6 = ProfData.Tables("Profile").Rows(x)(5).ToString
-            V7 = ProfData.Tables("Profile").Rows(x)(4).ToString
-            V8 = ProfData.Tables("Profile").Rows(x)(6).ToString
-            V9 = ProfData.Tables("Profile").Rows(x)(7).ToString
-            V10 = ProfData.Tables("Profile").Rows(x)(8).ToString
-            V11 = ProfData.Tables("Profile").Rows(x)(9).ToString
-            V12 = ProfData.Tables("Profile").Rows(x)(10).ToString
-            V13 = ProfData.Tables("Profile").Rows(x)(11).ToString
-            V14 = ProfData.Tables("Profile").Rows(x)(12).ToString
+            V2 = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(x)(0).ToString
+            V3 = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(x)(1).ToString
+            V4 = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(x)(2).ToString
+            V5 = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(x)(3).ToString
+            V6 = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(x)(5).ToString
+            V7 = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(x)(4).ToString
+            V8 = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(x)(6).ToString
+            V9 = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(x)(7).ToString
+            V10 = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(x)(8).ToString
+            V11 = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(x)(9).ToString
+            V12 = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(x)(10).ToString
+            V13 = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(x)(11).ToString
+            V14 = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(x)(12).ToString
             ' Columns 12 to 16 may be empty; they default to 0 so the CDbl calls below do not
             ' throw.
             If V14 = "" Then V14 = 0
-            V15 = ProfData.Tables("Profile").Rows(x)(13).ToString
+            V15 = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(x)(13).ToString
             If V15 = "" Then V15 = 0
-            V16 = ProfData.Tables("Profile").Rows(x)(14).ToString
+            V16 = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(x)(14).ToString
             If V16 = "" Then V16 = 0
-            V17 = ProfData.Tables("Profile").Rows(x)(15).ToString
+            V17 = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(x)(15).ToString
             If V17 = "" Then V17 = 0
-            V18 = ProfData.Tables("Profile").Rows(x)(16).ToString
+            V18 = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(x)(16).ToString
             If V18 = "" Then V18 = 0
             ' Columns 0 to 11 get no empty default, so an empty or non-numeric cell there makes
             ' CDbl throw.
@@ -119,12 +119,12 @@ Partial Public Class frmProfileAdvance
                 frmMain.Graph.ChartAreas("ChartArea1").AxisY.Maximum += 50
             End If
         Next
-        frmMain.ProfCompare = ProfData.Tables("Profile")
+        frmMain.ProfCompare = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890))
         ' Smoothing runs once, after all rows are plotted, so it covers the whole series.
         func.SmoothGraph(frmGraph.graphBCPM, frmMain.RoRSensitivity, "")
         func.SmoothGraph(frmMain.Graph, frmMain.RoRSensitivity, "ET Temp")
         ' The divisor is the Data row count. With no rows, each sum is 0 and 0/0 gives NaN.
-        Dim z As Integer = ProfData.Tables("Data").Rows.Count
+        Dim z As Integer = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count
 
         DryTemp = DryTemp / z
         DryModeExT = func.CalcMode(DryExTList)
@@ -152,7 +152,7 @@ Partial Public Class frmProfileAdvance
             TP = func.FindTurnPoint(frmMain.Graph, frmMain.GraphP, True, False)
 
             frmMain.lblTurnPoint.Text = func.Deg(TP.Temp, True, False, 0, False) & " " & func.ConvertToTime(TP.Time)
-            frmProfiles.loadNotesFromString(ProfData.Tables("Notes").Rows(30)(0).ToString, frmMain.Graph, frmMain.GraphP, True, -1)
+            frmProfiles.loadNotesFromString(ProfData.Tables(My.Resources.str43961).Rows(30)(0).ToString, frmMain.Graph, frmMain.GraphP, True, -1)
 
         End If
         Dim r As New List(Of CDat.CFunctions.Rule)

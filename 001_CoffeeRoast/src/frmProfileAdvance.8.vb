@@ -205,8 +205,8 @@ Partial Public Class frmProfileAdvance
                 frmProfiles.GraphP.Series("roastTemp").Points.AddXY(Graph.Series("roastTemp").Points.Item(i).XValue, Graph.Series("roastTemp").Points.Item(i).YValues(0))
                 ' Column 4 takes the roastTempF curve and column 5 the roastTemp curve. Both are
                 ' stored exactly as plotted, with no unit conversion, whatever TUnit is.
-                ProfData.Tables("Table").Rows.Item(i)(4) = Graph.Series("roastTempF").Points.Item(i).YValues(0)
-                ProfData.Tables("Table").Rows.Item(i)(5) = Graph.Series("roastTemp").Points.Item(i).YValues(0)
+                ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows.Item(i)(4) = Graph.Series("roastTempF").Points.Item(i).YValues(0)
+                ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows.Item(i)(5) = Graph.Series("roastTemp").Points.Item(i).YValues(0)
             Next
         Else
             ' The rules branch replaces ProfRules only. It leaves AdvancedEdit, the target curves

@@ -12,8 +12,8 @@ Partial Public Class frmProfileComparer
 
     Public Sub AddProfile(ByVal ProfNumber As Integer, Optional ByVal SupressMsgs As Boolean = False)
         Dim SplitBuffer As String() 'Fields from the profiler file
-        ' Needs at least 7 "@@"-separated fields, or the index reads below throw.
-        SplitBuffer = Split(frmProfiles.ProfileData.GetProfileName(ProfNumber, True, False), "@@")
+        ' Needs at least 7 "~"-separated fields, or the index reads below throw.
+        SplitBuffer = Split(frmProfiles.ProfileData.GetProfileName(ProfNumber, True, False), "~")
 
         Dim _ProfName As String = SplitBuffer(0) 'Profile Name
         Dim _ProfNo As String = SplitBuffer(1)

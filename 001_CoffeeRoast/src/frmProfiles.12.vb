@@ -177,9 +177,9 @@ Partial Public Class frmProfiles
         Dim numRows As Int32
         ' If the DataSet has no tables, numRows stays 0 and the crack lookups are skipped, leaving
         ' every crack position at 0. If it has any table, one must be named "datacollect".
-        If Not Profdata.Tables.Count = 0 Then numRows = Profdata.Tables("datacollect").Rows.Count '2010.11.9
+        If Not Profdata.Tables.Count = 0 Then numRows = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count '2010.11.9
         Dim numRowsC As Int32
-        If Not Comparedata.Tables.Count = 0 Then numRowsC = Comparedata.Tables("datacollect").Rows.Count
+        If Not Comparedata.Tables.Count = 0 Then numRowsC = Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count
         If Not numRows = 0 Then tmpFirstStart = CrackStart(1, False, False) : tmpFirstEnd = CrackEnd(1, False, False) : tmpSecondStart = CrackStart(2, False, False) : tmpSecondEnd = CrackEnd(2, False, False)
         If Not numRowsC = 0 Then tmpFirstStartC = CrackStart(1, False, True) : tmpFirstEndC = CrackEnd(1, False, True) : tmpSecondStartC = CrackStart(2, False, True) : tmpSecondEndC = CrackEnd(2, False, True)
 
@@ -301,9 +301,9 @@ Partial Public Class frmProfiles
         Dim tmpSecondStartC As Integer
         Dim DevTime As Integer
         Dim numRows As Int32
-        If Not Profdata.Tables.Count = 0 Then numRows = Profdata.Tables("datacollect").Rows.Count
+        If Not Profdata.Tables.Count = 0 Then numRows = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count
         Dim numRowsC As Int32
-        If Not Comparedata.Tables.Count = 0 Then numRowsC = Comparedata.Tables("datacollect").Rows.Count '2010.11.9
+        If Not Comparedata.Tables.Count = 0 Then numRowsC = Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count '2010.11.9
         If Not numRows = 0 Then tmpFirstStart = CrackStart(1, False, False) : tmpSecondStart = CrackStart(2, False, False)
         If Not numRowsC = 0 Then tmpFirstStartC = CrackStart(1, False, True) : tmpSecondStartC = CrackStart(2, False, True)
 

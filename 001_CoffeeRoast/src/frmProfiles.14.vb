@@ -17,10 +17,10 @@ Partial Public Class frmProfiles
             CompareProfile = profileId
         End If
         ResetGraph(True)
-        ' The notes sit in row 30 of table 5. If there are fewer than 31 rows, Notestr1 keeps its
+        ' The notes sit in row 30 of table 4, the details. If there are fewer than 31 rows, Notestr1 keeps its
         ' previous value.
-        If Comparedata.Tables(5).Rows.Count >= 31 Then
-            Notestr1 = (Comparedata.Tables(5).Rows(30))(0).ToString()
+        If Comparedata.Tables(4).Rows.Count >= 31 Then
+            Notestr1 = (Comparedata.Tables(4).Rows(30))(0).ToString()
         End If
 
         Dim beanRoRList As New List(Of Double)

@@ -73,7 +73,7 @@ Partial Public Class frmProfiles
         Else
             opNotes.Enabled = True
             ' The table needs at least 31 rows, because row 30 receives the value.
-            Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(56550)).Rows(30).Item(0) = Getnotedata()
+            Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(43961)).Rows(30).Item(0) = Getnotedata()
             Graph.Cursor = Cursors.Default
             Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18206)).Points.RemoveAt(0)
             GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18206)).Points.RemoveAt(0)

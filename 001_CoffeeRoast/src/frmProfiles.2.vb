@@ -82,9 +82,9 @@ Partial Public Class frmProfiles
             Case 2
         End Select
         Func.TempUnit = frmMain.tempUnit
-        ' The folder is relative to the executable, as StartupPath\RoastLogs, and is set before
+        ' The folder is relative to the executable, as StartupPath\Profiles\, and is set before
         ' LoadProfileNames runs.
-        ProfileData.ProfilesFolder = Application.StartupPath & "\RoastLogs"
+        ProfileData.ProfilesFolder = Application.StartupPath & "\Profiles\"
         LoadProfileNames()
         ResetGraph(True)
         ' Every button starts disabled except Load. Roaster Profiles is enabled only when frmMain

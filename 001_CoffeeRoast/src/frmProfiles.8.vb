@@ -44,7 +44,7 @@ Partial Public Class frmProfiles
                 Exit Sub
             End If
             ' An empty Data table means no recorded curve, so saving it needs an explicit Yes.
-            If Profdata.Tables("Data").Rows.Count = 0 Then
+            If Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count = 0 Then
                 If MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1061), MsgBoxStyle.Question + MsgBoxStyle.YesNo, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16)) <> MsgBoxResult.Yes Then Exit Sub
             End If
         End If
@@ -109,9 +109,9 @@ Partial Public Class frmProfiles
         ' Points are appended without clearing first, so the series relies on the previous uncheck
         ' having emptied it; otherwise the curve would be drawn twice.
         If opBean.Checked Then
-            For i As Integer = 0 To Profdata.Tables("Data").Rows.Count - 1
-                Dim RecX As String = Profdata.Tables("Data").Rows(i).Item(0).ToString()
-                Dim RecY As String = Profdata.Tables("Profile").Rows(i).Item(0).ToString()
+            For i As Integer = 0 To Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
+                Dim RecX As String = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(i).Item(0).ToString()
+                Dim RecY As String = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(0).ToString()
                 ' Stored values are already in the unit-0 scale and are plotted as they are; any
                 ' other unit passes through Func.Deg first.
                 If frmMain.tempUnit = 0 Then
@@ -120,9 +120,9 @@ Partial Public Class frmProfiles
                     Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(381)).Points.AddXY(CDbl(RecX), Func.Deg(CDbl(RecY), False, False, 2, False))
                 End If
             Next
-            For i As Integer = 0 To Comparedata.Tables("Data").Rows.Count - 1
-                Dim RecX As String = Comparedata.Tables("Data").Rows(i).Item(0).ToString()
-                Dim RecY As String = Comparedata.Tables("Profile").Rows(i).Item(0).ToString()
+            For i As Integer = 0 To Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
+                Dim RecX As String = Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(i).Item(0).ToString()
+                Dim RecY As String = Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(0).ToString()
                 If frmMain.tempUnit = 0 Then
                     Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(383)).Points.AddXY(CDbl(RecX), CDbl(RecY))
                 Else
@@ -138,9 +138,9 @@ Partial Public Class frmProfiles
         On Error Resume Next
         If Not KVUutclnDl Then Exit Sub
         If opDrum.Checked Then
-            For i As Integer = 0 To Profdata.Tables("Data").Rows.Count - 1
-                Dim RecX As String = Profdata.Tables("Data").Rows(i).Item(0).ToString()
-                Dim RecY As String = Profdata.Tables("Profile").Rows(i).Item(1).ToString()
+            For i As Integer = 0 To Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
+                Dim RecX As String = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(i).Item(0).ToString()
+                Dim RecY As String = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(1).ToString()
 
                 If frmMain.tempUnit = 0 Then
                     Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(385)).Points.AddXY(CDbl(RecX), CDbl(RecY))
@@ -150,9 +150,9 @@ Partial Public Class frmProfiles
 
 
             Next
-            For i As Integer = 0 To Comparedata.Tables("Data").Rows.Count - 1
-                Dim RecX As String = Comparedata.Tables("Data").Rows(i).Item(0).ToString()
-                Dim RecY As String = Comparedata.Tables("Profile").Rows(i).Item(1).ToString()
+            For i As Integer = 0 To Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
+                Dim RecX As String = Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(i).Item(0).ToString()
+                Dim RecY As String = Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(1).ToString()
                 If frmMain.tempUnit = 0 Then
                     Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(387)).Points.AddXY(CDbl(RecX), CDbl(RecY))
                 Else
@@ -168,19 +168,19 @@ Partial Public Class frmProfiles
         On Error Resume Next
         If Not KVUutclnDl Then Exit Sub
         If opExht.Checked Then
-            For i As Integer = 0 To Profdata.Tables("Data").Rows.Count - 1
-                Dim RecX As String = Profdata.Tables("Data").Rows(i).Item(0).ToString()
-                Dim RecY As String = Profdata.Tables("Profile").Rows(i).Item(2).ToString()
+            For i As Integer = 0 To Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
+                Dim RecX As String = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(i).Item(0).ToString()
+                Dim RecY As String = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(2).ToString()
                 If frmMain.tempUnit = 0 Then
                     Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(386)).Points.AddXY(CDbl(RecX), CDbl(RecY))
                 Else
                     Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(386)).Points.AddXY(CDbl(RecX), Func.Deg(CDbl(RecY), False, False, 2, False))
                 End If
             Next
-            For i As Integer = 0 To Comparedata.Tables("Data").Rows.Count - 1
+            For i As Integer = 0 To Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
 
-                Dim RecX As String = Comparedata.Tables("Data").Rows(i).Item(0).ToString()
-                Dim RecY As String = Comparedata.Tables("Profile").Rows(i).Item(2).ToString()
+                Dim RecX As String = Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(i).Item(0).ToString()
+                Dim RecY As String = Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(2).ToString()
                 If frmMain.tempUnit = 0 Then
                     Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(388)).Points.AddXY(CDbl(RecX), CDbl(RecY))
                 Else
@@ -196,18 +196,18 @@ Partial Public Class frmProfiles
         On Error Resume Next
         If Not KVUutclnDl Then Exit Sub
         If opFlue.Checked Then
-            For i As Integer = 0 To Profdata.Tables("Data").Rows.Count - 1
-                Dim RecX As String = Profdata.Tables("Data").Rows(i).Item(0).ToString()
-                Dim RecY As String = Profdata.Tables("Profile").Rows(i).Item(3).ToString()
+            For i As Integer = 0 To Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
+                Dim RecX As String = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(i).Item(0).ToString()
+                Dim RecY As String = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(3).ToString()
                 If frmMain.tempUnit = 0 Then
                     Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(382)).Points.AddXY(CDbl(RecX), CDbl(RecY))
                 Else
                     Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(382)).Points.AddXY(CDbl(RecX), Func.Deg(CDbl(RecY), False, False, 2, False))
                 End If
             Next
-            For i As Integer = 0 To Comparedata.Tables("Data").Rows.Count - 1
-                Dim RecX As String = Comparedata.Tables("Data").Rows(i).Item(0).ToString()
-                Dim RecY As String = Comparedata.Tables("Profile").Rows(i).Item(3).ToString()
+            For i As Integer = 0 To Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
+                Dim RecX As String = Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(i).Item(0).ToString()
+                Dim RecY As String = Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(3).ToString()
                 If frmMain.tempUnit = 0 Then
                     Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(384)).Points.AddXY(CDbl(RecX), CDbl(RecY))
                 Else
@@ -228,14 +228,14 @@ Partial Public Class frmProfiles
         On Error Resume Next
         If Not KVUutclnDl Then Exit Sub
         If opGas.Checked Then
-            For i As Integer = 0 To Profdata.Tables("Data").Rows.Count - 1
-                Dim RecX As String = Profdata.Tables("Data").Rows(i).Item(0).ToString()
-                Dim RecY As String = Profdata.Tables("Profile").Rows(i).Item(4).ToString()
+            For i As Integer = 0 To Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
+                Dim RecX As String = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(i).Item(0).ToString()
+                Dim RecY As String = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(4).ToString()
                 GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(819)).Points.AddXY(CDbl(RecX), CDbl(RecY))
             Next
-            For i As Integer = 0 To Comparedata.Tables("Data").Rows.Count - 1
-                Dim RecX As String = Comparedata.Tables("Data").Rows(i).Item(0).ToString()
-                Dim RecY As String = Comparedata.Tables("Profile").Rows(i).Item(4).ToString()
+            For i As Integer = 0 To Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
+                Dim RecX As String = Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(i).Item(0).ToString()
+                Dim RecY As String = Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(4).ToString()
                 GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(785)).Points.AddXY(CDbl(RecX), CDbl(RecY))
             Next
         Else
@@ -247,15 +247,15 @@ Partial Public Class frmProfiles
         On Error Resume Next
         If Not KVUutclnDl Then Exit Sub
         If opFan.Checked Then
-            For i As Integer = 0 To Profdata.Tables("Data").Rows.Count - 1
-                Dim RecX As String = Profdata.Tables("Data").Rows(i).Item(0).ToString()
-                Dim RecY As String = Profdata.Tables("Profile").Rows(i).Item(5).ToString()
+            For i As Integer = 0 To Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
+                Dim RecX As String = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(i).Item(0).ToString()
+                Dim RecY As String = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(5).ToString()
                 GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(821)).Points.AddXY(CDbl(RecX), CDbl(RecY))
             Next
-            For i As Integer = 0 To Comparedata.Tables("Data").Rows.Count - 1
+            For i As Integer = 0 To Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
 
-                Dim RecX As String = Comparedata.Tables("Data").Rows(i).Item(0).ToString()
-                Dim RecY As String = Comparedata.Tables("Profile").Rows(i).Item(5).ToString()
+                Dim RecX As String = Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(i).Item(0).ToString()
+                Dim RecY As String = Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(i).Item(5).ToString()
                 GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(787)).Points.AddXY(CDbl(RecX), CDbl(RecY))
             Next
         Else

@@ -49,7 +49,7 @@ Public Class frmTempSett1
     Public Sub SavetoProfile()
         Try
             ' The profile file path must be set before the profile is loaded.
-            frmProfiles.ProfileData.ProfilesFolder = Application.StartupPath + "\Profiles.PRO"
+            frmProfiles.ProfileData.ProfilesFolder = Application.StartupPath + "\Profiles\"
             ' Get the latest version of the profile
             frmProfiles.LoadLocalProfile(frmMain.AdvRoastProfNum)
             Application.DoEvents()

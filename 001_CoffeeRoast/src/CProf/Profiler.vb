@@ -144,8 +144,8 @@ Namespace Global.CProf
                 If Data.Tables.Count > 0 Then Source(0) = Data.Tables(0)
                 If Data.Tables.Count > 1 Then Source(1) = Data.Tables(1)
             End If
-            ds.Tables.Add(CopyTable(Source(0), "Data"))
-            ds.Tables.Add(CopyTable(Source(1), "Profile"))
+            ds.Tables.Add(CopyTable(Source(0), AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)))
+            ds.Tables.Add(CopyTable(Source(1), AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)))
             ds.Tables.Add(CopyTable(Cupping, "CuppingDT"))
             ds.Tables.Add(CopyTable(Blend, "ProSweetBlendDT"))
 
