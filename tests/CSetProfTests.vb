@@ -44,7 +44,7 @@ Public Class CSetProfTests
 
         Dim ds As DataSet = p.LoadProfile(5)
         Dim d As DataTable = ds.Tables(Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(43961))
-        Assert.Equal("101", ds.Tables("Profile").Rows(0).Item(0))
+        Assert.Equal("101", ds.Tables(Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(0).Item(0))
         Assert.Equal("12", ds.Tables(0).Rows(0).Item(0))
         Assert.Same(d, ds.Tables(4))
         Assert.Equal("Kenya", d.Rows(0).Item(0))

@@ -143,6 +143,8 @@ Namespace Global.CDat
         ''' </summary>
         Public Shared Function RulesToString(ByVal Rules As List(Of Rule)) As String
             Dim s As New System.Text.StringBuilder
+            ' A profile saved before any rules were loaded has none.
+            If Rules Is Nothing Then Return ""
             For Each r As Rule In Rules
                 s.Append(Join(New String() {CStr(r.isEnabled), CStr(r.FromTemp), CStr(r.ToTemp), CStr(r.Gas), CStr(r.Fan), CStr(r.DrumSpeed), CStr(r.Instances)}, ",") & ";")
             Next

@@ -5,7 +5,7 @@ Namespace Global.CProf
 
     ''' <summary>
     ''' The local roast profiles, one numbered slot per file under ProfilesFolder. A profile is a
-    ''' DataSet written as XML with its schema: "Data" (time), "Profile" (readings), the cupping and
+    ''' DataSet written as XML with its schema: the time and readings tables (named as their readers look them up), the cupping and
     ''' blend tables, and the details table, one value a row in column 0.
     ''' </summary>
     Public Class Profiler
@@ -90,7 +90,7 @@ Namespace Global.CProf
         ''' <summary>
         ''' The slot's name for the lists: "" for an empty slot. Short, it is name;;;modified date;
         ''' with Details, the fields name, modified, load temp, batch size, time, dump temp and time
-        ''' joined by "~".
+        ''' joined by "~", the one separator all four lists split on.
         ''' </summary>
         Public Function GetProfileName(ByVal Slot As Integer, ByVal Details As Boolean, ByVal ShowBlanks As Boolean) As String
             If Not File.Exists(ProfileFile(Slot)) Then Return ""

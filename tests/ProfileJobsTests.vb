@@ -1,0 +1,59 @@
+Imports Coffee_Roast
+
+''' <summary>The profile jobs, tried on profiles saved as a finished roast saves them.</summary>
+<Collection("Forms")>
+Public Class ProfileJobsTests
+    Implements IDisposable
+
+    Private ReadOnly Main As frmMain = Coffee_Roast.My.MyProject.Forms.frmMain
+    Private ReadOnly Folder As String = Path.Combine(Application.StartupPath, "Profiles")
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Main.proSweet = False
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f IsNot Main Then f.Dispose()
+        Next
+        Coffee_Roast.My.MyProject.Forms.frmProfiles = Nothing
+        If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
+        Main.Enabled = True
+    End Sub
+
+    ''' <summary>Opens the profile window as cmdProfiles does.</summary>
+    Private Function OpenProfiles() As frmProfiles
+        Main.cmdProfiles.PerformClick()
+        Return Coffee_Roast.My.MyProject.Forms.frmProfiles
+    End Function
+
+    ''' <summary>Saves a roast of the given length into the slot as the end of a roast does.</summary>
+    Private Sub SaveRoast(p As frmProfiles, slot As Integer, name As String, seconds As Integer)
+        Main.ResetGraphData()
+        For s = 0 To seconds
+            Main.GraphData.Tables(0).Rows.Add(s / 60)
+            Dim bt = 100 + s
+            Main.GraphData.Tables(1).Rows.Add(bt, bt + 20, bt + 40, bt + 60, 50, 40, 0, 0, 1, 1, 1, 1, 1, 1, 1, 1, 60)
+        Next
+        p.Profdata = Main.GraphData
+        p.txtProfName.Text = name
+        p.txtBatchSize.Value = 250
+        p.txtLoadTemp.Value = 180
+        p.numDumpTemp.Value = 210
+        p.lblProfTime.Text = "00:" & seconds
+        p.lblAmbientTemp.Text = "21"
+        p.lblHumidity.Text = "40"
+        p.UpdateLocalProfile(True, slot)
+        p.LoadProfileNames()
+    End Sub
+
+    <Fact>
+    Public Sub ProfileIsSavedListedAndLoaded()
+        Dim p = OpenProfiles()
+        SaveRoast(p, 2, "Kenya", 40)
+        Assert.Equal("-", p.cmbProfiles.Items(0))
+        p.cmbProfiles.SelectedIndex = 1
+        p.cmdLoadProfile.PerformClick()
+        Assert.Equal("Kenya", p.txtProfName.Text)
+        Assert.Equal(250D, p.txtBatchSize.Value)
+        Assert.Equal("21", p.lblAmbientTemp.Text)
+        Assert.NotEqual("", p.lblModified.Text)
+    End Sub
+End Class
