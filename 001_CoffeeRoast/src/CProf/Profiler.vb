@@ -5,7 +5,7 @@ Namespace Global.CProf
 
     ''' <summary>
     ''' The local roast profiles, one numbered slot per file under ProfilesFolder. A profile is a
-    ''' DataSet written as XML with its schema: "Data" (time), "Profile" (readings), the cupping and
+    ''' DataSet written as XML with its schema: the time and readings tables (named as their readers look them up), the cupping and
     ''' blend tables, and the details table, one value a row in column 0.
     ''' </summary>
     Public Class Profiler
@@ -90,7 +90,7 @@ Namespace Global.CProf
         ''' <summary>
         ''' The slot's name for the lists: "" for an empty slot. Short, it is name;;;modified date;
         ''' with Details, the fields name, modified, load temp, batch size, time, dump temp and time
-        ''' joined by "~".
+        ''' joined by "~", the one separator all four lists split on.
         ''' </summary>
         Public Function GetProfileName(ByVal Slot As Integer, ByVal Details As Boolean, ByVal ShowBlanks As Boolean) As String
             If Not File.Exists(ProfileFile(Slot)) Then Return ""
@@ -144,8 +144,8 @@ Namespace Global.CProf
                 If Data.Tables.Count > 0 Then Source(0) = Data.Tables(0)
                 If Data.Tables.Count > 1 Then Source(1) = Data.Tables(1)
             End If
-            ds.Tables.Add(CopyTable(Source(0), "Data"))
-            ds.Tables.Add(CopyTable(Source(1), "Profile"))
+            ds.Tables.Add(CopyTable(Source(0), AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)))
+            ds.Tables.Add(CopyTable(Source(1), AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)))
             ds.Tables.Add(CopyTable(Cupping, "CuppingDT"))
             ds.Tables.Add(CopyTable(Blend, "ProSweetBlendDT"))
 
