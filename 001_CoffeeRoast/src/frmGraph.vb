@@ -120,7 +120,7 @@ Public Class frmGraph
                     ListBean.Add(Bean)
                     calcMode = Func.CalcMode(ListBean)
                     '--- Calculate average ---
-                    If SumBean <> 0 Then avgData = SumBean / frmMain.GraphData.Tables("ProfileData").Rows.Count
+                    If SumBean <> 0 Then avgData = SumBean / frmMain.GraphData.Tables("graphing").Rows.Count
                     lblBeanCurrent.Text = vbTab & Func.Deg(calcMode, True, False, 2, False) & " / " & Func.Deg(avgData, True, False, 2, False)
                 End If
             End If
@@ -134,7 +134,7 @@ Public Class frmGraph
                     ListDrum.Add(Drum)
                     calcMode = Func.CalcMode(ListDrum)
                     '--- Calculate average ---
-                    If SumDrum <> 0 Then avgData = SumDrum / frmMain.GraphData.Tables("ProfileData").Rows.Count
+                    If SumDrum <> 0 Then avgData = SumDrum / frmMain.GraphData.Tables("graphing").Rows.Count
                     lblDrumCurrent.Text = vbTab & Func.Deg(calcMode, True, False, 2, False) & " / " & Func.Deg(avgData, True, False, 2, False)
                 End If
             End If
@@ -148,7 +148,7 @@ Public Class frmGraph
                     ListExht.Add(Exht)
                     calcMode = Func.CalcMode(ListExht)
                     '--- Calculate average ---
-                    If SumExht <> 0 Then avgData = SumExht / frmMain.GraphData.Tables("ProfileData").Rows.Count
+                    If SumExht <> 0 Then avgData = SumExht / frmMain.GraphData.Tables("graphing").Rows.Count
                     lblExhtCurrent.Text = vbTab & Func.Deg(calcMode, True, False, 2, False) & " / " & Func.Deg(avgData, True, False, 2, False)
                 End If
             End If
@@ -162,7 +162,7 @@ Public Class frmGraph
                     ListFlue.Add(Flue)
                     calcMode = Func.CalcMode(ListFlue)
                     '--- Calculate average ---
-                    If SumFlue <> 0 Then avgData = SumFlue / frmMain.GraphData.Tables("ProfileData").Rows.Count
+                    If SumFlue <> 0 Then avgData = SumFlue / frmMain.GraphData.Tables("graphing").Rows.Count
                     lblFlueCurrent.Text = vbTab & Func.Deg(calcMode, True, False, 2, False) & " / " & Func.Deg(avgData, True, False, 2, False)
                 End If
             End If
@@ -449,9 +449,9 @@ Public Class frmGraph
                     If .Profdata.Tables.Count > 0 Then
                         ' Rows of ProfileData and DBDTProfileData are read by the same index, so
                         ' both tables must have the same row count and order.
-                        For ij = 0 To .Profdata.Tables("ProfileData").Rows.Count - 1
-                            Dim vexp = .Profdata.Tables("ProfileData").Rows(ij)(0).ToString
-                            Dim value = .Profdata.Tables("DBDTProfileData").Rows(ij)(drRoR).ToString
+                        For ij = 0 To .Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
+                            Dim vexp = .Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(ij)(0).ToString
+                            Dim value = .Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(ij)(drRoR).ToString
                             graphBCPM.Series(tmp & "Delta").Points.AddXY(CDbl(vexp), Func.Deg(CDbl(value), False, False, 2, False))
                         Next
                         Func.SmoothGraph(graphBCPM, frmMain.RoRSensitivity, tmp & "Delta")
@@ -460,9 +460,9 @@ Public Class frmGraph
                     ' the other channels the lookup fails and On Error Resume Next skips those
                     ' statements.
                     If .Comparedata.Tables.Count > 0 Then
-                        For ij = 0 To .Comparedata.Tables("ProfileData").Rows.Count - 1
-                            Dim vexp = .Comparedata.Tables("ProfileData").Rows(ij)(0).ToString
-                            Dim value = .Comparedata.Tables("DBDTProfileData").Rows(ij)(drRoR).ToString
+                        For ij = 0 To .Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
+                            Dim vexp = .Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(ij)(0).ToString
+                            Dim value = .Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(ij)(drRoR).ToString
                             graphBCPM.Series(tmp & "CompareDelta").Points.AddXY(CDbl(vexp), Func.Deg(CDbl(value), False, False, 2, False))
                         Next
                         Func.SmoothGraph(graphBCPM, frmMain.RoRSensitivity, tmp & "CompareDelta")
@@ -577,12 +577,12 @@ Public Class frmGraph
             '--- Process the main data set ---
             If frmProfiles.Profdata.Tables.Count > 0 Then
 
-                dtDataSet = Func.SmoothDTAsDT(frmProfiles.Profdata.Tables("DBDTProfileData"), frmMain.RoRSensitivity, frmMain.useDelta)
+                dtDataSet = Func.SmoothDTAsDT(frmProfiles.Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)), frmMain.RoRSensitivity, frmMain.useDelta)
 
                 For ij = 0 To dtDataSet.Rows.Count - 1
                     ' X values come from ProfileData by row index, so it must have at least as
                     ' many rows as the smoothed table.
-                    expressCompare = CDbl(frmProfiles.Profdata.Tables("ProfileData").Rows(ij)(0).ToString)
+                    expressCompare = CDbl(frmProfiles.Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(ij)(0).ToString)
                     ' Despite the variable names, these map to channels in order: 8 is bean, 9
                     ' drum, 10 exhaust and 11 flue. They are passed in AddtoGraph's Bean, Drum,
                     ' Flue, Exht order.
@@ -599,10 +599,10 @@ Public Class frmGraph
 
             '--- Process the compare data set if exists ---
             If frmProfiles.Comparedata.Tables.Count > 0 Then
-                dtCompareSet = Func.SmoothDTAsDT(frmProfiles.Comparedata.Tables("DBDTProfileData"), frmMain.RoRSensitivity, frmMain.useDelta)
+                dtCompareSet = Func.SmoothDTAsDT(frmProfiles.Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)), frmMain.RoRSensitivity, frmMain.useDelta)
 
                 For ij = 0 To dtCompareSet.Rows.Count - 1
-                    expressCompare = CDbl(frmProfiles.Comparedata.Tables("ProfileData").Rows(ij)(0).ToString)
+                    expressCompare = CDbl(frmProfiles.Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(ij)(0).ToString)
                     delta = CDbl(dtCompareSet.Rows(ij)(8 + prevExpress))
                     mode = CDbl(dtCompareSet.Rows(ij)(9 + prevExpress))
                     avg = CDbl(dtCompareSet.Rows(ij)(10 + prevExpress))

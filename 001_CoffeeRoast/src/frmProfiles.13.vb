@@ -14,7 +14,7 @@ Partial Class frmProfiles
     ''' <summary>
     ''' The table of readings: bean temperature first, the crack flags in columns 6 and 7.
     ''' </summary>
-    Private Const ProfTable As String = "Profile"
+    Private ReadOnly ProfTable As String = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)
 
     Public Function CrackStart(ByVal CrackNo As Integer, Optional ByVal RetStr As Boolean = True, Optional ByVal CompareGraph As Boolean = False) As String
         Dim p As Integer
@@ -158,7 +158,7 @@ Partial Class frmProfiles
             End If
             If frmMain.proSweet = True Then
                 If opDSpeed.Checked = True Then
-                    Profdata.Tables(ProfTable).Rows(i)(16) = GraphP.Series("DSpeed").Points(i).YValues(0)
+                    Profdata.Tables(ProfTable).Rows(i)(16) = GraphP.Series("Air Temp").Points(i).YValues(0)
                 End If
             End If
         Next
@@ -289,9 +289,9 @@ Partial Class frmProfiles
             If IsSelectionMade <> -1 Then
                 Dim CC As New frmRoastNotes
                 With CC
-                    .lblTime.Text = Func.ConvertToTime(Graph.Series("Note").Points(IsSelectionMade).XValue * 60)
+                    .lblTime.Text = Func.ConvertToTime(Graph.Series("Notes").Points(IsSelectionMade).XValue * 60)
                     .Text = "Edit Note"
-                    .txtNote.Text = Graph.Series("Note").Points(IsSelectionMade).ToolTip
+                    .txtNote.Text = Graph.Series("Notes").Points(IsSelectionMade).ToolTip
                     .cmdOK.Text = "Change Note Text"
                     .cmdRemove.Visible = True
                     .ShowDialog()
@@ -299,14 +299,14 @@ Partial Class frmProfiles
                         If .Isremove = True Then
                             ' Each note sits at the same index in Graph and GraphP, so it is
                             ' removed from both series to keep them in line.
-                            Graph.Series("Note").Points.RemoveAt(IsSelectionMade)
-                            GraphP.Series("Note").Points.RemoveAt(IsSelectionMade)
+                            Graph.Series("Notes").Points.RemoveAt(IsSelectionMade)
+                            GraphP.Series("Notes").Points.RemoveAt(IsSelectionMade)
                         Else
                             If opNotes.Checked = True Then
-                                Graph.Series("Note").Points(IsSelectionMade).Label = .Notedata
+                                Graph.Series("Notes").Points(IsSelectionMade).Label = .Notedata
                             End If
-                            Graph.Series("Note").Points(IsSelectionMade).ToolTip = .Notedata
-                            GraphP.Series("Note").Points(IsSelectionMade).ToolTip = .Notedata
+                            Graph.Series("Notes").Points(IsSelectionMade).ToolTip = .Notedata
+                            GraphP.Series("Notes").Points(IsSelectionMade).ToolTip = .Notedata
                             Graph.Invalidate()
                             GraphP.Invalidate()
                         End If
@@ -325,15 +325,15 @@ Partial Class frmProfiles
                         Dim DP As New DataPoint
                         DP.XValue = (NoteTime / 60)
                         ' Placed at the top of the Y axis so the marker sits above the curves.
-                        DP.YValues(0) = Graph.ChartAreas("Curve").AxisY.Maximum
+                        DP.YValues(0) = Graph.ChartAreas("Default").AxisY.Maximum
                         ' The text shows on the chart only while opNotes is checked. The tooltip
                         ' always carries it.
                         If opNotes.Checked = True Then
                             DP.Label = .Notedata
                         End If
                         DP.ToolTip = .Notedata
-                        Graph.Series("Note").Points.Add(DP)
-                        GraphP.Series("Note").Points.Add(DP)
+                        Graph.Series("Notes").Points.Add(DP)
+                        GraphP.Series("Notes").Points.Add(DP)
                     End If
 
                 End With
@@ -361,10 +361,10 @@ Partial Class frmProfiles
     Private Function FoundSelectedPoint(ByVal si As Integer, ByVal SeriesName As String, ByVal vn As Integer) As Integer
         'Returns -1 if not valid.
         Dim t As Double = 0
-        If Not Graph.Series("Note").Points.Count < 1 Then
+        If Not Graph.Series("Notes").Points.Count < 1 Then
 
-            For i As Integer = 0 To Graph.Series("Note").Points.Count - 1
-                t = (Graph.Series("Note").Points(i)).XValue * 60
+            For i As Integer = 0 To Graph.Series("Notes").Points.Count - 1
+                t = (Graph.Series("Notes").Points(i)).XValue * 60
                 If Math.Abs(t - si) < vn Or Math.Abs(si - t) < vn Then
                     Return i
 
@@ -380,7 +380,7 @@ Partial Class frmProfiles
         ' what was built so far.
         Dim RetStr As String = ">Notes<"
         Try
-            For Each chartdata As DataPoint In Graph.Series("Note").Points
+            For Each chartdata As DataPoint In Graph.Series("Notes").Points
                 RetStr &= chartdata.XValue & vbTab & Replace(chartdata.ToolTip, vbCrLf, "~") & ">Notes<"
             Next
         Catch ex As Exception

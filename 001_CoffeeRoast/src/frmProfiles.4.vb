@@ -56,31 +56,31 @@ Partial Public Class frmProfiles
             Dim DrumSpeed As String = Profdata.Tables(1).Rows(i)(16).ToString
 
             If Me.opBean.Checked Then
-                Me.Graph.Series("beantemp").Points.AddXY(CDbl(Time), Func.Deg(CDbl(BT), False, False, 2, False))
+                Me.Graph.Series("BeanTemp").Points.AddXY(CDbl(Time), Func.Deg(CDbl(BT), False, False, 2, False))
             End If
             If Me.opDrum.Checked Then
-                Me.Graph.Series("drumtemp").Points.AddXY(CDbl(Time), Func.Deg(CDbl(DT), False, False, 2, False))
+                Me.Graph.Series("DrumTemp").Points.AddXY(CDbl(Time), Func.Deg(CDbl(DT), False, False, 2, False))
             End If
             If Me.opExht.Checked Then
-                Me.Graph.Series("ambienttemp").Points.AddXY(CDbl(Time), Func.Deg(CDbl(ET), False, False, 2, False))
+                Me.Graph.Series("ExhtTemp2").Points.AddXY(CDbl(Time), Func.Deg(CDbl(ET), False, False, 2, False))
             End If
             If Me.opFlue.Checked Then
-                Me.Graph.Series("flue temp").Points.AddXY(CDbl(Time), Func.Deg(CDbl(FT), False, False, 2, False))
+                Me.Graph.Series("FlueTemp2").Points.AddXY(CDbl(Time), Func.Deg(CDbl(FT), False, False, 2, False))
             End If
             If Me.opGas.Checked Then
-                Me.GraphP.Series("gas").Points.AddXY(CDbl(Time), CDbl(GasPer))
+                Me.GraphP.Series("Gas").Points.AddXY(CDbl(Time), CDbl(GasPer))
             End If
             If Me.opFan.Checked Then
-                Me.GraphP.Series("fan").Points.AddXY(CDbl(Time), CDbl(FanPer))
+                Me.GraphP.Series("Fan").Points.AddXY(CDbl(Time), CDbl(FanPer))
             End If
             ' Without proSweet the drum series gets -1 for every row instead of the stored speed.
             If Not frmMain.proSweet Then
                 If Me.opDSpeed.Checked Then
-                    Me.GraphP.Series("drum").Points.AddXY(CDbl(Time), -1)
+                    Me.GraphP.Series("Air Temp").Points.AddXY(CDbl(Time), -1)
                 End If
             Else
                 If Me.opDSpeed.Checked Then
-                    Me.GraphP.Series("drum").Points.AddXY(CDbl(Time), CDbl(DrumSpeed))
+                    Me.GraphP.Series("Air Temp").Points.AddXY(CDbl(Time), CDbl(DrumSpeed))
                 End If
             End If
 
@@ -92,26 +92,26 @@ Partial Public Class frmProfiles
             ' A marker above zero is drawn at the top of each Y axis, except on the last row,
             ' which always takes the raw value.
             If CDbl(MarCPM) > 0 And Not i = Profdata.Tables(0).Rows.Count - 1 Then
-                Me.Graph.Series("marconi").Points.AddXY(CDbl(Time), Me.Graph.ChartAreas("sharedxaxes").AxisY.Maximum)
-                Me.GraphP.Series("marconi").Points.AddXY(CDbl(Time), Me.GraphP.ChartAreas("sharedxaxes").AxisY.Maximum)
+                Me.Graph.Series("cmpProfLines2").Points.AddXY(CDbl(Time), Me.Graph.ChartAreas("Default").AxisY.Maximum)
+                Me.GraphP.Series("cmpProfLines2").Points.AddXY(CDbl(Time), Me.GraphP.ChartAreas("Default").AxisY.Maximum)
             Else
-                Me.Graph.Series("marconi").Points.AddXY(CDbl(Time), MarCPM)
-                Me.GraphP.Series("marconi").Points.AddXY(CDbl(Time), MarCPM)
+                Me.Graph.Series("cmpProfLines2").Points.AddXY(CDbl(Time), MarCPM)
+                Me.GraphP.Series("cmpProfLines2").Points.AddXY(CDbl(Time), MarCPM)
             End If
 
             If CDbl(DryCPM) > 0 And Not i = Profdata.Tables(0).Rows.Count - 1 Then
-                Me.Graph.Series("yellowing").Points.AddXY(CDbl(Time), Me.Graph.ChartAreas("sharedxaxes").AxisY.Maximum)
-                Me.GraphP.Series("yellowing").Points.AddXY(CDbl(Time), Me.GraphP.ChartAreas("sharedxaxes").AxisY.Maximum)
+                Me.Graph.Series("Series1").Points.AddXY(CDbl(Time), Me.Graph.ChartAreas("Default").AxisY.Maximum)
+                Me.GraphP.Series("Series1").Points.AddXY(CDbl(Time), Me.GraphP.ChartAreas("Default").AxisY.Maximum)
             Else
-                Me.Graph.Series("yellowing").Points.AddXY(CDbl(Time), DryCPM)
-                Me.GraphP.Series("yellowing").Points.AddXY(CDbl(Time), DryCPM)
+                Me.Graph.Series("Series1").Points.AddXY(CDbl(Time), DryCPM)
+                Me.GraphP.Series("Series1").Points.AddXY(CDbl(Time), DryCPM)
             End If
 
             If frmMain.proSweet Then
                 If frmMain.useDelta Then
-                    Me.Graph.Series("ROR").Points.AddXY(CDbl(Time), Func.Deg(CDbl(BeanRoR), False, False, 2, False))
+                    Me.Graph.Series("PreGas").Points.AddXY(CDbl(Time), Func.Deg(CDbl(BeanRoR), False, False, 2, False))
                 Else
-                    Me.Graph.Series("ROR").Points.AddXY(CDbl(Time), Func.Deg(CDbl(BeanCPM), False, False, 2, False))
+                    Me.Graph.Series("PreGas").Points.AddXY(CDbl(Time), Func.Deg(CDbl(BeanCPM), False, False, 2, False))
                 End If
             End If
 
@@ -149,22 +149,22 @@ Partial Public Class frmProfiles
             ' Only beantemp points are counted. For example, with a maximum of 15, the 902nd point
             ' (901 > 900) raises the axis to 16. If opBean is unchecked, the count stays zero and
             ' the axis never grows.
-            If Me.Graph.Series("beantemp").Points.Count - 1 > Me.Graph.ChartAreas("sharedxaxes").AxisX.Maximum * 60 Then
-                Me.Graph.ChartAreas("sharedxaxes").AxisX.Maximum += 1
-                Me.GraphP.ChartAreas("sharedxaxes").AxisX.Maximum = Me.Graph.ChartAreas("sharedxaxes").AxisX.Maximum
+            If Me.Graph.Series("BeanTemp").Points.Count - 1 > Me.Graph.ChartAreas("Default").AxisX.Maximum * 60 Then
+                Me.Graph.ChartAreas("Default").AxisX.Maximum += 1
+                Me.GraphP.ChartAreas("Default").AxisX.Maximum = Me.Graph.ChartAreas("Default").AxisX.Maximum
             End If
             ' The raw BT is compared, not the Func.Deg value, and the axis rises by at most 50 per
             ' row.
-            If CDbl(BT) > Me.Graph.ChartAreas("sharedxaxes").AxisY.Maximum Then
-                Me.Graph.ChartAreas("sharedxaxes").AxisY.Maximum += 50
+            If CDbl(BT) > Me.Graph.ChartAreas("Default").AxisY.Maximum Then
+                Me.Graph.ChartAreas("Default").AxisY.Maximum += 50
             End If
 
             ' This repeats the same test after the first may have already grown the axis. It also
             ' copies the maximum to the frmRoR chart.
-            If Me.Graph.Series("beantemp").Points.Count - 1 > Me.Graph.ChartAreas("sharedxaxes").AxisX.Maximum * 60 Then
-                Me.Graph.ChartAreas("sharedxaxes").AxisX.Maximum += 1
-                Me.GraphP.ChartAreas("sharedxaxes").AxisX.Maximum = Me.Graph.ChartAreas("sharedxaxes").AxisX.Maximum
-                Me.frmRoR.graphBCPM.ChartAreas("sharedxaxes").AxisX.Maximum = Me.Graph.ChartAreas("sharedxaxes").AxisX.Maximum
+            If Me.Graph.Series("BeanTemp").Points.Count - 1 > Me.Graph.ChartAreas("Default").AxisX.Maximum * 60 Then
+                Me.Graph.ChartAreas("Default").AxisX.Maximum += 1
+                Me.GraphP.ChartAreas("Default").AxisX.Maximum = Me.Graph.ChartAreas("Default").AxisX.Maximum
+                Me.frmRoR.graphBCPM.ChartAreas("ChartArea1").AxisX.Maximum = Me.Graph.ChartAreas("Default").AxisX.Maximum
             End If
 
         Next
@@ -173,7 +173,7 @@ Partial Public Class frmProfiles
 
         ' Smoothing runs only after every point has been added.
         Call Func.SmoothGraph(Me.frmRoR.graphBCPM, frmMain.RoRSensitivity, "")
-        Call Func.SmoothGraph(Me.Graph, frmMain.RoRSensitivity, "ROR")
+        Call Func.SmoothGraph(Me.Graph, frmMain.RoRSensitivity, "PreGas")
 
         ' The divisor is the row count of table 0. With no rows, the Double division 0/0 gives NaN
         ' rather than an error.

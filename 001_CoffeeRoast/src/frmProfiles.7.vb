@@ -137,7 +137,7 @@ Partial Public Class frmProfiles
             If Graph.Series(CDat.RoastLog.BP).Points.Count < (Duration * 60) And Graph.Series(CDat.RoastLog.RoR).Points.Count < (Duration * 60) Then
                 Graph.ChartAreas(CDat.RoastLog.Graph).AxisX.Maximum = Duration
                 GraphP.ChartAreas(CDat.RoastLog.Graph).AxisX.Maximum = Duration
-                frmRoR.graphBCPM.ChartAreas(CDat.RoastLog.Graph).AxisX.Maximum = Duration
+                frmRoR.graphBCPM.ChartAreas("ChartArea1").AxisX.Maximum = Duration
             Else
                 Dim TotalD As Integer
                 Dim ETotalD As Integer
@@ -148,7 +148,7 @@ Partial Public Class frmProfiles
                 If TotalD < ETotalD Then TotalD = ETotalD
                 Graph.ChartAreas(CDat.RoastLog.Graph).AxisX.Maximum = TotalD
                 GraphP.ChartAreas(CDat.RoastLog.Graph).AxisX.Maximum = TotalD
-                frmRoR.graphBCPM.ChartAreas(CDat.RoastLog.Graph).AxisX.Maximum = TotalD
+                frmRoR.graphBCPM.ChartAreas("ChartArea1").AxisX.Maximum = TotalD
                 Duration = TotalD
             End If
         Catch ex As Exception
@@ -170,7 +170,7 @@ Partial Public Class frmProfiles
                 Graph.ChartAreas(CDat.RoastLog.Graph).AxisY.Maximum = Yvalue
                 Graph.ChartAreas(CDat.RoastLog.Graph).AxisY.LabelStyle.Format = "d"
                 Graph.ChartAreas(CDat.RoastLog.Graph).AxisY.Interval = 50
-                frmGraph.graphBCPM.ChartAreas(CDat.RoastLog.Graph).AxisY.LabelStyle.Format = "d"
+                frmGraph.graphBCPM.ChartAreas("ChartArea1").AxisY.LabelStyle.Format = "d"
             Case 1, 2
                 Graph.ChartAreas(CDat.RoastLog.Graph).AxisY.Minimum = 32
                 ' CInt rounds the converted maximum to the nearest whole number, with ties going
@@ -178,7 +178,7 @@ Partial Public Class frmProfiles
                 Graph.ChartAreas(CDat.RoastLog.Graph).AxisY.Maximum = CInt(Func.Deg(Yvalue, False, False, 0, False))
                 Graph.ChartAreas(CDat.RoastLog.Graph).AxisY.LabelStyle.Format = "F1"
                 Graph.ChartAreas(CDat.RoastLog.Graph).AxisY.Interval = 90
-                frmGraph.graphBCPM.ChartAreas(CDat.RoastLog.Graph).AxisY.LabelStyle.Format = "F1"
+                frmGraph.graphBCPM.ChartAreas("ChartArea1").AxisY.LabelStyle.Format = "F1"
         End Select
     End Sub
 
@@ -201,19 +201,19 @@ Partial Public Class frmProfiles
                 Graph.ChartAreas(CDat.RoastLog.Graph).AxisY2.Interval = 10
                 ' graphBCPM shows the rate on its primary Y axis, which mirrors Graph's AxisY2.
                 ' Keep both in step when changing limits.
-                frmRoR.graphBCPM.ChartAreas(CDat.RoastLog.Graph).AxisY.Minimum = Func.Deg(SetVal, False, False, 0, False)
-                frmRoR.graphBCPM.ChartAreas(CDat.RoastLog.Graph).AxisY.Maximum = Func.Deg(Posval, False, False, 0, False)
-                frmRoR.graphBCPM.ChartAreas(CDat.RoastLog.Graph).AxisY.LabelStyle.Format = "d"
-                frmRoR.graphBCPM.ChartAreas(CDat.RoastLog.Graph).AxisY.Interval = 10
+                frmRoR.graphBCPM.ChartAreas("ChartArea1").AxisY.Minimum = Func.Deg(SetVal, False, False, 0, False)
+                frmRoR.graphBCPM.ChartAreas("ChartArea1").AxisY.Maximum = Func.Deg(Posval, False, False, 0, False)
+                frmRoR.graphBCPM.ChartAreas("ChartArea1").AxisY.LabelStyle.Format = "d"
+                frmRoR.graphBCPM.ChartAreas("ChartArea1").AxisY.Interval = 10
             Case 1, 2
                 Graph.ChartAreas(CDat.RoastLog.Graph).AxisY2.Minimum = Func.Deg(SetVal, False, False, 0, False)
                 Graph.ChartAreas(CDat.RoastLog.Graph).AxisY2.Maximum = Func.Deg(Posval, False, False, 0, False)
                 Graph.ChartAreas(CDat.RoastLog.Graph).AxisY2.LabelStyle.Format = "F1"
                 Graph.ChartAreas(CDat.RoastLog.Graph).AxisY2.Interval = 9
-                frmRoR.graphBCPM.ChartAreas(CDat.RoastLog.Graph).AxisY.Minimum = Func.Deg(SetVal, False, False, 0, False)
-                frmRoR.graphBCPM.ChartAreas(CDat.RoastLog.Graph).AxisY.Maximum = Func.Deg(Posval, False, False, 0, False)
-                frmRoR.graphBCPM.ChartAreas(CDat.RoastLog.Graph).AxisY.LabelStyle.Format = "F1"
-                frmRoR.graphBCPM.ChartAreas(CDat.RoastLog.Graph).AxisY.Interval = 9
+                frmRoR.graphBCPM.ChartAreas("ChartArea1").AxisY.Minimum = Func.Deg(SetVal, False, False, 0, False)
+                frmRoR.graphBCPM.ChartAreas("ChartArea1").AxisY.Maximum = Func.Deg(Posval, False, False, 0, False)
+                frmRoR.graphBCPM.ChartAreas("ChartArea1").AxisY.LabelStyle.Format = "F1"
+                frmRoR.graphBCPM.ChartAreas("ChartArea1").AxisY.Interval = 9
         End Select
     End Sub
 
