@@ -18,10 +18,25 @@ Public Class ProfileJobsTests
         Main.Enabled = True
     End Sub
 
+    ''' <summary>Runs a control's click handler as a click on the shown window would.</summary>
+    Private Shared Sub Click(f As Form, handler As String)
+        f.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
+    End Sub
+
     ''' <summary>Opens the profile window as cmdProfiles does.</summary>
     Private Function OpenProfiles() As frmProfiles
-        Main.cmdProfiles.PerformClick()
+        Click(Main, "cmdProfiles_Click")
         Return Coffee_Roast.My.MyProject.Forms.frmProfiles
+    End Function
+
+    ''' <summary>Saves a roast in slot 2 and loads it as a pick in the list and a click on load do.</summary>
+    Private Function OpenLoaded() As frmProfiles
+        Dim p = OpenProfiles()
+        SaveRoast(p, 2, "Kenya", 40)
+        p.txtProfName.Text = "x"
+        p.cmbProfiles.SelectedIndex = 1
+        Click(p, "cmdLoadProfile_Click")
+        Return p
     End Function
 
     ''' <summary>Saves a roast of the given length into the slot as the end of a roast does.</summary>
@@ -30,7 +45,7 @@ Public Class ProfileJobsTests
         For s = 0 To seconds
             Main.GraphData.Tables(0).Rows.Add(s / 60)
             Dim bt = 100 + s
-            Main.GraphData.Tables(1).Rows.Add(bt, bt + 20, bt + 40, bt + 60, 50, 40, 0, 0, 1, 1, 1, 1, 1, 1, 1, 1, 60)
+            Main.GraphData.Tables(1).Rows.Add(bt, bt + 20, bt + 40, bt + 60, 50, 40, If(s >= 20 And s < 25, 1, 0), If(s >= 30 And s < 35, 1, 0), 1, 1, 1, 1, 1, 1, 1, 1, 60)
         Next
         p.Profdata = Main.GraphData
         p.txtProfName.Text = name
@@ -45,15 +60,37 @@ Public Class ProfileJobsTests
     End Sub
 
     <Fact>
-    Public Sub ProfileIsSavedListedAndLoaded()
-        Dim p = OpenProfiles()
-        SaveRoast(p, 2, "Kenya", 40)
+    Public Sub ProfileIsSavedListedLoadedWithItsGraphAndDeleted()
+        Dim p = OpenLoaded()
         Assert.Equal("-", p.cmbProfiles.Items(0))
-        p.cmbProfiles.SelectedIndex = 1
-        p.cmdLoadProfile.PerformClick()
         Assert.Equal("Kenya", p.txtProfName.Text)
         Assert.Equal(250D, p.txtBatchSize.Value)
         Assert.Equal("21", p.lblAmbientTemp.Text)
         Assert.NotEqual("", p.lblModified.Text)
+        Assert.Equal(41, p.Graph.Series("BeanTemp").Points.Count)
+        Assert.Equal(41, p.GraphP.Series("Gas").Points.Count)
+        Assert.True(p.cmdDeleteLocal.Enabled)
+        Click(p, "cmdDeleteLocal_Click")
+        Assert.Equal("-", p.cmbProfiles.Items(1))
+    End Sub
+
+    <Fact>
+    Public Sub UpdateValuesSavesTheProfile()
+        Dim p = OpenLoaded()
+        Using d As New Dialogs("OK")
+            Click(p, "cmdUpdateVals_Click")
+            Application.DoEvents()
+            Assert.Equal(1, d.Messages.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AdvancedEditAndExportOpenOnTheLoadedProfile()
+        Dim p = OpenLoaded()
+        Main.proSweet = True
+        Click(p, "cmdAdvancedEdit_Click")
+        Assert.True(Coffee_Roast.My.MyProject.Forms.frmProfileAdvance.Visible)
+        Click(p, "cmdExport_Click")
+        Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(f) f.Name = "frmExport")
     End Sub
 End Class

@@ -155,7 +155,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 Else
                     Dim v As Double = Math.Ceiling(low / st - 0.000001) * st
                     While v <= high + st * 0.000001
-                        Dim txt As String = v.ToString(ax.LabelStyle.Format)
+                        Dim txt As String = If(ax.LabelStyle.Format.ToLower() = "d", CLng(v).ToString(ax.LabelStyle.Format), v.ToString(ax.LabelStyle.Format))
                         Dim sz As SizeF = g.MeasureString(txt, font)
                         If ax.IsX Then
                             Dim x As Single = ax.ValueToPixel(v)
