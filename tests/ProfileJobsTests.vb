@@ -93,4 +93,44 @@ Public Class ProfileJobsTests
         Click(p, "cmdExport_Click")
         Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(f) f.Name = "frmExport")
     End Sub
+
+    <Fact>
+    Public Sub AdvancedEditPhasesAreCheckedAppliedAndSavedToTheProfile()
+        Dim p = OpenLoaded()
+        Click(p, "cmdAdvancedEdit_Click")
+        Dim a = Coffee_Roast.My.MyProject.Forms.frmProfileAdvance
+        a.min1.Value = 100 : a.max1.Value = 120 : a.gas1.Value = 77
+        a.chk1.Checked = True
+        a.min2.Value = 110 : a.max2.Value = 130
+        Using d As New Dialogs("OK")
+            a.chk2.Checked = True
+            Assert.Equal(1, d.Messages.Count)
+        End Using
+        Assert.False(a.chk2.Checked)
+        Click(a, "Save_Click")
+        Assert.Equal(1, p.AdvancedEdit.Use1)
+        Assert.Equal(77.0, p.GraphP.Series("Gas").Points(5).YValues(0))
+    End Sub
+
+    <Fact>
+    Public Sub AdvancedEditRulesAreAddedCheckedForOverlapEditedRemovedAndSaved()
+        Dim p = OpenLoaded()
+        Main.proSweet = True
+        Click(p, "cmdAdvancedEdit_Click")
+        Dim a = Coffee_Roast.My.MyProject.Forms.frmProfileAdvance
+        Dim ok = "frmAddEditRule.cmdOK"
+        Using d As New Dialogs(ok, ok, "OK", ok, ok)
+            Click(a, "cmdAddRule_Click")
+            Click(a, "cmdAddRule_Click")
+            Assert.Equal(1, d.Messages.Count)
+            a.lstRules.Items(0).Selected = True
+            Click(a, "cmdRemoveRule_Click")
+            Assert.Equal(0, a.lstRules.Items.Count)
+            Click(a, "cmdAddRule_Click")
+            a.lstRules.Items(0).Selected = True
+            Click(a, "cmdEditRule_Click")
+        End Using
+        Click(a, "Save_Click")
+        Assert.Equal(1, p.ProfRules.Count)
+    End Sub
 End Class

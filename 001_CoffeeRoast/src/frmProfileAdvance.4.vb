@@ -418,4 +418,13 @@ Partial Public Class frmProfileAdvance
         ' when Chkval is outside 1 to 10.
         Return True
     End Function
+
+    ''' <summary>
+    ''' Checking a phase keeps it checked only while IsInRange accepts its bounds against the other
+    ''' checked phases, as frmTempProf does.
+    ''' </summary>
+    Private Sub chk_CheckedChanged(sender As Object, e As EventArgs) Handles chk1.CheckedChanged, chk2.CheckedChanged, chk3.CheckedChanged, chk4.CheckedChanged, chk5.CheckedChanged, chk6.CheckedChanged, chk7.CheckedChanged, chk8.CheckedChanged, chk9.CheckedChanged, chk10.CheckedChanged
+        Dim chk = CType(sender, CheckBox), n As Integer = CInt(chk.Name.Substring(3))
+        If chk.Checked Then chk.Checked = IsInRange(n, CInt(CType(Controls.Find("min" & n, True)(0), NumericUpDown).Value), CInt(CType(Controls.Find("max" & n, True)(0), NumericUpDown).Value))
+    End Sub
 End Class

@@ -191,22 +191,22 @@ Partial Public Class frmProfileAdvance
             End If
             'update frmProfile
             'BT am Profil Zeichnen
-            frmProfiles.GraphP.Series("roastTempF").Points.Clear()
+            frmProfiles.GraphP.Series("Gas").Points.Clear()
             ' The target series are cleared before refilling so that repeated saves do not stack
-            ' points. "Nr." is cleared too but is not refilled here.
-            frmProfiles.GraphP.Series("roastTemp").Points.Clear()
-            frmProfiles.GraphP.Series("Nr.").Points.Clear()
+            ' points. "Air Temp" is cleared too but is not refilled here.
+            frmProfiles.GraphP.Series("Fan").Points.Clear()
+            frmProfiles.GraphP.Series("Air Temp").Points.Clear()
 
-            ' The count comes from roastTempF only, so roastTemp must have at least as many points
+            ' The count comes from the gas curve only, so the fan curve must have at least as many points
             ' and ProfData's "Table" at least as many rows, or the indexing throws. Point i is
             ' written to row i, so point order must match row order.
-            For i As Integer = 0 To Graph.Series("roastTempF").Points.Count - 1
-                frmProfiles.GraphP.Series("roastTempF").Points.AddXY(Graph.Series("roastTempF").Points.Item(i).XValue, Graph.Series("roastTempF").Points.Item(i).YValues(0))
-                frmProfiles.GraphP.Series("roastTemp").Points.AddXY(Graph.Series("roastTemp").Points.Item(i).XValue, Graph.Series("roastTemp").Points.Item(i).YValues(0))
-                ' Column 4 takes the roastTempF curve and column 5 the roastTemp curve. Both are
+            For i As Integer = 0 To GraphP.Series(gasTempCol).Points.Count - 1
+                frmProfiles.GraphP.Series("Gas").Points.AddXY(GraphP.Series(gasTempCol).Points.Item(i).XValue, GraphP.Series(gasTempCol).Points.Item(i).YValues(0))
+                frmProfiles.GraphP.Series("Fan").Points.AddXY(GraphP.Series(fanSpeedCol).Points.Item(i).XValue, GraphP.Series(fanSpeedCol).Points.Item(i).YValues(0))
+                ' Column 4 takes the gas curve and column 5 the fan curve. Both are
                 ' stored exactly as plotted, with no unit conversion, whatever TUnit is.
-                ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows.Item(i)(4) = Graph.Series("roastTempF").Points.Item(i).YValues(0)
-                ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows.Item(i)(5) = Graph.Series("roastTemp").Points.Item(i).YValues(0)
+                ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows.Item(i)(4) = GraphP.Series(gasTempCol).Points.Item(i).YValues(0)
+                ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows.Item(i)(5) = GraphP.Series(fanSpeedCol).Points.Item(i).YValues(0)
             Next
         Else
             ' The rules branch replaces ProfRules only. It leaves AdvancedEdit, the target curves

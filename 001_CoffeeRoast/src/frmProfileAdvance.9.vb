@@ -169,7 +169,7 @@ Partial Public Class frmProfileAdvance
                 .SubItems(1).Text = ft & frmMain.Func.Deg(0, True, True, 2, False)
                 .SubItems(2).Text = tt & frmMain.Func.Deg(0, True, True, 2, False)
                 .SubItems(3).Text = g & " " & modLanguages.ResourceMngr.GetString("tPercent")
-                .SubItems(4).Text = fn & " " & modLanguages.ResourceMngr.GetString("tFan")
+                .SubItems(4).Text = fn & " " & modLanguages.ResourceMngr.GetString("tPercent")
                 .SubItems(5).Text = ds & " " & modLanguages.ResourceMngr.GetString("tPercent")
                 .SubItems(6).Text = ins
             End With

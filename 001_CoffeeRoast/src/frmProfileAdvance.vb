@@ -6,10 +6,9 @@ Partial Public Class frmProfileAdvance
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' func starts as Nothing. Any member call through it before it is assigned throws a
-    ''' NullReferenceException.
+    ''' The form's own conversions, as every other form holds one.
     ''' </summary>
-    Public func As CDat.CFunctions
+    Public func As New CDat.CFunctions
 
     ''' <summary>
     ''' FormReady starts as False, the default for a Boolean field. It is Public, so code outside
