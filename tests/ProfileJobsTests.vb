@@ -133,4 +133,14 @@ Public Class ProfileJobsTests
         Click(a, "Save_Click")
         Assert.Equal(1, p.ProfRules.Count)
     End Sub
+
+    <Fact>
+    Public Sub CompareShowsTheLockNoticeWithoutTheLicence()
+        Dim p = OpenProfiles()
+        Using d As New Dialogs("No")
+            Click(p, "cmdProfCompare_Click")
+            Assert.Equal(1, d.Messages.Count)
+        End Using
+        Assert.False(Coffee_Roast.My.MyProject.Forms.frmProfileComparer.Visible)
+    End Sub
 End Class

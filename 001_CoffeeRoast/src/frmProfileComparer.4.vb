@@ -16,14 +16,14 @@ Partial Public Class frmProfileComparer
         SplitBuffer = Split(frmProfiles.ProfileData.GetProfileName(ProfNumber, True, False), "~")
 
         Dim _ProfName As String = SplitBuffer(0) 'Profile Name
-        Dim _ProfNo As String = SplitBuffer(1)
-        Dim _ProfAirTemp As String = SplitBuffer(2) 'Heater Temp
+        Dim _ProfNo As String = SplitBuffer(4)
+        Dim _ProfAirTemp As String = SplitBuffer(5) 'Heater Temp
         Dim _ProfDate As String 'Profile Date
         Dim greenWeight As String
-        Dim _ProfBeanTemp As String = SplitBuffer(4) 'Start Temp
-        greenWeight = SplitBuffer(5)
+        Dim _ProfBeanTemp As String = SplitBuffer(2) 'Start Temp
+        greenWeight = SplitBuffer(3)
         Dim _CropNo As String = SplitBuffer(6)
-        _ProfDate = SplitBuffer(3)
+        _ProfDate = SplitBuffer(1)
 
 
         'Warn about adding dup profiles
