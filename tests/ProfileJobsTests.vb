@@ -135,6 +135,22 @@ Public Class ProfileJobsTests
     End Sub
 
     <Fact>
+    Public Sub ExportReportShowsTheProfilesValues()
+        Dim p = OpenLoaded()
+        Main.proSweet = True
+        p.ProfileCupData = New DataTable
+        For c = 0 To 13 : p.ProfileCupData.Columns.Add() : Next
+        For r = 0 To 9 : p.ProfileCupData.Rows.Add(Enumerable.Range(0, 14).Select(Function(c) r & "," & c).ToArray()) : Next
+        Click(p, "cmdExport_Click")
+        Dim exp = Application.OpenForms.Cast(Of Form)().OfType(Of frmExport)().Single()
+        exp.LoadReport()
+        Dim cells = exp.RPV.Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(c) Convert.ToString(c.Value)).ToList()
+        Assert.Contains("Kenya", cells)
+        Assert.Equal(1, cells.Where(Function(v) v = "6,3").Count())
+        Assert.Contains("6,13", cells)
+    End Sub
+
+    <Fact>
     Public Sub CompareShowsTheLockNoticeWithoutTheLicence()
         Dim p = OpenProfiles()
         Using d As New Dialogs("No")
