@@ -40,12 +40,12 @@ Public Class ProfileJobsTests
     End Function
 
     ''' <summary>Saves a roast of the given length into the slot as the end of a roast does.</summary>
-    Private Sub SaveRoast(p As frmProfiles, slot As Integer, name As String, seconds As Integer)
+    Private Sub SaveRoast(p As frmProfiles, slot As Integer, name As String, seconds As Integer, Optional marks As Boolean = True)
         Main.ResetGraphData()
         For s = 0 To seconds
             Main.GraphData.Tables(0).Rows.Add(s / 60)
             Dim bt = 100 + s
-            Main.GraphData.Tables(1).Rows.Add(bt, bt + 20, bt + 40, bt + 60, 50, 40, If(s >= 20 And s < 25, 1, 0), If(s >= 30 And s < 35, 1, 0), 1, 1, 1, 1, 1, 1, 1, 1, 60)
+            Main.GraphData.Tables(1).Rows.Add(bt, bt + 20, bt + 40, bt + 60, 50, 40, If(marks And s >= 20 And s < 25, 1, 0), If(marks And s >= 30 And s < 35, 1, 0), 1, 1, 1, 1, 1, 1, 1, 1, 60)
         Next
         p.Profdata = Main.GraphData
         p.txtProfName.Text = name
@@ -72,6 +72,16 @@ Public Class ProfileJobsTests
         Assert.True(p.cmdDeleteLocal.Enabled)
         Click(p, "cmdDeleteLocal_Click")
         Assert.Equal("-", p.cmbProfiles.Items(1))
+    End Sub
+
+    <Fact>
+    Public Sub ProfileWithoutCrackMarksLoads()
+        Dim p = OpenProfiles()
+        SaveRoast(p, 2, "Plain", 40, False)
+        p.cmbProfiles.SelectedIndex = 1
+        Click(p, "cmdLoadProfile_Click")
+        Assert.Equal("Plain", p.txtProfName.Text)
+        Assert.Equal("0%", p.lblDevCrack1.Text)
     End Sub
 
     <Fact>

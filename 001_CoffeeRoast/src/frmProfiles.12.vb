@@ -180,8 +180,8 @@ Partial Public Class frmProfiles
         If Not Profdata.Tables.Count = 0 Then numRows = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count '2010.11.9
         Dim numRowsC As Int32
         If Not Comparedata.Tables.Count = 0 Then numRowsC = Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count
-        If Not numRows = 0 Then tmpFirstStart = CrackStart(1, False, False) : tmpFirstEnd = CrackEnd(1, False, False) : tmpSecondStart = CrackStart(2, False, False) : tmpSecondEnd = CrackEnd(2, False, False)
-        If Not numRowsC = 0 Then tmpFirstStartC = CrackStart(1, False, True) : tmpFirstEndC = CrackEnd(1, False, True) : tmpSecondStartC = CrackStart(2, False, True) : tmpSecondEndC = CrackEnd(2, False, True)
+        If Not numRows = 0 Then tmpFirstStart = Val(CrackStart(1, False, False)) : tmpFirstEnd = Val(CrackEnd(1, False, False)) : tmpSecondStart = Val(CrackStart(2, False, False)) : tmpSecondEnd = Val(CrackEnd(2, False, False))
+        If Not numRowsC = 0 Then tmpFirstStartC = Val(CrackStart(1, False, True)) : tmpFirstEndC = Val(CrackEnd(1, False, True)) : tmpSecondStartC = Val(CrackStart(2, False, True)) : tmpSecondEndC = Val(CrackEnd(2, False, True))
 
 
         ' Example: first crack starting at row 300 and ending at row 420 gives 119 rows.
@@ -304,8 +304,8 @@ Partial Public Class frmProfiles
         If Not Profdata.Tables.Count = 0 Then numRows = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count
         Dim numRowsC As Int32
         If Not Comparedata.Tables.Count = 0 Then numRowsC = Comparedata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count '2010.11.9
-        If Not numRows = 0 Then tmpFirstStart = CrackStart(1, False, False) : tmpSecondStart = CrackStart(2, False, False)
-        If Not numRowsC = 0 Then tmpFirstStartC = CrackStart(1, False, True) : tmpSecondStartC = CrackStart(2, False, True)
+        If Not numRows = 0 Then tmpFirstStart = Val(CrackStart(1, False, False)) : tmpSecondStart = Val(CrackStart(2, False, False))
+        If Not numRowsC = 0 Then tmpFirstStartC = Val(CrackStart(1, False, True)) : tmpSecondStartC = Val(CrackStart(2, False, True))
 
 
         ' Example: 600 rows with first crack at row 420 gives 179 rows, which is 29.83%.
