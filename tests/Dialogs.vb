@@ -44,7 +44,7 @@ Public Class Dialogs
         Dim name = If(answer.Contains("."), answer.Substring(answer.IndexOf("."c) + 1), Nothing)
         For Each c As Control In root.Controls
             Dim b = TryCast(c, Button)
-            If b IsNot Nothing AndAlso (b.Name = name OrElse b.Text.Replace("&", "") = answer) Then Return b
+            If b IsNot Nothing AndAlso (name IsNot Nothing AndAlso b.Name = name OrElse b.Text.Replace("&", "") = answer) Then Return b
             Dim inner = FindButton(c, answer)
             If inner IsNot Nothing Then Return inner
         Next

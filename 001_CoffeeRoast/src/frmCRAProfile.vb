@@ -64,7 +64,7 @@ Public Class frmCRAProfile
 
     End Sub
 
-    Private Sub Update_Contact()
+    Private Sub Update_Contact() Handles cmdUpdateDetails.Click
         Try
             Dim objval As New frmMain.Validation
             Dim objDT As New DataTable

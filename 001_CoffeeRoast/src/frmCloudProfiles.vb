@@ -136,9 +136,9 @@ Public Class frmCloudProfiles
         lblStatus.Text = "Getting Profile Info"
         Dim s As String = frmProfiles.ProfileData.GetProfileName(nArg, True, False)
         If s <> "" Then
-            ' The fields are tab-separated and read by position 0 to 6, so at least seven are
+            ' The fields are "~"-separated and read by position 0 to 6, so at least seven are
             ' needed.
-            Dim v() As String = Split(s, vbTab)
+            Dim v() As String = Split(s, "~")
             Dim ProfName As String = v(0)
             Dim BeanID As String = v(1)
 

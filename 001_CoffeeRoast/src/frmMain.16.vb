@@ -3,7 +3,7 @@ Imports CDat.CFunctions, System.Drawing.Printing
 Partial Public Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Private sOtFnuw0go As String
+    Private sOtFnuw0go As String = Application.StartupPath & "\lasttime.dat"
 
     'Sweet Arxs
 
@@ -381,7 +381,7 @@ Partial Public Class frmMain
         cmdBigView.BorderStyle = BorderStyle.None
     End Sub
 
-    Private Sub tmr2nd_Tick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tmr2nd_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer2.Tick
         Dim ProSweetT As New Validation
         ' When the check fails, features are turned off and the credentials file is deleted. A
         ' second delete is tried if the first throws, and any error from it is ignored.

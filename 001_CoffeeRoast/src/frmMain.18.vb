@@ -173,10 +173,10 @@ Partial Public Class frmMain
                 Catch
                     HasTimeBeenHacked = True
                 End Try
-                Dim ArrT() As String = Strings.Split(TimeText, "|", -1)
+                Dim ArrT() As String = Strings.Split(TimeText, "=", -1)
 
-                ' The timestamp must follow the first "|" in "u" format. Text without a "|" makes
-                ' this index throw, which is handled as tampering.
+                ' The timestamp must follow the first "=" (LASTTIME=) in "u" format. Text without a
+                ' "=" makes this index throw, which is handled as tampering.
                 Dim PTime As DateTime = DateTime.ParseExact(ArrT(1), "u", CultureInfo.InvariantCulture)
                 Dim NTIME As DateTime = nowutc
                 ' Only a stored time strictly later than now counts; an equal time passes.
