@@ -21,117 +21,117 @@ Partial Public Class frmProfileComparer
 
             Case 0
 
-                GraphMixed.ChartAreas("Default").AxisY.Minimum = 0
-                GraphMixed.ChartAreas("Default").AxisY.Maximum = Yvalue
-                GraphMixed.ChartAreas("Default").AxisY.LabelStyle.Format = "{0}"
-                GraphMixed.ChartAreas("Default").AxisY.Interval = 50
+                GraphMixed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Minimum = 0
+                GraphMixed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum = Yvalue
+                GraphMixed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.LabelStyle.Format = "{0}"
+                GraphMixed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Interval = 50
 
-                GraphMixed.ChartAreas("Default").AxisY2.Minimum = newYvalue
-                GraphMixed.ChartAreas("Default").AxisY2.Maximum = frmMain.RoRGraphMinPos
-                GraphMixed.ChartAreas("Default").AxisY2.LabelStyle.Format = "{0}"
-                GraphMixed.ChartAreas("Default").AxisY2.Interval = 10
+                GraphMixed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY2.Minimum = newYvalue
+                GraphMixed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY2.Maximum = frmMain.RoRGraphMinPos
+                GraphMixed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY2.LabelStyle.Format = "{0}"
+                GraphMixed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY2.Interval = 10
 
-                GraphMixedP.ChartAreas("Default").AxisY.Minimum = 0
-                GraphMixedP.ChartAreas("Default").AxisY.Maximum = 100
-                GraphMixedP.ChartAreas("Default").AxisY.LabelStyle.Format = "{0} %"
-                GraphMixedP.ChartAreas("Default").AxisY.Interval = 10
+                GraphMixedP.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Minimum = 0
+                GraphMixedP.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum = 100
+                GraphMixedP.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.LabelStyle.Format = "{0} %"
+                GraphMixedP.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Interval = 10
 
-                GraphDrum.ChartAreas("Default").AxisY.Minimum = 0
-                GraphDrum.ChartAreas("Default").AxisY.Maximum = Yvalue
-                GraphDrum.ChartAreas("Default").AxisY.LabelStyle.Format = "{0}"
-                GraphDrum.ChartAreas("Default").AxisY.Interval = 50
+                GraphDrum.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Minimum = 0
+                GraphDrum.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum = Yvalue
+                GraphDrum.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.LabelStyle.Format = "{0}"
+                GraphDrum.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Interval = 50
 
-                GraphBean.ChartAreas("Default").AxisY.Minimum = 0
-                GraphBean.ChartAreas("Default").AxisY.Maximum = Yvalue
-                GraphBean.ChartAreas("Default").AxisY.LabelStyle.Format = "{0}"
-                GraphBean.ChartAreas("Default").AxisY.Interval = 50
+                GraphBean.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Minimum = 0
+                GraphBean.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum = Yvalue
+                GraphBean.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.LabelStyle.Format = "{0}"
+                GraphBean.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Interval = 50
 
-                GraphExhaust.ChartAreas("Default").AxisY.Minimum = 0
-                GraphExhaust.ChartAreas("Default").AxisY.Maximum = Yvalue
-                GraphExhaust.ChartAreas("Default").AxisY.LabelStyle.Format = "{0}"
-                GraphExhaust.ChartAreas("Default").AxisY.Interval = 50
+                GraphExhaust.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Minimum = 0
+                GraphExhaust.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum = Yvalue
+                GraphExhaust.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.LabelStyle.Format = "{0}"
+                GraphExhaust.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Interval = 50
 
-                GraphFlue.ChartAreas("Default").AxisY.Minimum = 0
-                GraphFlue.ChartAreas("Default").AxisY.Maximum = Yvalue
-                GraphFlue.ChartAreas("Default").AxisY.LabelStyle.Format = "{0}"
-                GraphFlue.ChartAreas("Default").AxisY.Interval = 50
+                GraphFlue.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Minimum = 0
+                GraphFlue.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum = Yvalue
+                GraphFlue.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.LabelStyle.Format = "{0}"
+                GraphFlue.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Interval = 50
 
-                GraphGas.ChartAreas("Default").AxisY.Minimum = 0
-                GraphGas.ChartAreas("Default").AxisY.Maximum = 100
-                GraphGas.ChartAreas("Default").AxisY.LabelStyle.Format = "{0} %"
-                GraphGas.ChartAreas("Default").AxisY.Interval = 10
+                GraphGas.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Minimum = 0
+                GraphGas.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum = 100
+                GraphGas.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.LabelStyle.Format = "{0} %"
+                GraphGas.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Interval = 10
 
-                GraphFan.ChartAreas("Default").AxisY.Minimum = 0
-                GraphFan.ChartAreas("Default").AxisY.Maximum = 100
-                GraphFan.ChartAreas("Default").AxisY.LabelStyle.Format = "{0} %"
-                GraphFan.ChartAreas("Default").AxisY.Interval = 10
+                GraphFan.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Minimum = 0
+                GraphFan.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum = 100
+                GraphFan.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.LabelStyle.Format = "{0} %"
+                GraphFan.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Interval = 10
 
-                GraphDrumSpeed.ChartAreas("Default").AxisY.Minimum = 0
-                GraphDrumSpeed.ChartAreas("Default").AxisY.Maximum = 100
-                GraphDrumSpeed.ChartAreas("Default").AxisY.LabelStyle.Format = "{0} %"
-                GraphDrumSpeed.ChartAreas("Default").AxisY.Interval = 10
+                GraphDrumSpeed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Minimum = 0
+                GraphDrumSpeed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum = 100
+                GraphDrumSpeed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.LabelStyle.Format = "{0} %"
+                GraphDrumSpeed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Interval = 10
 
-                GraphRoR.ChartAreas("Default").AxisY.Minimum = newYvalue
-                GraphRoR.ChartAreas("Default").AxisY.Maximum = frmMain.RoRGraphMinPos
-                GraphRoR.ChartAreas("Default").AxisY.LabelStyle.Format = "{0}"
-                GraphRoR.ChartAreas("Default").AxisY.Interval = 10
+                GraphRoR.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Minimum = newYvalue
+                GraphRoR.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum = frmMain.RoRGraphMinPos
+                GraphRoR.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.LabelStyle.Format = "{0}"
+                GraphRoR.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Interval = 10
 
             Case 1
 
-                GraphMixed.ChartAreas("Default").AxisY.Minimum = 0
+                GraphMixed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Minimum = 0
                 ' Every temperature maximum is passed through Func.Deg and CInt, so Yvalue is
                 ' always given in the Case 0 scale and the axis maximum is a whole number.
-                GraphMixed.ChartAreas("Default").AxisY.Maximum = CInt(frmMain.Func.Deg(Yvalue, False, False, 0, False))
-                GraphMixed.ChartAreas("Default").AxisY.LabelStyle.Format = "{0} °C"
-                GraphMixed.ChartAreas("Default").AxisY.Interval = 50
+                GraphMixed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum = CInt(frmMain.Func.Deg(Yvalue, False, False, 0, False))
+                GraphMixed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.LabelStyle.Format = "{0} °C"
+                GraphMixed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Interval = 50
 
                 ' The rate-of-rise bounds use CDbl rather than CInt, so fractional converted
                 ' limits are kept.
-                GraphMixed.ChartAreas("Default").AxisY2.Minimum = CDbl(frmMain.Func.Deg(newYvalue, False, False, 2, False))
-                GraphMixed.ChartAreas("Default").AxisY2.Maximum = CDbl(frmMain.Func.Deg(frmMain.RoRGraphMinPos, False, False, 2, False))
-                GraphMixed.ChartAreas("Default").AxisY2.LabelStyle.Format = "{0} °C"
-                GraphMixed.ChartAreas("Default").AxisY2.Interval = 10
+                GraphMixed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY2.Minimum = CDbl(frmMain.Func.Deg(newYvalue, False, False, 2, False))
+                GraphMixed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY2.Maximum = CDbl(frmMain.Func.Deg(frmMain.RoRGraphMinPos, False, False, 2, False))
+                GraphMixed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY2.LabelStyle.Format = "{0} °C"
+                GraphMixed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY2.Interval = 10
 
                 ' GraphMixedP is not set in this branch and keeps whatever scale it already has.
-                GraphDrum.ChartAreas("Default").AxisY.Minimum = 32
-                GraphDrum.ChartAreas("Default").AxisY.Maximum = CInt(frmMain.Func.Deg(Yvalue, False, False, 0, False))
-                GraphDrum.ChartAreas("Default").AxisY.LabelStyle.Format = "{0} °C"
-                GraphDrum.ChartAreas("Default").AxisY.Interval = 90
+                GraphDrum.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Minimum = 32
+                GraphDrum.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum = CInt(frmMain.Func.Deg(Yvalue, False, False, 0, False))
+                GraphDrum.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.LabelStyle.Format = "{0} °C"
+                GraphDrum.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Interval = 90
 
-                GraphBean.ChartAreas("Default").AxisY.Minimum = 32
-                GraphBean.ChartAreas("Default").AxisY.Maximum = CInt(frmMain.Func.Deg(Yvalue, False, False, 0, False))
-                GraphBean.ChartAreas("Default").AxisY.LabelStyle.Format = "{0} °C"
-                GraphBean.ChartAreas("Default").AxisY.Interval = 90
+                GraphBean.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Minimum = 32
+                GraphBean.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum = CInt(frmMain.Func.Deg(Yvalue, False, False, 0, False))
+                GraphBean.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.LabelStyle.Format = "{0} °C"
+                GraphBean.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Interval = 90
 
-                GraphExhaust.ChartAreas("Default").AxisY.Minimum = 32
-                GraphExhaust.ChartAreas("Default").AxisY.Maximum = CInt(frmMain.Func.Deg(Yvalue, False, False, 0, False))
-                GraphExhaust.ChartAreas("Default").AxisY.LabelStyle.Format = "{0} °C"
-                GraphExhaust.ChartAreas("Default").AxisY.Interval = 90
+                GraphExhaust.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Minimum = 32
+                GraphExhaust.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum = CInt(frmMain.Func.Deg(Yvalue, False, False, 0, False))
+                GraphExhaust.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.LabelStyle.Format = "{0} °C"
+                GraphExhaust.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Interval = 90
 
-                GraphFlue.ChartAreas("Default").AxisY.Minimum = 32
-                GraphFlue.ChartAreas("Default").AxisY.Maximum = CInt(frmMain.Func.Deg(Yvalue, False, False, 0, False))
-                GraphFlue.ChartAreas("Default").AxisY.LabelStyle.Format = "{0} °C"
-                GraphFlue.ChartAreas("Default").AxisY.Interval = 90
+                GraphFlue.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Minimum = 32
+                GraphFlue.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum = CInt(frmMain.Func.Deg(Yvalue, False, False, 0, False))
+                GraphFlue.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.LabelStyle.Format = "{0} °C"
+                GraphFlue.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Interval = 90
 
-                GraphGas.ChartAreas("Default").AxisY.Minimum = 0
-                GraphGas.ChartAreas("Default").AxisY.Maximum = 100
-                GraphGas.ChartAreas("Default").AxisY.LabelStyle.Format = "{0} %"
-                GraphGas.ChartAreas("Default").AxisY.Interval = 10
+                GraphGas.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Minimum = 0
+                GraphGas.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum = 100
+                GraphGas.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.LabelStyle.Format = "{0} %"
+                GraphGas.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Interval = 10
 
-                GraphFan.ChartAreas("Default").AxisY.Minimum = 0
-                GraphFan.ChartAreas("Default").AxisY.Maximum = 100
-                GraphFan.ChartAreas("Default").AxisY.LabelStyle.Format = "{0} %"
-                GraphFan.ChartAreas("Default").AxisY.Interval = 10
+                GraphFan.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Minimum = 0
+                GraphFan.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum = 100
+                GraphFan.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.LabelStyle.Format = "{0} %"
+                GraphFan.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Interval = 10
 
-                GraphDrumSpeed.ChartAreas("Default").AxisY.Minimum = 0
-                GraphDrumSpeed.ChartAreas("Default").AxisY.Maximum = 100
-                GraphDrumSpeed.ChartAreas("Default").AxisY.LabelStyle.Format = "{0} %"
-                GraphDrumSpeed.ChartAreas("Default").AxisY.Interval = 10
+                GraphDrumSpeed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Minimum = 0
+                GraphDrumSpeed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum = 100
+                GraphDrumSpeed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.LabelStyle.Format = "{0} %"
+                GraphDrumSpeed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Interval = 10
 
-                GraphRoR.ChartAreas("Default").AxisY.Minimum = CDbl(frmMain.Func.Deg(newYvalue, False, False, 2, False))
-                GraphRoR.ChartAreas("Default").AxisY.Maximum = CDbl(frmMain.Func.Deg(frmMain.RoRGraphMinPos, False, False, 2, False))
-                GraphRoR.ChartAreas("Default").AxisY.LabelStyle.Format = "{0} °C"
-                GraphRoR.ChartAreas("Default").AxisY.Interval = 9
+                GraphRoR.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Minimum = CDbl(frmMain.Func.Deg(newYvalue, False, False, 2, False))
+                GraphRoR.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum = CDbl(frmMain.Func.Deg(frmMain.RoRGraphMinPos, False, False, 2, False))
+                GraphRoR.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.LabelStyle.Format = "{0} °C"
+                GraphRoR.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Interval = 9
 
         End Select
 
@@ -165,25 +165,25 @@ Partial Public Class frmProfileComparer
         End If
 
         ' All ten charts get the same maximum so their time axes line up when compared.
-        GraphMixed.ChartAreas("Default").AxisX.Maximum = graphMax
+        GraphMixed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum = graphMax
 
-        GraphMixedP.ChartAreas("Default").AxisX.Maximum = graphMax
+        GraphMixedP.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum = graphMax
 
-        GraphDrum.ChartAreas("Default").AxisX.Maximum = graphMax
+        GraphDrum.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum = graphMax
 
-        GraphBean.ChartAreas("Default").AxisX.Maximum = graphMax
+        GraphBean.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum = graphMax
 
-        GraphExhaust.ChartAreas("Default").AxisX.Maximum = graphMax
+        GraphExhaust.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum = graphMax
 
-        GraphFlue.ChartAreas("Default").AxisX.Maximum = graphMax
+        GraphFlue.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum = graphMax
 
-        GraphGas.ChartAreas("Default").AxisX.Maximum = graphMax
+        GraphGas.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum = graphMax
 
-        GraphFan.ChartAreas("Default").AxisX.Maximum = graphMax
+        GraphFan.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum = graphMax
 
-        GraphDrumSpeed.ChartAreas("Default").AxisX.Maximum = graphMax
+        GraphDrumSpeed.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum = graphMax
 
-        GraphRoR.ChartAreas("Default").AxisX.Maximum = graphMax
+        GraphRoR.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum = graphMax
 
     End Sub
 

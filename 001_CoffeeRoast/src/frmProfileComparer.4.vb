@@ -58,7 +58,7 @@ Partial Public Class frmProfileComparer
         NewItem.SubItems.Add("")
         'Add profile data and display it in the Grid:
         LocalSet = ProfileData.LoadProfile(ProfNumber)
-        Dim RoastLen As Integer = frmProfiles.Func.TimeToInt("20" & _ProfNo) 'Length in seconds
+        Dim RoastLen As Integer = frmProfiles.Func.TimeToInt("00:" & _ProfNo) 'Length in seconds
         FixBuffer(RoastLen)
 
         'Add to graph
@@ -74,8 +74,8 @@ Partial Public Class frmProfileComparer
         ActualLen = LocalSet.Tables(0).Rows.Count - 1 'Find shortest profile length
 
         'Create new buffer table for graph
-        Dim ProfileBuffer As New DataTable("Chart")
-        Dim ProfileBuffer2 As New DataTable("Values")
+        Dim ProfileBuffer As New DataTable(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290))
+        Dim ProfileBuffer2 As New DataTable(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890))
         ProfileBuffer.Columns.Add("Column0")
         ProfileBuffer2.Columns.Add("Column0") 'Time
         ProfileBuffer2.Columns.Add("Column1") 'Temp
@@ -177,10 +177,10 @@ Partial Public Class frmProfileComparer
 
             ' LocalSet must hold tables named "Chart" and "Values". Tables.Remove throws if either
             ' is missing.
-            LocalSet.Tables.Remove("Chart")
+            LocalSet.Tables.Remove(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290))
             LocalSet.Tables.Add(ProfileBuffer)
 
-            LocalSet.Tables.Remove("Values")
+            LocalSet.Tables.Remove(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890))
             LocalSet.Tables.Add(ProfileBuffer2)
 
         ElseIf CurrentLen < ActualLen Then

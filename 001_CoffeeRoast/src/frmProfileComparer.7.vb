@@ -220,13 +220,13 @@ Partial Public Class frmProfileComparer
 
     ''' <summary>
     ''' This handler runs when opBean becomes checked and also when it becomes unchecked, so both
-    ''' branches are needed. It affects every series in GraphMixed whose name starts with Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19604).
+    ''' branches are needed. It affects every series in GraphMixed whose name starts with Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19364).
     ''' The series stay in the chart; only their Y values change.
     ''' </summary>
     Private Sub rbBeanVisible_CheckedChanged(sender As Object, e As EventArgs) Handles opBean.CheckedChanged
         If opBean.Checked Then
             For i = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(i).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19604)) Then
+                If GraphMixed.Series(i).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19364)) Then
                     For p = 0 To GraphMixed.Series(i).Points.Count - 1
                         ' The real value is read back from the point's Tag, because hiding
                         ' overwrites YValues(0). Tag must be filled before the first hide. A point
@@ -237,7 +237,7 @@ Partial Public Class frmProfileComparer
             Next
         Else
             For i = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(i).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19604)) Then
+                If GraphMixed.Series(i).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19364)) Then
                     For p = 0 To GraphMixed.Series(i).Points.Count - 1
                         ' Hiding moves every point to Y = -1000 instead of removing it, so point
                         ' count and X positions stay the same. The curve only vanishes while -1000
@@ -253,13 +253,13 @@ Partial Public Class frmProfileComparer
     End Sub
 
     ''' <summary>
-    ''' Same show/hide rule as the bean handler, for series whose name starts with Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19616). Tag
+    ''' Same show/hide rule as the bean handler, for series whose name starts with Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19328). Tag
     ''' holds the value to restore, and -1000 hides the point.
     ''' </summary>
     Private Sub rbDrumVisible_CheckedChanged(sender As Object, e As EventArgs) Handles opDrum.CheckedChanged
         If opDrum.Checked Then
             For i = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(i).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19616)) Then
+                If GraphMixed.Series(i).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19328)) Then
                     For p = 0 To GraphMixed.Series(i).Points.Count - 1
                         GraphMixed.Series(i).Points(p).YValues(0) = CDbl(GraphMixed.Series(i).Points(p).Tag)
                     Next
@@ -267,7 +267,7 @@ Partial Public Class frmProfileComparer
             Next
         Else
             For i = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(i).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19616)) Then
+                If GraphMixed.Series(i).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19328)) Then
                     For p = 0 To GraphMixed.Series(i).Points.Count - 1
                         GraphMixed.Series(i).Points(p).YValues(0) = -1000
                     Next
@@ -279,13 +279,13 @@ Partial Public Class frmProfileComparer
 
 
     ''' <summary>
-    ''' Same show/hide rule as the bean handler, for series whose name starts with Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19628). Tag
+    ''' Same show/hide rule as the bean handler, for series whose name starts with Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19400). Tag
     ''' holds the value to restore, and -1000 hides the point.
     ''' </summary>
     Private Sub rbExhtVisible_CheckedChanged(sender As Object, e As EventArgs) Handles opExht.CheckedChanged
         If opExht.Checked Then
             For i = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(i).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19628)) Then
+                If GraphMixed.Series(i).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19400)) Then
                     For p = 0 To GraphMixed.Series(i).Points.Count - 1
                         GraphMixed.Series(i).Points(p).YValues(0) = CDbl(GraphMixed.Series(i).Points(p).Tag)
                     Next
@@ -293,7 +293,7 @@ Partial Public Class frmProfileComparer
             Next
         Else
             For i = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(i).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19628)) Then
+                If GraphMixed.Series(i).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19400)) Then
                     For p = 0 To GraphMixed.Series(i).Points.Count - 1
                         GraphMixed.Series(i).Points(p).YValues(0) = -1000
                     Next

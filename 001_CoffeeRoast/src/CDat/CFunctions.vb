@@ -286,10 +286,11 @@ Namespace Global.CDat
         ''' column XColumn of table XTable (tables by name or index), from row StartRow: the values
         ''' are smoothed by Sensitivity, then each point is the mean of the last Period values.
         ''' ClearFirst empties the series first. The callers pick the RoR or delta column for
-        ''' UseDelta themselves.
+        ''' UseDelta themselves. A named series the chart does not hold yet is added.
         ''' </summary>
         Public Shared Sub TrendGraphFromDataSet(ByVal Data As DataSet, ByVal Chart As Chart, ByVal XTable As Object, ByVal YTable As Object, ByVal XColumn As Integer, ByVal YColumn As Integer, ByVal Series As Object, ByVal Period As Integer, ByVal ClearFirst As Boolean, ByVal Sensitivity As Integer, ByVal UseDelta As Boolean, ByVal StartRow As Integer)
             Dim XT As DataTable = Data.Tables(XTable), YT As DataTable = Data.Tables(YTable)
+            If TypeOf Series Is String AndAlso Chart.Series.IndexOf(CStr(Series)) < 0 Then Chart.Series.Add(CStr(Series))
             Dim Target As Series = Chart.Series(Series)
             If ClearFirst Then Target.Points.Clear()
             Dim Values As New List(Of Double)

@@ -1,0 +1,111 @@
+Imports Coffee_Roast
+
+''' <summary>The comparer, filter, cupping and graph jobs of the profiles window, on profiles saved as a finished roast saves them.</summary>
+<Collection("Forms")>
+Public Class ProfileToolsTests
+    Implements IDisposable
+
+    Private ReadOnly Main As frmMain = Coffee_Roast.My.MyProject.Forms.frmMain
+    Private ReadOnly Folder As String = Path.Combine(Application.StartupPath, "Profiles")
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Main.proSweet = False
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f IsNot Main Then f.Dispose()
+        Next
+        Coffee_Roast.My.MyProject.Forms.frmProfiles = Nothing
+        Coffee_Roast.My.MyProject.Forms.frmProfileComparer = Nothing
+        Coffee_Roast.My.MyProject.Forms.frmProfFilter = Nothing
+        If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
+        Main.Enabled = True
+    End Sub
+
+    Private Shared Sub Click(f As Form, handler As String)
+        f.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Runs the step on the first shown window of type T (a modal one waits in its own loop), keeping what it throws.</summary>
+    Private Shared Function WhenShown(Of T As Form)(doStep As Action(Of T), failures As List(Of Exception)) As Timer
+        Dim tick As New Timer With {.Interval = 100}
+        AddHandler tick.Tick, Sub()
+                                  Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                  If f Is Nothing Then Return
+                                  tick.Stop()
+                                  Try
+                                      doStep(f)
+                                  Catch ex As Exception
+                                      failures.Add(ex)
+                                      f.Close()
+                                  End Try
+                              End Sub
+        tick.Start()
+        Return tick
+    End Function
+
+    ''' <summary>Opens the profile window as cmdProfiles does and saves two roasts in slots 2 and 3.</summary>
+    Private Function OpenWithTwoRoasts() As frmProfiles
+        Main.GetType().GetMethod("cmdProfiles_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, {Nothing, EventArgs.Empty})
+        Dim p = Coffee_Roast.My.MyProject.Forms.frmProfiles
+        SaveRoast(p, 2, "Kenya", 40)
+        SaveRoast(p, 3, "Peru", 50)
+        Return p
+    End Function
+
+    Private Sub SaveRoast(p As frmProfiles, slot As Integer, name As String, seconds As Integer)
+        Main.ResetGraphData()
+        For s = 0 To seconds
+            Main.GraphData.Tables(0).Rows.Add(s / 60)
+            Dim bt = 100 + s
+            Main.GraphData.Tables(1).Rows.Add(bt, bt + 20, bt + 40, bt + 60, 50, 40, 0, 0, 1, 1, 1, 1, 1, 1, 1, 1, 60)
+        Next
+        p.Profdata = Main.GraphData
+        p.txtProfName.Text = name
+        p.txtBatchSize.Value = slot * 100
+        p.txtLoadTemp.Value = 180
+        p.numDumpTemp.Value = 210
+        p.lblProfTime.Text = "00:" & seconds
+        p.UpdateLocalProfile(True, slot)
+        p.LoadProfileNames()
+    End Sub
+
+    <Fact>
+    Public Sub CompareAddsProfilesTogglesRemovesAndClears()
+        Dim p = OpenWithTwoRoasts()
+        Main.proSweet = True
+        Dim failures As New List(Of Exception)
+        Dim mixed As New List(Of String), points As Integer, hidden As Double, afterRemove As Integer, afterClear As Integer
+        Dim messages As List(Of String) = Nothing
+        Using pick = WhenShown(Of frmProfFilter)(Sub(f)
+                                                    For Each item As ListViewItem In f.LstProfiles.Items : item.Selected = True : Next
+                                                    f.cmdLoadProfile.PerformClick()
+                                                End Sub, failures)
+            Using work = WhenShown(Of frmProfileComparer)(Sub(c)
+                                                             Click(c, "cmdAddRule_Click")
+                                                             mixed.AddRange(c.GraphMixed.Series.Select(Function(s) s.Name))
+                                                             points = c.GraphBean.Series("Kenya").Points.Count
+                                                             c.opBean.Checked = False
+                                                             hidden = c.GraphMixed.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19364) & "Peru").Points(10).YValues(0)
+                                                             Using d As New Dialogs("OK")
+                                                                 Click(c, "cmdRemove_Click")
+                                                                 messages = d.Messages
+                                                             End Using
+                                                             c.LstProfiles.Items(0).Selected = True
+                                                             Click(c, "cmdRemove_Click")
+                                                             afterRemove = c.LstProfiles.Items.Count
+                                                             Click(c, "cmdClear_Click")
+                                                             afterClear = c.LstProfiles.Items.Count + c.GraphBean.Series.Count - 1
+                                                             c.Close()
+                                                         End Sub, failures)
+                Click(p, "cmdProfCompare_Click")
+            End Using
+        End Using
+        Assert.Empty(failures)
+        Assert.Contains(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19364) & "Kenya", mixed)
+        Assert.Contains(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19572) & "Peru", mixed)
+        Assert.Equal(41, points)
+        Assert.Equal(-1000.0, hidden)
+        Assert.Equal(1, messages.Count)
+        Assert.Equal(1, afterRemove)
+        Assert.Equal(0, afterClear)
+    End Sub
+End Class
