@@ -60,7 +60,7 @@ Public Class ProfileToolsTests
         Next
         p.Profdata = Main.GraphData
         p.txtProfName.Text = name
-        p.txtBatchSize.Value = slot * 100
+        p.txtBatchSize.Value = slot
         p.txtLoadTemp.Value = 180
         p.numDumpTemp.Value = 210
         p.lblProfTime.Text = "00:" & seconds
@@ -107,5 +107,34 @@ Public Class ProfileToolsTests
         Assert.Equal(1, messages.Count)
         Assert.Equal(1, afterRemove)
         Assert.Equal(0, afterClear)
+    End Sub
+
+    <Fact>
+    Public Sub FilterListsByNameAndAmountClearsAndLoadsTheChosenProfile()
+        Dim p = OpenWithTwoRoasts()
+        Dim failures As New List(Of Exception)
+        Dim byAmount As String = "", cleared As Integer, byName As Integer
+        Using work = WhenShown(Of frmProfFilter)(Sub(f)
+                                                    f.cmbFilter.SelectedIndex = 1
+                                                    f.numVal1.Value = 3 : f.numVal2.Value = 3
+                                                    Click(f, "cmdGO_Click")
+                                                    byAmount = String.Join(",", f.LstProfiles.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(2).Text))
+                                                    Click(f, "cmdClear_Click")
+                                                    cleared = f.LstProfiles.Items.Count
+                                                    f.cmbFilter.SelectedIndex = 0
+                                                    f.txtFilter.Text = "KEN"
+                                                    Click(f, "cmdGO_Click")
+                                                    byName = f.LstProfiles.Items.Count
+                                                    f.LstProfiles.Items(0).Selected = True
+                                                    Click(f, "cmdLoadProfile_Click")
+                                                End Sub, failures)
+            Click(p, "cmdFilter_Click")
+        End Using
+        Assert.Empty(failures)
+        Assert.Equal("Peru", byAmount)
+        Assert.Equal(2, cleared)
+        Assert.Equal(1, byName)
+        Assert.Equal("Kenya", p.txtProfName.Text)
+        Assert.Equal(41, p.Graph.Series("BeanTemp").Points.Count)
     End Sub
 End Class
