@@ -137,4 +137,33 @@ Public Class ProfileToolsTests
         Assert.Equal("Kenya", p.txtProfName.Text)
         Assert.Equal(41, p.Graph.Series("BeanTemp").Points.Count)
     End Sub
+
+    <Fact>
+    Public Sub CupScoresNotesAndColourAreEnteredViewedClearedAndUpdated()
+        Dim p = OpenWithTwoRoasts()
+        p.cmbProfiles.SelectedIndex = 1
+        Click(p, "cmdLoadProfile_Click")
+        Click(p, "cmdCupProperties_Click")
+        Dim c = Coffee_Roast.My.MyProject.Forms.frmCupProfile
+        c.tb1.Value = 7
+        c.txtNotes.Text = "fruity"
+        Dim png As String
+        Using img As New Bitmap(4, 4), ms As New MemoryStream()
+            img.Save(ms, Imaging.ImageFormat.Png)
+            png = Convert.ToBase64String(ms.ToArray())
+        End Using
+        c.LoadColorData("58|57|56|2" & vbNewLine & String.Join("|", Enumerable.Range(1, 24)) & vbNewLine & png)
+        Assert.Equal("58", c.lblAgtron.Text)
+        Using d As New Dialogs("OK")
+            Click(c, "cmdViewRoastImage_Click")
+        End Using
+        Assert.NotNull(Coffee_Roast.My.MyProject.Forms.frmRoastImage.PBRoast.Image)
+        Using d As New Dialogs("Yes")
+            Click(c, "cmdClear_Click")
+        End Using
+        Assert.Equal("___", c.lblAgtron.Text)
+        Click(c, "cmdUpdate_Click")
+        Assert.Equal(7, p.CupDetails.Acidity)
+        Assert.Equal("fruity", p.CupDetails.CupNotes)
+    End Sub
 End Class

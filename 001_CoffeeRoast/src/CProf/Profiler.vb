@@ -117,12 +117,13 @@ Namespace Global.CProf
             If File.Exists(ProfileFile(Slot)) Then File.Delete(ProfileFile(Slot))
         End Sub
 
-        Private Shared Function CopyTable(ByVal Source As DataTable, ByVal Name As String) As DataTable
+        Private Shared Function CopyTable(ByVal Source As DataTable, ByVal Name As String, Optional ByVal FirstColumn As String = "Column0") As DataTable
             Dim t As DataTable
             If Source Is Nothing Then t = New DataTable Else t = Source.Copy()
             t.TableName = Name
-            ' A table with no columns would not be written, so every table keeps one.
-            If t.Columns.Count = 0 Then t.Columns.Add("Column0")
+            ' A table with no columns would not be written, so every table keeps one; the blend
+            ' table's is the sensor column its grid freezes.
+            If t.Columns.Count = 0 Then t.Columns.Add(FirstColumn)
             Return t
         End Function
 
@@ -147,7 +148,7 @@ Namespace Global.CProf
             ds.Tables.Add(CopyTable(Source(0), AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)))
             ds.Tables.Add(CopyTable(Source(1), AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)))
             ds.Tables.Add(CopyTable(Cupping, "CuppingDT"))
-            ds.Tables.Add(CopyTable(Blend, "ProSweetBlendDT"))
+            ds.Tables.Add(CopyTable(Blend, "ProSweetBlendDT", "Sensor"))
 
             Dim Sep As String = AnEZfEN2mkjrwJAjOf.chvnEBfCZS(46806)
             Dim Values As New List(Of String) From {Name, BatchSize.ToString, ProfTime, LoadTemp.ToString, DumpTemp.ToString, Ambient, Humidity, DateTime.Now.ToString, _
