@@ -166,4 +166,32 @@ Public Class ProfileToolsTests
         Assert.Equal(7, p.CupDetails.Acidity)
         Assert.Equal("fruity", p.CupDetails.CupNotes)
     End Sub
+
+    <Fact>
+    Public Sub CuppingSessionIsSavedPlottedDeletedAndKeptWithTheProfile()
+        Dim p = OpenWithTwoRoasts()
+        p.cmbProfiles.SelectedIndex = 1
+        Click(p, "cmdLoadProfile_Click")
+        Main.LabSweet = True
+        Try
+            p.LaunchCuppingWindow(True, "", 2)
+        Finally
+            Main.LabSweet = False
+        End Try
+        Dim c = Coffee_Roast.My.MyProject.Forms.frmCuppingProfile
+        Click(c, "cmdUpdate_Click")
+        c.LstProfiles.Items(0).Checked = True
+        Assert.Contains("BT #1", c.GraphMixed.Series.Select(Function(x) x.Name))
+        Click(c, "cmdSaveandClose_Click")
+        Assert.Equal(1, p.CuppingData.Rows.Count)
+        Main.LabSweet = True
+        p.LaunchCuppingWindow()
+        Main.LabSweet = False
+        c = Coffee_Roast.My.MyProject.Forms.frmCuppingProfile
+        c.LstProfiles.Items(0).Checked = True
+        Using d As New Dialogs("Yes")
+            Click(c, "cmdDelete_Click")
+        End Using
+        Assert.Equal(0, c.LstProfiles.Items.Count)
+    End Sub
 End Class
