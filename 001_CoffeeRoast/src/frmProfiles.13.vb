@@ -374,14 +374,14 @@ Partial Class frmProfiles
         Return -1
     End Function
     Private Function Getnotedata() As String
-        ' The format is ">Notes<" and then "x<TAB>text>Notes<" for each note, with the x value in
-        ' minutes and line breaks turned into "~". For example, a note "Yellow" at 5.5 gives
-        ' ">Notes<5.5<TAB>Yellow>Notes<". With no notes the result is ">Notes<". An error returns
+        ' The format is a line break and then "x,,text" and a line break for each note, as
+        ' loadNotesFromString reads it, with the x value in minutes and line breaks turned into "~".
+        ' For example, a note "Yellow" at 5.5 gives "<CRLF>5.5,,Yellow<CRLF>". An error returns
         ' what was built so far.
-        Dim RetStr As String = ">Notes<"
+        Dim RetStr As String = vbCrLf
         Try
             For Each chartdata As DataPoint In Graph.Series("Notes").Points
-                RetStr &= chartdata.XValue & vbTab & Replace(chartdata.ToolTip, vbCrLf, "~") & ">Notes<"
+                RetStr &= chartdata.XValue & ",," & Replace(chartdata.ToolTip, vbCrLf, "~") & vbCrLf
             Next
         Catch ex As Exception
         End Try

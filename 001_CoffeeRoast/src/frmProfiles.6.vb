@@ -303,13 +303,13 @@ Partial Public Class frmProfiles
 
         'Cleanup any existing note points
         If Not CompareNotes Then
-            ' Series 0 holds this roast's notes and series 1 the comparison notes, so each kind
+            ' "Notes" holds this roast's notes and "cmpProfNotes" the comparison notes, so each kind
             ' only clears its own.
-            ToGraph.Series(0).Points.Clear()
-            ToGraphPcent.Series(0).Points.Clear()
+            ToGraph.Series("Notes").Points.Clear()
+            ToGraphPcent.Series("Notes").Points.Clear()
         Else
-            ToGraph.Series(1).Points.Clear()
-            ToGraphPcent.Series(1).Points.Clear()
+            ToGraph.Series("cmpProfNotes").Points.Clear()
+            ToGraphPcent.Series("cmpProfNotes").Points.Clear()
         End If
 
         'Now add any new ones from the passed-in string.
@@ -330,12 +330,12 @@ Partial Public Class frmProfiles
                 DP.Label = Replace(Line(1), "~", ",")
                 DP.ToolTip = Replace(Line(1), "~", ",")
                 If Not CompareNotes Then
-                    ToGraph.Series(0).Points.Add(DP)
+                    ToGraph.Series("Notes").Points.Add(DP)
                     ' The same DataPoint object is added to both charts.
-                    ToGraphPcent.Series(0).Points.Add(DP)
+                    ToGraphPcent.Series("Notes").Points.Add(DP)
                 Else
-                    ToGraph.Series(1).Points.Add(DP)
-                    ToGraphPcent.Series(1).Points.Add(DP)
+                    ToGraph.Series("cmpProfNotes").Points.Add(DP)
+                    ToGraphPcent.Series("cmpProfNotes").Points.Add(DP)
                 End If
 
             End If

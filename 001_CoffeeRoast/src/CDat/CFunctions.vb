@@ -316,6 +316,8 @@ Namespace Global.CDat
         Public Shared Function FindTurnPoint(ByVal Graph As Chart, ByVal GraphP As Chart, ByVal CompareVals As Boolean, ByVal IsRoasting As Boolean) As TPointer
             Dim TP As New TPointer
             Dim BeanSer As String = If(CompareVals, "BeanTempHistorical", "BeanTemp2")
+            ' frmProfiles' charts hold the profile in BeanTemp and the comparison in cmpBeanTemp.
+            If Graph.Series.IndexOf("cmpBeanTemp") >= 0 Then BeanSer = If(CompareVals, "cmpBeanTemp", "BeanTemp")
             Dim MarkSer As String = If(CompareVals, "TurningPointHistorical", "TurningPoint")
             If Graph.Series.IndexOf(BeanSer) < 0 OrElse Graph.Series(BeanSer).Points.Count = 0 Then Return TP
             Dim Low As DataPoint = Graph.Series(BeanSer).Points(0)
