@@ -194,4 +194,57 @@ Public Class ProfileToolsTests
         End Using
         Assert.Equal(0, c.LstProfiles.Items.Count)
     End Sub
+
+    <Fact>
+    Public Sub NotesTurningPointAndZoomWorkOnTheLoadedProfile()
+        Dim p = OpenWithTwoRoasts()
+        Main.proSweet = True
+        p.cmbProfiles.SelectedIndex = 1
+        Click(p, "cmdLoadProfile_Click")
+        Assert.StartsWith("100", p.lblTurnPoint.Text)
+        p.Profdata.Tables(4).Rows(30)(0) = vbCrLf & "0.25,,Yellow" & vbCrLf
+        p.UpdateLocalProfile(True)
+        Click(p, "cmdLoadProfile_Click")
+        Assert.Equal("Yellow", p.Graph.Series("Notes").Points.Single().ToolTip)
+        Assert.Equal(41, p.Graph.Series("BeanTemp").Points.Count)
+        p.chkZoom.Checked = True
+        Assert.True(p.Graph.ChartAreas(0).AxisX.ScaleView.Zoomable)
+        Assert.False(p.chkAddNote.Enabled)
+        p.chkZoom.Checked = False
+        Assert.False(p.Graph.ChartAreas(0).AxisX.ScaleView.Zoomable)
+    End Sub
+
+    <Fact>
+    Public Sub FullScreenGraphTogglesSeriesScalesAndSetsSensitivity()
+        Dim p = OpenWithTwoRoasts()
+        p.cmbProfiles.SelectedIndex = 1
+        Click(p, "cmdLoadProfile_Click")
+        Main.RoRSensitivity = Main.AppS.RoRSensitivity
+        Dim failures As New List(Of Exception)
+        Dim drum As Integer, cleared As Integer, top As Double, bottom As Double
+        Using work = WhenShown(Of frmGraph)(Sub(g)
+                                                ' Activation comes from the window manager, which Xvfb lacks.
+                                                Click(g, "frmGraph_Activated")
+                                                g.chkDrum.Checked = True
+                                                drum = g.graphBCPM.Series("DrumDelta").Points.Count
+                                                g.chkDrum.Checked = False
+                                                cleared = g.graphBCPM.Series("DrumDelta").Points.Count
+                                                g.tbRoRYPlus.Value = 40
+                                                g.tbRoRyNeg.Value = 30
+                                                top = g.graphBCPM.ChartAreas(0).AxisY.Maximum
+                                                bottom = g.graphBCPM.ChartAreas(0).AxisY.Minimum
+                                                g.tbSensitivity.Value = 3
+                                                g.GetType().GetMethod("tbSensitivity_MouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {Nothing, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+                                                g.Close()
+                                            End Sub, failures)
+            Click(p, "cmdFS_Click")
+        End Using
+        Dim sensitivity = Main.RoRSensitivity
+        Main.RoRSensitivity = 0
+        Assert.Empty(failures)
+        Assert.Equal(41, drum)
+        Assert.Equal(0, cleared)
+        Assert.Equal({40.0, -30.0}, {top, bottom})
+        Assert.Equal(3, sensitivity)
+    End Sub
 End Class
