@@ -16,9 +16,9 @@ Public Class frmProfileQuickSelect
             ProfName = frmProfiles.ProfileData.GetProfileName(ProfID, True, ShowBlanks)
             If ProfName <> "" Then
                 Dim Arr() As String
-                ' The name holds Chr(1)-separated fields and needs at least seven, or the indexing
+                ' The name holds "~"-separated fields and needs at least seven, or the indexing
                 ' below throws IndexOutOfRangeException.
-                Arr = Split(ProfName, Chr(1))
+                Arr = Split(ProfName, Chr(126))
                 Dim ProfNamex, ProfAuth, ProfGCat, ProfRCat As String
                 ProfNamex = Arr(0)
                 ProfAuth = Arr(1)

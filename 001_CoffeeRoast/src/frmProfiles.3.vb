@@ -7,7 +7,7 @@ Imports CProf
 Partial Public Class frmProfiles
     Inherits System.Windows.Forms.Form
 
-    Dim UpWuMwisPR As List(Of Integer)
+    Dim UpWuMwisPR As New List(Of Integer)
 
     Public Sub LoadProfileNames()
         cmbProfiles.Items.Clear()
