@@ -83,7 +83,7 @@ Partial Public Class frmMain
                 Else
 
                     'Send command for Info
-                    ConnectPort(False, "", "", True, False)
+                    SendData("VER")
                     Exit Sub
                 End If
 
@@ -1029,7 +1029,7 @@ Partial Public Class frmMain
                             ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40868) & PadInteger(ProfLoadTemp) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
                             SendData(CommandSent)
                             Exit Select
-                        ElseIf Editval = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42562) Then
+                        ElseIf EditProfTime And Editval = 0 Then
                             If frmRoasterProfiles.Visible Then
                                 Editval = 0
                                 frmRoasterProfiles.lblStatus.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42574)

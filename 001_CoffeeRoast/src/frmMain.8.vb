@@ -313,6 +313,13 @@ Partial Public Class frmMain
 
     Private Function CheckAppVersion(ByVal AppVer As Double) As Boolean
         Dim Display As Boolean = False, SendStr As String, BinFile As Integer, UpgradeAction As String
+        ' The upgrade server's addresses and the current application versions, one a line (CR), as
+        ' the firmware updater keeps its own: address 1, address 2, beta, application, 4.x model.
+        If IO.File.Exists(Application.StartupPath & "\Upgrade.ini") Then
+            Dim Lines As String() = Split(IO.File.ReadAllText(Application.StartupPath & "\Upgrade.ini"), Chr(13))
+            DownloadUrl1 = Lines(0) : DownloadUrl2 = Lines(1)
+            BetaAppVersion = Val(Lines(2)) : AppVersion = Val(Lines(3)) : PhantomAppVersion = Val(Lines(4))
+        End If
         If AppVer >= 2.0 And AppVer < 3 Then
             SendStr = BetaAppVersion
             BinFile = 0

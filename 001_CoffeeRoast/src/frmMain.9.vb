@@ -360,4 +360,30 @@ JumpOut:
         End If
         Return -1
     End Function
+    'Sends the next line of the profile being written (ProfileWrite); each answer starts the timer
+    'again (Device_Received), and after the last line the roaster goes back to its main menu.
+    Private Sub tmrWriteProfile_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tmrWriteProfile.Tick, tmrWriteProfileNEW.Tick
+        CType(sender, System.Windows.Forms.Timer).Enabled = False
+        If ProfLinesLeft <= 0 Then
+            frmProfiles.PB.Visible = False
+            frmProfiles.lblStatus1.Text = ""
+            Currstate = ChipProp.Waiting
+            frmProfiles.EnableButtons(True)
+            frmProfiles.ProfileXfer = False
+            ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
+            SendData(CommandSent)
+            Exit Sub
+        End If
+        Dim Row As DataRow = ProfWriteData.Tables("Profile").Rows(ProfLineCount - ProfLinesLeft)
+        Dim Sep As String = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(30106)
+        Dim Line As String = Sep & PadInteger(CInt(Val(Row(4).ToString))) & Sep & PadInteger(CInt(Val(Row(5).ToString)))
+        If sender Is tmrWriteProfileNEW Then
+            Line = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40880) & Line & Sep & PadInteger(CInt(Val(Row(16).ToString)))
+        Else
+            Line = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40874) & Line
+        End If
+        ProfLinesLeft -= 1
+        ConfigTimeOut(Line & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
+        SendData(CommandSent)
+    End Sub
 End Class

@@ -64,9 +64,9 @@ Public Class frmRoasterProfiles
             Dim yn As New MsgBoxResult
             yn = MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(71154), MsgBoxStyle.Question + MsgBoxStyle.YesNo, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(71294))
             If yn = vbYes Then
-                ' These flags are set before the delete command is sent.
+                ' These flags are set before the delete command is sent: a profile time of 0 deletes.
                 frmMain.EditProfTime = True
-                frmMain.Editval = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(42562)
+                frmMain.Editval = 0
                 frmMain.SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40856) & Func.PadInteger(Func.LetterToInt(LstProfiles.SelectedItems(0).Text)) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
             End If
         Catch ex As Exception
