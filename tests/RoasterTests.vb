@@ -1,0 +1,126 @@
+Imports System.Threading
+Imports Coffee_Roast
+
+' A socat pseudo-terminal pair: the program's port names one end (its DataPort, frmMain.Comport),
+' the roaster stand-in (stubs/Roaster) or the test itself plays the device on the other.
+Public Class RoasterTests
+    Private ReadOnly Main As frmMain = Coffee_Roast.My.MyProject.Forms.frmMain
+    Private Stand As Process
+
+    Private Shared Function H(ByVal id As Integer) As String
+        Return Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(id)
+    End Function
+
+    Private Shared Function Start(ByVal file As String, ByVal args As String) As Process
+        Return Process.Start(New ProcessStartInfo(file, args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+    End Function
+
+    Private Shared Sub Until(ByVal done As Func(Of Boolean), Optional ByVal seconds As Integer = 20)
+        Dim t As Stopwatch = Stopwatch.StartNew
+        Do Until done() OrElse t.Elapsed.TotalSeconds > seconds
+            Application.DoEvents()
+            Thread.Sleep(20)
+        Loop
+        Assert.True(done())
+    End Sub
+
+    ' Opens the pair, starts the stand-in on it unless the test plays the device, points the
+    ' program at the other end and clicks Connect; the action runs, then everything is closed.
+    Private Sub WithPort(ByVal roaster As Boolean, ByVal action As Action(Of String))
+        Dim dir As String = Path.Combine(Path.GetTempPath(), "roastertest" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(dir)
+        Dim app As String = Path.Combine(dir, "app"), dev As String = Path.Combine(dir, "dev")
+        Dim socat As Process = Start("socat", "PTY,link=" & app & ",raw,echo=0 PTY,link=" & dev & ",raw,echo=0")
+        Try
+            Until(Function() File.Exists(app) AndAlso File.Exists(dev), 5)
+            ' Without the stand-in, cat holds the device end open and takes what the program sends.
+            Stand = If(roaster, Start("mono", Path.GetFullPath("../../../../stubs/Roaster/bin/Debug/net48/Roaster.exe") & " " & dev & " roaster 3.010"), Start("cat", dev))
+            Dim unused As IntPtr = Main.Handle
+            Main.Comport = app
+            ' The button reads Connect once the form has loaded (frmMain's Load).
+            Main.cmdConnect.Text = "Connect"
+            Thread.Sleep(500)
+            Main.ConnectButton(True)
+            action(dev)
+        Finally
+            If Main.cmdConnect.Text = "Cancel" Then Main.ConnectButton(True)
+            ' A command still waiting for its answer would retry on the closed port.
+            Main.tmrCmdTimeout.Enabled = False
+            Main.OpenPortList.Clear()
+            If Stand IsNot Nothing AndAlso Not Stand.HasExited Then Stand.Kill() : Stand.WaitForExit()
+            Stand = Nothing
+            socat.Kill()
+            socat.WaitForExit()
+            Directory.Delete(dir, True)
+        End Try
+    End Sub
+
+    ' Jobs 1 and 2: the roaster is identified, its readings reach the labels, Cancel disconnects.
+    <Fact>
+    Public Sub ConnectIdentifiesAndShowsReadings()
+        WithPort(True, Sub(dev)
+                           Until(Function() Main.FoundDevice)
+                           Assert.Contains("3.010", Main.lblStatus1.Text)
+                           Until(Function() Main.lblBeanTemp.Text <> "" AndAlso Main.lblAmbient.Text <> "")
+                           Main.ConnectButton(True)
+                           Assert.False(Main.FoundDevice)
+                           Assert.Equal("Connect", Main.cmdConnect.Text)
+                       End Sub)
+    End Sub
+
+    ' Job 7: a profile written to a roaster slot goes out as slot, time, load temperature and its lines.
+    <Fact>
+    Public Sub ProfileWrittenToRoasterReadsBack()
+        WithPort(True, Sub(dev)
+                           Until(Function() Main.FoundDevice)
+                           Dim ds As New DataSet, t As DataTable = ds.Tables.Add("Profile")
+                           For c As Integer = 0 To 16 : t.Columns.Add() : Next
+                           t.Rows.Add(0, 0, 0, 0, 60, 40, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 50)
+                           t.Rows.Add(0, 0, 0, 0, 70, 45, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 50)
+                           Main.ProfileWrite(ds, 2, 200, 300)
+                           Until(Function() Main.Currstate = frmMain.ChipProp.Waiting, 30)
+                           ' The stand-in logs each command it takes: slot, time, load temperature, both lines.
+                           Main.ConnectButton(True)
+                           Stand.Kill() : Stand.WaitForExit()
+                           Dim log As String = Stand.StandardOutput.ReadToEnd
+                           Assert.Contains("<- " & H(40856) & "0002", log)
+                           Assert.Contains("<- " & H(40874) & H(30106) & "0060" & H(30106) & "0040", log)
+                           Assert.Contains("<- " & H(40874) & H(30106) & "0070" & H(30106) & "0045", log)
+                       End Sub)
+    End Sub
+
+    ' The telemetry parser keeps the last value when a probe jumps by 300 or more, and a short
+    ' line repeats the last complete one. The test plays the roaster.
+    <Fact>
+    Public Sub TelemetryDropsJumpsAndShortLines()
+        WithPort(False, Sub(dev)
+                            Using w As New FileStream(dev, FileMode.Open, FileAccess.Write, FileShare.ReadWrite, 1)
+                                Dim send = Sub(line As String)
+                                               Dim b As Byte() = Text.Encoding.ASCII.GetBytes(line & H(3994))
+                                               w.Write(b, 0, b.Length) : w.Flush()
+                                           End Sub
+                                Dim reading = Function(bean As Integer) As String
+                                                  Dim f As New List(Of String) From {H(31960), "20", "40", "150", bean.ToString, "100", "100"}
+                                                  Do While f.Count < 28 : f.Add("0") : Loop
+                                                  Return String.Join(H(30106), f)
+                                              End Function
+                                Thread.Sleep(300)
+                                send(H(40714) & H(30106) & "HW3.010" & H(30106) & "1.0")
+                                Until(Function() Main.FoundDevice)
+                                send(reading(100))
+                                Until(Function() Main.lblBeanTemp.Text = CDat.CFunctions.Deg(100, True, False, 0, False).ToString)
+                                send(reading(450))
+                                send(H(31960) & H(30106) & "20" & H(30106) & "40")
+                                send(reading(180))
+                                Until(Function() Main.lblBeanTemp.Text = CDat.CFunctions.Deg(180, True, False, 0, False).ToString)
+                                Main.lblBeanTemp.Text = ""
+                                send(reading(500))
+                                send(H(31960) & H(30106) & "20")
+                                Until(Function() Main.lblBeanTemp.Text <> "")
+                                Thread.Sleep(300)
+                                Application.DoEvents()
+                                Assert.Equal(CDat.CFunctions.Deg(180, True, False, 0, False).ToString, Main.lblBeanTemp.Text)
+                            End Using
+                        End Sub)
+    End Sub
+End Class
