@@ -1,5 +1,7 @@
 Imports System.Reflection
 
+<Assembly: TestFramework("Tests.WatchedFramework", "Tests")>
+
 ''' <summary>
 ''' Answers the modal windows a job opens, as a user would: a timer on the UI thread finds the
 ''' next open window (a message box or a form by name) and clicks one of its buttons, keeping
@@ -54,5 +56,40 @@ Public Class Dialogs
     Public Sub Dispose() Implements IDisposable.Dispose
         Tick.Stop()
         Tick.Dispose()
+    End Sub
+
+    Private Shared ReadOnly Seen As New Dictionary(Of Form, Date)
+    Private Shared Watchdog As Threading.Timer
+
+    ''' <summary>
+    ''' Closes a modal window that no test answers within ten seconds (a message box a timer of
+    ''' the program raised after its test ended), so that it fails that test instead of hanging
+    ''' the run; its text goes to the error output.
+    ''' </summary>
+    Public Shared Sub StartWatchdog()
+        Watchdog = New Threading.Timer(
+            Sub()
+                Try
+                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                        If Not f.Modal OrElse f.IsDisposed Then Seen.Remove(f) : Continue For
+                        If Not Seen.ContainsKey(f) Then Seen(f) = Date.Now : Continue For
+                        If (Date.Now - Seen(f)).TotalSeconds < 10 Then Continue For
+                        Seen.Remove(f)
+                        Console.Error.WriteLine("Closed an unanswered window: " & f.Text)
+                        f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
+                    Next
+                Catch
+                End Try
+            End Sub, Nothing, 1000, 1000)
+    End Sub
+End Class
+
+''' <summary>The test framework, with the watchdog for unanswered windows running.</summary>
+Public Class WatchedFramework
+    Inherits Xunit.Sdk.XunitTestFramework
+
+    Public Sub New(sink As Xunit.Abstractions.IMessageSink)
+        MyBase.New(sink)
+        Dialogs.StartWatchdog()
     End Sub
 End Class

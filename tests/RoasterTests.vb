@@ -46,6 +46,8 @@ Public Class RoasterTests
             If Main.cmdConnect.Text = "Cancel" Then Main.ConnectButton(True)
             ' A command still waiting for its answer would retry on the closed port.
             Main.tmrCmdTimeout.Enabled = False
+            ' The licence re-check that a found roaster starts would turn a later test's features off.
+            Main.Timer2.Enabled = False
             Main.OpenPortList.Clear()
             If Stand IsNot Nothing AndAlso Not Stand.HasExited Then Stand.Kill() : Stand.WaitForExit()
             Stand = Nothing
