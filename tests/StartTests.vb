@@ -88,8 +88,7 @@ Public Class StartTests
         Finally
             Main.proSweet = False
         End Try
-        ' frmProfiles' own load still names chart series its designer lacks (its owner's part, reported): those aside, nothing throws.
-        Assert.Empty(Thrown.Where(Function(x) Not x.StackTrace.Contains("frmProfiles.ResetGraph")))
+        Assert.Empty(Thrown)
     End Sub
 
     <Fact>
