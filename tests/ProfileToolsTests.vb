@@ -73,7 +73,7 @@ Public Class ProfileToolsTests
         Dim p = OpenWithTwoRoasts()
         Main.proSweet = True
         Dim failures As New List(Of Exception)
-        Dim mixed As New List(Of String), points As Integer, hidden As Double, afterRemove As Integer, afterClear As Integer
+        Dim mixed As New List(Of String), points As Integer, hidden As Double, gasHidden As Double, afterRemove As Integer, afterClear As Integer
         Dim messages As List(Of String) = Nothing
         Using pick = WhenShown(Of frmProfFilter)(Sub(f)
                                                     For Each item As ListViewItem In f.LstProfiles.Items : item.Selected = True : Next
@@ -85,6 +85,8 @@ Public Class ProfileToolsTests
                                                              points = c.GraphBean.Series("Kenya").Points.Count
                                                              c.opBean.Checked = False
                                                              hidden = c.GraphMixed.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19364) & "Peru").Points(10).YValues(0)
+                                                             c.opGas.Checked = False
+                                                             gasHidden = c.GraphMixedP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19472) & "Peru").Points(10).YValues(0)
                                                              Using d As New Dialogs("OK")
                                                                  Click(c, "cmdRemove_Click")
                                                                  messages = d.Messages
@@ -104,6 +106,7 @@ Public Class ProfileToolsTests
         Assert.Contains(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19572) & "Peru", mixed)
         Assert.Equal(41, points)
         Assert.Equal(-1000.0, hidden)
+        Assert.Equal(-1000.0, gasHidden)
         Assert.Equal(1, messages.Count)
         Assert.Equal(1, afterRemove)
         Assert.Equal(0, afterClear)

@@ -14,11 +14,10 @@ Partial Public Class frmProfileComparer
     Private Sub opFlue_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opFlue.CheckedChanged
         If opFlue.Checked Then
             For k = 0 To GraphMixed.Series.Count - 1
-                ' Series names start with the translated label, so one checkbox covers the
-                ' matching series of every profile being compared. If a name drops that prefix,
-                ' its series stops toggling. If one label is the prefix of another, both kinds
-                ' toggle together.
-                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("FLUE_TEMP")) Then
+                ' Series names start with the prefix DefineSeriesForMixedChart gives them, so one
+                ' checkbox covers the matching series of every profile being compared. If a name
+                ' drops that prefix, its series stops toggling.
+                If GraphMixed.Series(k).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19436)) Then
                     For pp = 0 To GraphMixed.Series(k).Points.Count - 1
                         ' CDbl(Tag) puts back the value saved when the chart was filled. This
                         ' converts Tag, so it must hold a number or numeric text, or an exception
@@ -29,7 +28,7 @@ Partial Public Class frmProfileComparer
             Next
         Else
             For k = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("FLUE_TEMP")) Then
+                If GraphMixed.Series(k).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19436)) Then
                     For pp = 0 To GraphMixed.Series(k).Points.Count - 1
                         ' A point is hidden by moving it to -1000. This works only while -1000
                         ' stays outside the Y range the chart shows.
@@ -44,72 +43,72 @@ Partial Public Class frmProfileComparer
 
     Private Sub opGas_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opGas.CheckedChanged
         If opGas.Checked Then
-            For k = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("GAS_LEVEL")) Then
-                    For pp = 0 To GraphMixed.Series(k).Points.Count - 1
-                        GraphMixed.Series(k).Points(pp).YValues(0) = CDbl(GraphMixed.Series(k).Points(pp).Tag)
+            For k = 0 To GraphMixedP.Series.Count - 1
+                If GraphMixedP.Series(k).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19472)) Then
+                    For pp = 0 To GraphMixedP.Series(k).Points.Count - 1
+                        GraphMixedP.Series(k).Points(pp).YValues(0) = CDbl(GraphMixedP.Series(k).Points(pp).Tag)
                     Next
                 End If
             Next
         Else
-            For k = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("GAS_LEVEL")) Then
-                    For pp = 0 To GraphMixed.Series(k).Points.Count - 1
-                        GraphMixed.Series(k).Points(pp).YValues(0) = -1000
+            For k = 0 To GraphMixedP.Series.Count - 1
+                If GraphMixedP.Series(k).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19472)) Then
+                    For pp = 0 To GraphMixedP.Series(k).Points.Count - 1
+                        GraphMixedP.Series(k).Points(pp).YValues(0) = -1000
                     Next
                 End If
             Next
         End If
-        GraphMixed.Invalidate()
+        GraphMixedP.Invalidate()
     End Sub
 
     Private Sub opFan_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles opFan.CheckedChanged
         If opFan.Checked Then
-            For k = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("FAN_SPEED")) Then
-                    For pp = 0 To GraphMixed.Series(k).Points.Count - 1
-                        GraphMixed.Series(k).Points(pp).YValues(0) = CDbl(GraphMixed.Series(k).Points(pp).Tag)
+            For k = 0 To GraphMixedP.Series.Count - 1
+                If GraphMixedP.Series(k).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19504)) Then
+                    For pp = 0 To GraphMixedP.Series(k).Points.Count - 1
+                        GraphMixedP.Series(k).Points(pp).YValues(0) = CDbl(GraphMixedP.Series(k).Points(pp).Tag)
                     Next
                 End If
             Next
         Else
-            For k = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("FAN_SPEED")) Then
-                    For pp = 0 To GraphMixed.Series(k).Points.Count - 1
-                        GraphMixed.Series(k).Points(pp).YValues(0) = -1000
+            For k = 0 To GraphMixedP.Series.Count - 1
+                If GraphMixedP.Series(k).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19504)) Then
+                    For pp = 0 To GraphMixedP.Series(k).Points.Count - 1
+                        GraphMixedP.Series(k).Points(pp).YValues(0) = -1000
                     Next
                 End If
             Next
         End If
-        GraphMixed.Invalidate()
+        GraphMixedP.Invalidate()
     End Sub
 
     Private Sub opDSpeed_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opDSpeed.CheckedChanged
         If opDSpeed.Checked Then
-            For k = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("DRUM_SPEED")) Then
-                    For pp = 0 To GraphMixed.Series(k).Points.Count - 1
-                        GraphMixed.Series(k).Points(pp).YValues(0) = CDbl(GraphMixed.Series(k).Points(pp).Tag)
+            For k = 0 To GraphMixedP.Series.Count - 1
+                If GraphMixedP.Series(k).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19536)) Then
+                    For pp = 0 To GraphMixedP.Series(k).Points.Count - 1
+                        GraphMixedP.Series(k).Points(pp).YValues(0) = CDbl(GraphMixedP.Series(k).Points(pp).Tag)
                     Next
                 End If
             Next
         Else
-            For k = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("DRUM_SPEED")) Then
-                    For pp = 0 To GraphMixed.Series(k).Points.Count - 1
-                        GraphMixed.Series(k).Points(pp).YValues(0) = -1000
+            For k = 0 To GraphMixedP.Series.Count - 1
+                If GraphMixedP.Series(k).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19536)) Then
+                    For pp = 0 To GraphMixedP.Series(k).Points.Count - 1
+                        GraphMixedP.Series(k).Points(pp).YValues(0) = -1000
                     Next
                 End If
             Next
         End If
-        GraphMixed.Invalidate()
+        GraphMixedP.Invalidate()
     End Sub
 
     Private Sub opRoR_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opRoR.CheckedChanged
         If opRoR.Checked Then
             For k = 0 To GraphMixed.Series.Count - 1
-                ' Rate-of-rise series are found by the "DTR" label key, not by a "ROR" key.
-                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("DTR")) Then
+                ' Rate-of-rise series are found by the prefix of MySeriesMixedRor.
+                If GraphMixed.Series(k).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19572)) Then
                     For pp = 0 To GraphMixed.Series(k).Points.Count - 1
                         GraphMixed.Series(k).Points(pp).YValues(0) = CDbl(GraphMixed.Series(k).Points(pp).Tag)
                     Next
@@ -117,7 +116,7 @@ Partial Public Class frmProfileComparer
             Next
         Else
             For k = 0 To GraphMixed.Series.Count - 1
-                If GraphMixed.Series(k).Name.StartsWith(modLanguages.ResourceMngr.GetString("DTR")) Then
+                If GraphMixed.Series(k).Name.StartsWith(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19572)) Then
                     For pp = 0 To GraphMixed.Series(k).Points.Count - 1
                         GraphMixed.Series(k).Points(pp).YValues(0) = -1000
                     Next
