@@ -185,6 +185,8 @@ Public Class ProfileToolsTests
         Click(c, "cmdUpdate_Click")
         c.LstProfiles.Items(0).Checked = True
         Assert.Contains("BT #1", c.GraphMixed.Series.Select(Function(x) x.Name))
+        ' Each session's series sits in its chart's area, so it is drawn.
+        Assert.Same(c.GraphMixedP.ChartAreas(0), c.GraphMixedP.ChartAreas(c.GraphMixedP.Series("Gas #1").ChartArea))
         Click(c, "cmdSaveandClose_Click")
         Assert.Equal(1, p.CuppingData.Rows.Count)
         Main.LabSweet = True

@@ -809,7 +809,7 @@ Partial Class frmCuppingProfile
         ChartArea1.AxisY.Minimum = -40.0R
         ChartArea1.AxisY2.Title = ""
         ChartArea1.BorderColor = System.Drawing.Color.FromArgb(64, 64, 64)
-        ChartArea1.Name = ""
+        ChartArea1.Name = "0"
         Me.graphBCPM.ChartAreas.Add(ChartArea1)
         Me.graphBCPM.Dock = System.Windows.Forms.DockStyle.Fill
         Me.graphBCPM.Location = New System.Drawing.Point(0, 0)
@@ -1048,7 +1048,7 @@ Partial Class frmCuppingProfile
         ChartArea2.InnerPlotPosition.Width = 88.94965!
         ChartArea2.InnerPlotPosition.X = 5.52518!
         ChartArea2.InnerPlotPosition.Y = 2.23404!
-        ChartArea2.Name = ""
+        ChartArea2.Name = "AreaAll"
         Me.GraphMixed.ChartAreas.Add(ChartArea2)
         Legend1.Name = ""
         Legend1.TableStyle = System.Windows.Forms.DataVisualization.Charting.LegendTableStyle.Tall
@@ -1100,7 +1100,7 @@ Partial Class frmCuppingProfile
         ChartArea3.InnerPlotPosition.Width = 88.94973!
         ChartArea3.InnerPlotPosition.X = 5.52514!
         ChartArea3.InnerPlotPosition.Y = 5.0266!
-        ChartArea3.Name = ""
+        ChartArea3.Name = "AreaAll"
         Me.GraphMixedP.ChartAreas.Add(ChartArea3)
         Legend2.Name = ""
         Legend2.TableStyle = System.Windows.Forms.DataVisualization.Charting.LegendTableStyle.Tall
@@ -1277,7 +1277,7 @@ Partial Class frmCuppingProfile
         ChartArea4.InnerPlotPosition.Width = 88.94965!
         ChartArea4.InnerPlotPosition.X = 5.52518!
         ChartArea4.InnerPlotPosition.Y = 2.23404!
-        ChartArea4.Name = ""
+        ChartArea4.Name = "0"
         Me.Graph.ChartAreas.Add(ChartArea4)
         Me.Graph.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Graph.Location = New System.Drawing.Point(3, 3)
