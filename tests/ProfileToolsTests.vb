@@ -113,15 +113,19 @@ Public Class ProfileToolsTests
     End Sub
 
     <Fact>
-    Public Sub FilterListsByNameAndAmountClearsAndLoadsTheChosenProfile()
+    Public Sub FilterListsByNameAmountAndDateClearsAndLoadsTheChosenProfile()
         Dim p = OpenWithTwoRoasts()
         Dim failures As New List(Of Exception)
-        Dim byAmount As String = "", cleared As Integer, byName As Integer
+        Dim byAmount As String = "", cleared As Integer, byName As Integer, byDate As Integer
         Using work = WhenShown(Of frmProfFilter)(Sub(f)
                                                     f.cmbFilter.SelectedIndex = 1
                                                     f.numVal1.Value = 3 : f.numVal2.Value = 3
                                                     Click(f, "cmdGO_Click")
                                                     byAmount = String.Join(",", f.LstProfiles.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(2).Text))
+                                                    f.cmbFilter.SelectedIndex = 6
+                                                    f.DTfrom.Value = Now.AddMinutes(-5) : f.DTto.Value = Now.AddMinutes(5)
+                                                    Click(f, "cmdGO_Click")
+                                                    byDate = f.LstProfiles.Items.Count
                                                     Click(f, "cmdClear_Click")
                                                     cleared = f.LstProfiles.Items.Count
                                                     f.cmbFilter.SelectedIndex = 0
@@ -135,6 +139,7 @@ Public Class ProfileToolsTests
         End Using
         Assert.Empty(failures)
         Assert.Equal("Peru", byAmount)
+        Assert.Equal(2, byDate)
         Assert.Equal(2, cleared)
         Assert.Equal(1, byName)
         Assert.Equal("Kenya", p.txtProfName.Text)

@@ -89,7 +89,7 @@ Namespace Global.CProf
 
         ''' <summary>
         ''' The slot's name for the lists: "" for an empty slot. Short, it is name;;;modified date;
-        ''' with Details, the fields name, modified, load temp, batch size, time, dump temp and time
+        ''' with Details, the fields name, modified, load temp, batch size, time, dump temp and modified
         ''' joined by "~", the one separator all four lists split on.
         ''' </summary>
         Public Function GetProfileName(ByVal Slot As Integer, ByVal Details As Boolean, ByVal ShowBlanks As Boolean) As String
@@ -99,7 +99,7 @@ Namespace Global.CProf
             Dim r As DataRowCollection = ds.Tables(DetailsTable).Rows
             If Not Details Then Return r(RowName).Item(0).ToString & ";;;" & r(RowModified).Item(0).ToString
             Return String.Join("~", New String() {r(RowName).Item(0).ToString, r(RowModified).Item(0).ToString, r(RowLoad).Item(0).ToString, _
-                r(RowBatch).Item(0).ToString, r(RowTime).Item(0).ToString, r(RowDump).Item(0).ToString, r(RowTime).Item(0).ToString})
+                r(RowBatch).Item(0).ToString, r(RowTime).Item(0).ToString, r(RowDump).Item(0).ToString, r(RowModified).Item(0).ToString})
         End Function
 
         ''' <summary>The slot's whole file as text, as it is uploaded.</summary>
