@@ -24,9 +24,14 @@ Public Class RoasterTests
         Assert.True(done())
     End Sub
 
+    ' Raises a control's event as a click or drag on the (unshown) main form would.
+    Private Shared Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
+    End Sub
+
     ' Opens the pair, starts the stand-in on it unless the test plays the device, points the
     ' program at the other end and clicks Connect; the action runs, then everything is closed.
-    Private Sub WithPort(ByVal roaster As Boolean, ByVal action As Action(Of String))
+    Private Sub WithPort(ByVal roaster As Boolean, ByVal action As Action(Of String), Optional ByVal model As String = "roaster 3.010")
         Dim dir As String = Path.Combine(Path.GetTempPath(), "roastertest" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(dir)
         Dim app As String = Path.Combine(dir, "app"), dev As String = Path.Combine(dir, "dev")
@@ -34,7 +39,7 @@ Public Class RoasterTests
         Try
             Until(Function() File.Exists(app) AndAlso File.Exists(dev), 5)
             ' Without the stand-in, cat holds the device end open and takes what the program sends.
-            Stand = If(roaster, Start("mono", Path.GetFullPath("../../../../stubs/Roaster/bin/Debug/net48/Roaster.exe") & " " & dev & " roaster 3.010"), Start("cat", dev))
+            Stand = If(roaster, Start("mono", Path.GetFullPath("../../../../stubs/Roaster/bin/Debug/net48/Roaster.exe") & " " & dev & " " & model), Start("cat", dev))
             Dim unused As IntPtr = Main.Handle
             Main.Comport = app
             ' The button reads Connect once the form has loaded (frmMain's Load).
@@ -49,6 +54,7 @@ Public Class RoasterTests
             ' The licence re-check that a found roaster starts would turn a later test's features off.
             Main.Timer2.Enabled = False
             Main.OpenPortList.Clear()
+            Main.proSweet = False
             If Stand IsNot Nothing AndAlso Not Stand.HasExited Then Stand.Kill() : Stand.WaitForExit()
             Stand = Nothing
             socat.Kill()
@@ -124,5 +130,35 @@ Public Class RoasterTests
                                 Assert.Equal(CDat.CFunctions.Deg(180, True, False, 0, False).ToString, Main.lblBeanTemp.Text)
                             End Using
                         End Sub)
+    End Sub
+
+    ' Job 3: gas and fan from the number pickers and the gas slider reach the roaster, whose
+    ' readings then move the sliders; without the pro features the set button only shows its lock.
+    <Fact>
+    Public Sub ManualControlReachesRoaster()
+        WithPort(True, Sub(dev)
+                           Until(Function() Main.FoundDevice)
+                           ' The licence re-check would take the pro features away again.
+                           Main.Timer2.Enabled = False
+                           Main.proSweet = False
+                           Using d As New Dialogs("No")
+                               Raise(Main.lockGasNum, "OnClick", EventArgs.Empty)
+                               Assert.Contains("Override", d.Messages.Single)
+                           End Using
+                           Main.proSweet = True
+                           Main.numGas.Value = 60 : Raise(Main.cmdSetGas, "OnClick", EventArgs.Empty)
+                           Until(Function() Main.tbGas.Value = 60)
+                           Main.numFan.Value = 70 : Raise(Main.cmdSetfan, "OnClick", EventArgs.Empty)
+                           Until(Function() Main.tbFan.Value = 70)
+                           Dim e As New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)
+                           Raise(Main.tbGas, "OnMouseDown", e)
+                           Main.tbGas.Value = 20
+                           Raise(Main.tbGas, "OnMouseUp", e)
+                           ' Two readings later the slider still shows what the roaster took.
+                           Dim t As Stopwatch = Stopwatch.StartNew
+                           Do While t.ElapsedMilliseconds < 2500 : Application.DoEvents() : Thread.Sleep(20) : Loop
+                           Assert.Equal(20, Main.tbGas.Value)
+                           Assert.Equal(70, Main.tbFan.Value)
+                       End Sub)
     End Sub
 End Class
