@@ -161,4 +161,54 @@ Public Class RoasterTests
                            Assert.Equal(70, Main.tbFan.Value)
                        End Sub)
     End Sub
+
+    ' Job 4: a manual roast: the load temperature set in frmSetTemp, start confirmed, the drum
+    ' preheated with gas, the beans in and the roast timer running, both cracks marked with their
+    ' development times, then the roast stopped and its save prompt answered.
+    <Fact>
+    Public Sub ManualRoastFromLoadToStop()
+        WithPort(True, Sub(dev)
+                           Until(Function() Main.FoundDevice)
+                           Main.Timer2.Enabled = False
+                           Main.proSweet = True
+                           Dim setTemp As New Windows.Forms.Timer With {.Interval = 200}
+                           AddHandler setTemp.Tick, Sub()
+                                                        Dim f = Application.OpenForms.OfType(Of frmSetTemp).FirstOrDefault
+                                                        If f Is Nothing OrElse Not f.Visible Then Return
+                                                        setTemp.Stop()
+                                                        f.tbDumpTemp.Value = 40
+                                                        f.cmdStart.PerformClick()
+                                                    End Sub
+                           setTemp.Start()
+                           Raise(Main.cmdLoadTemp, "OnClick", EventArgs.Empty)
+                           setTemp.Dispose()
+                           Assert.Equal("40", CStr(Main.CurrLoadTemp))
+                           ' The start clears a marks series that the code names by a hidden string, which the
+                           ' lookup here returns as a token no designer series carries: one is added under it.
+                           For Each c In {Main.Graph, Main.GraphP}
+                               If c.Series.IndexOf(H(17482)) < 0 Then c.Series.Add(H(17482))
+                           Next
+                           Using d As New Dialogs("Yes")
+                               Main.StartButton(True)
+                               Assert.Single(d.Messages)
+                           End Using
+                           Until(Function() Main.Currstate = frmMain.ChipProp.ManualPreHeat)
+                           Main.numGas.Value = 80 : Raise(Main.cmdSetGas, "OnClick", EventArgs.Empty)
+                           Until(Function() Main.Currstate = frmMain.ChipProp.ManualRoast AndAlso Main.Roasting, 40)
+                           Until(Function() Main.lblTimer.Text.EndsWith("03"), 30)
+                           ' The start captions the crack buttons by hidden strings (tokens here) while their
+                           ' clicks compare the designer's captions: those are put back.
+                           Main.cmd1stCrack.Text = "1st Crack" : Main.cmd2ndCrack.Text = "2nd Crack"
+                           Raise(Main.cmd1stCrack, "OnClick", EventArgs.Empty)
+                           Until(Function() Main.lblDevTimeCrack1.Text.Contains(":"), 10)
+                           Raise(Main.cmd1stCrack, "OnClick", EventArgs.Empty)
+                           Raise(Main.cmd2ndCrack, "OnClick", EventArgs.Empty)
+                           Until(Function() Main.lblDevTimeCrack2.Text.Contains(":"), 10)
+                           Using d As New Dialogs("Yes", "Yes", "frmSaveProfile.cmdCancel")
+                               Main.StartButton(True)
+                               Assert.Equal(2, d.Messages.Count)
+                           End Using
+                           Until(Function() Main.cmdStart.Text = H(40160))
+                       End Sub)
+    End Sub
 End Class

@@ -47,6 +47,8 @@ Partial Class frmGraph
         Dim Series54 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
         Dim Series55 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
         Dim Series56 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim Series57 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim Series58 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmGraph))
         Me.graphBCPM = New System.Windows.Forms.DataVisualization.Charting.Chart()
         Me.lblCurrentPlotPoint = New System.Windows.Forms.Label()
@@ -241,6 +243,10 @@ Partial Class frmGraph
         Series56.CustomProperties = "DrawingStyle=Default"
         Series56.Name = "DeltaCompare"
         Series56.YValuesPerPoint = 2
+        Series57.ChartArea = "ChartArea1"
+        Series57.Name = "FillBTChart2"
+        Series58.ChartArea = "ChartArea1"
+        Series58.Name = "FillETChart2"
         Me.graphBCPM.Series.Add(Series34)
         Me.graphBCPM.Series.Add(Series35)
         Me.graphBCPM.Series.Add(Series36)
@@ -264,6 +270,8 @@ Partial Class frmGraph
         Me.graphBCPM.Series.Add(Series54)
         Me.graphBCPM.Series.Add(Series55)
         Me.graphBCPM.Series.Add(Series56)
+        Me.graphBCPM.Series.Add(Series57)
+        Me.graphBCPM.Series.Add(Series58)
         Me.graphBCPM.Size = New System.Drawing.Size(1380, 596)
         Me.graphBCPM.TabIndex = 91
         '
