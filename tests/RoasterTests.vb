@@ -7,7 +7,7 @@ Public Class RoasterTests
     Private ReadOnly Main As frmMain = Coffee_Roast.My.MyProject.Forms.frmMain
     Private Stand As Process
 
-    Private Shared Function H(ByVal id As Integer) As String
+    Friend Shared Function H(ByVal id As Integer) As String
         Return Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(id)
     End Function
 
@@ -15,7 +15,7 @@ Public Class RoasterTests
         Return Process.Start(New ProcessStartInfo(file, args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
     End Function
 
-    Private Shared Sub Until(ByVal done As Func(Of Boolean), Optional ByVal seconds As Integer = 20)
+    Friend Shared Sub Until(ByVal done As Func(Of Boolean), Optional ByVal seconds As Integer = 20)
         Dim t As Stopwatch = Stopwatch.StartNew
         Do Until done() OrElse t.Elapsed.TotalSeconds > seconds
             Application.DoEvents()
@@ -31,7 +31,7 @@ Public Class RoasterTests
 
     ' Opens the pair, starts the stand-in on it unless the test plays the device, points the
     ' program at the other end and clicks Connect; the action runs, then everything is closed.
-    Private Sub WithPort(ByVal roaster As Boolean, ByVal action As Action(Of String), Optional ByVal model As String = "roaster 3.010")
+    Friend Sub WithPort(ByVal roaster As Boolean, ByVal action As Action(Of String), Optional ByVal model As String = "roaster 3.010")
         Dim dir As String = Path.Combine(Path.GetTempPath(), "roastertest" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(dir)
         Dim app As String = Path.Combine(dir, "app"), dev As String = Path.Combine(dir, "dev")
