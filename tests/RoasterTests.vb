@@ -211,4 +211,68 @@ Public Class RoasterTests
                            Until(Function() Main.cmdStart.Text = H(40160))
                        End Sub)
     End Sub
+
+    ' Clicks a button whose window T opens modally; a timer answers it once it shows and ready holds.
+    Private Shared Sub ClickWith(Of T As Form)(ByVal button As Control, ByVal answer As Action(Of T), Optional ByVal ready As Func(Of Boolean) = Nothing)
+        Dim tick As New Windows.Forms.Timer With {.Interval = 200}
+        AddHandler tick.Tick, Sub()
+                                  Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault
+                                  If f Is Nothing OrElse Not f.Visible OrElse (ready IsNot Nothing AndAlso Not ready()) Then Return
+                                  tick.Stop()
+                                  answer(f)
+                              End Sub
+        tick.Start()
+        Raise(button, "OnClick", EventArgs.Empty)
+        tick.Dispose()
+    End Sub
+
+    ' Job 5 on the bigger model: cooling and destoning times set from their dialogs come back in
+    ' the readings onto the buttons, the cooler evac reports its end, and the E-stop locks the
+    ' controls until a door is opened and closed and the roaster restarted; the cooling tray clear.
+    <Fact>
+    Public Sub CoolingDestoningEvacAndEStop()
+        WithPort(True, Sub(dev)
+                           Using d As New Dialogs("No")
+                               Until(Function() Main.FoundDevice)
+                               Assert.Contains("upgrading", d.Messages.Single)
+                           End Using
+                           Assert.True(Main.isPhantom)
+                           ' The dialogs send what they set once the readings have shown the roaster's menu.
+                           Until(Function() Main.ChipState = frmMain.ChipProp.MainMenu)
+                           ClickWith(Of frmSetTemp)(Main.cmdCoolingCycle, Sub(f)
+                                                                               f.tbDumpTemp.Value = 300 : f.tb2ndVal.Value = 30
+                                                                               f.cmdStart.PerformClick()
+                                                                           End Sub)
+                           Until(Function() Main.cmdCoolingCycle.Text = H(40934) & CDat.CFunctions.ConvertToTime(300))
+                           ' Outside a manual roast or preheat the destoning sends the second value.
+                           ClickWith(Of frmSetTemp)(Main.cmdDestoning, Sub(f)
+                                                                            f.tbDumpTemp.Value = 180 : f.tb2ndVal.Value = 40
+                                                                            f.cmdStart.PerformClick()
+                                                                        End Sub)
+                           Until(Function() Main.cmdDestoning.Text = H(40968) & CDat.CFunctions.ConvertToTime(40))
+                           Using d As New Dialogs("OK")
+                               Raise(Main.cmdCoolerEvac, "OnClick", EventArgs.Empty)
+                               Assert.False(Main.cmdCoolerEvac.Enabled)
+                               Until(Function() Main.cmdCoolerEvac.Enabled)
+                               Assert.Single(d.Messages)
+                           End Using
+                           Until(Function() Main.ControlReady)
+                           ' The door is opened and closed and the roaster restarted once the lock shows.
+                           ClickWith(Of frmEStop)(Main.cmdEstop, Sub(f)
+                                                                     f.cmdOpen1.PerformClick() : f.cmdClose1.PerformClick()
+                                                                     f.cmdStart.PerformClick()
+                                                                 End Sub, Function() Not Main.ControlReady)
+                           Until(Function() Main.ControlReady)
+                           Using d As New Dialogs("Yes")
+                               Raise(Coffee_Roast.My.MyProject.Forms.frmEStop.cmdClearCoolingTray, "OnClick", EventArgs.Empty)
+                               Assert.Single(d.Messages)
+                           End Using
+                           Main.ConnectButton(True)
+                           Stand.Kill() : Stand.WaitForExit()
+                           Dim log As String = Stand.StandardOutput.ReadToEnd
+                           For Each c In {"O0300000", H(40820) & "0030", "P0040000", H(40832) & "0040", "27960", "PTST@", "L12000", "L13000", "L10000", "L32000"}
+                               Assert.Contains(c, log)
+                           Next
+                       End Sub, "roaster 4.010")
+    End Sub
 End Class
