@@ -275,4 +275,46 @@ Public Class RoasterTests
                            Next
                        End Sub, "roaster 4.010")
     End Sub
+
+    ' Job 6: during a manual roast an enabled rule whose range holds the bean temperature sets gas
+    ' and fan on the roaster; the rules pause; after the roast the profile clears.
+    <Fact>
+    Public Sub TemperatureRuleDrivesGasAndFan()
+        WithPort(True, Sub(dev)
+                           Until(Function() Main.FoundDevice)
+                           Main.Timer2.Enabled = False
+                           Main.proSweet = True
+                           Main.CurrLoadTemp = "40"
+                           Main.Rules = New List(Of CDat.CFunctions.Rule) From {New CDat.CFunctions.Rule With {
+                               .isEnabled = 1, .FromTemp = 0, .ToTemp = 1000, .Gas = 55, .Fan = 65, .DrumSpeed = Main.tbDrumSpeed.Value}}
+                           ' What frmTempSett1's Update sets when the rules are enabled.
+                           Main.TempControl = 1
+                           For Each c In {Main.Graph, Main.GraphP}
+                               If c.Series.IndexOf(H(17482)) < 0 Then c.Series.Add(H(17482))
+                           Next
+                           ' The start compares its caption with a hidden string that the designer's caption is not.
+                           Main.cmdStart.Text = H(40160)
+                           Using d As New Dialogs("Yes")
+                               Main.StartButton(True)
+                           End Using
+                           Until(Function() Main.Currstate = frmMain.ChipProp.ManualPreHeat)
+                           Main.numGas.Value = 80 : Raise(Main.cmdSetGas, "OnClick", EventArgs.Empty)
+                           Until(Function() Main.Currstate = frmMain.ChipProp.ManualRoast AndAlso Main.Roasting, 40)
+                           Until(Function() Main.tbGas.Value = 55 AndAlso Main.tbFan.Value = 65, 20)
+                           Dim click = Sub() GetType(ToolStripItem).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.lblStopRules, {EventArgs.Empty})
+                           click() : click()
+                           Assert.True(Main.PauseTemp)
+                           Until(Function() Main.lblTempcontrol.Text = "Roast To Heat Rules ")
+                           Using d As New Dialogs("Yes", "Yes", "frmSaveProfile.cmdCancel")
+                               Main.StartButton(True)
+                           End Using
+                           Until(Function() Main.ChipState = frmMain.ChipProp.MainMenu)
+                           Main.AdvRoastProfNum = 3
+                           Raise(Main.lblClearProf, "OnClick", EventArgs.Empty)
+                           Assert.Equal(-1, Main.AdvRoastProfNum)
+                           Main.PauseTemp = False
+                           Main.TempControl = 0
+                           Main.ClearTempControl()
+                       End Sub)
+    End Sub
 End Class

@@ -18,9 +18,8 @@ Public Class frmTempSett1
         Else
             SetNewSettings()
         End If
-        ' CInt of a Boolean gives -1 for True and 0 for False. AppS.TempControl is set to 1 or 0
-        ' instead.
-        frmMain.TempControl = CInt(chkEnableTemp.Checked)
+        ' 1 or 0, as frmMain's roast code compares it with 1 (CInt of True would give -1).
+        frmMain.TempControl = If(chkEnableTemp.Checked, 1, 0)
      
     End Sub
 
