@@ -6,8 +6,10 @@
 ' matched as the program writes them. Readings are computed once a second from the state that the
 ' commands set: the drum warms while gas is on and cools otherwise, the beans follow the drum, the
 ' fan cools. Profile slots live in memory for the run.
-' Start: mono Roaster.exe PTY-PATH [roaster|homebrew] [APP-VERSION] [FIRMWARE]
+' Start: mono Roaster.exe PTY-PATH [roaster|homebrew] [APP-VERSION] [FIRMWARE] [PROFILE]
 '   APP-VERSION is the roaster's application version, e.g. 3.010 (4.x is the bigger model).
+'   PROFILE is the slot picked on the roaster's screen; a slot number typed on the standard input
+'   picks another (a profile download asks the user to pick it on the roaster).
 Imports System.Globalization
 Imports System.Text
 Imports System.Text.RegularExpressions
@@ -70,6 +72,7 @@ Module Program
         If args.Length > 1 Then Homebrew = args(1).ToLower = "homebrew"
         If args.Length > 2 Then Version = Double.Parse(args(2), Inv)
         If args.Length > 3 Then Firmware = args(3)
+        If args.Length > 4 Then CurProfile = CInt(args(4))
         Bigger = Version >= 4.0
         ' Reading and writing get a stream each: Mono's FileStream shares one buffer for both.
         Dim input As New FileStream(args(0), FileMode.Open, FileAccess.Read, FileShare.ReadWrite, 1)
@@ -77,6 +80,8 @@ Module Program
         Console.WriteLine("Roaster on " & args(0) & ": " & If(Homebrew, "homebrew", "roaster") & " " & Version.ToString("0.000", Inv))
         Dim reader As New Thread(Sub() ReadLoop(input)) With {.IsBackground = True}
         reader.Start()
+        Dim picker As New Thread(AddressOf PickLoop) With {.IsBackground = True}
+        picker.Start()
         Dim clock As Stopwatch = Stopwatch.StartNew, nextTick As Long = 1000
         Do
             Thread.Sleep(50)
@@ -115,6 +120,21 @@ Module Program
             SyncLock Gate
                 pending = Parse(pending & Latin1.GetString(buf, 0, n))
             End SyncLock
+        Loop
+    End Sub
+
+    ' The roaster's screen: each slot number typed on the standard input picks that profile.
+    Private Sub PickLoop()
+        Dim line As String = Console.ReadLine
+        Do While line IsNot Nothing
+            Dim n As Integer
+            If Integer.TryParse(line.Trim, n) Then
+                SyncLock Gate
+                    CurProfile = n
+                End SyncLock
+                Console.WriteLine("Profile " & n & " picked")
+            End If
+            line = Console.ReadLine
         Loop
     End Sub
 
