@@ -1064,6 +1064,7 @@ Partial Public Class frmMain
                         End If
 
                     Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40874)
+                        CommandSent = ""
 
                         If Currstate = ChipProp.WritingProfile Then
                             tmrWriteProfile.Enabled = True
