@@ -19,7 +19,7 @@ Public Class ProfileJobsTests
     End Sub
 
     ''' <summary>Runs a control's click handler as a click on the shown window would.</summary>
-    Private Shared Sub Click(f As Form, handler As String)
+    Friend Shared Sub Click(f As Form, handler As String)
         f.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
     End Sub
 

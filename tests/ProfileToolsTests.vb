@@ -1,4 +1,5 @@
 Imports Coffee_Roast
+Imports Tests.ProfileJobsTests
 
 ''' <summary>The comparer, filter, cupping and graph jobs of the profiles window, on profiles saved as a finished roast saves them.</summary>
 <Collection("Forms")>
@@ -18,10 +19,6 @@ Public Class ProfileToolsTests
         Coffee_Roast.My.MyProject.Forms.frmProfFilter = Nothing
         If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
         Main.Enabled = True
-    End Sub
-
-    Private Shared Sub Click(f As Form, handler As String)
-        f.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
     End Sub
 
     ''' <summary>Runs the step on the first shown window of type T (a modal one waits in its own loop), keeping what it throws.</summary>

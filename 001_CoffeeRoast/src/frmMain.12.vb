@@ -159,9 +159,9 @@ Partial Public Class frmMain
             cmdSettings.Enabled = False
 
             cmdMyAcount.Enabled = False
-            SetRoastControls(False)
+            EnableRoastFunc(False)
 
-            ' SetRoastControls(False) also disables Start and 1st crack, so both are enabled again
+            ' EnableRoastFunc(False) also disables Start and 1st crack, so both are enabled again
             ' to allow stopping and marking the crack.
             cmdStart.Enabled = True
             cmd1stCrack.Enabled = True
@@ -278,7 +278,7 @@ Partial Public Class frmMain
                 MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48064) & Func.IntToLetter(CurrProfile) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48136), MsgBoxStyle.Information, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48244))
                 Roasting = False
                 Currstate = ChipProp.Waiting
-                SetRoastControls(False)
+                EnableRoastFunc(False)
                 cmdStart.Enabled = True
                 cmdEditProfile.Enabled = True
                 ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
@@ -288,7 +288,7 @@ Partial Public Class frmMain
                 ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                 SendData(CommandSent)
             Else
-                SetRoastControls(False)
+                EnableRoastFunc(False)
                 cmdStart.Enabled = True
                 ConfigTimeOut(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(21552))
                 SendData(CommandSent)
