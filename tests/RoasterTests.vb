@@ -188,6 +188,8 @@ Public Class RoasterTests
                            For Each c In {Main.Graph, Main.GraphP}
                                If c.Series.IndexOf(H(17482)) < 0 Then c.Series.Add(H(17482))
                            Next
+                           ' Start compares its caption with a hidden string (a token here), not the designer's.
+                           Main.cmdStart.Text = H(40160)
                            Using d As New Dialogs("Yes")
                                Main.StartButton(True)
                                Assert.Single(d.Messages)
@@ -204,11 +206,30 @@ Public Class RoasterTests
                            Raise(Main.cmd1stCrack, "OnClick", EventArgs.Empty)
                            Raise(Main.cmd2ndCrack, "OnClick", EventArgs.Empty)
                            Until(Function() Main.lblDevTimeCrack2.Text.Contains(":"), 10)
-                           Using d As New Dialogs("Yes", "Yes", "frmSaveProfile.cmdCancel")
+                           Using d As New Dialogs("Yes", "Yes", "frmSaveProfile.cmdNewProfile")
                                Main.StartButton(True)
                                Assert.Equal(2, d.Messages.Count)
                            End Using
                            Until(Function() Main.cmdStart.Text = H(40160))
+                           ' The new profile opens in the editor with the roast's time; named, it is saved.
+                           Dim editor As frmProfiles = Coffee_Roast.My.MyProject.Forms.frmProfiles
+                           Dim saved As String = Path.Combine(Application.StartupPath, "Profiles", "Profile1.xml")
+                           Try
+                               Assert.True(editor.Visible)
+                               Assert.Equal(Main.lblTimer.Text, editor.lblProfTime.Text)
+                               editor.cmbProfiles.SelectedIndex = 0
+                               editor.txtProfName.Text = "Roast one"
+                               ' The editor reads the roast's time table by a hidden name (a token here): it is renamed to it.
+                               Main.GraphData.Tables("graphing").TableName = H(33290)
+                               Using New Dialogs("OK")
+                                   editor.cmdUpdate.PerformClick()
+                               End Using
+                               Assert.StartsWith("Roast one;;;", editor.ProfileData.GetProfileName(1, False, False))
+                           Finally
+                               editor.Close()
+                               Main.Enabled = True
+                               File.Delete(saved)
+                           End Try
                        End Sub)
     End Sub
 
@@ -267,6 +288,8 @@ Public Class RoasterTests
                                Raise(Coffee_Roast.My.MyProject.Forms.frmEStop.cmdClearCoolingTray, "OnClick", EventArgs.Empty)
                                Assert.Single(d.Messages)
                            End Using
+                           ' The stand-in logs the clear command it was last sent before it is stopped.
+                           Thread.Sleep(1000)
                            Main.ConnectButton(True)
                            Stand.Kill() : Stand.WaitForExit()
                            Dim log As String = Stand.StandardOutput.ReadToEnd
