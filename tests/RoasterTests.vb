@@ -55,6 +55,8 @@ Public Class RoasterTests
             Main.Timer2.Enabled = False
             Main.OpenPortList.Clear()
             Main.proSweet = False
+            ' Under Mono, dialogs that a test answers back to back can leave the main window disabled.
+            Main.Enabled = True
             If Stand IsNot Nothing AndAlso Not Stand.HasExited Then Stand.Kill() : Stand.WaitForExit()
             Stand = Nothing
             socat.Kill()
@@ -164,11 +166,14 @@ Public Class RoasterTests
 
     ' Job 4: a manual roast: the load temperature set in frmSetTemp, start confirmed, the drum
     ' preheated with gas, the beans in and the roast timer running, both cracks marked with their
-    ' development times, then the roast stopped and its save prompt answered.
+    ' development times, then the roast ended from frmEndRoast and saved as a new profile.
     <Fact>
     Public Sub ManualRoastFromLoadToStop()
         WithPort(True, Sub(dev)
-                           Until(Function() Main.FoundDevice)
+                           Using New Dialogs("No")
+                               Until(Function() Main.FoundDevice)
+                           End Using
+                           Until(Function() Main.ChipState = frmMain.ChipProp.MainMenu)
                            Main.Timer2.Enabled = False
                            Main.proSweet = True
                            Dim setTemp As New Windows.Forms.Timer With {.Interval = 200}
@@ -206,9 +211,9 @@ Public Class RoasterTests
                            Raise(Main.cmd1stCrack, "OnClick", EventArgs.Empty)
                            Raise(Main.cmd2ndCrack, "OnClick", EventArgs.Empty)
                            Until(Function() Main.lblDevTimeCrack2.Text.Contains(":"), 10)
-                           Using d As New Dialogs("Yes", "Yes", "frmSaveProfile.cmdNewProfile")
+                           Using d As New Dialogs("frmEndRoast.cmdCRS", "Yes", "frmSaveProfile.cmdNewProfile")
                                Main.StartButton(True)
-                               Assert.Equal(2, d.Messages.Count)
+                               Assert.Single(d.Messages)
                            End Using
                            Until(Function() Main.cmdStart.Text = H(40160))
                            ' The new profile opens in the editor with the roast's time; named, it is saved.
@@ -227,10 +232,11 @@ Public Class RoasterTests
                                Assert.StartsWith("Roast one;;;", editor.ProfileData.GetProfileName(1, False, False))
                            Finally
                                editor.Close()
-                               Main.Enabled = True
+                               ' The editor keeps the edit button locked while it holds the roast.
+                               Main.Enabled = True : Main.cmdEditProfile.Enabled = True
                                File.Delete(saved)
                            End Try
-                       End Sub)
+                       End Sub, "roaster 4.010")
     End Sub
 
     ' Clicks a button whose window T opens modally; a timer answers it once it shows and ready holds.

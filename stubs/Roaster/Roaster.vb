@@ -269,6 +269,7 @@ Module Program
                     Case "Rule" : Send(40754, MaxBean, MaxDrum, MaxExht, MaxFlue)
                     Case "S0" : StopRoast() : Send(40808)
                     Case "PTST@" : Locked = True : Gas = 0 : StopRoast()
+                    Case "D00000000" : Send(4006) ' the drum speed command of a model without drum speed control
                     Case "27960" : If EvacLeft = 0 Then EvacLeft = 3 ' a repeat of the command does not restart a running evac
                     Case Else
                         If m.Groups(2).Success Then Doors_(CInt(m.Groups(2).Value), CInt(m.Groups(3).Value), CInt(m.Groups(4).Value))
