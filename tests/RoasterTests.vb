@@ -55,8 +55,6 @@ Public Class RoasterTests
             Main.Timer2.Enabled = False
             Main.OpenPortList.Clear()
             Main.proSweet = False
-            ' Under Mono, dialogs that a test answers back to back can leave the main window disabled.
-            Main.Enabled = True
             If Stand IsNot Nothing AndAlso Not Stand.HasExited Then Stand.Kill() : Stand.WaitForExit()
             Stand = Nothing
             socat.Kill()
@@ -337,6 +335,8 @@ Public Class RoasterTests
                            Using d As New Dialogs("Yes", "Yes", "frmSaveProfile.cmdCancel")
                                Main.StartButton(True)
                            End Using
+                           ' Declining the save leaves the main window usable.
+                           Assert.True(Main.Enabled)
                            Until(Function() Main.ChipState = frmMain.ChipProp.MainMenu)
                            Main.AdvRoastProfNum = 3
                            Raise(Main.lblClearProf, "OnClick", EventArgs.Empty)
