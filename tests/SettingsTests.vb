@@ -52,11 +52,12 @@ Public Class SettingsTests
     <Fact>
     Public Sub TemperatureUnitFollowsTheChoice()
         Dim f = OpenSettings()
-        f.cmbTempUnit.SelectedIndex = 1
+        f.cmbTempUnit.SelectedItem = "Fahrenheit"
         f.cmdApply.PerformClick()
         Assert.Equal(1, Saved().TemperatureUnit)
         Assert.Equal(1, Main.tempUnit)
-        Assert.Equal(1, OpenSettings().cmbTempUnit.SelectedIndex)
+        Assert.EndsWith("°F", Main.cmdLoadTemp.Text)
+        Assert.Equal("Fahrenheit", OpenSettings().cmbTempUnit.Text)
     End Sub
 
     <Fact>

@@ -395,7 +395,7 @@ Partial Class frmSettings
         '
         Me.cmbTempUnit.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbTempUnit.FormattingEnabled = True
-        Me.cmbTempUnit.Items.AddRange(New Object() {"Fahrenheit", "Celsius"})
+        Me.cmbTempUnit.Items.AddRange(New Object() {"Celsius", "Fahrenheit"})
         Me.cmbTempUnit.Location = New System.Drawing.Point(113, 2)
         Me.cmbTempUnit.Name = "cmbTempUnit"
         Me.cmbTempUnit.Size = New System.Drawing.Size(117, 23)
