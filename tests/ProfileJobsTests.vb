@@ -6,14 +6,22 @@ Public Class ProfileJobsTests
     Implements IDisposable
 
     Private ReadOnly Main As frmMain = Coffee_Roast.My.MyProject.Forms.frmMain
-    Private ReadOnly Folder As String = Path.Combine(Application.StartupPath, "Profiles")
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        CloseProfileWindows()
+    End Sub
+
+    ''' <summary>Closes every window but the main one, drops the profile windows' default instances and the saved profiles.</summary>
+    Friend Shared Sub CloseProfileWindows()
+        Dim Main As frmMain = Coffee_Roast.My.MyProject.Forms.frmMain
+        Dim Folder As String = Path.Combine(Application.StartupPath, "Profiles")
         Main.proSweet = False
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f IsNot Main Then f.Dispose()
         Next
         Coffee_Roast.My.MyProject.Forms.frmProfiles = Nothing
+        Coffee_Roast.My.MyProject.Forms.frmProfileComparer = Nothing
+        Coffee_Roast.My.MyProject.Forms.frmProfFilter = Nothing
         If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
         Main.Enabled = True
     End Sub
@@ -40,7 +48,8 @@ Public Class ProfileJobsTests
     End Function
 
     ''' <summary>Saves a roast of the given length into the slot as the end of a roast does.</summary>
-    Private Sub SaveRoast(p As frmProfiles, slot As Integer, name As String, seconds As Integer, Optional marks As Boolean = True)
+    Friend Shared Sub SaveRoast(p As frmProfiles, slot As Integer, name As String, seconds As Integer, Optional marks As Boolean = True, Optional batch As Decimal = 250)
+        Dim Main As frmMain = Coffee_Roast.My.MyProject.Forms.frmMain
         Main.ResetGraphData()
         For s = 0 To seconds
             Main.GraphData.Tables(0).Rows.Add(s / 60)
@@ -49,7 +58,7 @@ Public Class ProfileJobsTests
         Next
         p.Profdata = Main.GraphData
         p.txtProfName.Text = name
-        p.txtBatchSize.Value = 250
+        p.txtBatchSize.Value = batch
         p.txtLoadTemp.Value = 180
         p.numDumpTemp.Value = 210
         p.lblProfTime.Text = "00:" & seconds

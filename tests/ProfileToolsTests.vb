@@ -7,18 +7,9 @@ Public Class ProfileToolsTests
     Implements IDisposable
 
     Private ReadOnly Main As frmMain = Coffee_Roast.My.MyProject.Forms.frmMain
-    Private ReadOnly Folder As String = Path.Combine(Application.StartupPath, "Profiles")
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Main.proSweet = False
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If f IsNot Main Then f.Dispose()
-        Next
-        Coffee_Roast.My.MyProject.Forms.frmProfiles = Nothing
-        Coffee_Roast.My.MyProject.Forms.frmProfileComparer = Nothing
-        Coffee_Roast.My.MyProject.Forms.frmProfFilter = Nothing
-        If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
-        Main.Enabled = True
+        CloseProfileWindows()
     End Sub
 
     ''' <summary>Runs the step on the first shown window of type T (a modal one waits in its own loop), keeping what it throws.</summary>
@@ -41,29 +32,12 @@ Public Class ProfileToolsTests
 
     ''' <summary>Opens the profile window as cmdProfiles does and saves two roasts in slots 2 and 3.</summary>
     Private Function OpenWithTwoRoasts() As frmProfiles
-        Main.GetType().GetMethod("cmdProfiles_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, {Nothing, EventArgs.Empty})
+        Click(Main, "cmdProfiles_Click")
         Dim p = Coffee_Roast.My.MyProject.Forms.frmProfiles
-        SaveRoast(p, 2, "Kenya", 40)
-        SaveRoast(p, 3, "Peru", 50)
+        SaveRoast(p, 2, "Kenya", 40, False, 2)
+        SaveRoast(p, 3, "Peru", 50, False, 3)
         Return p
     End Function
-
-    Private Sub SaveRoast(p As frmProfiles, slot As Integer, name As String, seconds As Integer)
-        Main.ResetGraphData()
-        For s = 0 To seconds
-            Main.GraphData.Tables(0).Rows.Add(s / 60)
-            Dim bt = 100 + s
-            Main.GraphData.Tables(1).Rows.Add(bt, bt + 20, bt + 40, bt + 60, 50, 40, 0, 0, 1, 1, 1, 1, 1, 1, 1, 1, 60)
-        Next
-        p.Profdata = Main.GraphData
-        p.txtProfName.Text = name
-        p.txtBatchSize.Value = slot
-        p.txtLoadTemp.Value = 180
-        p.numDumpTemp.Value = 210
-        p.lblProfTime.Text = "00:" & seconds
-        p.UpdateLocalProfile(True, slot)
-        p.LoadProfileNames()
-    End Sub
 
     <Fact>
     Public Sub CompareAddsProfilesTogglesRemovesAndClears()

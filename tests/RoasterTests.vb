@@ -24,8 +24,17 @@ Public Class RoasterTests
         Assert.True(done())
     End Sub
 
+    ' What Start needs that the hidden texts (tokens here) keep from the designer: the marks series
+    ' it clears and its caption go by hidden names that no designer series or caption carries.
+    Friend Sub ReadyToStart()
+        For Each c In {Main.Graph, Main.GraphP}
+            If c.Series.IndexOf(H(17482)) < 0 Then c.Series.Add(H(17482))
+        Next
+        Main.cmdStart.Text = H(40160)
+    End Sub
+
     ' Raises a control's event as a click or drag on the (unshown) main form would.
-    Private Shared Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
+    Friend Shared Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
         GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
@@ -186,13 +195,7 @@ Public Class RoasterTests
                            Raise(Main.cmdLoadTemp, "OnClick", EventArgs.Empty)
                            setTemp.Dispose()
                            Assert.Equal("40", CStr(Main.CurrLoadTemp))
-                           ' The start clears a marks series that the code names by a hidden string, which the
-                           ' lookup here returns as a token no designer series carries: one is added under it.
-                           For Each c In {Main.Graph, Main.GraphP}
-                               If c.Series.IndexOf(H(17482)) < 0 Then c.Series.Add(H(17482))
-                           Next
-                           ' Start compares its caption with a hidden string (a token here), not the designer's.
-                           Main.cmdStart.Text = H(40160)
+                           ReadyToStart()
                            Using d As New Dialogs("Yes")
                                Main.StartButton(True)
                                Assert.Single(d.Messages)
@@ -316,11 +319,7 @@ Public Class RoasterTests
                                .isEnabled = 1, .FromTemp = 0, .ToTemp = 1000, .Gas = 55, .Fan = 65, .DrumSpeed = Main.tbDrumSpeed.Value}}
                            ' What frmTempSett1's Update sets when the rules are enabled.
                            Main.TempControl = 1
-                           For Each c In {Main.Graph, Main.GraphP}
-                               If c.Series.IndexOf(H(17482)) < 0 Then c.Series.Add(H(17482))
-                           Next
-                           ' The start compares its caption with a hidden string that the designer's caption is not.
-                           Main.cmdStart.Text = H(40160)
+                           ReadyToStart()
                            Using d As New Dialogs("Yes")
                                Main.StartButton(True)
                            End Using

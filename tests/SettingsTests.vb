@@ -121,7 +121,7 @@ Public Class SettingsTests
         f.TabControl1.SelectedTab = f.tabCupProp
         f.lstDesc.SelectedIndex = 2
         ' A click on the list takes the chosen label into the edit box.
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.lstDesc, {EventArgs.Empty})
+        RoasterTests.Raise(f.lstDesc, "OnClick", EventArgs.Empty)
         Assert.Equal(f.lstDesc.Items(2), f.txtEdit.Text)
         f.txtEdit.Text = "Body"
         f.cmdEdit.PerformClick()

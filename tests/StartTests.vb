@@ -84,7 +84,7 @@ Public Class StartTests
         ' The big view needs the licence; a test may set it itself.
         Main.proSweet = True
         Try
-            Assert.Contains("frmBigView", FormsOpenedBy(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.cmdBigView, {EventArgs.Empty})))
+            Assert.Contains("frmBigView", FormsOpenedBy(Sub() RoasterTests.Raise(Main.cmdBigView, "OnClick", EventArgs.Empty)))
         Finally
             Main.proSweet = False
         End Try
