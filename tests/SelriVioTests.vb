@@ -61,19 +61,50 @@ Public Class SelriVioTests
         Assert.True(File.Exists(Path.Combine(Dir, "fw2.hex")))
     End Sub
 
+    ''' <summary>
+    ''' Runs the check, keeping each status text and progress that the window draws on screen; the
+    ''' probe, if any, looks at the window every 100 ms.
+    ''' </summary>
+    Private Function RunCheck(answers As Dialogs, drawn As List(Of String), Optional probe As Action(Of frmMain) = Nothing) As String
+        Dim f = SelriVio.My.MyProject.Forms.frmMain
+        AddHandler f.lblResponse.Paint, Sub() drawn.Add(f.lblResponse.Text)
+        AddHandler f.PB.Paint, Sub() drawn.Add("progress " & f.PB.Value & " of " & f.PB.Maximum)
+        Dim tick As New Timer With {.Interval = 100}
+        AddHandler tick.Tick, Sub() probe(f)
+        tick.Enabled = probe IsNot Nothing
+        Try
+            Return RunCheck(answers)
+        Finally
+            tick.Dispose()
+        End Try
+    End Function
+
     <Fact>
-    Public Sub CancelDuringTheCheck()
+    Public Sub CancelOnTheShownWindowDuringTheCheck()
         WriteIni(Server.Url, Server.Url, "1.3")
         Serve("1.4*notes*" & New String("x"c, 200000))
         Server.ChunkDelayMs = 20
-        Dim f = SelriVio.My.MyProject.Forms.frmMain
-        Dim clicker As New Timer With {.Interval = 300}
-        AddHandler clicker.Tick, Sub()
-                                     clicker.Stop()
-                                     f.cmdCancel.PerformClick()
-                                 End Sub
-        clicker.Start()
-        Assert.Equal("Connection Cancelled!", RunCheck(New Dialogs()))
+        Dim drawn As New List(Of String)
+        Assert.Equal("Connection Cancelled!", RunCheck(New Dialogs(), drawn,
+            Sub(f) If drawn.Count > 0 AndAlso f.cmdCancel.Visible AndAlso f.lblResponse.Text <> "Connection Cancelled!" Then f.cmdCancel.PerformClick()))
+    End Sub
+
+    ''' <summary>Takes the update of the served files (slow.bin comes in slowly) and returns what the window drew.</summary>
+    Private Function DrawnDuringTheUpdate(files As String, slowBytes As Integer) As List(Of String)
+        WriteIni(Server.Url, Server.Url, "1.3")
+        Serve("1.4*notes*" & files)
+        Server.Files("slow.bin") = New Byte(slowBytes - 1) {}
+        Server.ChunkDelayMs = 20
+        Dim drawn As New List(Of String)
+        Assert.Equal("Update Completed! restarting please wait!.", RunCheck(New Dialogs("Yes"), drawn))
+        Return drawn
+    End Function
+
+    <Fact>
+    Public Sub TheWindowShowsTheDownloadWhileTheFirmwareComesIn()
+        Dim drawn = DrawnDuringTheUpdate("slow.bin", 60000)
+        Assert.Contains("Downloading Firmware.. please wait.", drawn)
+        Assert.Contains(drawn, Function(d) d Like "progress [1-9]* of 60000" AndAlso d <> "progress 60000 of 60000")
     End Sub
 
     <Fact>

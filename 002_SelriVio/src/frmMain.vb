@@ -21,7 +21,7 @@ Public Class frmMain
     Public Homeval As Boolean = False
 
     Private _
-    Sub frmMain_Load(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MyBase.Load
+    Sub frmMain_Load(ByVal e As System.Object, ByVal o As System.EventArgs) Handles MyBase.Shown
         Show()
         BootLoader = Application.StartupPath & "\FlexUpd.exe"
         Application.DoEvents()
