@@ -112,9 +112,11 @@ Public Class SelriVioTests
         File.WriteAllText(Path.Combine(Dir, "FlexUpd.exe"), String.Join(vbCr, Enumerable.Repeat("#", 19)) & vbCr & "1" & vbCr & "#")
         WriteIni(Server.Url, Server.Url, "1.4")
         Serve("1.4*notes")
-        Dim answers As New Dialogs("frmEULA.cmdYes", "OK", "OK")
+        Directory.CreateDirectory(Path.Combine(Dir, "amd64"))
+        File.Copy("../../../../stubs/amd64/dpinst.exe", Path.Combine(Dir, "amd64", "dpinst.exe"), True)
+        Dim answers As New Dialogs("frmEULA.cmdYes", "OK")
         Assert.Equal("Already UptoDate!", RunCheck(answers))
-        Assert.Contains(answers.Messages, Function(m) m.StartsWith("Error - Unable to install driver properly"))
+        Assert.DoesNotContain(answers.Messages, Function(m) m.StartsWith("Error - Unable to install driver properly"))
         Assert.DoesNotContain(vbCr, File.ReadAllText(Path.Combine(Dir, "FlexUpd.exe")))
     End Sub
 

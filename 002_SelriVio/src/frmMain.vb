@@ -206,11 +206,11 @@ Public Class frmMain
     Public Sub CheckVer()
         If IsX64() Then
             'install 64bit drivers
-            InstallDriver(BootLoader & "\amd64\dpinst.exe")
+            InstallDriver(Application.StartupPath & "\amd64\dpinst.exe")
         Else
 
             'install 32bit drivers
-            InstallDriver(BootLoader & "\i386\dpinst.exe")
+            InstallDriver(Application.StartupPath & "\i386\dpinst.exe")
         End If
     End Sub
 
