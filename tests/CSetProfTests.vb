@@ -29,9 +29,9 @@ Public Class CSetProfTests
     Public Sub ProfileSurvivesWriteLoadAndDelete()
         Dim p As New Profiler With {.ProfilesFolder = Folder & "\"}
         Dim Data As New DataSet
-        Data.Tables.Add("graphing").Columns.Add("Time")
+        Data.Tables.Add(RoasterTests.H(33290)).Columns.Add("Time")
         Data.Tables(0).Rows.Add("12")
-        Data.Tables.Add("graphingR").Columns.Add("Bean Temp")
+        Data.Tables.Add(RoasterTests.H(33890)).Columns.Add("Bean Temp")
         Data.Tables(1).Rows.Add("101")
         Dim Cup As Profiler.ExtraData
         Cup.Acidity = 7 : Cup.Flavour = 9 : Cup.CupNotes = "nutty"

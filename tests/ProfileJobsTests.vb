@@ -71,16 +71,40 @@ Public Class ProfileJobsTests
     <Fact>
     Public Sub ProfileIsSavedListedLoadedWithItsGraphAndDeleted()
         Dim p = OpenLoaded()
-        Assert.Equal("-", p.cmbProfiles.Items(0))
+        Assert.Equal(Coffee_Roast.My.Resources.str55007, p.cmbProfiles.Items(0))
         Assert.Equal("Kenya", p.txtProfName.Text)
         Assert.Equal(250D, p.txtBatchSize.Value)
         Assert.Equal("21", p.lblAmbientTemp.Text)
         Assert.NotEqual("", p.lblModified.Text)
-        Assert.Equal(41, p.Graph.Series("BeanTemp").Points.Count)
-        Assert.Equal(41, p.GraphP.Series("Gas").Points.Count)
+        Assert.Equal(41, p.Graph.Series(RoasterTests.H(381)).Points.Count)
+        Assert.Equal(41, p.GraphP.Series(RoasterTests.H(819)).Points.Count)
         Assert.True(p.cmdDeleteLocal.Enabled)
         Click(p, "cmdDeleteLocal_Click")
-        Assert.Equal("-", p.cmbProfiles.Items(1))
+        Assert.Equal(Coffee_Roast.My.Resources.str55007, p.cmbProfiles.Items(1))
+    End Sub
+
+    <Fact>
+    Public Sub EmptySlotLoadsAsEmpty()
+        Dim p = OpenProfiles()
+        p.cmbProfiles.SelectedIndex = 0
+        Using d As New Dialogs("OK")
+            Click(p, "cmdLoadProfile_Click")
+            Assert.Single(d.Messages)
+        End Using
+        Assert.Equal(1, p.CurrProfile)
+        Assert.False(p.cmdUpdate.Enabled)
+        Assert.False(p.cmdExport.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub CurveOptionsHideAndShowTheirCurves()
+        Dim p = OpenLoaded()
+        For Each c In {New With {.Box = p.opBean, .Chart = p.Graph, .Id = 381}, New With {.Box = p.opDrum, .Chart = p.Graph, .Id = 385}, New With {.Box = p.opGas, .Chart = p.GraphP, .Id = 819}}
+            c.Box.Checked = False
+            Assert.Equal(0, c.Chart.Series(RoasterTests.H(c.Id)).Points.Count)
+            c.Box.Checked = True
+            Assert.Equal(41, c.Chart.Series(RoasterTests.H(c.Id)).Points.Count)
+        Next
     End Sub
 
     <Fact>
@@ -128,7 +152,7 @@ Public Class ProfileJobsTests
         Assert.False(a.chk2.Checked)
         Click(a, "Save_Click")
         Assert.Equal(1, p.AdvancedEdit.Use1)
-        Assert.Equal(77.0, p.GraphP.Series("Gas").Points(5).YValues(0))
+        Assert.Equal(77.0, p.GraphP.Series(RoasterTests.H(819)).Points(5).YValues(0))
     End Sub
 
     <Fact>

@@ -114,7 +114,7 @@ Public Class ProfileToolsTests
         Assert.Equal(2, cleared)
         Assert.Equal(1, byName)
         Assert.Equal("Kenya", p.txtProfName.Text)
-        Assert.Equal(41, p.Graph.Series("BeanTemp").Points.Count)
+        Assert.Equal(41, p.Graph.Series(RoasterTests.H(381)).Points.Count)
     End Sub
 
     <Fact>
@@ -186,8 +186,8 @@ Public Class ProfileToolsTests
         p.Profdata.Tables(4).Rows(30)(0) = vbCrLf & "0.25,,Yellow" & vbCrLf
         p.UpdateLocalProfile(True)
         Click(p, "cmdLoadProfile_Click")
-        Assert.Equal("Yellow", p.Graph.Series("Notes").Points.Single().ToolTip)
-        Assert.Equal(41, p.Graph.Series("BeanTemp").Points.Count)
+        Assert.Equal("Yellow", p.Graph.Series(RoasterTests.H(18192)).Points.Single().ToolTip)
+        Assert.Equal(41, p.Graph.Series(RoasterTests.H(381)).Points.Count)
         p.chkZoom.Checked = True
         Assert.True(p.Graph.ChartAreas(0).AxisX.ScaleView.Zoomable)
         Assert.False(p.chkAddNote.Enabled)

@@ -24,15 +24,6 @@ Public Class RoasterTests
         Assert.True(done())
     End Sub
 
-    ' What Start needs that the hidden texts (tokens here) keep from the designer: the marks series
-    ' it clears and its caption go by hidden names that no designer series or caption carries.
-    Friend Sub ReadyToStart()
-        For Each c In {Main.Graph, Main.GraphP}
-            If c.Series.IndexOf(H(17482)) < 0 Then c.Series.Add(H(17482))
-        Next
-        Main.cmdStart.Text = H(40160)
-    End Sub
-
     ' Raises a control's event as a click or drag on the (unshown) main form would.
     Friend Shared Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
         GetType(Control).GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {e})
@@ -85,24 +76,29 @@ Public Class RoasterTests
                        End Sub)
     End Sub
 
-    ' Job 7: a profile written to a roaster slot goes out as slot, time, load temperature and its lines.
+    ' Job 7: a profile saved in slot 2 and loaded in the profile window goes to the roaster by
+    ' Send Roasting Profile as slot, time, load temperature and its lines.
     <Fact>
     Public Sub ProfileWrittenToRoasterReadsBack()
         WithPort(True, Sub(dev)
                            Until(Function() Main.FoundDevice)
-                           Dim ds As New DataSet, t As DataTable = ds.Tables.Add("Profile")
-                           For c As Integer = 0 To 16 : t.Columns.Add() : Next
-                           t.Rows.Add(0, 0, 0, 0, 60, 40, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 50)
-                           t.Rows.Add(0, 0, 0, 0, 70, 45, 0, 0, 0, 0, 0, 0, 0, 0, 0, 0, 50)
-                           Main.ProfileWrite(ds, 2, 200, 300)
-                           Until(Function() Main.Currstate = frmMain.ChipProp.Waiting, 30)
-                           ' The stand-in logs each command it takes: slot, time, load temperature, both lines.
+                           ProfileJobsTests.Click(Main, "cmdProfiles_Click")
+                           Dim p As frmProfiles = Coffee_Roast.My.MyProject.Forms.frmProfiles
+                           Try
+                               ProfileJobsTests.SaveRoast(p, 2, "Kenya", 1)
+                               p.cmbProfiles.SelectedIndex = 1
+                               ProfileJobsTests.Click(p, "cmdLoadProfile_Click")
+                               ProfileJobsTests.Click(p, "cmdUploadProfile_Click")
+                               Until(Function() Main.Currstate = frmMain.ChipProp.Waiting, 30)
+                           Finally
+                               ProfileJobsTests.CloseProfileWindows()
+                           End Try
+                           ' The stand-in logs each command it takes: slot, time, load temperature, the lines.
                            Main.ConnectButton(True)
                            Stand.Kill() : Stand.WaitForExit()
                            Dim log As String = Stand.StandardOutput.ReadToEnd
                            Assert.Contains("<- " & H(40856) & "0002", log)
-                           Assert.Contains("<- " & H(40874) & H(30106) & "0060" & H(30106) & "0040", log)
-                           Assert.Contains("<- " & H(40874) & H(30106) & "0070" & H(30106) & "0045", log)
+                           Assert.Contains("<- " & H(40874) & H(30106) & "0050" & H(30106) & "0040", log)
                        End Sub)
     End Sub
 
@@ -195,7 +191,6 @@ Public Class RoasterTests
                            Raise(Main.cmdLoadTemp, "OnClick", EventArgs.Empty)
                            setTemp.Dispose()
                            Assert.Equal("40", CStr(Main.CurrLoadTemp))
-                           ReadyToStart()
                            Using d As New Dialogs("Yes")
                                Main.StartButton(True)
                                Assert.Single(d.Messages)
@@ -204,14 +199,25 @@ Public Class RoasterTests
                            Main.numGas.Value = 80 : Raise(Main.cmdSetGas, "OnClick", EventArgs.Empty)
                            Until(Function() Main.Currstate = frmMain.ChipProp.ManualRoast AndAlso Main.Roasting, 40)
                            Until(Function() Main.lblTimer.Text.EndsWith("03"), 30)
-                           ' The start captions the crack buttons by hidden strings (tokens here) while their
-                           ' clicks compare the designer's captions: those are put back.
-                           Main.cmd1stCrack.Text = "1st Crack" : Main.cmd2ndCrack.Text = "2nd Crack"
+                           ' Each crack button marks on its first press and un-marks on the second.
                            Raise(Main.cmd1stCrack, "OnClick", EventArgs.Empty)
+                           Assert.Equal("Un-Press!", Main.cmd1stCrack.Text)
                            Until(Function() Main.lblDevTimeCrack1.Text.Contains(":"), 10)
                            Raise(Main.cmd1stCrack, "OnClick", EventArgs.Empty)
+                           Assert.Equal(H(40138), Main.cmd1stCrack.Text)
                            Raise(Main.cmd2ndCrack, "OnClick", EventArgs.Empty)
+                           Assert.Equal("Un-Press!", Main.cmd2ndCrack.Text)
                            Until(Function() Main.lblDevTimeCrack2.Text.Contains(":"), 10)
+                           Raise(Main.cmd2ndCrack, "OnClick", EventArgs.Empty)
+                           Assert.Equal(H(40090), Main.cmd2ndCrack.Text)
+                           ' Add Note: a click on the graph opens the notes window; its note goes on both graphs.
+                           Main.chkAddNote.Checked = True
+                           Using New Dialogs("frmRoastNotes.cmdOK")
+                               Raise(Main.Graph, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+                           End Using
+                           Main.chkAddNote.Checked = False
+                           Assert.Equal(1, Main.Graph.Series(H(18192)).Points.Count)
+                           Assert.Equal(1, Main.GraphP.Series(H(18192)).Points.Count)
                            Using d As New Dialogs("frmEndRoast.cmdCRS", "Yes", "frmSaveProfile.cmdNewProfile")
                                Main.StartButton(True)
                                Assert.Single(d.Messages)
@@ -225,8 +231,6 @@ Public Class RoasterTests
                                Assert.Equal(Main.lblTimer.Text, editor.lblProfTime.Text)
                                editor.cmbProfiles.SelectedIndex = 0
                                editor.txtProfName.Text = "Roast one"
-                               ' The editor reads the roast's time table by a hidden name (a token here): it is renamed to it.
-                               Main.GraphData.Tables("graphing").TableName = H(33290)
                                Using New Dialogs("OK")
                                    editor.cmdUpdate.PerformClick()
                                End Using
@@ -319,7 +323,6 @@ Public Class RoasterTests
                                .isEnabled = 1, .FromTemp = 0, .ToTemp = 1000, .Gas = 55, .Fan = 65, .DrumSpeed = Main.tbDrumSpeed.Value}}
                            ' What frmTempSett1's Update sets when the rules are enabled.
                            Main.TempControl = 1
-                           ReadyToStart()
                            Using d As New Dialogs("Yes")
                                Main.StartButton(True)
                            End Using

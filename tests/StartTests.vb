@@ -190,8 +190,8 @@ Public Class StartTests
     Public Sub ProfileQuickSelectListsTheSlotsAndGivesTheChosenOne()
         Dim p = Coffee_Roast.My.MyProject.Forms.frmProfiles.ProfileData
         Dim Data As New DataSet
-        Data.Tables.Add("graphing").Columns.Add("Time")
-        Data.Tables.Add("graphingR").Columns.Add("Bean Temp")
+        Data.Tables.Add(RoasterTests.H(33290)).Columns.Add("Time")
+        Data.Tables.Add(RoasterTests.H(33890)).Columns.Add("Bean Temp")
         p.UpdateProfile(2, "Kenya", 250, "12:00", 180, 210, "21", "40", Nothing, Nothing, Data, "55", 0, "", 0, New DataTable, New DataTable, "")
         Try
             Dim f As New frmProfileQuickSelect

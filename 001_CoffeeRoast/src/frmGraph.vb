@@ -120,7 +120,7 @@ Public Class frmGraph
                     ListBean.Add(Bean)
                     calcMode = Func.CalcMode(ListBean)
                     '--- Calculate average ---
-                    If SumBean <> 0 Then avgData = SumBean / frmMain.GraphData.Tables("graphing").Rows.Count
+                    If SumBean <> 0 Then avgData = SumBean / frmMain.GraphData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count
                     lblBeanCurrent.Text = vbTab & Func.Deg(calcMode, True, False, 2, False) & " / " & Func.Deg(avgData, True, False, 2, False)
                 End If
             End If
@@ -134,7 +134,7 @@ Public Class frmGraph
                     ListDrum.Add(Drum)
                     calcMode = Func.CalcMode(ListDrum)
                     '--- Calculate average ---
-                    If SumDrum <> 0 Then avgData = SumDrum / frmMain.GraphData.Tables("graphing").Rows.Count
+                    If SumDrum <> 0 Then avgData = SumDrum / frmMain.GraphData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count
                     lblDrumCurrent.Text = vbTab & Func.Deg(calcMode, True, False, 2, False) & " / " & Func.Deg(avgData, True, False, 2, False)
                 End If
             End If
@@ -148,7 +148,7 @@ Public Class frmGraph
                     ListExht.Add(Exht)
                     calcMode = Func.CalcMode(ListExht)
                     '--- Calculate average ---
-                    If SumExht <> 0 Then avgData = SumExht / frmMain.GraphData.Tables("graphing").Rows.Count
+                    If SumExht <> 0 Then avgData = SumExht / frmMain.GraphData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count
                     lblExhtCurrent.Text = vbTab & Func.Deg(calcMode, True, False, 2, False) & " / " & Func.Deg(avgData, True, False, 2, False)
                 End If
             End If
@@ -162,7 +162,7 @@ Public Class frmGraph
                     ListFlue.Add(Flue)
                     calcMode = Func.CalcMode(ListFlue)
                     '--- Calculate average ---
-                    If SumFlue <> 0 Then avgData = SumFlue / frmMain.GraphData.Tables("graphing").Rows.Count
+                    If SumFlue <> 0 Then avgData = SumFlue / frmMain.GraphData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count
                     lblFlueCurrent.Text = vbTab & Func.Deg(calcMode, True, False, 2, False) & " / " & Func.Deg(avgData, True, False, 2, False)
                 End If
             End If

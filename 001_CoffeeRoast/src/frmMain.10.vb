@@ -21,10 +21,10 @@ Partial Public Class frmMain
 
     Private Sub cmd1stCrack_Click(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmd1stCrack.Click
 
-        ' The button caption doubles as the toggle state, so renaming "1st Crack" here or below
-        ' breaks the press/un-press test. Un-pressing disables this button and only then enables
+        ' The button caption doubles as the toggle state: the caption the start gives it (40138)
+        ' is the unpressed one, here and below. Un-pressing disables this button and only then enables
         ' 2nd crack, so the second crack can never be marked before the first is released.
-        If cmd1stCrack.Text = "1st Crack" Then
+        If cmd1stCrack.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40138) Then
             lblDevTimeCrack1.Text = "Dev Time"
             lblDevTimeCrack1.Visible = True
             ' Both first-crack counters restart from zero on each press.
@@ -39,7 +39,7 @@ Partial Public Class frmMain
             ' 4.
             AddtoGraphData(0, 0, 0, 0, 0, 0, 1, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000)
         Else
-            cmd1stCrack.Text = "1st Crack"
+            cmd1stCrack.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40138)
             AddtoGraphData(0, 0, 0, 0, 0, 0, 2, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000)
             cmd1stCrack.Enabled = False
             cmd2ndCrack.Enabled = True
@@ -50,7 +50,7 @@ Partial Public Class frmMain
 
     Private Sub cmd2ndCrack_Click(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmd2ndCrack.Click
 
-        If cmd2ndCrack.Text = "2nd Crack" Then
+        If cmd2ndCrack.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40090) Then
             lblDevTimeCrack2.Text = "Dev Time"
             lblDevTimeCrack2.Visible = True
             CrackCount2 = 0
@@ -61,7 +61,7 @@ Partial Public Class frmMain
             AddtoGraphData(0, 0, 0, 0, 0, 0, 3, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000)
         Else
             T3bFNkLyQ8 = False
-            cmd2ndCrack.Text = "2nd Crack"
+            cmd2ndCrack.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40090)
             AddtoGraphData(0, 0, 0, 0, 0, 0, 4, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000)
             cmd2ndCrack.Enabled = False
         End If

@@ -123,7 +123,7 @@ Partial Public Class frmMain
         frmProfiles.CurrProfile = CurrProfile
         ' CurrProfile is 1-based, while the combo index is 0-based.
         frmProfiles.cmbProfiles.SelectedIndex = CurrProfile - 1
-        If frmProfiles.cmbProfiles.Text.Substring(0, 1) = "-" Then
+        If frmProfiles.cmbProfiles.Text.StartsWith(My.Resources.str55007) Then
             frmProfiles.txtProfName.Text = ""
         Else
             frmProfiles.txtProfName.Text = ""
@@ -176,7 +176,7 @@ Partial Public Class frmMain
         ' The local profile is loaded before the name check and the field copies below.
         frmProfiles.LoadLocalProfile(-7)
 
-        If frmProfiles.cmbProfiles.Text.Substring(0, 1) = "-" Then
+        If frmProfiles.cmbProfiles.Text.StartsWith(My.Resources.str55007) Then
             frmProfiles.txtProfName.Text = ""
         End If
         frmProfiles.EnableButtons(False)

@@ -187,14 +187,14 @@ Partial Public Class frmMain
             lblTurnPoint.Text = TurnPoint
 
             ' Y is set to the Drum axis maximum so the marker sits at the top of the chart.
-            Dim PointAdd = Graph.Series(TPSer).Points.Add(Graph.ChartAreas("Drum").AxisY.Maximum)
+            Dim PointAdd = Graph.Series(TPSer).Points.Add(Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum)
             PointAdd.XValue = TPIndex
             If CompareVals = False Then
                 PointAdd.ToolTip = "Actual Turn Point = " & TurnPoint
             Else
                 PointAdd.ToolTip = "Compare To Turn Point = " & TurnPoint
             End If
-            Dim PointAddP = GraphP.Series(TPSer).Points.Add(GraphP.ChartAreas("Drum").AxisY.Maximum)
+            Dim PointAddP = GraphP.Series(TPSer).Points.Add(GraphP.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum)
             PointAddP.XValue = TPIndex
             If CompareVals = False Then
                 PointAddP.ToolTip = "Actual Turn Point = " & TurnPoint
@@ -262,16 +262,16 @@ Partial Public Class frmMain
 
                 ' Puts a cursor point at X = -1 on each chart. The uncheck branch removes it at
                 ' index 0.
-                Graph.Series("NoteCursor").Points.AddXY(-1, Graph.ChartAreas("Drum").AxisY.Maximum)
-                GraphP.Series("NoteCursor").Points.AddXY(-1, GraphP.ChartAreas("Drum").AxisY.Maximum)
+                Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18206)).Points.AddXY(-1, Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum)
+                GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18206)).Points.AddXY(-1, GraphP.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum)
 
             Else
 
                 ' Notes are saved to NoteStr before the cursor point is removed.
                 NoteStr = Func.NotestoString(Graph, False)
                 Graph.Cursor = Cursors.Default
-                Graph.Series("NoteCursor").Points.RemoveAt(0)
-                GraphP.Series("NoteCursor").Points.RemoveAt(0)
+                Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18206)).Points.RemoveAt(0)
+                GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18206)).Points.RemoveAt(0)
 
             End If
         Else
@@ -288,10 +288,10 @@ Partial Public Class frmMain
             loadNotesFromString(NoteStr1, Graph, GraphP, True)
         Else
             chkAddNote.Enabled = False
-            Graph.Series("Notes").Points.Clear()
-            Graph.Series("CompareNotes").Points.Clear()
-            GraphP.Series("Notes").Points.Clear()
-            GraphP.Series("CompareNotes").Points.Clear()
+            Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.Clear()
+            Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18080)).Points.Clear()
+            GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.Clear()
+            GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18080)).Points.Clear()
         End If
 
 
@@ -301,11 +301,11 @@ Partial Public Class frmMain
         If ToGraph.Name <> "" Then
 
             If CompareNotes = False Then
-                ToGraph.Series("Notes").Points.Clear()
-                ToGraphPcent.Series("Notes").Points.Clear()
+                ToGraph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.Clear()
+                ToGraphPcent.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.Clear()
             Else
-                ToGraph.Series("CompareNotes").Points.Clear()
-                ToGraphPcent.Series("CompareNotes").Points.Clear()
+                ToGraph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18080)).Points.Clear()
+                ToGraphPcent.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18080)).Points.Clear()
             End If
 
             ' Entries are separated by "~". The first and last pieces are skipped, so the string
@@ -319,18 +319,18 @@ Partial Public Class frmMain
                 StrArr1 = Split(StrArr(i), "|", , CompareMethod.Binary)
                 Dim Point As New System.Windows.Forms.DataVisualization.Charting.DataPoint
                 Point.XValue = CDbl(StrArr1(0))
-                Point.YValues(0) = Graph.ChartAreas("Drum").AxisY.Maximum
+                Point.YValues(0) = Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum
                 ' The label is shown only while notes are switched on. The tooltip is always set.
                 If opNotes.Checked = True Then
                     Point.Label = Replace(StrArr1(1), "Â", ">>")
                 End If
                 Point.ToolTip = Replace(StrArr1(1), "Â", ">>")
                 If CompareNotes = False Then
-                    ToGraph.Series("Notes").Points.Add(Point)
-                    ToGraphPcent.Series("Notes").Points.Add(Point)
+                    ToGraph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.Add(Point)
+                    ToGraphPcent.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.Add(Point)
                 Else
-                    ToGraph.Series("CompareNotes").Points.Add(Point)
-                    ToGraphPcent.Series("CompareNotes").Points.Add(Point)
+                    ToGraph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18080)).Points.Add(Point)
+                    ToGraphPcent.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18080)).Points.Add(Point)
                 End If
             Next
         End If

@@ -31,7 +31,7 @@ Partial Public Class frmMain
     ' Chart area and series names as the designers create them: Graph and GraphP
     ' (frmMain.Designer.vb) and frmGraph.graphBCPM (frmGraph.Designer.vb). R and historical
     ' series hold the loaded profile.
-    Const GST_MAIN As String = "Default"
+    ReadOnly GST_MAIN As String = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
     Const GST_BEANS As String = "Burner2"
     Const GST_DRUM As String = "Drum2"
     Const GST_HEATER As String = "Exht2"
@@ -88,10 +88,10 @@ Partial Public Class frmMain
 
                     Dim CG1 As Integer = 0
                     Dim CG2 As Integer = 0
-                    ' Exactly one "graphing" row and one "graphingR" row are added per data
+                    ' Exactly one time row (33290) and one reading row (33890) are added per data
                     ' sample, so row n of each table describes the same moment. The smoothing call
                     ' below reads both tables together.
-                    GraphData.Tables("graphing").Rows.Add(x)
+                    GraphData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Add(x)
 
                     ' The start is captured only on the first sample of a crack. A later crack
                     ' period of the same kind keeps the first start.
@@ -135,7 +135,7 @@ Partial Public Class frmMain
 
                     ' Argument order must match the column order in ResetGraphData, including gas
                     ' power (FP) before fan (FD).
-                    GraphData.Tables("graphingR").Rows.Add(BT, DT, ET, GS, FP, FD,
+                    GraphData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows.Add(BT, DT, ET, GS, FP, FD,
                     CG1, CG2, iBT, iDT, iET, iGS, rBT, rDT, rET, rGS, DS)
 
                     If opBean.Checked Then Graph.Series(GST_BEANS).Points.AddXY(x, Func.Deg(BT, False, False, 2, False))
@@ -150,9 +150,9 @@ Partial Public Class frmMain
 
                     If proSweet = True AndAlso opBean.Checked = True Then
                         If useDelta = True Then
-                            Func.SmoothGraphSeriesFromDT(Graph, GST_ROR, GraphData.Tables("graphingR"), GraphData.Tables("graphing"), 12, RoRSensitivity)
+                            Func.SmoothGraphSeriesFromDT(Graph, GST_ROR, GraphData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)), GraphData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)), 12, RoRSensitivity)
                         Else
-                            Func.SmoothGraphSeriesFromDT(Graph, GST_ROR, GraphData.Tables("graphingR"), GraphData.Tables("graphing"), 8, RoRSensitivity)
+                            Func.SmoothGraphSeriesFromDT(Graph, GST_ROR, GraphData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)), GraphData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)), 8, RoRSensitivity)
                         End If
                     End If
 
@@ -378,8 +378,8 @@ Partial Public Class frmMain
         ' sees stale data.
         GraphData = New DataSet("datasetgraph")
 
-        Dim table1 As New DataTable("graphing")
-        Dim table2 As New DataTable("graphingR")
+        Dim table1 As New DataTable(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290))
+        Dim table2 As New DataTable(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890))
         frmGraph.ResetLabels(False)
 
         table1.Clear()

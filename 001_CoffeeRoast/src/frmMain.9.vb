@@ -374,7 +374,7 @@ JumpOut:
             SendData(CommandSent)
             Exit Sub
         End If
-        Dim Row As DataRow = ProfWriteData.Tables("Profile").Rows(ProfLineCount - ProfLinesLeft)
+        Dim Row As DataRow = ProfWriteData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows(ProfLineCount - ProfLinesLeft)
         Dim Sep As String = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(30106)
         Dim Line As String = Sep & PadInteger(CInt(Val(Row(4).ToString))) & Sep & PadInteger(CInt(Val(Row(5).ToString)))
         If sender Is tmrWriteProfileNEW Then

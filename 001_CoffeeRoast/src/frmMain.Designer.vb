@@ -30,6 +30,10 @@ Partial Class frmMain
         Dim Series18 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
         Dim Series19 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
         Dim Series20 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim Series38 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim Series39 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim Series40 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim Series41 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
         Dim ChartArea2 As System.Windows.Forms.DataVisualization.Charting.ChartArea = New System.Windows.Forms.DataVisualization.Charting.ChartArea()
         Dim Series22 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
         Dim DataPoint2 As System.Windows.Forms.DataVisualization.Charting.DataPoint = New System.Windows.Forms.DataVisualization.Charting.DataPoint(CType(0, Double), CType(0, Double))
@@ -48,6 +52,10 @@ Partial Class frmMain
         Dim Series35 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
         Dim Series36 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
         Dim Series37 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim Series42 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim Series43 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim Series44 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim Series45 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
         Dim DataPoint3 As System.Windows.Forms.DataVisualization.Charting.DataPoint = New System.Windows.Forms.DataVisualization.Charting.DataPoint(CType(0, Double), CType(0, Double))
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.Label8 = New System.Windows.Forms.Label()
@@ -1803,7 +1811,7 @@ Partial Class frmMain
         ChartArea1.InnerPlotPosition.Width = 88.94965!
         ChartArea1.InnerPlotPosition.X = 5.52518!
         ChartArea1.InnerPlotPosition.Y = 2.23404!
-        ChartArea1.Name = "Default"
+        ChartArea1.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         ChartArea1.Position.Auto = False
         ChartArea1.Position.Height = 94.0!
         ChartArea1.Position.Width = 94.0!
@@ -1813,96 +1821,111 @@ Partial Class frmMain
         Me.Graph.Location = New System.Drawing.Point(-32, 0)
         Me.Graph.Name = "Graph"
         Series1.BorderWidth = 2
-        Series1.ChartArea = "Default"
+        Series1.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series1.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
         Series1.Name = "Power"
         Series1.Points.Add(DataPoint1)
-        Series2.ChartArea = "Default"
+        Series2.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series2.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.[Area]
         Series2.Color = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Series2.Name = "FillBTChart"
-        Series3.ChartArea = "Default"
+        Series3.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series3.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.[Area]
         Series3.Color = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Series3.Name = "FillETChart"
         Series4.BorderDashStyle = System.Windows.Forms.DataVisualization.Charting.ChartDashStyle.Dash
-        Series4.ChartArea = "Default"
+        Series4.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series4.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series4.Color = System.Drawing.Color.FromArgb(CType(CType(155, Byte), Integer), CType(CType(146, Byte), Integer), CType(CType(132, Byte), Integer))
         Series4.Name = "BeanTemp2"
         Series4.YAxisType = System.Windows.Forms.DataVisualization.Charting.AxisType.Secondary
-        Series5.ChartArea = "Default"
+        Series5.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series5.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series5.Color = System.Drawing.Color.FromArgb(CType(CType(106, Byte), Integer), CType(CType(52, Byte), Integer), CType(CType(45, Byte), Integer))
         Series5.Name = "Burner2"
-        Series6.ChartArea = "Default"
+        Series6.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series6.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series6.Color = System.Drawing.Color.FromArgb(CType(CType(28, Byte), Integer), CType(CType(136, Byte), Integer), CType(CType(208, Byte), Integer))
         Series6.Name = "Drum2"
-        Series7.ChartArea = "Default"
+        Series7.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series7.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series7.Color = System.Drawing.Color.Red
         Series7.Name = "Exht2"
-        Series8.ChartArea = "Default"
+        Series8.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series8.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series8.Color = System.Drawing.Color.Green
         Series8.Name = "Flue2"
-        Series9.ChartArea = "Default"
+        Series9.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series9.Color = System.Drawing.Color.Maroon
         Series9.CustomProperties = "LabelStyle=Left"
         Series9.Name = "TurningPoint"
-        Series10.ChartArea = "Default"
+        Series10.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series10.Color = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
         Series10.CustomProperties = "LabelStyle=Top, PointWidth=2.8"
         Series10.Name = "FirstCrack"
-        Series11.ChartArea = "Default"
+        Series11.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series11.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.[Area]
         Series11.Color = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Series11.Name = "FillBTChart2"
-        Series12.ChartArea = "Default"
+        Series12.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series12.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.[Area]
         Series12.Color = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Series12.Name = "FillETChart2"
         Series13.BorderDashStyle = System.Windows.Forms.DataVisualization.Charting.ChartDashStyle.Dash
         Series13.BorderWidth = 2
-        Series13.ChartArea = "Default"
+        Series13.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series13.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series13.Color = System.Drawing.Color.FromArgb(CType(CType(155, Byte), Integer), CType(CType(146, Byte), Integer), CType(CType(132, Byte), Integer))
         Series13.Name = "BeanTempHistorical"
         Series13.YAxisType = System.Windows.Forms.DataVisualization.Charting.AxisType.Secondary
         Series14.BorderWidth = 2
-        Series14.ChartArea = "Default"
+        Series14.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series14.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series14.Color = System.Drawing.Color.FromArgb(CType(CType(106, Byte), Integer), CType(CType(52, Byte), Integer), CType(CType(45, Byte), Integer))
         Series14.Name = "BurnerHistorical"
         Series15.BorderWidth = 2
-        Series15.ChartArea = "Default"
+        Series15.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series15.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series15.Color = System.Drawing.Color.FromArgb(CType(CType(28, Byte), Integer), CType(CType(136, Byte), Integer), CType(CType(208, Byte), Integer))
         Series15.Name = "DrumHistorical"
         Series16.BorderWidth = 2
-        Series16.ChartArea = "Default"
+        Series16.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series16.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series16.Color = System.Drawing.Color.Red
         Series16.Name = "ExhtHistorical"
         Series17.BorderWidth = 2
-        Series17.ChartArea = "Default"
+        Series17.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series17.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series17.Color = System.Drawing.Color.Green
         Series17.Name = "FlueHistorical"
-        Series18.ChartArea = "Default"
+        Series18.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series18.Color = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
         Series18.CustomProperties = "LabelStyle=Top, PointWidth=2.8"
         Series18.IsVisibleInLegend = False
         Series18.Name = "FirstCrackHistorical"
-        Series19.ChartArea = "Default"
+        Series19.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series19.Color = System.Drawing.Color.Maroon
         Series19.CustomProperties = "LabelStyle=Left"
         Series19.Name = "TurningPointHistorical"
-        Series20.ChartArea = "Default"
+        Series20.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series20.Color = System.Drawing.Color.Black
         Series20.CustomProperties = "LabelStyle=Left"
         Series20.Name = "GasValve"
+        Series38.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
+        Series38.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(17482)
+        Series39.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
+        Series39.Color = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Series39.CustomProperties = "PointWidth=1"
+        Series39.IsVisibleInLegend = False
+        Series39.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)
+        Series40.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
+        Series40.IsVisibleInLegend = False
+        Series40.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18206)
+        Series41.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
+        Series41.Color = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Series41.CustomProperties = "PointWidth=1"
+        Series41.IsVisibleInLegend = False
+        Series41.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18080)
         Me.Graph.Series.Add(Series1)
         Me.Graph.Series.Add(Series2)
         Me.Graph.Series.Add(Series3)
@@ -1923,6 +1946,10 @@ Partial Class frmMain
         Me.Graph.Series.Add(Series18)
         Me.Graph.Series.Add(Series19)
         Me.Graph.Series.Add(Series20)
+        Me.Graph.Series.Add(Series38)
+        Me.Graph.Series.Add(Series39)
+        Me.Graph.Series.Add(Series40)
+        Me.Graph.Series.Add(Series41)
         Me.Graph.Size = New System.Drawing.Size(1218, 308)
         Me.Graph.TabIndex = 116
         '
@@ -1988,81 +2015,96 @@ Partial Class frmMain
         ChartArea2.InnerPlotPosition.Width = 88.94973!
         ChartArea2.InnerPlotPosition.X = 5.52514!
         ChartArea2.InnerPlotPosition.Y = 5.0266!
-        ChartArea2.Name = "Default"
+        ChartArea2.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Me.GraphP.ChartAreas.Add(ChartArea2)
         Me.GraphP.Location = New System.Drawing.Point(-32, 0)
         Me.GraphP.Name = "GraphP"
         Series22.BorderWidth = 2
-        Series22.ChartArea = "Default"
+        Series22.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series22.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
         Series22.Name = "Power"
         Series22.Points.Add(DataPoint2)
-        Series23.ChartArea = "Default"
+        Series23.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series23.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.[Area]
         Series23.Color = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Series23.Name = "FillBTChart"
-        Series24.ChartArea = "Default"
+        Series24.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series24.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.[Area]
         Series24.Color = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Series24.Name = "FillETChart"
-        Series25.ChartArea = "Default"
+        Series25.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series25.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
         Series25.Color = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Series25.Name = "FanPercent"
-        Series26.ChartArea = "Default"
+        Series26.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series26.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
         Series26.Color = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(156, Byte), Integer), CType(CType(68, Byte), Integer))
         Series26.Name = "GasPercent"
-        Series27.ChartArea = "Default"
+        Series27.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series27.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
         Series27.Color = System.Drawing.Color.FromArgb(CType(CType(142, Byte), Integer), CType(CType(197, Byte), Integer), CType(CType(247, Byte), Integer))
         Series27.Name = "DrumSpeed"
-        Series28.ChartArea = "Default"
+        Series28.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series28.Color = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
         Series28.CustomProperties = "LabelStyle=Top, PointWidth=2.8"
         Series28.Name = "FirstCrack"
-        Series29.ChartArea = "Default"
+        Series29.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series29.Color = System.Drawing.Color.Maroon
         Series29.CustomProperties = "LabelStyle=Left"
         Series29.Name = "TurningPoint"
-        Series30.ChartArea = "Default"
+        Series30.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series30.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.[Area]
         Series30.Color = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Series30.Name = "FillBTChart2"
-        Series31.ChartArea = "Default"
+        Series31.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series31.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.[Area]
         Series31.Color = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
         Series31.Name = "FillETChart2"
         Series32.BorderWidth = 2
-        Series32.ChartArea = "Default"
+        Series32.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series32.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
         Series32.Color = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Series32.Name = "FanHistorical"
         Series33.BorderWidth = 2
-        Series33.ChartArea = "Default"
+        Series33.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series33.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
         Series33.Color = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(156, Byte), Integer), CType(CType(68, Byte), Integer))
         Series33.Name = "GasHistorical"
         Series34.BorderWidth = 2
-        Series34.ChartArea = "Default"
+        Series34.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series34.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
         Series34.Color = System.Drawing.Color.FromArgb(CType(CType(142, Byte), Integer), CType(CType(197, Byte), Integer), CType(CType(247, Byte), Integer))
         Series34.Name = "DrumSpeedHistorical"
-        Series35.ChartArea = "Default"
+        Series35.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series35.Color = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
         Series35.CustomProperties = "LabelStyle=Top, PointWidth=2.8"
         Series35.Name = "FirstCrackHistorical"
-        Series36.ChartArea = "Default"
+        Series36.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series36.Color = System.Drawing.Color.Maroon
         Series36.CustomProperties = "LabelStyle=Left"
         Series36.LabelBorderDashStyle = System.Windows.Forms.DataVisualization.Charting.ChartDashStyle.Dash
         Series36.MarkerSize = 2
         Series36.Name = "TurningPointHistorical"
-        Series37.ChartArea = "Default"
+        Series37.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series37.Color = System.Drawing.Color.Black
         Series37.CustomProperties = "LabelStyle=Left"
         Series37.Name = "GasValve"
         Series37.Points.Add(DataPoint3)
+        Series42.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
+        Series42.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(17482)
+        Series43.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
+        Series43.Color = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Series43.CustomProperties = "PointWidth=1"
+        Series43.IsVisibleInLegend = False
+        Series43.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)
+        Series44.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
+        Series44.IsVisibleInLegend = False
+        Series44.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18206)
+        Series45.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
+        Series45.Color = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
+        Series45.CustomProperties = "PointWidth=1"
+        Series45.IsVisibleInLegend = False
+        Series45.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18080)
         Me.GraphP.Series.Add(Series22)
         Me.GraphP.Series.Add(Series23)
         Me.GraphP.Series.Add(Series24)
@@ -2079,6 +2121,10 @@ Partial Class frmMain
         Me.GraphP.Series.Add(Series35)
         Me.GraphP.Series.Add(Series36)
         Me.GraphP.Series.Add(Series37)
+        Me.GraphP.Series.Add(Series42)
+        Me.GraphP.Series.Add(Series43)
+        Me.GraphP.Series.Add(Series44)
+        Me.GraphP.Series.Add(Series45)
         Me.GraphP.Size = New System.Drawing.Size(1218, 223)
         Me.GraphP.TabIndex = 113
         '
@@ -2242,7 +2288,7 @@ Partial Class frmMain
         Me.cmd2ndCrack.Name = "cmd2ndCrack"
         Me.cmd2ndCrack.Size = New System.Drawing.Size(97, 38)
         Me.cmd2ndCrack.TabIndex = 74
-        Me.cmd2ndCrack.Text = "2nd Crack"
+        Me.cmd2ndCrack.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40090)
         Me.cmd2ndCrack.ThemeColor = System.Drawing.Color.LightSteelBlue
         '
         'cmd1stCrack
@@ -2255,7 +2301,7 @@ Partial Class frmMain
         Me.cmd1stCrack.Name = "cmd1stCrack"
         Me.cmd1stCrack.Size = New System.Drawing.Size(97, 38)
         Me.cmd1stCrack.TabIndex = 73
-        Me.cmd1stCrack.Text = "1st Crack"
+        Me.cmd1stCrack.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40138)
         Me.cmd1stCrack.ThemeColor = System.Drawing.Color.LightSteelBlue
         '
         'cmdStart
@@ -2268,7 +2314,7 @@ Partial Class frmMain
         Me.cmdStart.Name = "cmdStart"
         Me.cmdStart.Size = New System.Drawing.Size(97, 38)
         Me.cmdStart.TabIndex = 72
-        Me.cmdStart.Text = "BEGIN"
+        Me.cmdStart.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40160)
         Me.cmdStart.ThemeColor = System.Drawing.Color.IndianRed
         '
         'frmMain

@@ -191,18 +191,18 @@ Partial Public Class frmProfileAdvance
             End If
             'update frmProfile
             'BT am Profil Zeichnen
-            frmProfiles.GraphP.Series("Gas").Points.Clear()
+            frmProfiles.GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(819)).Points.Clear()
             ' The target series are cleared before refilling so that repeated saves do not stack
-            ' points. "Air Temp" is cleared too but is not refilled here.
-            frmProfiles.GraphP.Series("Fan").Points.Clear()
-            frmProfiles.GraphP.Series("Air Temp").Points.Clear()
+            ' points. The drum-speed series (39802) is cleared too but is not refilled here.
+            frmProfiles.GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(821)).Points.Clear()
+            frmProfiles.GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(39802)).Points.Clear()
 
             ' The count comes from the gas curve only, so the fan curve must have at least as many points
             ' and ProfData's "Table" at least as many rows, or the indexing throws. Point i is
             ' written to row i, so point order must match row order.
             For i As Integer = 0 To GraphP.Series(gasTempCol).Points.Count - 1
-                frmProfiles.GraphP.Series("Gas").Points.AddXY(GraphP.Series(gasTempCol).Points.Item(i).XValue, GraphP.Series(gasTempCol).Points.Item(i).YValues(0))
-                frmProfiles.GraphP.Series("Fan").Points.AddXY(GraphP.Series(fanSpeedCol).Points.Item(i).XValue, GraphP.Series(fanSpeedCol).Points.Item(i).YValues(0))
+                frmProfiles.GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(819)).Points.AddXY(GraphP.Series(gasTempCol).Points.Item(i).XValue, GraphP.Series(gasTempCol).Points.Item(i).YValues(0))
+                frmProfiles.GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(821)).Points.AddXY(GraphP.Series(fanSpeedCol).Points.Item(i).XValue, GraphP.Series(fanSpeedCol).Points.Item(i).YValues(0))
                 ' Column 4 takes the gas curve and column 5 the fan curve. Both are
                 ' stored exactly as plotted, with no unit conversion, whatever TUnit is.
                 ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33890)).Rows.Item(i)(4) = GraphP.Series(gasTempCol).Points.Item(i).YValues(0)

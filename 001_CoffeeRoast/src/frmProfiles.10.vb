@@ -169,8 +169,8 @@ Partial Public Class frmProfiles
 
                 ' The first point of the Gas and Fan graph series gives the starting defaults, so
                 ' each series needs at least one point.
-                frmMain.DefGas = CInt(GraphP.Series("Gas").Points(0).YValues(0))
-                frmMain.DefFan = CInt(GraphP.Series("Fan").Points(0).YValues(0))
+                frmMain.DefGas = CInt(GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(819)).Points(0).YValues(0))
+                frmMain.DefFan = CInt(GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(821)).Points(0).YValues(0))
 
                 ' Column 16 of the first profile row gives DefDSpeed. A value of zero or less
                 ' falls back to DefDSpeedStatic.
@@ -224,8 +224,8 @@ Partial Public Class frmProfiles
             frmMain.UpdateLoadTemp()
 
 
-            frmMain.DefGas = CInt(GraphP.Series("Gas").Points(0).YValues(0))
-            frmMain.DefFan = CInt(GraphP.Series("Fan").Points(0).YValues(0))
+            frmMain.DefGas = CInt(GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(819)).Points(0).YValues(0))
+            frmMain.DefFan = CInt(GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(821)).Points(0).YValues(0))
 
             frmMain.cmdDumpTemp.Text = Deg(numDumpTemp.Value, True, False, 0)
 

@@ -149,16 +149,16 @@ Partial Class frmProfiles
         ' speed.
         For i As Integer = 0 To Profdata.Tables(1).Rows.Count - 1
             If opFan.Checked = True Then
-                Profdata.Tables(ProfTable).Rows(i)(5) = GraphP.Series("Fan").Points(i).YValues(0)
+                Profdata.Tables(ProfTable).Rows(i)(5) = GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(821)).Points(i).YValues(0)
 
             End If
             If opGas.Checked = True Then
-                Profdata.Tables(ProfTable).Rows(i)(4) = GraphP.Series("Gas").Points(i).YValues(0)
+                Profdata.Tables(ProfTable).Rows(i)(4) = GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(819)).Points(i).YValues(0)
 
             End If
             If frmMain.proSweet = True Then
                 If opDSpeed.Checked = True Then
-                    Profdata.Tables(ProfTable).Rows(i)(16) = GraphP.Series("Air Temp").Points(i).YValues(0)
+                    Profdata.Tables(ProfTable).Rows(i)(16) = GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(39802)).Points(i).YValues(0)
                 End If
             End If
         Next
@@ -289,9 +289,9 @@ Partial Class frmProfiles
             If IsSelectionMade <> -1 Then
                 Dim CC As New frmRoastNotes
                 With CC
-                    .lblTime.Text = Func.ConvertToTime(Graph.Series("Notes").Points(IsSelectionMade).XValue * 60)
+                    .lblTime.Text = Func.ConvertToTime(Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points(IsSelectionMade).XValue * 60)
                     .Text = "Edit Note"
-                    .txtNote.Text = Graph.Series("Notes").Points(IsSelectionMade).ToolTip
+                    .txtNote.Text = Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points(IsSelectionMade).ToolTip
                     .cmdOK.Text = "Change Note Text"
                     .cmdRemove.Visible = True
                     .ShowDialog()
@@ -299,14 +299,14 @@ Partial Class frmProfiles
                         If .Isremove = True Then
                             ' Each note sits at the same index in Graph and GraphP, so it is
                             ' removed from both series to keep them in line.
-                            Graph.Series("Notes").Points.RemoveAt(IsSelectionMade)
-                            GraphP.Series("Notes").Points.RemoveAt(IsSelectionMade)
+                            Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.RemoveAt(IsSelectionMade)
+                            GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.RemoveAt(IsSelectionMade)
                         Else
                             If opNotes.Checked = True Then
-                                Graph.Series("Notes").Points(IsSelectionMade).Label = .Notedata
+                                Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points(IsSelectionMade).Label = .Notedata
                             End If
-                            Graph.Series("Notes").Points(IsSelectionMade).ToolTip = .Notedata
-                            GraphP.Series("Notes").Points(IsSelectionMade).ToolTip = .Notedata
+                            Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points(IsSelectionMade).ToolTip = .Notedata
+                            GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points(IsSelectionMade).ToolTip = .Notedata
                             Graph.Invalidate()
                             GraphP.Invalidate()
                         End If
@@ -325,15 +325,15 @@ Partial Class frmProfiles
                         Dim DP As New DataPoint
                         DP.XValue = (NoteTime / 60)
                         ' Placed at the top of the Y axis so the marker sits above the curves.
-                        DP.YValues(0) = Graph.ChartAreas("Default").AxisY.Maximum
+                        DP.YValues(0) = Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum
                         ' The text shows on the chart only while opNotes is checked. The tooltip
                         ' always carries it.
                         If opNotes.Checked = True Then
                             DP.Label = .Notedata
                         End If
                         DP.ToolTip = .Notedata
-                        Graph.Series("Notes").Points.Add(DP)
-                        GraphP.Series("Notes").Points.Add(DP)
+                        Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.Add(DP)
+                        GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.Add(DP)
                     End If
 
                 End With
@@ -361,10 +361,10 @@ Partial Class frmProfiles
     Private Function FoundSelectedPoint(ByVal si As Integer, ByVal SeriesName As String, ByVal vn As Integer) As Integer
         'Returns -1 if not valid.
         Dim t As Double = 0
-        If Not Graph.Series("Notes").Points.Count < 1 Then
+        If Not Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.Count < 1 Then
 
-            For i As Integer = 0 To Graph.Series("Notes").Points.Count - 1
-                t = (Graph.Series("Notes").Points(i)).XValue * 60
+            For i As Integer = 0 To Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.Count - 1
+                t = (Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points(i)).XValue * 60
                 If Math.Abs(t - si) < vn Or Math.Abs(si - t) < vn Then
                     Return i
 
@@ -380,7 +380,7 @@ Partial Class frmProfiles
         ' what was built so far.
         Dim RetStr As String = vbCrLf
         Try
-            For Each chartdata As DataPoint In Graph.Series("Notes").Points
+            For Each chartdata As DataPoint In Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points
                 RetStr &= chartdata.XValue & ",," & Replace(chartdata.ToolTip, vbCrLf, "~") & vbCrLf
             Next
         Catch ex As Exception

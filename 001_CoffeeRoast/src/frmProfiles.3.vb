@@ -27,7 +27,7 @@ Partial Public Class frmProfiles
             Dim s() As String = Split(ProfileData.GetProfileName(n, False, False), ";;;")
             Dim ProfName As String = s(0)
             If s(0) = "" Then
-                cmbProfiles.Items.Add("-")
+                cmbProfiles.Items.Add(My.Resources.str55007)
             Else
                 cmbProfiles.Items.Add(ProfName + " (" + s(1) + ")")
 
@@ -71,8 +71,8 @@ Partial Public Class frmProfiles
             If opDrum.Checked Then Graph.Series("Drum").Points.AddXY(CType(Cupno, Double), Func.Deg(CType(Drum, Double), False, False, 2, False))
             If opExht.Checked Then Graph.Series("Exht").Points.AddXY(CType(Cupno, Double), Func.Deg(CType(Exht, Double), False, False, 2, False))
             If opFlue.Checked Then Graph.Series("Flue").Points.AddXY(CType(Cupno, Double), Func.Deg(CType(Flue, Double), False, False, 2, False))
-            If opGas.Checked Then GraphP.Series("Gas").Points.AddXY(CType(Cupno, Double), CType(Gas, Double))
-            If opFan.Checked Then GraphP.Series("Fan").Points.AddXY(CType(Cupno, Double), CType(Fan, Double))
+            If opGas.Checked Then GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(819)).Points.AddXY(CType(Cupno, Double), CType(Gas, Double))
+            If opFan.Checked Then GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(821)).Points.AddXY(CType(Cupno, Double), CType(Fan, Double))
 
         Next
 

@@ -56,31 +56,31 @@ Partial Public Class frmProfiles
             Dim DrumSpeed As String = Profdata.Tables(1).Rows(i)(16).ToString
 
             If Me.opBean.Checked Then
-                Me.Graph.Series("BeanTemp").Points.AddXY(CDbl(Time), Func.Deg(CDbl(BT), False, False, 2, False))
+                Me.Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(381)).Points.AddXY(CDbl(Time), Func.Deg(CDbl(BT), False, False, 2, False))
             End If
             If Me.opDrum.Checked Then
-                Me.Graph.Series("DrumTemp").Points.AddXY(CDbl(Time), Func.Deg(CDbl(DT), False, False, 2, False))
+                Me.Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(385)).Points.AddXY(CDbl(Time), Func.Deg(CDbl(DT), False, False, 2, False))
             End If
             If Me.opExht.Checked Then
-                Me.Graph.Series("ExhtTemp2").Points.AddXY(CDbl(Time), Func.Deg(CDbl(ET), False, False, 2, False))
+                Me.Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(386)).Points.AddXY(CDbl(Time), Func.Deg(CDbl(ET), False, False, 2, False))
             End If
             If Me.opFlue.Checked Then
-                Me.Graph.Series("FlueTemp2").Points.AddXY(CDbl(Time), Func.Deg(CDbl(FT), False, False, 2, False))
+                Me.Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(382)).Points.AddXY(CDbl(Time), Func.Deg(CDbl(FT), False, False, 2, False))
             End If
             If Me.opGas.Checked Then
-                Me.GraphP.Series("Gas").Points.AddXY(CDbl(Time), CDbl(GasPer))
+                Me.GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(819)).Points.AddXY(CDbl(Time), CDbl(GasPer))
             End If
             If Me.opFan.Checked Then
-                Me.GraphP.Series("Fan").Points.AddXY(CDbl(Time), CDbl(FanPer))
+                Me.GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(821)).Points.AddXY(CDbl(Time), CDbl(FanPer))
             End If
             ' Without proSweet the drum series gets -1 for every row instead of the stored speed.
             If Not frmMain.proSweet Then
                 If Me.opDSpeed.Checked Then
-                    Me.GraphP.Series("Air Temp").Points.AddXY(CDbl(Time), -1)
+                    Me.GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(39802)).Points.AddXY(CDbl(Time), -1)
                 End If
             Else
                 If Me.opDSpeed.Checked Then
-                    Me.GraphP.Series("Air Temp").Points.AddXY(CDbl(Time), CDbl(DrumSpeed))
+                    Me.GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(39802)).Points.AddXY(CDbl(Time), CDbl(DrumSpeed))
                 End If
             End If
 
@@ -92,16 +92,16 @@ Partial Public Class frmProfiles
             ' A marker above zero is drawn at the top of each Y axis, except on the last row,
             ' which always takes the raw value.
             If CDbl(MarCPM) > 0 And Not i = Profdata.Tables(0).Rows.Count - 1 Then
-                Me.Graph.Series("cmpProfLines2").Points.AddXY(CDbl(Time), Me.Graph.ChartAreas("Default").AxisY.Maximum)
-                Me.GraphP.Series("cmpProfLines2").Points.AddXY(CDbl(Time), Me.GraphP.ChartAreas("Default").AxisY.Maximum)
+                Me.Graph.Series("cmpProfLines2").Points.AddXY(CDbl(Time), Me.Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum)
+                Me.GraphP.Series("cmpProfLines2").Points.AddXY(CDbl(Time), Me.GraphP.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum)
             Else
                 Me.Graph.Series("cmpProfLines2").Points.AddXY(CDbl(Time), MarCPM)
                 Me.GraphP.Series("cmpProfLines2").Points.AddXY(CDbl(Time), MarCPM)
             End If
 
             If CDbl(DryCPM) > 0 And Not i = Profdata.Tables(0).Rows.Count - 1 Then
-                Me.Graph.Series("Series1").Points.AddXY(CDbl(Time), Me.Graph.ChartAreas("Default").AxisY.Maximum)
-                Me.GraphP.Series("Series1").Points.AddXY(CDbl(Time), Me.GraphP.ChartAreas("Default").AxisY.Maximum)
+                Me.Graph.Series("Series1").Points.AddXY(CDbl(Time), Me.Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum)
+                Me.GraphP.Series("Series1").Points.AddXY(CDbl(Time), Me.GraphP.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum)
             Else
                 Me.Graph.Series("Series1").Points.AddXY(CDbl(Time), DryCPM)
                 Me.GraphP.Series("Series1").Points.AddXY(CDbl(Time), DryCPM)
@@ -149,22 +149,22 @@ Partial Public Class frmProfiles
             ' Only beantemp points are counted. For example, with a maximum of 15, the 902nd point
             ' (901 > 900) raises the axis to 16. If opBean is unchecked, the count stays zero and
             ' the axis never grows.
-            If Me.Graph.Series("BeanTemp").Points.Count - 1 > Me.Graph.ChartAreas("Default").AxisX.Maximum * 60 Then
-                Me.Graph.ChartAreas("Default").AxisX.Maximum += 1
-                Me.GraphP.ChartAreas("Default").AxisX.Maximum = Me.Graph.ChartAreas("Default").AxisX.Maximum
+            If Me.Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(381)).Points.Count - 1 > Me.Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum * 60 Then
+                Me.Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum += 1
+                Me.GraphP.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum = Me.Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum
             End If
             ' The raw BT is compared, not the Func.Deg value, and the axis rises by at most 50 per
             ' row.
-            If CDbl(BT) > Me.Graph.ChartAreas("Default").AxisY.Maximum Then
-                Me.Graph.ChartAreas("Default").AxisY.Maximum += 50
+            If CDbl(BT) > Me.Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum Then
+                Me.Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.Maximum += 50
             End If
 
             ' This repeats the same test after the first may have already grown the axis. It also
             ' copies the maximum to the frmRoR chart.
-            If Me.Graph.Series("BeanTemp").Points.Count - 1 > Me.Graph.ChartAreas("Default").AxisX.Maximum * 60 Then
-                Me.Graph.ChartAreas("Default").AxisX.Maximum += 1
-                Me.GraphP.ChartAreas("Default").AxisX.Maximum = Me.Graph.ChartAreas("Default").AxisX.Maximum
-                Me.frmRoR.graphBCPM.ChartAreas("ChartArea1").AxisX.Maximum = Me.Graph.ChartAreas("Default").AxisX.Maximum
+            If Me.Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(381)).Points.Count - 1 > Me.Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum * 60 Then
+                Me.Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum += 1
+                Me.GraphP.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum = Me.Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum
+                Me.frmRoR.graphBCPM.ChartAreas("ChartArea1").AxisX.Maximum = Me.Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.Maximum
             End If
 
         Next
@@ -195,6 +195,8 @@ Partial Public Class frmProfiles
             turnPointer = Func.FindTurnPoint(Me.Graph, Me.GraphP, False, False)
             Me.lblTurnPoint.Text = Func.Deg(turnPointer.Temp, True, False, 0, False) & "  " & Func.ConvertToTime(turnPointer.Time)
         End If
+        ' The graph is loaded: the curve options may now show and hide their series.
+        KVUutclnDl = True
     End Sub
 
 

@@ -21,9 +21,9 @@ Partial Public Class frmProfiles
 
             cmdUpdate.Enabled = True 'We can update local profiles
 
-            ' A first character equal to str55007 marks a slot with no local save. Only the device
+            ' An item beginning with str55007 marks a slot with no local save. Only the device
             ' download stays enabled, and the method stops before reading any rows.
-            If cmbProfiles.Text.Substring(0, 1) = My.Resources.str55007 Then
+            If cmbProfiles.Text.StartsWith(My.Resources.str55007) Then
                 CurrProfile = cmbProfiles.SelectedIndex + 1
                 cmdAutoRun.Enabled = False     'Manually selected profile, none loaded. start button edit not available
                 cmdExport.Enabled = False   'Cannot export a profile that does not exist locally
@@ -303,13 +303,13 @@ Partial Public Class frmProfiles
 
         'Cleanup any existing note points
         If Not CompareNotes Then
-            ' "Notes" holds this roast's notes and "cmpProfNotes" the comparison notes, so each kind
+            ' Series 18192 holds this roast's notes and 18080 the comparison notes, so each kind
             ' only clears its own.
-            ToGraph.Series("Notes").Points.Clear()
-            ToGraphPcent.Series("Notes").Points.Clear()
+            ToGraph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.Clear()
+            ToGraphPcent.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.Clear()
         Else
-            ToGraph.Series("cmpProfNotes").Points.Clear()
-            ToGraphPcent.Series("cmpProfNotes").Points.Clear()
+            ToGraph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18080)).Points.Clear()
+            ToGraphPcent.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18080)).Points.Clear()
         End If
 
         'Now add any new ones from the passed-in string.
@@ -330,12 +330,12 @@ Partial Public Class frmProfiles
                 DP.Label = Replace(Line(1), "~", ",")
                 DP.ToolTip = Replace(Line(1), "~", ",")
                 If Not CompareNotes Then
-                    ToGraph.Series("Notes").Points.Add(DP)
+                    ToGraph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.Add(DP)
                     ' The same DataPoint object is added to both charts.
-                    ToGraphPcent.Series("Notes").Points.Add(DP)
+                    ToGraphPcent.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.Add(DP)
                 Else
-                    ToGraph.Series("cmpProfNotes").Points.Add(DP)
-                    ToGraphPcent.Series("cmpProfNotes").Points.Add(DP)
+                    ToGraph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18080)).Points.Add(DP)
+                    ToGraphPcent.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18080)).Points.Add(DP)
                 End If
 
             End If

@@ -17,13 +17,13 @@ Partial Public Class frmProfiles
                 ' Clicks on GraphP read the axes of Graph, and other clicks read GraphP. Pixels
                 ' are clamped into the chart so the conversion gets an in-range position. X is in
                 ' minutes; Y is rounded to a whole number.
-                ptYAxis = Math.Round(Graph.ChartAreas("Default").AxisY.PixelPositionToValue(Math.Max(Math.Min(e.Y, Graph.Size.Height - 1), 0)), 0)
-                ptXAxis = Math.Round(Graph.ChartAreas("Default").AxisX.PixelPositionToValue(Math.Max(Math.Min(e.X, Graph.Size.Width - 1), 0)), 6)
-                MaxTm = Graph.Series("BeanTemp").Points(Graph.Series("BeanTemp").Points.Count - 1).XValue * 60
+                ptYAxis = Math.Round(Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.PixelPositionToValue(Math.Max(Math.Min(e.Y, Graph.Size.Height - 1), 0)), 0)
+                ptXAxis = Math.Round(Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.PixelPositionToValue(Math.Max(Math.Min(e.X, Graph.Size.Width - 1), 0)), 6)
+                MaxTm = Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(381)).Points(Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(381)).Points.Count - 1).XValue * 60
             Else
-                ptYAxis = Math.Round(GraphP.ChartAreas("Default").AxisY.PixelPositionToValue(Math.Max(Math.Min(e.Y, GraphP.Size.Height - 1), 0)), 0)
-                ptXAxis = Math.Round(GraphP.ChartAreas("Default").AxisX.PixelPositionToValue(Math.Max(Math.Min(e.X, GraphP.Size.Width - 1), 0)), 6)
-                MaxTm = GraphP.Series("Gas").Points(GraphP.Series("Gas").Points.Count - 1).XValue * 60
+                ptYAxis = Math.Round(GraphP.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.PixelPositionToValue(Math.Max(Math.Min(e.Y, GraphP.Size.Height - 1), 0)), 0)
+                ptXAxis = Math.Round(GraphP.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisX.PixelPositionToValue(Math.Max(Math.Min(e.X, GraphP.Size.Width - 1), 0)), 6)
+                MaxTm = GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(819)).Points(GraphP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(819)).Points.Count - 1).XValue * 60
             End If
 
         Catch

@@ -47,6 +47,8 @@ Partial Class frmProfiles
         Dim Series34 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
         Dim Series35 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
         Dim Series36 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim Series37 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim Series38 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
         Dim DataPoint3 As System.Windows.Forms.DataVisualization.Charting.DataPoint = New System.Windows.Forms.DataVisualization.Charting.DataPoint(0.0R, 0.0R)
         Me.lblProfTitle = New System.Windows.Forms.Label()
         Me.opFlue = New System.Windows.Forms.CheckBox()
@@ -1293,98 +1295,98 @@ Partial Class frmProfiles
         ChartArea4.InnerPlotPosition.Width = 88.94965!
         ChartArea4.InnerPlotPosition.X = 5.52518!
         ChartArea4.InnerPlotPosition.Y = 2.23404!
-        ChartArea4.Name = "Default"
+        ChartArea4.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Me.Graph.ChartAreas.Add(ChartArea4)
         Me.Graph.Location = New System.Drawing.Point(-43, 0)
         Me.Graph.Name = "Graph"
         Series1.BorderWidth = 2
-        Series1.ChartArea = "Default"
+        Series1.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series1.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
         Series1.Name = "PreCalc"
         Series1.Points.Add(DataPoint1)
-        Series2.ChartArea = "Default"
+        Series2.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series2.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Area
         Series2.Color = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
-        Series2.Name = "BeanTemp"
-        Series3.ChartArea = "Default"
+        Series2.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(381)
+        Series3.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series3.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Area
         Series3.Color = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
-        Series3.Name = "DrumTemp"
+        Series3.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(385)
         Series8.BorderDashStyle = System.Windows.Forms.DataVisualization.Charting.ChartDashStyle.Dash
-        Series8.ChartArea = "Default"
+        Series8.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series8.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series8.Color = System.Drawing.Color.FromArgb(CType(CType(155, Byte), Integer), CType(CType(146, Byte), Integer), CType(CType(132, Byte), Integer))
         Series8.Name = "PreGas"
         Series8.YAxisType = System.Windows.Forms.DataVisualization.Charting.AxisType.Secondary
-        Series9.ChartArea = "Default"
+        Series9.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series9.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series9.Color = System.Drawing.Color.FromArgb(CType(CType(106, Byte), Integer), CType(CType(52, Byte), Integer), CType(CType(45, Byte), Integer))
         Series9.Name = "PreFan"
-        Series10.ChartArea = "Default"
+        Series10.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series10.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series10.Color = System.Drawing.Color.FromArgb(CType(CType(28, Byte), Integer), CType(CType(136, Byte), Integer), CType(CType(208, Byte), Integer))
         Series10.Name = "BeanTemp2"
-        Series11.ChartArea = "Default"
+        Series11.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series11.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series11.Color = System.Drawing.Color.Red
-        Series11.Name = "ExhtTemp2"
-        Series12.ChartArea = "Default"
+        Series11.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(386)
+        Series12.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series12.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series12.Color = System.Drawing.Color.Green
-        Series12.Name = "FlueTemp2"
-        Series13.ChartArea = "Default"
+        Series12.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(382)
+        Series13.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series13.Color = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
         Series13.CustomProperties = "PointWidth=1"
-        Series13.Name = "cmpProfNotes"
-        Series14.ChartArea = "Default"
+        Series13.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18080)
+        Series14.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series14.Color = System.Drawing.Color.Maroon
         Series14.CustomProperties = "LabelStyle=Auto"
         Series14.Name = "cmpProfLines"
-        Series15.ChartArea = "Default"
+        Series15.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series15.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Area
         Series15.Color = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
-        Series15.Name = "cmpBeanTemp"
-        Series16.ChartArea = "Default"
+        Series15.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(383)
+        Series16.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series16.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Area
         Series16.Color = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
-        Series16.Name = "cmpDrumTemp"
+        Series16.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(387)
         Series17.BorderDashStyle = System.Windows.Forms.DataVisualization.Charting.ChartDashStyle.Dash
         Series17.BorderWidth = 2
-        Series17.ChartArea = "Default"
+        Series17.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series17.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series17.Color = System.Drawing.Color.FromArgb(CType(CType(155, Byte), Integer), CType(CType(146, Byte), Integer), CType(CType(132, Byte), Integer))
         Series17.Name = "cmpProfGas"
         Series17.YAxisType = System.Windows.Forms.DataVisualization.Charting.AxisType.Secondary
         Series18.BorderWidth = 2
-        Series18.ChartArea = "Default"
+        Series18.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series18.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series18.Color = System.Drawing.Color.FromArgb(CType(CType(106, Byte), Integer), CType(CType(52, Byte), Integer), CType(CType(45, Byte), Integer))
         Series18.Name = "Beans"
         Series19.BorderWidth = 2
-        Series19.ChartArea = "Default"
+        Series19.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series19.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series19.Color = System.Drawing.Color.FromArgb(CType(CType(28, Byte), Integer), CType(CType(136, Byte), Integer), CType(CType(208, Byte), Integer))
         Series19.Name = "Drum"
         Series20.BorderWidth = 2
-        Series20.ChartArea = "Default"
+        Series20.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series20.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series20.Color = System.Drawing.Color.Red
-        Series20.Name = "cmpExhtTemp2"
+        Series20.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(388)
         Series21.BorderWidth = 2
-        Series21.ChartArea = "Default"
+        Series21.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series21.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Spline
         Series21.Color = System.Drawing.Color.Green
-        Series21.Name = "cmpFlueTemp2"
-        Series22.ChartArea = "Default"
+        Series21.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(384)
+        Series22.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series22.Color = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
         Series22.CustomProperties = "PointWidth=1"
         Series22.IsVisibleInLegend = False
-        Series22.Name = "Notes"
-        Series23.ChartArea = "Default"
+        Series22.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)
+        Series23.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series23.Color = System.Drawing.Color.Maroon
         Series23.CustomProperties = "LabelStyle=Auto"
         Series23.Name = "cmpProfLines2"
-        Series4.ChartArea = "Default"
+        Series4.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series4.Color = System.Drawing.Color.Black
         Series4.CustomProperties = "LabelStyle=Auto"
         Series4.Name = "Series1"
@@ -1408,6 +1410,10 @@ Partial Class frmProfiles
         Me.Graph.Series.Add(Series22)
         Me.Graph.Series.Add(Series23)
         Me.Graph.Series.Add(Series4)
+        Series37.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
+        Series37.IsVisibleInLegend = False
+        Series37.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18206)
+        Me.Graph.Series.Add(Series37)
         Me.Graph.Size = New System.Drawing.Size(1146, 321)
         Me.Graph.TabIndex = 111
         '
@@ -1447,77 +1453,77 @@ Partial Class frmProfiles
         ChartArea5.InnerPlotPosition.Width = 88.94973!
         ChartArea5.InnerPlotPosition.X = 5.52514!
         ChartArea5.InnerPlotPosition.Y = 5.0266!
-        ChartArea5.Name = "Default"
+        ChartArea5.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Me.GraphP.ChartAreas.Add(ChartArea5)
         Me.GraphP.Location = New System.Drawing.Point(-43, -2)
         Me.GraphP.Name = "GraphP"
         Series5.BorderWidth = 2
-        Series5.ChartArea = "Default"
+        Series5.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series5.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
         Series5.Name = "PreCalc"
         Series5.Points.Add(DataPoint2)
-        Series6.ChartArea = "Default"
+        Series6.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series6.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Area
         Series6.Color = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
-        Series6.Name = "BeanTemp"
-        Series7.ChartArea = "Default"
+        Series6.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(381)
+        Series7.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series7.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Area
         Series7.Color = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
-        Series7.Name = "DrumTemp"
-        Series24.ChartArea = "Default"
+        Series7.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(385)
+        Series24.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series24.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
         Series24.Color = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Series24.Name = "Air Temp"
-        Series25.ChartArea = "Default"
+        Series24.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(39802)
+        Series25.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series25.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
         Series25.Color = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(156, Byte), Integer), CType(CType(68, Byte), Integer))
-        Series25.Name = "Gas"
-        Series26.ChartArea = "Default"
+        Series25.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(819)
+        Series26.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series26.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
         Series26.Color = System.Drawing.Color.FromArgb(CType(CType(142, Byte), Integer), CType(CType(197, Byte), Integer), CType(CType(247, Byte), Integer))
-        Series26.Name = "Fan"
-        Series27.ChartArea = "Default"
+        Series26.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(821)
+        Series27.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series27.Color = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
         Series27.CustomProperties = "PointWidth=1"
-        Series27.Name = "cmpProfNotes"
-        Series28.ChartArea = "Default"
+        Series27.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18080)
+        Series28.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series28.Color = System.Drawing.Color.Maroon
         Series28.CustomProperties = "LabelStyle=Auto"
         Series28.Name = "cmpProfLines"
-        Series29.ChartArea = "Default"
+        Series29.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series29.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Area
         Series29.Color = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
-        Series29.Name = "cmpBeanTemp"
-        Series30.ChartArea = "Default"
+        Series29.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(383)
+        Series30.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series30.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Area
         Series30.Color = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(255, Byte), Integer))
-        Series30.Name = "cmpDrumTemp"
+        Series30.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(387)
         Series31.BorderWidth = 2
-        Series31.ChartArea = "Default"
+        Series31.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series31.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
         Series31.Color = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Series31.Name = "cmpProfAir"
+        Series31.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(39756)
         Series32.BorderWidth = 2
-        Series32.ChartArea = "Default"
+        Series32.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series32.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
         Series32.Color = System.Drawing.Color.FromArgb(CType(CType(236, Byte), Integer), CType(CType(156, Byte), Integer), CType(CType(68, Byte), Integer))
-        Series32.Name = "cmpProfGas"
+        Series32.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(785)
         Series33.BorderWidth = 2
-        Series33.ChartArea = "Default"
+        Series33.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series33.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
         Series33.Color = System.Drawing.Color.FromArgb(CType(CType(142, Byte), Integer), CType(CType(197, Byte), Integer), CType(CType(247, Byte), Integer))
-        Series33.Name = "cmpProfFan"
-        Series34.ChartArea = "Default"
+        Series33.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(787)
+        Series34.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series34.Color = System.Drawing.Color.FromArgb(CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
         Series34.CustomProperties = "PointWidth=1"
-        Series34.Name = "Notes"
-        Series35.ChartArea = "Default"
+        Series34.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)
+        Series35.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series35.Color = System.Drawing.Color.Maroon
         Series35.CustomProperties = "LabelStyle=Auto"
         Series35.LabelBorderDashStyle = System.Windows.Forms.DataVisualization.Charting.ChartDashStyle.Dash
         Series35.MarkerSize = 2
         Series35.Name = "cmpProfLines2"
-        Series36.ChartArea = "Default"
+        Series36.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series36.Color = System.Drawing.Color.Black
         Series36.CustomProperties = "LabelStyle=Auto"
         Series36.Name = "Series1"
@@ -1538,6 +1544,10 @@ Partial Class frmProfiles
         Me.GraphP.Series.Add(Series34)
         Me.GraphP.Series.Add(Series35)
         Me.GraphP.Series.Add(Series36)
+        Series38.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
+        Series38.IsVisibleInLegend = False
+        Series38.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18206)
+        Me.GraphP.Series.Add(Series38)
         Me.GraphP.Size = New System.Drawing.Size(1147, 161)
         Me.GraphP.TabIndex = 112
         '

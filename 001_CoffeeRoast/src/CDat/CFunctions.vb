@@ -316,8 +316,8 @@ Namespace Global.CDat
         Public Shared Function FindTurnPoint(ByVal Graph As Chart, ByVal GraphP As Chart, ByVal CompareVals As Boolean, ByVal IsRoasting As Boolean) As TPointer
             Dim TP As New TPointer
             Dim BeanSer As String = If(CompareVals, "BeanTempHistorical", "BeanTemp2")
-            ' frmProfiles' charts hold the profile in BeanTemp and the comparison in cmpBeanTemp.
-            If Graph.Series.IndexOf("cmpBeanTemp") >= 0 Then BeanSer = If(CompareVals, "cmpBeanTemp", "BeanTemp")
+            ' frmProfiles' charts hold the profile in series 381 and the comparison in 383.
+            If Graph.Series.IndexOf(Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(383)) >= 0 Then BeanSer = If(CompareVals, Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(383), Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(381))
             Dim MarkSer As String = If(CompareVals, "TurningPointHistorical", "TurningPoint")
             If Graph.Series.IndexOf(BeanSer) < 0 OrElse Graph.Series(BeanSer).Points.Count = 0 Then Return TP
             Dim Low As DataPoint = Graph.Series(BeanSer).Points(0)
@@ -340,7 +340,7 @@ Namespace Global.CDat
         ''' reads them: one "minutes,,text" line each between vbCrLf, "~" standing for a comma.
         ''' </summary>
         Public Shared Function NotestoString(ByVal Graph As Chart, ByVal CompareNotes As Boolean) As String
-            Dim Name As String = If(CompareNotes, "CompareNotes", "Notes")
+            Dim Name As String = If(CompareNotes, Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18080), Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192))
             Dim s As String = vbCrLf
             If Graph.Series.IndexOf(Name) < 0 Then Return s
             For Each p As DataPoint In Graph.Series(Name).Points
@@ -353,11 +353,11 @@ Namespace Global.CDat
         ''' gas in column 4, fan in column 5), point i to row i.</summary>
         Public Shared Function UpdateGasFan(ByVal GraphP As Chart, ByVal ProfData As DataSet) As DataSet
             Dim Rows As DataRowCollection = ProfData.Tables(1).Rows
-            For i As Integer = 0 To Math.Min(Rows.Count, GraphP.Series("Gas").Points.Count) - 1
-                Rows(i)(4) = GraphP.Series("Gas").Points(i).YValues(0)
+            For i As Integer = 0 To Math.Min(Rows.Count, GraphP.Series(Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(819)).Points.Count) - 1
+                Rows(i)(4) = GraphP.Series(Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(819)).Points(i).YValues(0)
             Next
-            For i As Integer = 0 To Math.Min(Rows.Count, GraphP.Series("Fan").Points.Count) - 1
-                Rows(i)(5) = GraphP.Series("Fan").Points(i).YValues(0)
+            For i As Integer = 0 To Math.Min(Rows.Count, GraphP.Series(Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(821)).Points.Count) - 1
+                Rows(i)(5) = GraphP.Series(Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(821)).Points(i).YValues(0)
             Next
             Return ProfData
         End Function

@@ -12,34 +12,35 @@ Namespace Global.CDat
 
     ''' <summary>
     ''' Names of the profile charts' area (Graph) and series as frmProfiles' and frmGraph's designers
-    ''' name them. Each name is the text the chart is indexed with.
+    ''' name them (the hidden names where the code reads a series by one). Each name is the text
+    ''' the chart is indexed with.
     ''' </summary>
     Public Class RoastLog
-        Public Const Graph As String = "Default"
+        Public Shared ReadOnly Graph As String = Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Public Const RoR As String = "Beans"
         Public Const RoRB As String = "Drum"
-        Public Const RoR_S As String = "cmpExhtTemp2"
-        Public Const RoR_SB As String = "cmpFlueTemp2"
-        Public Const RoR_P As String = "cmpProfGas"
-        Public Const RoR_P_L As String = "Gas"
-        Public Const RoR_Z As String = "cmpProfAir"
-        Public Const RoR_Z_L As String = "Air Temp"
-        Public Const RoR_ZP As String = "cmpProfFan"
-        Public Const RoR_ZP_L As String = "Fan"
-        Public Const RoRQ As String = "FlueTemp2"
-        Public Const BT As String = "DrumTemp"
+        Public Shared ReadOnly RoR_S As String = Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(388)
+        Public Shared ReadOnly RoR_SB As String = Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(384)
+        Public Shared ReadOnly RoR_P As String = Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(785)
+        Public Shared ReadOnly RoR_P_L As String = Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(819)
+        Public Shared ReadOnly RoR_Z As String = Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(39756)
+        Public Shared ReadOnly RoR_Z_L As String = Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(39802)
+        Public Shared ReadOnly RoR_ZP As String = Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(787)
+        Public Shared ReadOnly RoR_ZP_L As String = Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(821)
+        Public Shared ReadOnly RoRQ As String = Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(382)
+        Public Shared ReadOnly BT As String = Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(385)
         Public Const BT_E As String = "PreGas"
         Public Const BTD As String = "cmpProfGas"
         Public Const BTD_L As String = "Series1"
-        Public Const FC_E As String = "cmpBeanTemp"
+        Public Shared ReadOnly FC_E As String = Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(383)
         Public Const FC_L As String = "cmpProfLines2"
-        Public Const SC_E As String = "cmpDrumTemp"
-        Public Const BH As String = "cmpProfNotes"
+        Public Shared ReadOnly SC_E As String = Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(387)
+        Public Shared ReadOnly BH As String = Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18080)
         Public Const AH As String = "cmpProfLines"
         Public Const BP As String = "PreFan"
         Public Const TI As String = "BeanTemp2"
-        Public Const AIV As String = "ExhtTemp2"
-        Public Const RoastReg As String = "BeanTemp"
+        Public Shared ReadOnly AIV As String = Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(386)
+        Public Shared ReadOnly RoastReg As String = Coffee_Roast.Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(381)
         Public Const TI_VAL As String = "BeanTemp"
         Public Const TI_VAL_C As String = "BeanCompare"
         Public Const IntenseControl_VAL As String = "DrumTemp"
