@@ -216,7 +216,7 @@ Partial Public Class frmMain
                         SendData(CommandSent)
                         Roasting = False
                         If Not isPhantom Then
-                            CurrDumpTemp = lblBeanTemp.Text
+                            CurrDumpTemp = Func.Deg(LastBeanTemp)
                             cmdProfiles.Enabled = True
                             cmdEditProfile.Enabled = True
                             cmdMyAcount.Enabled = True
@@ -300,7 +300,7 @@ Partial Public Class frmMain
             If IsStopping = False Then
                 Currstate = ChipProp.Waiting
                 lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48288)
-                CurrDumpTemp = lblBeanTemp.Text
+                CurrDumpTemp = Func.Deg(LastBeanTemp)
                 cmdProfiles.Enabled = True
                 cmdSettings.Enabled = True
 
@@ -310,7 +310,7 @@ Partial Public Class frmMain
             Else
                 Currstate = ChipProp.Waiting
                 lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48320)
-                CurrDumpTemp = lblBeanTemp.Text
+                CurrDumpTemp = Func.Deg(LastBeanTemp)
                 cmdProfiles.Enabled = False
                 cmdSettings.Enabled = False
 

@@ -74,7 +74,7 @@ Partial Public Class frmMain
         DataLogFile = System.Windows.Forms.Application.StartupPath & "\Data\.dat"
         ResetGraphData()
         Currstate = ChipProp.NotConnected
-        Me.ConnectPort(False)
+        Me.ConnectPort(False, , , True)
         SerialPort1.BaudRate = "2400"
         SerialPort1.StopBits = SerialStopBits.Stop1
         SerialPort1.DataWidth = SerialDataWidth.Data8
@@ -125,7 +125,7 @@ Partial Public Class frmMain
 
         Me.Show()
         Application.DoEvents()
-        SetupTempControl()
+        LoadTempSettings()
 
         ' Reads updatenew.bak, which the update block above writes, so this call must stay after
         ' it.

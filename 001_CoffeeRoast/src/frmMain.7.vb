@@ -88,6 +88,11 @@ Partial Public Class frmMain
 
                     Dim CG1 As Integer = 0
                     Dim CG2 As Integer = 0
+                    ' One sample a second: the next one plots 1/60 minute further on, and the
+                    ' development times and the rules' delay count the roast's samples.
+                    MaxGraphStored += 1
+                    PointSaveCount = MaxGraphStored
+                    Itr = MaxGraphStored
                     ' Exactly one "graphing" row and one "graphingR" row are added per data
                     ' sample, so row n of each table describes the same moment. The smoothing call
                     ' below reads both tables together.

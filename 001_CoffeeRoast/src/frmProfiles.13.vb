@@ -244,7 +244,7 @@ Partial Class frmProfiles
     End Sub
 
 #Region "Mouse Events"
-    Private Sub GraphP_MouseDoubleClick(ByVal sender As Chart, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub GraphP_MouseDoubleClick(ByVal sender As Chart, ByVal e As System.Windows.Forms.MouseEventArgs) Handles GraphP.MouseDoubleClick
         BufTimeEdit = -30
         If chkAdjustTime.Checked = True Then
             If TmAdjust = -1 Then

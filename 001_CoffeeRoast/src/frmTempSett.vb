@@ -126,10 +126,9 @@ Partial Public Class frmTempSett
     ''' </summary>
     Public keepOpen As Boolean = True
     ''' <summary>
-    ''' Each form instance creates its own settings object here. Nothing in this class shares it
-    ''' with other instances.
+    ''' The main window's settings, which its rules are loaded from.
     ''' </summary>
-    Public AppS As New CSet.CSettings
+    Public AppS As CSet.CSettings = frmMain.AppS
 
     ''' <summary>
     ''' Field initializers such as AppS run before this body, so AppS already exists while

@@ -260,7 +260,7 @@ Module Program
         Console.WriteLine("<- " & text.Replace(vbCr, "\r").Replace(vbLf, "\n").Replace(vbNullChar, "\0"))
         Dim m As Match
         Do While text <> ""
-            m = Regex.Match(text, "^(VER|Rule|S0|PTST@|PRSE0@|CURR\0|D00000000|27960|L(\d)(\d)(\d)00)")
+            m = Regex.Match(text, "^(VER|Rule|S0|PPRDF|PTST@|PRSE0@|CURR\0|D00000000|27960|L(\d)(\d)(\d)00)")
             If m.Success Then
                 Select Case m.Value
                     Case "VER"
@@ -268,11 +268,13 @@ Module Program
                         Send(H(If(Homebrew, 40734, 40714)) & H(30106) & "HW" & Version.ToString("0.000", Inv) & H(30106) & Firmware)
                     Case "Rule" : Send(40754, MaxBean, MaxDrum, MaxExht, MaxFlue)
                     Case "S0" : StopRoast() : Send(40808)
+                    ' A profile import: the roaster at its menu, as a download from its list starts.
+                    Case "PPRDF" : Send(40808)
                     Case "PTST@" : Locked = True : Gas = 0 : StopRoast()
                     Case "D00000000" : Send(4006) ' the drum speed command of a model without drum speed control
                     Case "27960" : If EvacLeft = 0 Then EvacLeft = 3 ' a repeat of the command does not restart a running evac
                     Case Else
-                        If m.Groups(2).Success Then Doors_(CInt(m.Groups(2).Value), CInt(m.Groups(3).Value), CInt(m.Groups(4).Value))
+                        If m.Groups(2).Success Then Doors_(CInt(m.Groups(2).Value), CInt(m.Groups(3).Value), CInt(m.Groups(4).Value)) : Send(40904)
                 End Select
             Else
                 m = Regex.Match(text, "^(?:([GFS])(\d{4})000000|([OP])(\d{4})000|(PTMA|PLDT|DRPM)(\d{4})@|\*,PRO,(S[GFD]),(\d{4})\r\n|!3([GHY])(\d{4})\r|(GAS|FAN|DSPEED)(\d{4})\0)")
@@ -285,13 +287,13 @@ Module Program
                 Select Case what
                     Case "G", "SG", "!G", "GAS"
                         If Not Locked Then Gas = Clamp(v)
-                        If what = "G" Then Send(3988)
+                        Send(3988)
                     Case "F", "SF", "!H", "FAN"
                         If Not Locked Then Fan = Clamp(v)
-                        If what = "F" Then Send(4000)
+                        Send(4000)
                     Case "S", "SD", "!Y", "DRPM", "DSPEED"
                         If Not Locked Then DrumSpeed = Clamp(v)
-                        If what = "S" Then Send(4006)
+                        Send(4006)
                     Case "O" : CoolTime = v : Send(40814)
                     Case "P" : DestoneTime = v : Send(40826)
                     Case "PTMA" : DumpTemp = v

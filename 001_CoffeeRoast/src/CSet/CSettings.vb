@@ -168,6 +168,18 @@ Namespace Global.CSet
             GetType(CSettings).GetField("Fan" & n).SetValue(Me, Fan)
         End Sub
 
+        ''' <summary>The ten stages as the roast code's rules (used as 1), each at the given drum speed.</summary>
+        Public Function TempRules(ByVal DrumSpeed As Integer) As List(Of CDat.CFunctions.Rule)
+            Dim Stages As New List(Of CDat.CFunctions.Rule)
+            For n As Integer = 1 To 10
+                Dim Stage As String = n.ToString
+                Dim Value = Function(Name As String) GetType(CSettings).GetField(Name & Stage, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(Me)
+                Stages.Add(New CDat.CFunctions.Rule With {.isEnabled = If(CBool(Value("Use")), 1, 0), .FromTemp = CInt(Value("Min")),
+                           .ToTemp = CInt(Value("Max")), .Gas = CInt(Value("Gas")), .Fan = CInt(Value("Fan")), .DrumSpeed = DrumSpeed})
+            Next
+            Return Stages
+        End Function
+
         ''' <summary>
         ''' Keeps the rules shown in the list view, in the unit they are shown in: rows split by
         ''' "|", cells by ";", each cell as its text.
