@@ -103,6 +103,8 @@ Public Class RoasterTests
                            Assert.Contains("<- " & H(40856) & "0002", log)
                            Assert.Contains("<- " & H(40874) & H(30106) & "0060" & H(30106) & "0040", log)
                            Assert.Contains("<- " & H(40874) & H(30106) & "0070" & H(30106) & "0045", log)
+                           ' Two rows, two line commands.
+                           Assert.Equal(2, Split(log, "<- " & H(40874)).Length - 1)
                        End Sub)
     End Sub
 
@@ -204,6 +206,9 @@ Public Class RoasterTests
                            Main.numGas.Value = 80 : Raise(Main.cmdSetGas, "OnClick", EventArgs.Empty)
                            Until(Function() Main.Currstate = frmMain.ChipProp.ManualRoast AndAlso Main.Roasting, 40)
                            Until(Function() Main.lblTimer.Text.EndsWith("03"), 30)
+                           ' The roast's samples, a second apart, go a sixtieth of a minute further along the graph each.
+                           Dim beans = Main.Graph.Series("Burner2").Points
+                           Assert.Equal(1 / 60, beans(beans.Count - 1).XValue - beans(beans.Count - 2).XValue, 6)
                            ' The start captions the crack buttons by hidden strings (tokens here) while their
                            ' clicks compare the designer's captions: those are put back.
                            Main.cmd1stCrack.Text = "1st Crack" : Main.cmd2ndCrack.Text = "2nd Crack"
@@ -212,6 +217,8 @@ Public Class RoasterTests
                            Raise(Main.cmd1stCrack, "OnClick", EventArgs.Empty)
                            Raise(Main.cmd2ndCrack, "OnClick", EventArgs.Empty)
                            Until(Function() Main.lblDevTimeCrack2.Text.Contains(":"), 10)
+                           ' The development times are shares of the roast's samples so far.
+                           Assert.Matches("^\d+\.\d\d%, ", Main.lblDevTimeRoast1.Text)
                            Using d As New Dialogs("frmEndRoast.cmdCRS", "Yes", "frmSaveProfile.cmdNewProfile")
                                Main.StartButton(True)
                                Assert.Single(d.Messages)
@@ -223,6 +230,8 @@ Public Class RoasterTests
                            Try
                                Assert.True(editor.Visible)
                                Assert.Equal(Main.lblTimer.Text, editor.lblProfTime.Text)
+                               ' The dump temperature is the bean temperature the roast ended at.
+                               Assert.Equal(Main.CurrDumpTemp, editor.numDumpTemp.Value.ToString)
                                editor.cmbProfiles.SelectedIndex = 0
                                editor.txtProfName.Text = "Roast one"
                                ' The editor reads the roast's time table by a hidden name (a token here): it is renamed to it.
@@ -306,19 +315,27 @@ Public Class RoasterTests
                        End Sub, "roaster 4.010")
     End Sub
 
-    ' Job 6: during a manual roast an enabled rule whose range holds the bean temperature sets gas
-    ' and fan on the roaster; the rules pause; after the roast the profile clears.
+    ' Job 6: a stage set in the rules window without the licence (enabled, no delay) is the rule
+    ' that, during a manual roast, sets gas and fan on the roaster once the beans are in its range;
+    ' the rules pause; after the roast the profile clears.
     <Fact>
     Public Sub TemperatureRuleDrivesGasAndFan()
         WithPort(True, Sub(dev)
                            Until(Function() Main.FoundDevice)
                            Main.Timer2.Enabled = False
-                           Main.proSweet = True
+                           Main.proSweet = False
                            Main.CurrLoadTemp = "40"
-                           Main.Rules = New List(Of CDat.CFunctions.Rule) From {New CDat.CFunctions.Rule With {
-                               .isEnabled = 1, .FromTemp = 0, .ToTemp = 1000, .Gas = 55, .Fan = 65, .DrumSpeed = Main.tbDrumSpeed.Value}}
-                           ' What frmTempSett1's Update sets when the rules are enabled.
-                           Main.TempControl = 1
+                           Dim rules As frmTempSett = Coffee_Roast.My.MyProject.Forms.frmTempSett
+                           rules.Show()
+                           rules.min1.Value = 34 : rules.max1.Value = 400 : rules.gas1.Value = 55 : rules.fan1.Value = 65
+                           rules.chk1.Checked = True
+                           rules.chkEnableTemp.Checked = True
+                           rules.numDelay.Value = 1
+                           rules.cmdUpdate.PerformClick()
+                           rules.Hide()
+                           Assert.Equal(1, Main.TempControl)
+                           ' The gas button of the preheat below is a licensed feature.
+                           Main.proSweet = True
                            ReadyToStart()
                            Using d As New Dialogs("Yes")
                                Main.StartButton(True)
@@ -343,6 +360,7 @@ Public Class RoasterTests
                            Main.PauseTemp = False
                            Main.TempControl = 0
                            Main.ClearTempControl()
+                           File.Delete(rules.AppS.SettingsFile)
                        End Sub)
     End Sub
 End Class

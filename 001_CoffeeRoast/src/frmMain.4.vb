@@ -125,7 +125,7 @@ Partial Public Class frmMain
 
         Me.Show()
         Application.DoEvents()
-        LoadTempSettings()
+        LoadTempSettings(AppS)
 
         ' Reads updatenew.bak, which the update block above writes, so this call must stay after
         ' it.

@@ -20,6 +20,7 @@ Partial Public Class frmTempSett
         ' whatever the current working directory is.
         AppS.SettingsFile = Application.StartupPath & "\Artisan_Settings.xml"
         UpdatetempVals()
+        IsLoaded = True
     End Sub
 
     ''' <summary>

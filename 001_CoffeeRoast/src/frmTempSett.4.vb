@@ -13,6 +13,9 @@ Partial Public Class frmTempSett
         UpdateSettings()
     End Sub
 
+    ''' <summary>
+    ''' AppS must be assigned before this runs, or the first call fails on a null reference.
+    ''' </summary>
     Private Sub UpdateSettings()
 
         ' Each band is stored with its current enabled state, including unchecked ones, so a
@@ -44,7 +47,7 @@ Partial Public Class frmTempSett
         ' temperature control from the saved settings.
         Application.DoEvents()
 
-        frmMain.LoadTempSettings()
+        frmMain.LoadTempSettings(AppS)
         If chkEnableTemp.Checked = False Then
             'clear applied rules
             frmMain.UpdateRuleWindow(-1)

@@ -110,7 +110,7 @@ Partial Public Class frmTempSett
     Friend WithEvents Label9 As System.Windows.Forms.Label
 
     ''' <summary>
-    ''' Starts False on every new instance, and nothing in this class sets it.
+    ''' False until the form has loaded: the range checks stay silent while its values are set up.
     ''' </summary>
     Public IsLoaded As Boolean = False
 
@@ -126,9 +126,10 @@ Partial Public Class frmTempSett
     ''' </summary>
     Public keepOpen As Boolean = True
     ''' <summary>
-    ''' The main window's settings, which its rules are loaded from.
+    ''' Each form instance creates its own settings object here. Nothing in this class shares it
+    ''' with other instances.
     ''' </summary>
-    Public AppS As CSet.CSettings = frmMain.AppS
+    Public AppS As New CSet.CSettings
 
     ''' <summary>
     ''' Field initializers such as AppS run before this body, so AppS already exists while

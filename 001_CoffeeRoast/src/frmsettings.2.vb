@@ -128,7 +128,7 @@ Partial Public Class frmSettings
         frmMain.ChangeGraphMinY(frmMain.MinGraphY)
         frmMain.ChangeRoRY(tbRoRYPlus.Value, tbRoRyNeg.Value)
 
-        frmMain.LoadTempSettings()
+        frmMain.LoadTempSettings(AppS)
 
         ' The new unit is applied to the main window only after SetupTempControl has run.
         frmMain.tempUnit = cmbTempUnit.SelectedIndex
