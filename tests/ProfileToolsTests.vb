@@ -193,6 +193,12 @@ Public Class ProfileToolsTests
         Assert.False(p.chkAddNote.Enabled)
         p.chkZoom.Checked = False
         Assert.False(p.Graph.ChartAreas(0).AxisX.ScaleView.Zoomable)
+        ' With Adjust Times ticked, a double-click on the lower graph asks to cut the profile there.
+        p.chkAdjustTime.Checked = True
+        Using d As New Dialogs("No")
+            RoasterTests.Raise(p.GraphP, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 5, 5, 0))
+            Assert.Contains("will be deleted", d.Messages.Single)
+        End Using
     End Sub
 
     <Fact>

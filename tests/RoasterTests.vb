@@ -170,6 +170,12 @@ Public Class RoasterTests
                            Do While t.ElapsedMilliseconds < 2500 : Application.DoEvents() : Thread.Sleep(20) : Loop
                            Assert.Equal(20, Main.tbGas.Value)
                            Assert.Equal(70, Main.tbFan.Value)
+                           ' The roaster acknowledged each picker command, so each went out once.
+                           Main.ConnectButton(True)
+                           Stand.Kill() : Stand.WaitForExit()
+                           Dim log As String = Stand.StandardOutput.ReadToEnd
+                           Assert.Equal(1, Split(log, "*,PRO,SG,0060").Length - 1)
+                           Assert.Equal(1, Split(log, "*,PRO,SF,0070").Length - 1)
                        End Sub)
     End Sub
 
@@ -312,6 +318,8 @@ Public Class RoasterTests
                            For Each c In {"O0300000", H(40820) & "0030", "P0040000", H(40832) & "0040", "27960", "PTST@", "L12000", "L13000", "L10000", "L32000"}
                                Assert.Contains(c, log)
                            Next
+                           ' Acknowledged, each door command went out once.
+                           Assert.Equal(1, Split(log, "L12000").Length - 1)
                        End Sub, "roaster 4.010")
     End Sub
 

@@ -7,6 +7,8 @@ Public Class StartTests
 
     Private ReadOnly Main As frmMain = Coffee_Roast.My.MyProject.Forms.frmMain
     Private ReadOnly Thrown As New List(Of Exception)
+    ' The status line as the start left it.
+    Private Shared StartStatus As String
 
     Public Sub New()
         AddHandler Application.ThreadException, AddressOf OnThreadException
@@ -24,6 +26,7 @@ Public Class StartTests
                 t.Start()
                 Main.Show()
             End Using
+            StartStatus = Main.lblStatus1.Text & "|" & Main.lblStatus2.Text
             Assert.Equal({"frmSignin", "frmFeaturesAlert"}, clicked.Select(Function(x) x.Name))
         End If
         Main.Enabled = True
@@ -65,6 +68,8 @@ Public Class StartTests
         Assert.True(Main.Visible)
         Assert.Empty(Thrown)
         Assert.Null(Main.Userval)
+        ' Not connected, and no roaster searched for before Connect.
+        Assert.Equal("Roaster not connected|", StartStatus)
         ' The load ran to its end: without a licence the locks show.
         Assert.False(Main.proSweet)
         Assert.True(Main.lockRoR.Visible)
