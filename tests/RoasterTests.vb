@@ -99,6 +99,8 @@ Public Class RoasterTests
                            Dim log As String = Stand.StandardOutput.ReadToEnd
                            Assert.Contains("<- " & H(40856) & "0002", log)
                            Assert.Contains("<- " & H(40874) & H(30106) & "0050" & H(30106) & "0040", log)
+                           ' Two rows, two line commands.
+                           Assert.Equal(2, Split(log, "<- " & H(40874)).Length - 1)
                        End Sub)
     End Sub
 
@@ -164,6 +166,12 @@ Public Class RoasterTests
                            Do While t.ElapsedMilliseconds < 2500 : Application.DoEvents() : Thread.Sleep(20) : Loop
                            Assert.Equal(20, Main.tbGas.Value)
                            Assert.Equal(70, Main.tbFan.Value)
+                           ' The roaster acknowledged each picker command, so each went out once.
+                           Main.ConnectButton(True)
+                           Stand.Kill() : Stand.WaitForExit()
+                           Dim log As String = Stand.StandardOutput.ReadToEnd
+                           Assert.Equal(1, Split(log, "*,PRO,SG,0060").Length - 1)
+                           Assert.Equal(1, Split(log, "*,PRO,SF,0070").Length - 1)
                        End Sub)
     End Sub
 
@@ -199,6 +207,9 @@ Public Class RoasterTests
                            Main.numGas.Value = 80 : Raise(Main.cmdSetGas, "OnClick", EventArgs.Empty)
                            Until(Function() Main.Currstate = frmMain.ChipProp.ManualRoast AndAlso Main.Roasting, 40)
                            Until(Function() Main.lblTimer.Text.EndsWith("03"), 30)
+                           ' The roast's samples, a second apart, go a sixtieth of a minute further along the graph each.
+                           Dim beans = Main.Graph.Series("Burner2").Points
+                           Assert.Equal(1 / 60, beans(beans.Count - 1).XValue - beans(beans.Count - 2).XValue, 6)
                            ' Each crack button marks on its first press and un-marks on the second.
                            Raise(Main.cmd1stCrack, "OnClick", EventArgs.Empty)
                            Assert.Equal("Un-Press!", Main.cmd1stCrack.Text)
@@ -218,6 +229,8 @@ Public Class RoasterTests
                            Main.chkAddNote.Checked = False
                            Assert.Equal(1, Main.Graph.Series(H(18192)).Points.Count)
                            Assert.Equal(1, Main.GraphP.Series(H(18192)).Points.Count)
+                           ' The development times are shares of the roast's samples so far.
+                           Assert.Matches("^\d+\.\d\d%, ", Main.lblDevTimeRoast1.Text)
                            Using d As New Dialogs("frmEndRoast.cmdCRS", "Yes", "frmSaveProfile.cmdNewProfile")
                                Main.StartButton(True)
                                Assert.Single(d.Messages)
@@ -229,6 +242,8 @@ Public Class RoasterTests
                            Try
                                Assert.True(editor.Visible)
                                Assert.Equal(Main.lblTimer.Text, editor.lblProfTime.Text)
+                               ' The dump temperature is the bean temperature the roast ended at.
+                               Assert.Equal(Main.CurrDumpTemp, editor.numDumpTemp.Value.ToString)
                                editor.cmbProfiles.SelectedIndex = 0
                                editor.txtProfName.Text = "Roast one"
                                Using New Dialogs("OK")
@@ -307,22 +322,32 @@ Public Class RoasterTests
                            For Each c In {"O0300000", H(40820) & "0030", "P0040000", H(40832) & "0040", "27960", "PTST@", "L12000", "L13000", "L10000", "L32000"}
                                Assert.Contains(c, log)
                            Next
+                           ' Acknowledged, each door command went out once.
+                           Assert.Equal(1, Split(log, "L12000").Length - 1)
                        End Sub, "roaster 4.010")
     End Sub
 
-    ' Job 6: during a manual roast an enabled rule whose range holds the bean temperature sets gas
-    ' and fan on the roaster; the rules pause; after the roast the profile clears.
+    ' Job 6: a stage set in the rules window without the licence (enabled, no delay) is the rule
+    ' that, during a manual roast, sets gas and fan on the roaster once the beans are in its range;
+    ' the rules pause; after the roast the profile clears.
     <Fact>
     Public Sub TemperatureRuleDrivesGasAndFan()
         WithPort(True, Sub(dev)
                            Until(Function() Main.FoundDevice)
                            Main.Timer2.Enabled = False
-                           Main.proSweet = True
+                           Main.proSweet = False
                            Main.CurrLoadTemp = "40"
-                           Main.Rules = New List(Of CDat.CFunctions.Rule) From {New CDat.CFunctions.Rule With {
-                               .isEnabled = 1, .FromTemp = 0, .ToTemp = 1000, .Gas = 55, .Fan = 65, .DrumSpeed = Main.tbDrumSpeed.Value}}
-                           ' What frmTempSett1's Update sets when the rules are enabled.
-                           Main.TempControl = 1
+                           Dim rules As frmTempSett = Coffee_Roast.My.MyProject.Forms.frmTempSett
+                           rules.Show()
+                           rules.min1.Value = 34 : rules.max1.Value = 400 : rules.gas1.Value = 55 : rules.fan1.Value = 65
+                           rules.chk1.Checked = True
+                           rules.chkEnableTemp.Checked = True
+                           rules.numDelay.Value = 1
+                           rules.cmdUpdate.PerformClick()
+                           rules.Hide()
+                           Assert.Equal(1, Main.TempControl)
+                           ' The gas button of the preheat below is a licensed feature.
+                           Main.proSweet = True
                            Using d As New Dialogs("Yes")
                                Main.StartButton(True)
                            End Using
@@ -346,6 +371,7 @@ Public Class RoasterTests
                            Main.PauseTemp = False
                            Main.TempControl = 0
                            Main.ClearTempControl()
+                           File.Delete(rules.AppS.SettingsFile)
                        End Sub)
     End Sub
 End Class

@@ -47,7 +47,7 @@ Partial Public Class frmTempSett
         ' temperature control from the saved settings.
         Application.DoEvents()
 
-        frmMain.SetupTempControl()
+        frmMain.LoadTempSettings(AppS)
         If chkEnableTemp.Checked = False Then
             'clear applied rules
             frmMain.UpdateRuleWindow(-1)

@@ -110,7 +110,7 @@ Partial Public Class frmTempSett
     Friend WithEvents Label9 As System.Windows.Forms.Label
 
     ''' <summary>
-    ''' Starts False on every new instance, and nothing in this class sets it.
+    ''' False until the form has loaded: the range checks stay silent while its values are set up.
     ''' </summary>
     Public IsLoaded As Boolean = False
 
