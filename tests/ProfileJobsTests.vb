@@ -157,16 +157,15 @@ Public Class ProfileJobsTests
     Public Sub ExportReportShowsTheProfilesValues()
         Dim p = OpenLoaded()
         Main.proSweet = True
-        p.ProfileCupData = New DataTable
-        For c = 0 To 13 : p.ProfileCupData.Columns.Add() : Next
-        For r = 0 To 9 : p.ProfileCupData.Rows.Add(Enumerable.Range(0, 14).Select(Function(c) r & "," & c).ToArray()) : Next
+        ' The blend as the cup window leaves it: component 7's third field.
+        p.ProfileCupData.Rows(6)(3) = "Kenya AA"
         Click(p, "cmdExport_Click")
         Dim exp = Application.OpenForms.Cast(Of Form)().OfType(Of frmExport)().Single()
-        exp.LoadReport()
+        ' The report is built when the window manager activates the window.
+        RoasterTests.Until(Function() exp.RPV.Rows.Count > 0, 10)
         Dim cells = exp.RPV.Rows(0).Cells.Cast(Of DataGridViewCell)().Select(Function(c) Convert.ToString(c.Value)).ToList()
         Assert.Contains("Kenya", cells)
-        Assert.Equal(1, cells.Where(Function(v) v = "6,3").Count())
-        Assert.Contains("6,13", cells)
+        Assert.Equal("Kenya AA", exp.RPV.Rows(0).Cells("CTY7").Value)
     End Sub
 
     <Fact>

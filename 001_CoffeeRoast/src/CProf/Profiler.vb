@@ -73,9 +73,23 @@ Namespace Global.CProf
             End Get
         End Property
 
+        ''' <summary>
+        ''' The blend table that the cup window edits and the export report reads: a row for each of
+        ''' the ten components, the sensor column, then one column for each of the report's thirteen
+        ''' fields. A profile saved before any blend was entered holds it empty and gets the rows here.
+        ''' </summary>
         Public ReadOnly Property ProSweetBlendDT() As DataTable
             Get
-                Return Loaded.Tables("ProSweetBlendDT")
+                Dim t As DataTable = Loaded.Tables("ProSweetBlendDT")
+                If t IsNot Nothing AndAlso t.Rows.Count = 0 Then
+                    For Each Field As String In New String() {"Blend", "KGS", "CTY", "ESTE", "VTY", "HD", "CERT", "PRO", "SS", "M", "D", "BCS", "RCS"}
+                        If Not t.Columns.Contains(Field) Then t.Columns.Add(Field)
+                    Next
+                    For i As Integer = 1 To 10
+                        t.Rows.Add(i)
+                    Next
+                End If
+                Return t
             End Get
         End Property
 
