@@ -13,7 +13,7 @@ Public Class ProfileToolsTests
     End Sub
 
     ''' <summary>Runs the step on the first shown window of type T (a modal one waits in its own loop), keeping what it throws.</summary>
-    Private Shared Function WhenShown(Of T As Form)(doStep As Action(Of T), failures As List(Of Exception)) As Timer
+    Friend Shared Function WhenShown(Of T As Form)(doStep As Action(Of T), failures As List(Of Exception)) As Timer
         Dim tick As New Timer With {.Interval = 100}
         AddHandler tick.Tick, Sub()
                                   Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
@@ -204,8 +204,8 @@ Public Class ProfileToolsTests
         Dim failures As New List(Of Exception)
         Dim drum As Integer, cleared As Integer, top As Double, bottom As Double
         Using work = WhenShown(Of frmGraph)(Sub(g)
-                                                ' Activation comes from the window manager, which Xvfb lacks.
-                                                Click(g, "frmGraph_Activated")
+                                                ' The boxes work once the window manager has activated the window.
+                                                RoasterTests.Until(Function() g.FormReady, 10)
                                                 g.chkDrum.Checked = True
                                                 drum = g.graphBCPM.Series("DrumDelta").Points.Count
                                                 g.chkDrum.Checked = False
@@ -216,10 +216,12 @@ Public Class ProfileToolsTests
                                                 bottom = g.graphBCPM.ChartAreas(0).AxisY.Minimum
                                                 g.tbSensitivity.Value = 3
                                                 g.GetType().GetMethod("tbSensitivity_MouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {Nothing, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
-                                                g.Close()
+                                                g.cmdClose.PerformClick()
                                             End Sub, failures)
             Click(p, "cmdFS_Click")
         End Using
+        ' Its Close gives the profiles window back.
+        Assert.True(p.Enabled)
         Dim sensitivity = Main.RoRSensitivity
         Main.RoRSensitivity = 0
         Assert.Empty(failures)

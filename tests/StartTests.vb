@@ -12,22 +12,30 @@ Public Class StartTests
         AddHandler Application.ThreadException, AddressOf OnThreadException
         If Not Main.Visible Then
             ' The start: frmMain's load shows the sign-in, which a new user cancels, then the features notice.
-            ' Each Cancel is posted, so the timer stays free for the window that Cancel opens.
-            Dim clicked As New List(Of Form)
-            Using t As New System.Windows.Forms.Timer With {.Interval = 150}
-                AddHandler t.Tick, Sub()
-                                       Dim f = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
-                                       If f Is Nothing OrElse clicked.Contains(f) Then Return
-                                       clicked.Add(f)
-                                       f.BeginInvoke(New MethodInvoker(AddressOf CType(f.Controls.Find("cmdCancel", True)(0), Button).PerformClick))
-                                   End Sub
-                t.Start()
-                Main.Show()
-            End Using
-            Assert.Equal({"frmSignin", "frmFeaturesAlert"}, clicked.Select(Function(x) x.Name))
+            Assert.Equal({"frmSignin", "frmFeaturesAlert"}, Start(Main, "cmdCancel", "cmdCancel"))
         End If
         Main.Enabled = True
     End Sub
+
+    ''' <summary>
+    ''' Shows a main window, clicking in each modal window its load opens the next of the buttons
+    ''' named; gives the windows' names. Each click is posted, so the timer stays free for the
+    ''' window that the click opens.
+    ''' </summary>
+    Private Shared Function Start(m As frmMain, ParamArray buttons As String()) As List(Of String)
+        Dim clicked As New List(Of Form)
+        Using t As New System.Windows.Forms.Timer With {.Interval = 150}
+            AddHandler t.Tick, Sub()
+                                   Dim f = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                   If f Is Nothing OrElse clicked.Contains(f) OrElse clicked.Count = buttons.Length Then Return
+                                   f.BeginInvoke(New MethodInvoker(AddressOf CType(f.Controls.Find(buttons(clicked.Count), True)(0), Button).PerformClick))
+                                   clicked.Add(f)
+                               End Sub
+            t.Start()
+            m.Show()
+        End Using
+        Return clicked.Select(Function(x) x.Name).ToList()
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         RemoveHandler Application.ThreadException, AddressOf OnThreadException
@@ -70,6 +78,14 @@ Public Class StartTests
         Assert.True(Main.lockRoR.Visible)
         Assert.Equal(Main.Func.Deg(Main.CurrLoadTemp, True, False, 0, False), Main.cmdLoadTemp.Text)
         Assert.True(Main.Graph.Series.Count > 0)
+    End Sub
+
+    <Fact>
+    Public Sub RegisterFromTheStartSignInLeavesTheMainWindowUsable()
+        Dim m As New frmMain
+        Assert.Equal({"frmSignin", "frmPWReset"}, Start(m, "cmdRegister", "cmdCancel"))
+        Assert.True(m.Enabled)
+        m.Dispose()
     End Sub
 
     <Fact>

@@ -120,6 +120,9 @@ Partial Public Class frmMain
             End If
         Else
             Call frmSignin.ShowDialog()
+            ' Under Mono a dialog that ends by hiding itself (frmSignin's register button) leaves
+            ' its owner disabled.
+            Me.Enabled = True
         End If
 
 

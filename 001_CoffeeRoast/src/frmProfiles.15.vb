@@ -154,6 +154,8 @@ Partial Public Class frmProfiles
             ' value from the last opening.
             .ShowDialog()
         End With
+        ' Under Mono a dialog that ends by hiding itself (frmRoR's Close) leaves its owner disabled.
+        Me.Enabled = True
     End Sub
 
     Private Sub cmdFilter_Click(sender As Object, e As EventArgs) Handles cmdFilter.Click
