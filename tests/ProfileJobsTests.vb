@@ -84,6 +84,16 @@ Public Class ProfileJobsTests
     End Sub
 
     <Fact>
+    Public Sub ProfileNameLosesItsCapitalMsAndIsSaved()
+        Dim p = OpenProfiles()
+        SaveRoast(p, 2, "Ethiopia Mokka", 40)
+        Assert.Equal("Ethiopia okka", p.txtProfName.Text)
+        Assert.StartsWith("Ethiopia okka;;;", p.ProfileData.GetProfileName(2, False, False))
+        p.txtProfName.Text = ""
+        Assert.Equal("", p.txtProfName.Text)
+    End Sub
+
+    <Fact>
     Public Sub ProfileWithoutCrackMarksLoads()
         Dim p = OpenProfiles()
         SaveRoast(p, 2, "Plain", 40, False)

@@ -103,9 +103,10 @@ Partial Public Class frmProfiles
     End Sub
 
     Private Sub txtProfName_TextChanged(sender As Object, e As EventArgs) Handles txtProfName.TextChanged
-        ' Removes every uppercase "M", so "MyMix" becomes "yix"; lowercase "m" stays. Setting Text
-        ' raises this event again, but the second pass finds nothing to replace.
-        txtProfName.Text = Replace(txtProfName.Text, "M", "")
+        ' Removes every uppercase "M", so "MyMix" becomes "yix"; lowercase "m" stays. The text is set
+        ' only when that changes it: setting it raises this event again (under Mono on every set).
+        Dim Stripped As String = Replace(txtProfName.Text, "M", "")
+        If Stripped <> txtProfName.Text Then txtProfName.Text = Stripped
     End Sub
 
     ''' <summary>
