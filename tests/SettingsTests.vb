@@ -171,6 +171,30 @@ Public Class SettingsTests
         f.Close()
     End Sub
 
+    <Fact>
+    Public Sub EditedRuleKeepsItsRange()
+        Dim f = OpenSettings()
+        f.TabControl1.SelectedTab = f.tabRoasting
+        Dim failures As New List(Of Exception)
+        Using ProfileToolsTests.WhenShown(Of frmAddEditRule)(Sub(r)
+                                                                 r.lblMinval.Value = 90 : r.lblMaxval.Value = 220
+                                                                 r.cmdOK.PerformClick()
+                                                             End Sub, failures)
+            f.cmdAddRule.PerformClick()
+        End Using
+        f.lstRules.Items(0).Selected = True
+        ' Only the power changes.
+        Using ProfileToolsTests.WhenShown(Of frmAddEditRule)(Sub(r)
+                                                                 r.tbGas.Value = 70
+                                                                 r.cmdOK.PerformClick()
+                                                             End Sub, failures)
+            f.cmdEditRule.PerformClick()
+        End Using
+        Assert.Empty(failures)
+        Assert.Equal({"90°C", "220°C", "70%"}, {f.lstRules.Items(0).SubItems(1).Text, f.lstRules.Items(0).SubItems(2).Text, f.lstRules.Items(0).SubItems(3).Text})
+        f.Close()
+    End Sub
+
     ''' <summary>
     ''' Ticks stage 2 of a form whose stage 1 holds 100..150 and is on, with stage 2 set to min..max;
     ''' gives "kept" or the messages shown. n holds min1, max1, min2, max2; c holds chk1, chk2.

@@ -139,7 +139,7 @@ Public Class frmAddEditRule
         ' This is the mirror rule: From can go no higher than one degree below To.
         tbRangeMin.MaxValue = tbRangeMax.Value - 1
         Me.lblMinval.Maximum = Me.tbRangeMin.MaxValue
-        Me.lblMaxval.Text = CType(Me.tbRangeMax.Value, String)
+        Me.lblMaxval.Value = Me.tbRangeMax.Value
     End Sub
 
     Private Sub tbGas_ValueChanged(sender As Object, e As EventArgs) Handles tbGas.ValueChanged
