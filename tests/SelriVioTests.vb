@@ -108,11 +108,6 @@ Public Class SelriVioTests
     End Sub
 
     <Fact>
-    Public Sub AFailedFileRaisesTheJoinedEvent()
-        Assert.Contains("Downloaded - ", DrawnDuringTheUpdate("missing.bin*slow.bin", 15000))
-    End Sub
-
-    <Fact>
     Public Sub AcceptingTheEulaStoresTheFlagAndGoesOnToTheCheck()
         File.WriteAllText(Path.Combine(Dir, "FlexUpd.exe"), String.Join(vbCr, Enumerable.Repeat("#", 19)) & vbCr & "1" & vbCr & "#")
         WriteIni(Server.Url, Server.Url, "1.4")

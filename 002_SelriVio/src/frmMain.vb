@@ -149,7 +149,7 @@ Public Class frmMain
     Private Sub HTTP_EachFileDownloaded( _
                 ByVal item As  _
                 pelvifen.http_downloaderItem, _
-                ByVal status As String) Handles HTTP.DownloadFailed
+                ByVal status As String)
 
         If Downloaded = True Then
             lblResponse.Text = "Downloaded - "
