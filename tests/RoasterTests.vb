@@ -221,13 +221,18 @@ Public Class RoasterTests
                            Until(Function() Main.lblDevTimeCrack2.Text.Contains(":"), 10)
                            Raise(Main.cmd2ndCrack, "OnClick", EventArgs.Empty)
                            Assert.Equal(H(40090), Main.cmd2ndCrack.Text)
-                           ' Add Note: a click on the graph opens the notes window; its note goes on both graphs.
+                           ' Add Note: a click on the graph opens the notes window; its note goes on both graphs,
+                           ' at the time under the mouse.
                            Main.chkAddNote.Checked = True
+                           Dim px As Integer = Main.Graph.Width \ 2
+                           Dim minutes As Double = Main.Graph.ChartAreas(0).AxisX.PixelPositionToValue(px)
+                           Raise(Main.Graph, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, px, 10, 0))
                            Using New Dialogs("frmRoastNotes.cmdOK")
-                               Raise(Main.Graph, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 10, 10, 0))
+                               Raise(Main.Graph, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, px, 10, 0))
                            End Using
                            Main.chkAddNote.Checked = False
-                           Assert.Equal(1, Main.Graph.Series(H(18192)).Points.Count)
+                           Assert.True(minutes > 0)
+                           Assert.Equal(CInt(Math.Round(minutes, 6) * 60) / 60, Main.Graph.Series(H(18192)).Points.Single().XValue, 6)
                            Assert.Equal(1, Main.GraphP.Series(H(18192)).Points.Count)
                            ' The development times are shares of the roast's samples so far.
                            Assert.Matches("^\d+\.\d\d%, ", Main.lblDevTimeRoast1.Text)

@@ -169,7 +169,7 @@ JumpOut:
 
 
     End Sub
-    Private Sub Graph_MouseMove(ByVal sender As Chart, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub Graph_MouseMove(ByVal sender As Chart, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Graph.MouseMove, GraphP.MouseMove
         Dim Yvalue, Xvalue As Double
         Dim message As String = ""
         Try

@@ -1819,7 +1819,7 @@ Partial Class frmMain
         ChartArea1.Position.Y = 3.0!
         Me.Graph.ChartAreas.Add(ChartArea1)
         Me.Graph.Location = New System.Drawing.Point(-32, 0)
-        Me.Graph.Name = "Graph"
+        Me.Graph.Name = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16886)
         Series1.BorderWidth = 2
         Series1.ChartArea = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)
         Series1.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.Line
