@@ -89,20 +89,14 @@ Public Class SelriVioTests
             Sub(f) If drawn.Count > 0 AndAlso f.cmdCancel.Visible AndAlso f.lblResponse.Text <> "Connection Cancelled!" Then f.cmdCancel.PerformClick()))
     End Sub
 
-    ''' <summary>Takes the update of the served files (slow.bin comes in slowly) and returns what the window drew.</summary>
-    Private Function DrawnDuringTheUpdate(files As String, slowBytes As Integer) As List(Of String)
+    <Fact>
+    Public Sub TheWindowShowsTheDownloadWhileTheFirmwareComesIn()
         WriteIni(Server.Url, Server.Url, "1.3")
-        Serve("1.4*notes*" & files)
-        Server.Files("slow.bin") = New Byte(slowBytes - 1) {}
+        Serve("1.4*notes*slow.bin")
+        Server.Files("slow.bin") = New Byte(59999) {}
         Server.ChunkDelayMs = 20
         Dim drawn As New List(Of String)
         Assert.Equal("Update Completed! restarting please wait!.", RunCheck(New Dialogs("Yes"), drawn))
-        Return drawn
-    End Function
-
-    <Fact>
-    Public Sub TheWindowShowsTheDownloadWhileTheFirmwareComesIn()
-        Dim drawn = DrawnDuringTheUpdate("slow.bin", 60000)
         Assert.Contains("Downloading Firmware.. please wait.", drawn)
         Assert.Contains(drawn, Function(d) d Like "progress [1-9]* of 60000" AndAlso d <> "progress 60000 of 60000")
     End Sub
