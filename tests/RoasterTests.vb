@@ -76,8 +76,9 @@ Public Class RoasterTests
                        End Sub)
     End Sub
 
-    ' Job 7: a profile saved in slot 2 and loaded in the profile window goes to the roaster by
-    ' Send Roasting Profile as slot, time, load temperature and its lines.
+    ' Job 7: a profile saved in slot 1 and loaded in the profile window goes to the roaster by
+    ' Send Roasting Profile as slot, time, load temperature and its lines; saved to slot 2 and
+    ' sent from the save, it goes to slot 2.
     <Fact>
     Public Sub ProfileWrittenToRoasterReadsBack()
         WithPort(True, Sub(dev)
@@ -85,10 +86,17 @@ Public Class RoasterTests
                            ProfileJobsTests.Click(Main, "cmdProfiles_Click")
                            Dim p As frmProfiles = Coffee_Roast.My.MyProject.Forms.frmProfiles
                            Try
-                               ProfileJobsTests.SaveRoast(p, 2, "Kenya", 1)
-                               p.cmbProfiles.SelectedIndex = 1
+                               ProfileJobsTests.SaveRoast(p, 1, "Kenya", 1)
+                               p.cmbProfiles.SelectedIndex = 0
                                ProfileJobsTests.Click(p, "cmdLoadProfile_Click")
                                ProfileJobsTests.Click(p, "cmdUploadProfile_Click")
+                               Until(Function() Main.Currstate = frmMain.ChipProp.Waiting, 30)
+                               ' Saved to slot 2 and sent from the save, it goes to slot 2, not the loaded slot 1.
+                               p.cmbProfiles.SelectedIndex = 1
+                               p.txtProfName.Text = "Brazil"
+                               Using New Dialogs("OK", "Yes")
+                                   p.cmdUpdate.PerformClick()
+                               End Using
                                Until(Function() Main.Currstate = frmMain.ChipProp.Waiting, 30)
                            Finally
                                ProfileJobsTests.CloseProfileWindows()
@@ -97,10 +105,11 @@ Public Class RoasterTests
                            Main.ConnectButton(True)
                            Stand.Kill() : Stand.WaitForExit()
                            Dim log As String = Stand.StandardOutput.ReadToEnd
+                           Assert.Contains("<- " & H(40856) & "0001", log)
                            Assert.Contains("<- " & H(40856) & "0002", log)
                            Assert.Contains("<- " & H(40874) & H(30106) & "0050" & H(30106) & "0040", log)
-                           ' Two rows, two line commands.
-                           Assert.Equal(2, Split(log, "<- " & H(40874)).Length - 1)
+                           ' Two rows, two line commands each time.
+                           Assert.Equal(4, Split(log, "<- " & H(40874)).Length - 1)
                        End Sub)
     End Sub
 
@@ -332,25 +341,21 @@ Public Class RoasterTests
                        End Sub, "roaster 4.010")
     End Sub
 
-    ' Job 6: a stage set in the rules window without the licence (enabled, no delay) is the rule
-    ' that, during a manual roast, sets gas and fan on the roaster once the beans are in its range;
-    ' the rules pause; after the roast the profile clears.
+    ' Job 6: a stage saved in Settings (enabled, no delay) is the rule that, during a manual roast,
+    ' sets gas and fan on the roaster once the beans are in its range. The View Rules link opens
+    ' the rules window without the licence on the saved stages, and a stage changed there drives
+    ' the same roast; Stop Rules pauses the rules and resumes them; after the roast the profile clears.
     <Fact>
     Public Sub TemperatureRuleDrivesGasAndFan()
         WithPort(True, Sub(dev)
                            Until(Function() Main.FoundDevice)
                            Main.Timer2.Enabled = False
-                           Main.proSweet = False
                            Main.CurrLoadTemp = "40"
-                           Dim rules As frmTempSett = Coffee_Roast.My.MyProject.Forms.frmTempSett
-                           rules.Show()
-                           rules.min1.Value = 34 : rules.max1.Value = 400 : rules.gas1.Value = 55 : rules.fan1.Value = 65
-                           rules.chk1.Checked = True
-                           rules.chkEnableTemp.Checked = True
-                           rules.numDelay.Value = 1
-                           rules.cmdUpdate.PerformClick()
-                           rules.Hide()
-                           Assert.Equal(1, Main.TempControl)
+                           Main.AppS.SettingsFile = Path.Combine(Application.StartupPath, "Settings.ini")
+                           Main.AppS.TempControls(CSet.CSettings.RoastUnits.Heating1, True, 34, 400, 55, 65)
+                           Main.AppS.TempControl = 1 : Main.AppS.TempDelay = 1
+                           Main.AppS.UpdateSettings()
+                           Main.LoadTempSettings(Main.AppS)
                            ' The gas button of the preheat below is a licensed feature.
                            Main.proSweet = True
                            Using d As New Dialogs("Yes")
@@ -360,10 +365,29 @@ Public Class RoasterTests
                            Main.numGas.Value = 80 : Raise(Main.cmdSetGas, "OnClick", EventArgs.Empty)
                            Until(Function() Main.Currstate = frmMain.ChipProp.ManualRoast AndAlso Main.Roasting, 40)
                            Until(Function() Main.tbGas.Value = 55 AndAlso Main.tbFan.Value = 65, 20)
-                           Dim click = Sub() GetType(ToolStripItem).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main.lblStopRules, {EventArgs.Empty})
-                           click() : click()
+                           Dim click = Sub(item As ToolStripItem) GetType(ToolStripItem).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item, {EventArgs.Empty})
+                           Main.proSweet = False
+                           Until(Function() Main.lblViewRules.Available)
+                           click(Main.lblViewRules)
+                           Dim rules As frmTempSett = Coffee_Roast.My.MyProject.Forms.frmTempSett
+                           Try
+                               Assert.True(rules.Visible)
+                               Assert.True(rules.chk1.Checked AndAlso rules.chkEnableTemp.Checked)
+                               Assert.Equal(55D, rules.gas1.Value)
+                               rules.chk1.Checked = False
+                               rules.gas1.Value = 45 : rules.fan1.Value = 70
+                               rules.chk1.Checked = True
+                               rules.cmdUpdate.PerformClick()
+                           Finally
+                               rules.Dispose()
+                           End Try
+                           Until(Function() Main.tbGas.Value = 45 AndAlso Main.tbFan.Value = 70, 20)
+                           click(Main.lblStopRules)
                            Assert.True(Main.PauseTemp)
                            Until(Function() Main.lblTempcontrol.Text = "Roast To Heat Rules ")
+                           click(Main.lblStopRules)
+                           Assert.False(Main.PauseTemp)
+                           Main.proSweet = True
                            Using d As New Dialogs("Yes", "Yes", "frmSaveProfile.cmdCancel")
                                Main.StartButton(True)
                            End Using
@@ -374,9 +398,10 @@ Public Class RoasterTests
                            Raise(Main.lblClearProf, "OnClick", EventArgs.Empty)
                            Assert.Equal(-1, Main.AdvRoastProfNum)
                            Main.PauseTemp = False
-                           Main.TempControl = 0
+                           Main.AppS.TempControl = 0
+                           Main.LoadTempSettings(Main.AppS)
                            Main.ClearTempControl()
-                           File.Delete(rules.AppS.SettingsFile)
+                           File.Delete(Main.AppS.SettingsFile)
                        End Sub)
     End Sub
 End Class

@@ -606,28 +606,22 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub lblViewRules_Click(sender As Object, e As EventArgs) Handles lblViewRules.Click
-        ' The window opens only while cmdStart shows "View\Edit rules"; the backslash is part of
-        ' the text. The label's own text is not checked.
-        If CType(cmdStart, Control).Text = "View\Edit rules" Then
-
-            If Not proftempControl Then
-                ' Both modes share frmTempSett1 when proSweet is set, so only its caption tells
-                ' manual and profile apart.
-                If proSweet Then
-                    frmTempSett1.Text = "Manual Temperature Control Settings"
-                    frmTempSett1.Show()
-                Else
-                    frmTempSett.Show()
-                End If
+        If Not proftempControl Then
+            ' Both modes share frmTempSett1 when proSweet is set, so only its caption tells
+            ' manual and profile apart.
+            If proSweet Then
+                frmTempSett1.Text = "Manual Temperature Control Settings"
+                frmTempSett1.Show()
             Else
-                If proSweet Then
-                    frmTempSett1.Text = "Profile Temperature Control Settings"
-                    frmTempSett1.Show()
-                Else
-                    frmTempProf.Show()
-                End If
+                frmTempSett.Show()
             End If
-
+        Else
+            If proSweet Then
+                frmTempSett1.Text = "Profile Temperature Control Settings"
+                frmTempSett1.Show()
+            Else
+                frmTempProf.Show()
+            End If
         End If
     End Sub
 

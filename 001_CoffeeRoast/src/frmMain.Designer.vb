@@ -509,7 +509,7 @@ Partial Class frmMain
         Me.lblStopRules.ForeColor = System.Drawing.Color.Navy
         Me.lblStopRules.Name = "lblStopRules"
         Me.lblStopRules.Size = New System.Drawing.Size(62, 17)
-        Me.lblStopRules.Text = "Stop Rules"
+        Me.lblStopRules.Text = "Pause rules"
         Me.lblStopRules.Visible = False
         '
         'lblViewRules

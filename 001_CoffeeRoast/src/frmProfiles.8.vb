@@ -84,8 +84,8 @@ Partial Public Class frmProfiles
             ' Only selected combo indices 0 to 26 are offered for sending to the roaster.
             If Selected <= 26 Then
                 ' 32 + 4 is a question icon with Yes and No buttons; with messages suppressed the
-                ' profile is never sent from here.
-                If SupressMsgs = False Then If MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1064), 32 + 4, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1065)) = vbYes Then UpdateRoasterProfile()
+                ' profile is never sent from here. It goes to the slot it was saved to.
+                If SupressMsgs = False Then If MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1064), 32 + 4, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(1065)) = vbYes Then CurrProfile = Selected + 1 : UpdateRoasterProfile()
             End If
             cmdRoasterProfiles.Enabled = True
             cmdAutoRun.Enabled = True

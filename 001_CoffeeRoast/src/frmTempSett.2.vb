@@ -15,12 +15,22 @@ Partial Public Class frmTempSett
     End Sub
 
     Private Sub frmTempSett_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' AppS is never created here, so the caller must assign it before the form loads or this
-        ' line throws. Using StartupPath ties the settings file to the executable's folder,
-        ' whatever the current working directory is.
-        AppS.SettingsFile = Application.StartupPath & "\Artisan_Settings.xml"
+        ' The main window's settings, which Settings saves too and the roast's rules are read from.
+        AppS = frmMain.AppS
         UpdatetempVals()
         IsLoaded = True
+        ' The saved stages, switch and delay, as UpdateSettings writes them; each enabled stage
+        ' passes the range check that enabled it.
+        Dim Stages As List(Of CDat.CFunctions.Rule) = AppS.TempRules(0)
+        For n As Integer = 1 To 10
+            CType(Controls.Find("min" & n, True)(0), NumericUpDown).Value = Stages(n - 1).FromTemp
+            CType(Controls.Find("max" & n, True)(0), NumericUpDown).Value = Stages(n - 1).ToTemp
+            CType(Controls.Find("gas" & n, True)(0), NumericUpDown).Value = Stages(n - 1).Gas
+            CType(Controls.Find("fan" & n, True)(0), NumericUpDown).Value = Stages(n - 1).Fan
+            CType(Controls.Find("chk" & n, True)(0), CheckBox).Checked = (Stages(n - 1).isEnabled = 1)
+        Next
+        chkEnableTemp.Checked = (AppS.TempControl = 1)
+        numDelay.Value = AppS.TempDelay
     End Sub
 
     ''' <summary>
