@@ -203,6 +203,71 @@ Public Class ProfileJobsTests
     End Sub
 
     <Fact>
+    Public Sub VisualEditOfGasChangesTheSavedGasSteps()
+        Dim p = OpenLoaded()
+        p.radGas.Checked = True
+        p.chVisualEdit.Checked = True
+        ' A drag on the lower graph at 35 s sets the gas around it to the height under the mouse.
+        Dim px = Enumerable.Range(0, p.GraphP.Width).First(Function(x) p.GraphP.ChartAreas(0).AxisX.PixelPositionToValue(x) >= 35 / 60)
+        Dim gas = Math.Round(p.GraphP.ChartAreas(0).AxisY.PixelPositionToValue(20), 0)
+        RoasterTests.Raise(p.GraphP, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, px, 20, 0))
+        Using d As New Dialogs("OK")
+            Click(p, "cmdUpdateVals_Click")
+        End Using
+        p.UpdateLocalProfile(True)
+        Click(p, "cmdLoadProfile_Click")
+        Assert.NotEqual(50.0, gas)
+        Assert.Equal(gas, p.GraphP.Series(RoasterTests.H(819)).Points(36).YValues(0))
+        Assert.Equal(50.0, p.GraphP.Series(RoasterTests.H(819)).Points(0).YValues(0))
+    End Sub
+
+    <Fact>
+    Public Sub AdjustTimesCutsTheProfileAndItIsSavedThatLong()
+        Dim p = OpenProfiles()
+        SaveRoast(p, 2, "Kenya", 374)
+        p.cmbProfiles.SelectedIndex = 1
+        Click(p, "cmdLoadProfile_Click")
+        p.chkAdjustTime.Checked = True
+        Dim px = Enumerable.Range(0, p.GraphP.Width).First(Function(x) p.GraphP.ChartAreas(0).AxisX.PixelPositionToValue(x) >= 5)
+        RoasterTests.Raise(p.GraphP, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, px, 10, 0))
+        Using d As New Dialogs("Yes")
+            RoasterTests.Raise(p.GraphP, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, px, 10, 0))
+        End Using
+        p.UpdateLocalProfile(True)
+        Click(p, "cmdLoadProfile_Click")
+        Dim bean = p.Graph.Series(RoasterTests.H(381)).Points
+        Assert.Matches("^05:0\d$", p.lblProfTime.Text)
+        Assert.InRange(bean.Count, 300, 310)
+        Assert.Equal(CInt(bean.Last().XValue * 60) + 1, bean.Count)
+        Assert.Equal(bean.Count, p.GraphP.Series(RoasterTests.H(819)).Points.Count)
+    End Sub
+
+    <Fact>
+    Public Sub CupDataSavedWithABlendShowsInTheExportAndReopens()
+        Dim p = OpenLoaded()
+        Main.proSweet = True
+        Click(p, "cmdCupProperties_Click")
+        Dim c = Coffee_Roast.My.MyProject.Forms.frmCupProfile
+        c.numEndWeight.Value = 210 : c.numColor.Value = 58 : c.numCupScore.Value = 85
+        c.txtNotes.Text = "fruity" & vbCrLf & "finish: long"
+        CType(c.DG1.DataSource, DataTable).Rows(0)(1) = "Yirga"
+        CType(c.DG1.DataSource, DataTable).Rows(0)(2) = "0.7"
+        Click(c, "cmdUpdate_Click")
+        p.UpdateLocalProfile(True)
+        Click(p, "cmdLoadProfile_Click")
+        Click(p, "cmdExport_Click")
+        Dim exp = Application.OpenForms.Cast(Of Form)().OfType(Of frmExport)().Single()
+        RoasterTests.Until(Function() exp.RPV.Rows.Count > 0, 10)
+        Dim row = exp.RPV.Rows(0)
+        Assert.Equal({"210", "58 Colour", "85", "Yirga"}, {"EndWeight", "AgtronColour", "BlendCupScore", "Blend1"}.Select(Function(n) Convert.ToString(row.Cells(n).Value)))
+        exp.Close()
+        Click(p, "cmdCupProperties_Click")
+        c = Coffee_Roast.My.MyProject.Forms.frmCupProfile
+        Assert.Equal({210D, 58D, 85D}, {c.numEndWeight.Value, c.numColor.Value, c.numCupScore.Value})
+        Assert.Equal("fruity" & vbCrLf & "finish: long", c.txtNotes.Text)
+    End Sub
+
+    <Fact>
     Public Sub CompareShowsTheLockNoticeWithoutTheLicence()
         Dim p = OpenProfiles()
         Using d As New Dialogs("No")

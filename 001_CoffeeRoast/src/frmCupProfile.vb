@@ -141,15 +141,14 @@ Public Class frmCupProfile
         frmProfiles.CupDetails.Balance = tb8.Value
         frmProfiles.CupDetails.Body = tb9.Value
         frmProfiles.CupDetails.Flavour = tb10.Value
-        ' Line breaks become ':' so the notes fit on one line. A ':' typed by the user is
-        ' indistinguishable from a break afterwards.
-        frmProfiles.CupDetails.CupNotes = Replace(txtNotes.Text, vbCrLf, ":")
+        ' Line breaks become ChrW(21) so the notes fit on one line.
+        frmProfiles.CupDetails.CupNotes = Replace(txtNotes.Text, vbCrLf, ChrW(21))
         frmProfiles.AgtronData = AgtronData
         frmProfiles.ProfileCupData = DG1.DataSource
 
-        ' Fixed order of end weight, loss %, loss kg, colour and cup score, joined by ':'. Numbers
+        ' Fixed order of end weight, loss %, loss kg, colour and cup score, joined by ChrW(21). Numbers
         ' use the current culture's decimal separator.
-        frmProfiles.ExtraDataStr = numEndWeight.Value.ToString & ":" & numLossPcent.Value.ToString & ":" & numLossKg.Value.ToString & ":" & numColor.Value.ToString & ":" & numCupScore.Value.ToString
+        frmProfiles.ExtraDataStr = numEndWeight.Value.ToString & ChrW(21) & numLossPcent.Value.ToString & ChrW(21) & numLossKg.Value.ToString & ChrW(21) & numColor.Value.ToString & ChrW(21) & numCupScore.Value.ToString
         Me.Close()
     End Sub
 

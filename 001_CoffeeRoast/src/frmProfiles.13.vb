@@ -259,10 +259,10 @@ Partial Class frmProfiles
                     ' rows 0 to 450 stay.
                     Dim LastPos As Integer = Profdata.Tables(1).Rows.Count - 1
                     ' The cut-off is held in seconds, and the chart X axis is in minutes.
-                    Dim CurrdatPos As Integer = GetIndexForPoint("Edit", TmAdjust / 60, Graph)
+                    Dim CurrdatPos As Integer = GetIndexForPoint(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(381), TmAdjust / 60, Graph)
                     Dim Total As Integer = Math.Abs(LastPos - CurrdatPos)
                     For i As Integer = 0 To Total - 1
-                        Profdata.Tables(1).Rows(LastPos - i).Delete()
+                        Profdata.Tables(0).Rows(LastPos - i).Delete()
                         Profdata.Tables(ProfTable).Rows(LastPos - i).Delete()
                     Next
                     lblProfTime.Text = Func.ConvertToTime(TmAdjust)

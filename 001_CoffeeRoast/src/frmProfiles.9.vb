@@ -13,8 +13,8 @@ Partial Public Class frmProfiles
         Dim d As Integer
         Dim SensorStr As String = ""
         Try
-            If MasterChart.Name = "GraphP" Then
-                ' Clicks on GraphP read the axes of Graph, and other clicks read GraphP. Pixels
+            If MasterChart.Name = "Graph" Then
+                ' Clicks on Graph read the axes of Graph, and other clicks read GraphP. Pixels
                 ' are clamped into the chart so the conversion gets an in-range position. X is in
                 ' minutes; Y is rounded to a whole number.
                 ptYAxis = Math.Round(Graph.ChartAreas(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(16956)).AxisY.PixelPositionToValue(Math.Max(Math.Min(e.Y, Graph.Size.Height - 1), 0)), 0)
@@ -43,9 +43,9 @@ Partial Public Class frmProfiles
         End If
         If e.Button = Windows.Forms.MouseButtons.Left Then
             If chVisualEdit.Checked = True Then
-                If radFan.Checked Then SensorStr = "PressureData"
-                If radGas.Checked Then SensorStr = "BTUData"
-                If radRPM.Checked Then SensorStr = "RPMData"
+                If radFan.Checked Then SensorStr = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(821)
+                If radGas.Checked Then SensorStr = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(819)
+                If radRPM.Checked Then SensorStr = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(39802)
                 Dim OffSetCnt As Integer = 30
                 Indx = GetIndexForPoint(SensorStr, ptXAxis, MasterChart)
                 ' Redraw only when the click lands more than 30 points from the last edited index.
@@ -160,8 +160,8 @@ Partial Public Class frmProfiles
         My.Forms.frmCupProfile.lbl10.Text = CupDetails.Flavour
 
 
-        ' Notes store line breaks as "~".
-        My.Forms.frmCupProfile.txtNotes.Text = Replace(CupDetails.CupNotes, "~", vbCrLf)
+        ' Notes store line breaks as ChrW(21).
+        My.Forms.frmCupProfile.txtNotes.Text = Replace(CupDetails.CupNotes, ChrW(21), vbCrLf)
         My.Forms.frmCupProfile.LoadGraph()
         My.Forms.frmCupProfile.LoadColorData(AgtronData)
 
@@ -171,9 +171,9 @@ Partial Public Class frmProfiles
         My.Forms.frmCupProfile.DG1.Columns("Sensor").DefaultCellStyle.BackColor = Color.Silver
         If ExtraDataStr <> "" Then
             Dim ExtraStr() As String
-            ' Fields are "~"-separated. 0 is end weight, 3 is colour and 4 is cup score, so at
-            ' least five fields are needed. For example, "210~~~58~85" gives 210, 58 and 85.
-            ExtraStr = Split(ExtraDataStr, "~")
+            ' Fields are ChrW(21)-separated. 0 is end weight, 3 is colour and 4 is cup score, so at
+            ' least five fields are needed.
+            ExtraStr = Split(ExtraDataStr, ChrW(21))
             My.Forms.frmCupProfile.numEndWeight.Value = CDbl(ExtraStr(0))
             My.Forms.frmCupProfile.numColor.Value = CInt(ExtraStr(3))
             My.Forms.frmCupProfile.numCupScore.Value = CInt(ExtraStr(4))
