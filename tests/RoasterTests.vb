@@ -177,7 +177,8 @@ Public Class RoasterTests
 
     ' Job 4: a manual roast: the load temperature set in frmSetTemp, start confirmed, the drum
     ' preheated with gas, the beans in and the roast timer running, both cracks marked with their
-    ' development times, then the roast ended from frmEndRoast and saved as a new profile.
+    ' development times, two notes placed, then the roast ended from frmEndRoast and saved as a new
+    ' profile with its dump temperature and notes, which come back when it is loaded.
     <Fact>
     Public Sub ManualRoastFromLoadToStop()
         WithPort(True, Sub(dev)
@@ -221,25 +222,35 @@ Public Class RoasterTests
                            Until(Function() Main.lblDevTimeCrack2.Text.Contains(":"), 10)
                            Raise(Main.cmd2ndCrack, "OnClick", EventArgs.Empty)
                            Assert.Equal(H(40090), Main.cmd2ndCrack.Text)
-                           ' Add Note: a click on the graph opens the notes window; its note goes on both graphs,
+                           ' Add Note: a click on the graph opens the notes window; each note goes on both graphs,
                            ' at the time under the mouse.
                            Main.chkAddNote.Checked = True
-                           Dim px As Integer = Main.Graph.Width \ 2
-                           Dim minutes As Double = Main.Graph.ChartAreas(0).AxisX.PixelPositionToValue(px)
-                           Raise(Main.Graph, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, px, 10, 0))
-                           Using New Dialogs("frmRoastNotes.cmdOK")
-                               Raise(Main.Graph, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, px, 10, 0))
-                           End Using
+                           Dim minutes As Double
+                           For Each px As Integer In {Main.Graph.Width \ 5, Main.Graph.Width \ 2}
+                               minutes = Main.Graph.ChartAreas(0).AxisX.PixelPositionToValue(px)
+                               Raise(Main.Graph, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, px, 10, 0))
+                               Using New Dialogs("frmRoastNotes.cmdOK")
+                                   Raise(Main.Graph, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, px, 10, 0))
+                               End Using
+                           Next
                            Main.chkAddNote.Checked = False
                            Assert.True(minutes > 0)
-                           Assert.Equal(CInt(Math.Round(minutes, 6) * 60) / 60, Main.Graph.Series(H(18192)).Points.Single().XValue, 6)
-                           Assert.Equal(1, Main.GraphP.Series(H(18192)).Points.Count)
+                           Assert.Equal(CInt(Math.Round(minutes, 6) * 60) / 60, Main.Graph.Series(H(18192)).Points.Last().XValue, 6)
+                           Assert.Equal(2, Main.GraphP.Series(H(18192)).Points.Count)
                            ' The development times are shares of the roast's samples so far.
                            Assert.Matches("^\d+\.\d\d%, ", Main.lblDevTimeRoast1.Text)
-                           Using d As New Dialogs("frmEndRoast.cmdCRS", "Yes", "frmSaveProfile.cmdNewProfile")
-                               Main.StartButton(True)
-                               Assert.Single(d.Messages)
-                           End Using
+                           ' The beans' reading at the stop; the end-of-roast window is answered once they read otherwise.
+                           Dim atStop As String = Main.lblBeanTemp.Text, answers As Dialogs = Nothing
+                           Dim later As New Windows.Forms.Timer With {.Interval = 100}
+                           AddHandler later.Tick, Sub()
+                                                      If Main.lblBeanTemp.Text = atStop Then Return
+                                                      later.Stop()
+                                                      answers = New Dialogs("frmEndRoast.cmdCRS", "Yes", "frmSaveProfile.cmdNewProfile")
+                                                  End Sub
+                           later.Start()
+                           Main.StartButton(True)
+                           later.Dispose() : answers.Dispose()
+                           Assert.Single(answers.Messages)
                            Until(Function() Main.cmdStart.Text = H(40160))
                            ' The new profile opens in the editor with the roast's time; named, it is saved.
                            Dim editor As frmProfiles = Coffee_Roast.My.MyProject.Forms.frmProfiles
@@ -247,14 +258,18 @@ Public Class RoasterTests
                            Try
                                Assert.True(editor.Visible)
                                Assert.Equal(Main.lblTimer.Text, editor.lblProfTime.Text)
-                               ' The dump temperature is the bean temperature the roast ended at.
-                               Assert.Equal(Main.CurrDumpTemp, editor.numDumpTemp.Value.ToString)
+                               ' The dump temperature is the bean temperature at the stop.
+                               Assert.Equal(Val(atStop), CDbl(editor.numDumpTemp.Value))
                                editor.cmbProfiles.SelectedIndex = 0
                                editor.txtProfName.Text = "Roast one"
                                Using New Dialogs("OK")
                                    editor.cmdUpdate.PerformClick()
                                End Using
                                Assert.StartsWith("Roast one;;;", editor.ProfileData.GetProfileName(1, False, False))
+                               ' The roast's notes are saved with it and come back when it is loaded.
+                               Dim notes As String = CDat.CFunctions.NotestoString(Main.Graph, False)
+                               ProfileJobsTests.Click(editor, "cmdLoadProfile_Click")
+                               Assert.Equal(notes, CDat.CFunctions.NotestoString(editor.Graph, False))
                            Finally
                                editor.Close()
                                ' The editor keeps the edit button locked while it holds the roast.

@@ -134,6 +134,8 @@ Partial Public Class frmMain
         frmProfiles.cmdExport.Enabled = False
         ' Profdata must be set before LoadGraph, which runs further down.
         frmProfiles.Profdata = Me.GraphData
+        ' The roast's notes go with its data, so that the profile saves them.
+        GraphData.Tables(My.Resources.str43961).Rows(30)(0) = Func.NotestoString(Me.Graph, False)
         frmProfiles.lblAmbientTemp.Text = lblAmbient.Text
         frmProfiles.lblHumidity.Text = lblHumidity.Text
         ' The profile's own load temperature takes priority over the current one when
@@ -182,6 +184,8 @@ Partial Public Class frmMain
         frmProfiles.EnableButtons(False)
         frmProfiles.cmdUpdate.Enabled = True
         frmProfiles.Profdata = Me.GraphData
+        ' The roast's notes go with its data, so that the profile saves them.
+        GraphData.Tables(My.Resources.str43961).Rows(30)(0) = Func.NotestoString(Me.Graph, False)
         frmProfiles.lblAmbientTemp.Text = lblAmbient.Text
         frmProfiles.lblHumidity.Text = lblHumidity.Text
         If UseProfLoadTemp = True Then

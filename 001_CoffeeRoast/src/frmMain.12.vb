@@ -181,6 +181,8 @@ Partial Public Class frmMain
                 ' the roast running.
                 If MsgBox(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(47322), MsgBoxStyle.YesNo + MsgBoxStyle.Question, Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(47434)) = MsgBoxResult.No Then GoTo exitg
             End If
+            ' The dump temperature is the bean temperature at the stop, before the beans cool.
+            CurrDumpTemp = Func.Deg(LastBeanTemp)
 
             DefaultGasFan()
             cmd1stCrack.Enabled = False
@@ -300,7 +302,6 @@ Partial Public Class frmMain
             If IsStopping = False Then
                 Currstate = ChipProp.Waiting
                 lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48288)
-                CurrDumpTemp = Func.Deg(LastBeanTemp)
                 cmdProfiles.Enabled = True
                 cmdSettings.Enabled = True
 
@@ -310,7 +311,6 @@ Partial Public Class frmMain
             Else
                 Currstate = ChipProp.Waiting
                 lblStatus2.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(48320)
-                CurrDumpTemp = Func.Deg(LastBeanTemp)
                 cmdProfiles.Enabled = False
                 cmdSettings.Enabled = False
 

@@ -411,8 +411,16 @@ Partial Public Class frmMain
         table2.Columns.Add("rBRS")
         table2.Columns.Add("Drum Speed %")
 
+        ' The details table carries the roast's notes to the editor in row 30, where a profile keeps them.
+        Dim table3 As New DataTable(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(43961))
+        table3.Columns.Add("Value")
+        For i As Integer = 0 To 30
+            table3.Rows.Add("")
+        Next
+
         GraphData.Tables.Add(table1)
         GraphData.Tables.Add(table2)
+        GraphData.Tables.Add(table3)
     End Sub
 
 #End Region
