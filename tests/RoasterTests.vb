@@ -327,7 +327,8 @@ Public Class RoasterTests
                            For Each c In {"O0300000", H(40820) & "0030", "P0040000", H(40832) & "0040", "27960", "PTST@", "L12000", "L13000", "L10000", "L32000"}
                                Assert.Contains(c, log)
                            Next
-                           ' Acknowledged, each door command went out once.
+                           ' Acknowledged, the E-stop and each door command went out once.
+                           Assert.Equal(1, Split(log, "PTST@").Length - 1)
                            Assert.Equal(1, Split(log, "L12000").Length - 1)
                        End Sub, "roaster 4.010")
     End Sub

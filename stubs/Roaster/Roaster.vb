@@ -5,7 +5,8 @@
 ' sends (VER, Rule, S0, G/F/S/O/P.., PTMA/PLDT/DRPM/PTST.., L.. doors, 27960, *,PRO,.., !3..) are
 ' matched as the program writes them. Readings are computed once a second from the state that the
 ' commands set: the drum warms while gas is on and cools otherwise, the beans follow the drum, the
-' fan cools. Profile slots live in memory for the run.
+' fan cools; an automatic roast runs its stored profile's gas and fan, and the homebrew model heats
+' by itself. Profile slots live in memory for the run.
 ' Start: mono Roaster.exe PTY-PATH [roaster|homebrew] [APP-VERSION] [FIRMWARE] [PROFILE]
 '   APP-VERSION is the roaster's application version, e.g. 3.010 (4.x is the bigger model).
 '   PROFILE is the slot picked on the roaster's screen; a slot number typed on the standard input
@@ -270,7 +271,7 @@ Module Program
                     Case "S0" : StopRoast() : Send(40808)
                     ' A profile import: the roaster at its menu, as a download from its list starts.
                     Case "PPRDF" : Send(40808)
-                    Case "PTST@" : Locked = True : Gas = 0 : StopRoast()
+                    Case "PTST@" : Locked = True : Gas = 0 : StopRoast() : Send(40910)
                     Case "D00000000" : Send(4006) ' the drum speed command of a model without drum speed control
                     Case "27960" : If EvacLeft = 0 Then EvacLeft = 3 ' a repeat of the command does not restart a running evac
                     Case Else
@@ -377,6 +378,17 @@ Module Program
                     CoolState = 0 : Mode = MainMenu
                 End If
         End Select
+        ' Running a stored profile, the roaster takes gas and fan (and drum speed) from the
+        ' profile's line for the roast's second; preheating for it, and on the homebrew model
+        ' (which is sent no gas), it heats by itself toward the load temperature.
+        If Mode = AutoRun AndAlso BeansIn AndAlso Slots.ContainsKey(CurProfile) AndAlso Slots(CurProfile).Lines.Count > 0 Then
+            Dim lines As List(Of String) = Slots(CurProfile).Lines
+            Dim f As String() = Split(lines(Math.Min(Counter, lines.Count) - 1), H(30106))
+            Gas = Clamp(CF.CleanInt(f(0))) : Fan = Clamp(CF.CleanInt(f(1)))
+            If f.Length > 2 Then DrumSpeed = Clamp(CF.CleanInt(f(2)))
+        ElseIf Mode = AutoPreHeat Or Mode = AutoRun Or (Homebrew And (Mode = ManualPreHeat Or Mode = ManualRoast)) Then
+            Gas = If(Drum < LoadTemp, 100, 0)
+        End If
         If EvacLeft > 0 Then
             EvacLeft -= 1
             If EvacLeft = 0 Then Send(40922)
