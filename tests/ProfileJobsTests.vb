@@ -221,6 +221,20 @@ Public Class ProfileJobsTests
         Assert.Equal(50.0, p.GraphP.Series(RoasterTests.H(819)).Points(0).YValues(0))
     End Sub
 
+    ' The hover label names the lower graph's gas, fan and drum-speed points, without a unit.
+    <Fact>
+    Public Sub HoverLabelNamesGasFanAndDrumSpeedPoints()
+        Dim p = OpenLoaded()
+        Dim area = p.GraphP.ChartAreas(0)
+        For Each sensor In {New With {.Id = 819, .Name = "Gas 1:"}, New With {.Id = 821, .Name = "Air Probe:"}, New With {.Id = 39802, .Name = "RPM:"}}
+            Dim pt = p.GraphP.Series(RoasterTests.H(sensor.Id)).Points(10)
+            Dim px = Enumerable.Range(0, p.GraphP.Width).First(Function(x) area.AxisX.PixelPositionToValue(x) >= pt.XValue)
+            Dim py = Enumerable.Range(0, p.GraphP.Height).First(Function(y) area.AxisY.PixelPositionToValue(y) <= pt.YValues(0))
+            RoasterTests.Raise(p.GraphP, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, px, py, 0))
+            Assert.Equal(sensor.Name & " at 00:10 = " & pt.YValues(0), p.lblCurrentPlotPoint.Text)
+        Next
+    End Sub
+
     <Fact>
     Public Sub AdjustTimesCutsTheProfileAndItIsSavedThatLong()
         Dim p = OpenProfiles()

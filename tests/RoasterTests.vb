@@ -249,12 +249,15 @@ Public Class RoasterTests
                            ' The development times are shares of the roast's samples so far.
                            Assert.Matches("^\d+\.\d\d%, ", Main.lblDevTimeRoast1.Text)
                            ' The beans' reading at the stop; the end-of-roast window is answered once they read otherwise.
-                           Dim atStop As String = Main.lblBeanTemp.Text, answers As Dialogs = Nothing
+                           Dim atStop As String = Main.lblBeanTemp.Text, atChoice As String = "", answers As Dialogs = Nothing
                            Dim later As New Windows.Forms.Timer With {.Interval = 100}
                            AddHandler later.Tick, Sub()
-                                                      If Main.lblBeanTemp.Text = atStop Then Return
+                                                      Dim f = Application.OpenForms.OfType(Of frmEndRoast).FirstOrDefault
+                                                      If f Is Nothing OrElse Main.lblBeanTemp.Text = atStop Then Return
                                                       later.Stop()
-                                                      answers = New Dialogs("frmEndRoast.cmdCRS", "Yes", "frmSaveProfile.cmdNewProfile")
+                                                      answers = New Dialogs("Yes", "frmSaveProfile.cmdNewProfile")
+                                                      atChoice = Main.lblBeanTemp.Text
+                                                      f.cmdCRS.PerformClick()
                                                   End Sub
                            later.Start()
                            Main.StartButton(True)
@@ -267,8 +270,8 @@ Public Class RoasterTests
                            Try
                                Assert.True(editor.Visible)
                                Assert.Equal(Main.lblTimer.Text, editor.lblProfTime.Text)
-                               ' The dump temperature is the bean temperature at the stop.
-                               Assert.Equal(Val(atStop), CDbl(editor.numDumpTemp.Value))
+                               ' The dump temperature is the bean temperature at the stopping choice.
+                               Assert.Equal(Val(atChoice), CDbl(editor.numDumpTemp.Value))
                                editor.cmbProfiles.SelectedIndex = 0
                                editor.txtProfName.Text = "Roast one"
                                Using New Dialogs("OK")
@@ -354,6 +357,61 @@ Public Class RoasterTests
                            ' Acknowledged, the E-stop and each door command went out once.
                            Assert.Equal(1, Split(log, "PTST@").Length - 1)
                            Assert.Equal(1, Split(log, "L12000").Length - 1)
+                       End Sub, "roaster 4.010")
+    End Sub
+
+    ' Job 5 on the bigger model: a roast ended from frmEndRoast, and one stopped by the E-stop, each
+    ' go to the cooling tray; the cooling counts down, destoning runs, the buttons show their set
+    ' times again and a new roast starts; the end of roast, the E-stop and the cool-down's end each
+    ' go out once.
+    <Fact>
+    Public Sub CoolingEndsAfterAnEndOfRoastAndAfterTheEStop()
+        WithPort(True, Sub(dev)
+                           Using New Dialogs("No")
+                               Until(Function() Main.FoundDevice)
+                           End Using
+                           Until(Function() Main.ChipState = frmMain.ChipProp.MainMenu)
+                           Main.Timer2.Enabled = False
+                           Main.proSweet = True
+                           Main.CurrLoadTemp = 40
+                           ' Short cooling and destoning times, sent as the cooling and destoning dialogs send theirs.
+                           Main.ConfigTimeOut("O0005000") : Main.SendData(Main.CommandSent)
+                           Main.ConfigTimeOut("P0003000") : Main.SendData(Main.CommandSent)
+                           Dim cooled = Sub()
+                                            Until(Function() Main.cmdDestoning.Text.StartsWith(H(41094)), 30)
+                                            Until(Function() Main.ChipState = frmMain.ChipProp.MainMenu AndAlso Main.cmdCoolingCycle.Text = H(40934) & CDat.CFunctions.ConvertToTime(5) AndAlso Main.cmdDestoning.Text = H(40968) & CDat.CFunctions.ConvertToTime(3), 20)
+                                        End Sub
+                           Dim roast = Sub()
+                                           Using New Dialogs("Yes")
+                                               Main.StartButton(True)
+                                           End Using
+                                           Until(Function() Main.Currstate = frmMain.ChipProp.ManualPreHeat, 30)
+                                           Main.numGas.Value = 80 : Raise(Main.cmdSetGas, "OnClick", EventArgs.Empty)
+                                           Until(Function() Main.Currstate = frmMain.ChipProp.ManualRoast AndAlso Main.Roasting, 60)
+                                       End Sub
+                           roast()
+                           Using New Dialogs("frmEndRoast.cmdBCD", "No")
+                               Main.StartButton(True)
+                           End Using
+                           cooled()
+                           ' The cool-down shown on the start button is ended there.
+                           Using New Dialogs("Yes")
+                               Main.StartButton(True)
+                           End Using
+                           Until(Function() Main.cmdStart.Text = H(40160))
+                           roast()
+                           ' The door opened and closed and the roaster restarted, then the save prompt answered.
+                           Using New Dialogs("frmEStop.cmdOpen1", "frmEStop.cmdClose1", "frmEStop.cmdStart", "No")
+                               Raise(Main.cmdEstop, "OnClick", EventArgs.Empty)
+                               cooled()
+                           End Using
+                           Assert.Equal(H(40160), Main.cmdStart.Text)
+                           Main.ConnectButton(True)
+                           Stand.Kill() : Stand.WaitForExit()
+                           Dim log As String = Stand.StandardOutput.ReadToEnd
+                           For Each c In {H(47458), H(48788), H(21624), H(21552), "PTST@"}
+                               Assert.True(Split(log, "<- " & c).Length = 2, c)
+                           Next
                        End Sub, "roaster 4.010")
     End Sub
 

@@ -107,6 +107,19 @@ Public Class SettingsTests
         Assert.Equal({190, 210, 220, 230, 185}, {s.MaxDrumTemp, s.MaxExhtTemp, s.MaxFlueTemp, s.MaxBeanTemp, s.LoadTemp})
     End Sub
 
+    ' Stages ticked in the rules window stay ticked, and run, after Settings is opened and saved.
+    <Fact>
+    Public Sub StageTicksAreKeptOverASave()
+        Main.AppS.TempControls(CSet.CSettings.RoastUnits.One, True, 160, 200, 60, 40)
+        Main.AppS.TempControls(CSet.CSettings.RoastUnits.Two, True, 200, 240, 40, 60)
+        Main.AppS.UpdateSettings()
+        Dim f = OpenSettings()
+        Assert.True(f.chk1.Checked And f.chk2.Checked And Not f.chk3.Checked)
+        f.cmdApply.PerformClick()
+        Assert.Equal({1, 1, 0}, Saved().TempRules(0).Take(3).Select(Function(r) r.isEnabled))
+        Assert.Equal({1, 1, 0}, Main.Rules.Take(3).Select(Function(r) r.isEnabled))
+    End Sub
+
     <Fact>
     Public Sub SlidersOrPickersIsSaved()
         Dim f = OpenSettings()
@@ -115,19 +128,28 @@ Public Class SettingsTests
         Assert.Equal(1, Saved().SlidersOrNumber)
     End Sub
 
+    ' The cup property names, edited and saved, label the cup window's sliders, each at its place.
     <Fact>
-    Public Sub DescriptionIsEditedAndSaved()
+    Public Sub DescriptionIsEditedAndSavedAndLabelsItsCupSlider()
         Dim f = OpenSettings()
         f.TabControl1.SelectedTab = f.tabCupProp
-        f.lstDesc.SelectedIndex = 2
-        ' A click on the list takes the chosen label into the edit box.
-        RoasterTests.Raise(f.lstDesc, "OnClick", EventArgs.Empty)
-        Assert.Equal(f.lstDesc.Items(2), f.txtEdit.Text)
-        f.txtEdit.Text = "Body"
-        f.cmdEdit.PerformClick()
+        For Each edit In {New With {.Index = 2, .Name = "Body"}, New With {.Index = 9, .Name = "Finish"}}
+            f.lstDesc.SelectedIndex = edit.Index
+            ' A click on the list takes the chosen label into the edit box.
+            RoasterTests.Raise(f.lstDesc, "OnClick", EventArgs.Empty)
+            Assert.Equal(f.lstDesc.Items(edit.Index), f.txtEdit.Text)
+            f.txtEdit.Text = edit.Name
+            f.cmdEdit.PerformClick()
+        Next
         Assert.Equal("Body", f.lstDesc.Items(2))
+        Dim first As String = CStr(f.lstDesc.Items(0))
         f.cmdApply.PerformClick()
         Assert.Equal("Body", OpenSettings().lstDesc.Items(2))
+        Dim cup = Coffee_Roast.My.MyProject.Forms.frmCupProfile
+        cup.Show()
+        Assert.Equal({first, "Body", "Finish"}, {cup.desc1.Text, cup.desc3.Text, cup.desc10.Text})
+        cup.Dispose()
+        Coffee_Roast.My.MyProject.Forms.frmCupProfile = Nothing
     End Sub
 
     <Fact>

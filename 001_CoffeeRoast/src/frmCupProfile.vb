@@ -178,16 +178,17 @@ Public Class frmCupProfile
         End If
     End Sub
     Public Sub GenNames()
-        set1.SettingsFile = Application.StartupPath & "\Settings.txt"
+        ' The names that Settings saves in the main window's settings.
+        set1 = frmMain.AppS
         FillNames1(set1.CupProperties)
     End Sub
     ''' <summary>
-    ''' Needs at least ten "|"-separated names. On a shorter list the first missing index ends the
+    ''' Needs at least ten ","-separated names. On a shorter list the first missing index ends the
     ''' Try, and the remaining labels keep their designer text.
     ''' </summary>
     Private Sub FillNames1(Data As String)
         Try
-            Dim Str() As String = Split(Data, "|")
+            Dim Str() As String = Split(Data, ",")
             desc1.Text = Replace(Str(0), ":", "")
             desc2.Text = Replace(Str(1), ":", "")
             desc3.Text = Replace(Str(2), ":", "")

@@ -111,7 +111,7 @@ Partial Public Class frmMain
 
                 If UseProfLoadTemp = False Then
                     CurrLoadTemp = CInt(x.HomeLoad)
-                    cmdLoadTemp.Text = Func.Deg(CurrLoadTemp)
+                    cmdLoadTemp.Text = Func.Deg(CurrLoadTemp, True, False, 0, False)
                     AppS.LoadTemp = CurrLoadTemp
                     AppS.UpdateSettings()
                     SetupTempControl()
@@ -207,6 +207,8 @@ Partial Public Class frmMain
                     Else
                         T.Choice = 0
                     End If
+                    ' Here a stopping choice confirms the stop, so the dump temperature is read again.
+                    CurrDumpTemp = Func.Deg(LastBeanTemp)
 
 
                     ' Choice 1 sends its own command and sets IsStopping, which switches the

@@ -79,9 +79,9 @@ Partial Public Class frmProfiles
                     ' nothing.
                     Dim SimbDes As String = Func.Deg(0, True, True, 2, False)
                     Select Case p.Series.Name
-                        Case "BTUData" : SensorStr = "Gas 1:" : SimbDes = ""
-                        Case "PressureData" : SensorStr = "Air Probe:" : SimbDes = ""
-                        Case "RPMData" : SensorStr = "RPM:" : SimbDes = ""
+                        Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(819) : SensorStr = "Gas 1:" : SimbDes = ""
+                        Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(821) : SensorStr = "Air Probe:" : SimbDes = ""
+                        Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(39802) : SensorStr = "RPM:" : SimbDes = ""
                         Case "Tempc1" : SensorStr = ""
                         Case "Tempc2" : SensorStr = ""
                         Case "Tempc3" : SensorStr = ""

@@ -58,6 +58,11 @@ Partial Public Class frmSettings
         Next
         SetTempFormat(AppS.TemperatureUnit)
         Settings_Profiles = True
+        ' Each stage's tick as saved; a ticked stage passes the range check that ticked it.
+        Dim Stages As List(Of CDat.CFunctions.Rule) = AppS.TempRules(0)
+        For n As Integer = 1 To 10
+            CType(Controls.Find("chk" & n, True)(0), CheckBox).Checked = (Stages(n - 1).isEnabled = 1)
+        Next
     End Sub
 
     Private Sub cmdApply_Click(sender As Object, e As EventArgs) Handles cmdApply.Click

@@ -227,7 +227,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                         End Using
                     End If
                 Case SeriesChartType.Column
-                    Dim w As Single = ColumnWidth(area, s, pts)
+                    Dim w As Single = ColumnWidth(area, s)
                     For i As Integer = 0 To pts.Length - 1
                         Dim pc As Color = If(s.Points(i).Color.IsEmpty, c, s.Points(i).Color)
                         Using b As New SolidBrush(pc)
@@ -252,17 +252,21 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         End Sub
 
         ''' <summary>A column's width: the series' PointWidth (custom property, 0.8 when not set) of the
-        ''' nearest distance between two of its points, or of one X unit when it has one point.</summary>
-        Private Shared Function ColumnWidth(ByVal area As ChartArea, ByVal s As Series, ByVal pts As PointF()) As Single
+        ''' nearest distance between two points of a series in its chart area, or of one X unit when none
+        ''' has two.</summary>
+        Private Function ColumnWidth(ByVal area As ChartArea, ByVal s As Series) As Single
             Dim pointWidth As Single = 0.8
             For Each prop As String In s.CustomProperties.Split(","c)
                 Dim kv As String() = prop.Split("="c)
                 If kv.Length = 2 AndAlso kv(0).Trim() = "PointWidth" Then Single.TryParse(kv(1).Trim(), Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, pointWidth)
             Next
             Dim unit As Single = Single.MaxValue
-            For i As Integer = 1 To pts.Length - 1
-                Dim d As Single = Math.Abs(pts(i).X - pts(i - 1).X)
-                If d > 0 Then unit = Math.Min(unit, d)
+            For Each other As Series In area.AreaSeries()
+                Dim pts As PointF() = PointsOnScreen(area, other)
+                For i As Integer = 1 To pts.Length - 1
+                    Dim d As Single = Math.Abs(pts(i).X - pts(i - 1).X)
+                    If d > 0 Then unit = Math.Min(unit, d)
+                Next
             Next
             If unit = Single.MaxValue Then unit = Math.Abs(area.AxisX.ValueToPixel(1) - area.AxisX.ValueToPixel(0))
             Return Math.Max(unit * pointWidth, 2)

@@ -246,8 +246,10 @@ Module Program
             Case 21552
                 StopRoast() : Send(40808)
             Case 47458
-                ' The bigger model's end of roast: the beans are dumped into the cooling tray.
-                StopRoast()
+                ' The bigger model's end of roast: the beans are dumped into the cooling tray. It is
+                ' acknowledged as the cooling tray's other command is, leaving the program's
+                ' cool-down on its start button until the user ends it.
+                StopRoast() : Send(40898)
             Case 48788
                 Mode = MainMenu : CoolState = 0 : Send(40898)
             Case 21624
@@ -329,6 +331,8 @@ Module Program
 
     ' A roast that ends on the bigger model goes to the cooling tray; otherwise back to the menu.
     Private Sub StopRoast()
+        ' A stop while the beans cool (a repeat, with the beans already out) leaves the cooling running.
+        If Mode = Cooling Then Return
         If Bigger And BeansIn Then
             Mode = Cooling : CoolState = 2 : CoolLeft = CoolTime : DestoneLeft = DestoneTime
         Else
