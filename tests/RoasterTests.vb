@@ -184,6 +184,17 @@ Public Class RoasterTests
                        End Sub)
     End Sub
 
+    ' Waits for the roaster, its upgrade prompt declined, and for its menu; the licence re-check
+    ' is stopped and the manual controls unlocked as the licence unlocks them.
+    Private Sub ConnectedAtMenu()
+        Using New Dialogs("No")
+            Until(Function() Main.FoundDevice)
+        End Using
+        Until(Function() Main.ChipState = frmMain.ChipProp.MainMenu)
+        Main.Timer2.Enabled = False
+        Main.proSweet = True
+    End Sub
+
     ' Job 4: a manual roast: the load temperature set in frmSetTemp, start confirmed, the drum
     ' preheated with gas, the beans in and the roast timer running, both cracks marked with their
     ' development times, two notes placed, then the roast ended from frmEndRoast and saved as a new
@@ -191,12 +202,7 @@ Public Class RoasterTests
     <Fact>
     Public Sub ManualRoastFromLoadToStop()
         WithPort(True, Sub(dev)
-                           Using New Dialogs("No")
-                               Until(Function() Main.FoundDevice)
-                           End Using
-                           Until(Function() Main.ChipState = frmMain.ChipProp.MainMenu)
-                           Main.Timer2.Enabled = False
-                           Main.proSweet = True
+                           ConnectedAtMenu()
                            Dim setTemp As New Windows.Forms.Timer With {.Interval = 200}
                            AddHandler setTemp.Tick, Sub()
                                                         Dim f = Application.OpenForms.OfType(Of frmSetTemp).FirstOrDefault
@@ -367,12 +373,7 @@ Public Class RoasterTests
     <Fact>
     Public Sub CoolingEndsAfterAnEndOfRoastAndAfterTheEStop()
         WithPort(True, Sub(dev)
-                           Using New Dialogs("No")
-                               Until(Function() Main.FoundDevice)
-                           End Using
-                           Until(Function() Main.ChipState = frmMain.ChipProp.MainMenu)
-                           Main.Timer2.Enabled = False
-                           Main.proSweet = True
+                           ConnectedAtMenu()
                            Main.CurrLoadTemp = 40
                            ' Short cooling and destoning times, sent as the cooling and destoning dialogs send theirs.
                            Main.ConfigTimeOut("O0005000") : Main.SendData(Main.CommandSent)
