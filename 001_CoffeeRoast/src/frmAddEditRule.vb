@@ -113,7 +113,7 @@ Public Class frmAddEditRule
 
     Private Sub SelectText(sender As Object, e As EventArgs) Handles numFrom.GotFocus, numTo.GotFocus, numGas.GotFocus, numFan.GotFocus, numDrum.GotFocus
         Dim s = CType(sender, NumericUpDown)
-        s.Select(0, s.Value.ToString.Length - 1)
+        s.Select(0, s.Text.Length)
     End Sub
 
     Private Sub tbRangeMin_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbRangeMin.ValueChanged, tbRangeMin.Scroll
