@@ -12,6 +12,7 @@ Public Class frmCRAProfile
 
     Private Sub Refresh_Subscriptions()
         Dim X As Integer
+        Dim loaded As Boolean = True
 
         lstSubscriptions.Items.Clear()
 
@@ -33,6 +34,8 @@ Public Class frmCRAProfile
 
             If frmMain.LoadModules(frmMain.Userval, frmMain.Passval, True) = False Then
 
+                loaded = False
+
                 If Not frmMain.Userval = "" Then
 
                     MsgBox("The available modules and subscriptions could not be loaded. Please try again later.", MsgBoxStyle.Exclamation, "Exception Occured")
@@ -43,7 +46,9 @@ Public Class frmCRAProfile
 
             End If
 
-        Else
+        End If
+
+        If loaded Then
 
             Dim myval As New frmMain.Validation
 
@@ -79,7 +84,7 @@ Public Class frmCRAProfile
             txtEmail.Text = objDT.Rows(0).Item(3)
             txtAddress.Text = objDT.Rows(0).Item(4)
             txtprovince.Text = objDT.Rows(0).Item(5)
-            cmbCountry.SelectedIndex = FindListIndex(objDT.Rows(0).Item(7))
+            cmbCountry.SelectedIndex = FindListIndex(objDT.Rows(0).Item(6))
             txtCompany.Text = objDT.Rows(0).Item(7)
 
         Catch ex As Exception
@@ -91,9 +96,9 @@ Public Class frmCRAProfile
         Dim X As Integer
 
         For X = 0 To cmbCountry.Items.Count - 1
-            ' Only the list item is lower-cased, so a match needs tval already in lower case; no
-            ' match selects the first country.
-            If LCase(cmbCountry.Items(X).ToString) = tval Then
+            ' Both the list item and tval are lower-cased before comparing; no match selects the
+            ' first country.
+            If LCase(cmbCountry.Items(X).ToString) = LCase(tval) Then
                 Return X
             End If
         Next
