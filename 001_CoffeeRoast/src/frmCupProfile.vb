@@ -212,7 +212,7 @@ Public Class frmCupProfile
     End Sub
 
     Private Sub cmdClear_Click(sender As Object, e As EventArgs) Handles cmdClear.Click
-        If MsgBox("Are you sure you want to clear the data", vbYesNo + vbCritical + vbQuestion, "Clear") = vbYes Then
+        If MsgBox("Are you sure you want to clear the data", vbYesNo + vbQuestion, "Clear") = vbYes Then
             ResetValues()
         End If
     End Sub
@@ -233,14 +233,14 @@ Public Class frmCupProfile
 
     Private Sub cmdImport_Click(sender As Object, e As EventArgs) Handles cmdImport.Click
         Try
-            OpFile.ShowDialog()
+            If OpFile.ShowDialog() <> DialogResult.OK Then Exit Sub
             ' Any failure while reading or parsing the file lands in the catch below and shows the
             ' format message.
             If OpFile.FileName = ("") = False Then
                 Dim objStreamReader As StreamReader = New StreamReader(OpFile.FileName)
                 Dim DString As String = objStreamReader.ReadToEnd()
-                LoadColorData(DString)
                 objStreamReader.Dispose()
+                LoadColorData(DString)
             End If
 
         Catch
@@ -263,8 +263,16 @@ Public Class frmCupProfile
         Dim Col2() As String = Split(ocol(1), "|", 24)
         If ocol(2) <> "" Then
             ' Copying into a new Bitmap gives an image that no longer reads from the MemoryStream.
-            Imgval = New Bitmap(ByteArrayToImage(ocol(2)))
+            Dim oldImg As Bitmap = Imgval
+            Using srcImg As Bitmap = ByteArrayToImage(ocol(2))
+                Imgval = New Bitmap(srcImg)
+            End Using
+            If oldImg IsNot Nothing Then oldImg.Dispose()
             cmdViewRoastImage.Visible = True
+        Else
+            If Imgval IsNot Nothing Then Imgval.Dispose()
+            Imgval = Nothing
+            cmdViewRoastImage.Visible = False
         End If
         lblResult.Text = GetAgtronResult(Col1(0))
         lblAgtron.Text = Math.Round(CDbl(Col1(0)), 2)
