@@ -86,6 +86,7 @@ Partial Public Class frmCuppingProfile
 					graphBCPM.Series("RoR").Points.AddXY(CDbl(sTime), Func.Deg(CDbl(SC4), False, False, 2, False))
 				End With
 			Next
+			ChangeGraphMinTime(frmMain.MinGraph)
 			TempItem = Nothing
 
 		End If
