@@ -79,8 +79,8 @@ Public Class frmDisp
     End Sub
 
     Private Sub cmdCopyAllText_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdCopyAllText.Click
-        ' Clipboard.SetText rejects an empty string, so an empty log raises an exception.
-        Clipboard.SetText(txtData.Text)
+        ' Clipboard.SetText rejects an empty string, so an empty log is not copied.
+        If txtData.Text.Length > 0 Then Clipboard.SetText(txtData.Text)
     End Sub
 
 End Class
