@@ -40,6 +40,7 @@ Public Class frmHomeBrew
             HomeLoad = -1
             HomeGas = -1
             HomeFan = -1
+            HomeDSP = -1
         End If
         e.Cancel = False
     End Sub
