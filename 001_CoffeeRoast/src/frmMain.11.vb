@@ -86,7 +86,6 @@ Partial Public Class frmMain
         ' columns 0 to 16. An empty table returns "".
         For x As Integer = 0 To GraphData.Tables("Details").Rows.Count - 1
             Dim row As DataRow = GraphData.Tables("Details").Rows(x)
-            RoastDataStr = RoastDataStr + GraphData.Tables("Details").Rows(x).Item(0).ToString + vbTab
             RoastDataStr = RoastDataStr + row.Item(0).ToString + vbTab
             RoastDataStr = RoastDataStr + row.Item(1).ToString + vbTab
             RoastDataStr = RoastDataStr + row.Item(2).ToString + vbTab
@@ -126,7 +125,7 @@ Partial Public Class frmMain
         If frmProfiles.cmbProfiles.Text.StartsWith(My.Resources.str55007) Then
             frmProfiles.txtProfName.Text = ""
         Else
-            frmProfiles.txtProfName.Text = ""
+            frmProfiles.txtProfName.Text = lblProfName.Text
         End If
 
         frmProfiles.EnableButtons(False)
