@@ -479,4 +479,25 @@ Public Class RoasterTests
                            File.Delete(Main.AppS.SettingsFile)
                        End Sub)
     End Sub
+
+    ' A rule that waits for its third entry into range counts an entry once, also when an earlier
+    ' enabled rule is out of range on every tick.
+    <Fact>
+    Public Sub RuleWaitsForItsEntriesBehindAnOutOfRangeRule()
+        Main.Rules.Add(New CDat.CFunctions.Rule With {.isEnabled = 1, .FromTemp = 300, .ToTemp = 350, .Gas = 50, .Fan = 50, .DrumSpeed = 50, .Instances = 1})
+        Main.Rules.Add(New CDat.CFunctions.Rule With {.isEnabled = 1, .FromTemp = 34, .ToTemp = 300, .Gas = 60, .Fan = 40, .DrumSpeed = 50, .Instances = 3})
+        Main.TempControl = 1 : Main.Currstate = frmMain.ChipProp.ManualRoast
+        Main.Roasting = True : Main.ControlReady = True : Main.BeanTempval = 100
+        Try
+            For n As Integer = 1 To 3
+                GetType(frmMain).GetMethod("RuleControl_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Main, Nothing)
+            Next
+            Assert.Equal("Active Heating Rule #2 Waiting for 1 of 3", Main.lblTempcontrol.Text)
+        Finally
+            Main.Rules.Clear() : Main.TempControl = 0 : Main.Currstate = frmMain.ChipProp.NotConnected
+            Main.Roasting = False : Main.ControlReady = False : Main.BeanTempval = 0
+            Main.cinst11 = 0 : Main.binst11 = False : Main.RuleChangeInt = 0
+            Coffee_Roast.My.MyProject.Forms.frmTempSett = Nothing
+        End Try
+    End Sub
 End Class

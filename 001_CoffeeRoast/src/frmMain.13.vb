@@ -39,6 +39,7 @@ Partial Public Class frmMain
             Dim lTemp As Integer = BeanTempval
             Dim RN As String = "Active Heating Rule #"
             Dim Ran As Boolean = False
+            Dim wasInRange As Boolean = binst11
             ' Rules are checked in list order. Every matching or waiting path leaves the loop, so
             ' the first enabled rule in range wins.
             For T = 0 To Rules.Count - 1
@@ -66,10 +67,10 @@ Partial Public Class frmMain
                         ' binst11 is shared by all rules and is cleared whenever an enabled rule
                         ' is out of range. So cinst11 rises once per entry into a range, not once
                         ' per tick.
-                        If binst11 = False Then
-                            binst11 = True
+                        If wasInRange = False Then
                             cinst11 = cinst11 + 1
                         End If
+                        binst11 = True
                         ' With Instances 3, the settings apply only from the third counted entry
                         ' onward.
                         If cinst11 >= Ignore11 Then
