@@ -328,7 +328,7 @@ Public Class RoasterTests
                                                                                f.tbDumpTemp.Value = 300 : f.tb2ndVal.Value = 30
                                                                                f.cmdStart.PerformClick()
                                                                            End Sub)
-                           Until(Function() Main.cmdCoolingCycle.Text = H(40934) & CDat.CFunctions.ConvertToTime(300))
+                           Until(Function() Main.cmdCoolingCycle.Text = H(40934) & CDat.CFunctions.ConvertToTime(30))
                            ' Outside a manual roast or preheat the destoning sends the second value.
                            ClickWith(Of frmSetTemp)(Main.cmdDestoning, Sub(f)
                                                                             f.tbDumpTemp.Value = 180 : f.tb2ndVal.Value = 40
@@ -357,7 +357,7 @@ Public Class RoasterTests
                            Main.ConnectButton(True)
                            Stand.Kill() : Stand.WaitForExit()
                            Dim log As String = Stand.StandardOutput.ReadToEnd
-                           For Each c In {"O0300000", H(40820) & "0030", "P0040000", H(40832) & "0040", "27960", "PTST@", "L12000", "L13000", "L10000", "L32000"}
+                           For Each c In {"O0030000", H(40820) & "0030", "P0040000", H(40832) & "0040", "27960", "PTST@", "L12000", "L13000", "L10000", "L32000"}
                                Assert.Contains(c, log)
                            Next
                            ' Acknowledged, the E-stop and each door command went out once.

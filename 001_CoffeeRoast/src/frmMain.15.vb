@@ -666,7 +666,7 @@ Partial Public Class frmMain
 
         ' change action based on if in sampling mode or not
         If Homebrew = False Then
-            If ChipState = ChipProp.ManualRoast Or ChipState = ChipProp.OptionsMenu Or ChipState Then
+            If ChipState = ChipProp.ManualRoast Or ChipState = ChipProp.OptionsMenu Or ChipState = ChipProp.ManualPreHeat Then
                 If UseProfLoadTemp = False Then
                     ' Cooling and destoning commands use the letter, the padded value, and three
                     ' zeros, not the six used for gas, fan and drum speed.
