@@ -17,6 +17,7 @@ Partial Public Class frmMain
 
         NewDumpTemp.ShowDialog()
         If NewDumpTemp.IsCancelled = True Then
+            NewDumpTemp.Dispose()
             Exit Sub
 
         Else
