@@ -69,11 +69,14 @@ Partial Public Class frmMain
                                        ByVal args As Object()) As Object
             Try
                 '--Get WSDL from web service 
-                Dim client As New Net.WebClient
-                ' Each call downloads the WSDL and compiles a new proxy, so every request pays for
-                ' a download and a compile before the method runs.
-                Dim wsdlStream As Stream = client.OpenRead(webServiceAsmxUrl & "?WSDL")
-                Dim description As ServiceDescription = ServiceDescription.Read(wsdlStream)
+                Dim description As ServiceDescription = Nothing
+                Using client As New Net.WebClient
+                    ' Each call downloads the WSDL and compiles a new proxy, so every request pays for
+                    ' a download and a compile before the method runs.
+                    Using wsdlStream As Stream = client.OpenRead(webServiceAsmxUrl & "?WSDL")
+                        description = ServiceDescription.Read(wsdlStream)
+                    End Using
+                End Using
                 '--Initialize a service description importer.
                 Dim importer As New ServiceDescriptionImporter
                 importer.ProtocolName = "Soap" '--Use SOAP 1.1
