@@ -171,7 +171,7 @@ Partial Public Class frmMain
                     End If
 
                     ' Compares the plotted value, after Func.Deg, not the raw BT.
-                    If Graph.Series(GST_BEANS).Points(Graph.Series(GST_BEANS).Points.Count - 1).YValues(0) > Graph.ChartAreas(GST_MAIN).AxisY.Maximum Then
+                    If Graph.Series(GST_BEANS).Points.Count > 0 AndAlso Graph.Series(GST_BEANS).Points(Graph.Series(GST_BEANS).Points.Count - 1).YValues(0) > Graph.ChartAreas(GST_MAIN).AxisY.Maximum Then
                         Graph.ChartAreas(GST_MAIN).AxisY.Maximum += 50
                         GraphP.ChartAreas(GST_MAIN).AxisY.Maximum = Graph.ChartAreas(GST_MAIN).AxisY.Maximum
                         frmGraph.graphBCPM.ChartAreas(GST_MAIN).AxisY.Maximum += 50
