@@ -37,7 +37,7 @@ Partial Public Class frmMain
             Case "Cancel"
                 Dim m As MsgBoxResult
                 If SupressMsg = False And Roasting = True Then
-                    m = MsgBox("Are you sure you want disconnect from the roaster?", vbCritical + vbYesNo + vbQuestion, "Disconnect")
+                    m = MsgBox("Are you sure you want disconnect from the roaster?", vbCritical + vbYesNo, "Disconnect")
                 End If
                 If m = MsgBoxResult.Yes Or SupressMsg = True Or Roasting = False Then
                     Roasting = False
@@ -157,6 +157,7 @@ Partial Public Class frmMain
                 IO.File.Delete(Application.StartupPath & "\diag_chksum.ini")
             End If
         Catch
+            Throw
         End Try
     End Sub
 
@@ -351,13 +352,17 @@ Partial Public Class frmMain
                     Try
                         Select Case BinFile
                             Case 0
-                                ShellandWait(Application.StartupPath & "\UpgradeTool.exe", RoasterPort & " " & Application.StartupPath & "\diag_upgrade.bin")
+                                ShellandWait(Application.StartupPath & "\UpgradeTool.exe", RoasterPort & " """ & Application.StartupPath & "\diag_upgrade.bin""")
                             Case 1
-                                ShellandWait(Application.StartupPath & "\diag_upgrade.exe", RoasterPort & " " & Application.StartupPath & "\diag_upgrade.ini")
+                                ShellandWait(Application.StartupPath & "\diag_upgrade.exe", RoasterPort & " """ & Application.StartupPath & "\diag_upgrade.ini""")
                             Case 2
-                                ShellandWait(Application.StartupPath & "\diag_Ph1.exe", RoasterPort & " " & Application.StartupPath & "\diag_upgrade.ini")
+                                ShellandWait(Application.StartupPath & "\diag_Ph1.exe", RoasterPort & " """ & Application.StartupPath & "\diag_upgrade.ini""")
                         End Select
                     Catch
+                        MsgBox("There was an error upgrading the roaster application, please try again. To manually upgrade, please contact your distributor.", MsgBoxStyle.Critical, "Upgrade Error:")
+                        cmdConnect.Text = "Cancel"
+                        ConnectButton(False)
+                        Return True
                     End Try
 
                     MsgBox("Your application has been upgraded successfully! Please re-connect to your roaster.", MsgBoxStyle.Information, "Version Complete")
@@ -368,7 +373,9 @@ Partial Public Class frmMain
                     CheckAppVersion = True
                 Else
                     MsgBox("There was an error downloading the Application upgrade, please try again. To manually upgrade, please contact your distributor.", MsgBoxStyle.Critical, "Connection Error:")
-                    CheckAppVersion = False
+                    cmdConnect.Text = "Cancel"
+                    ConnectButton(False)
+                    CheckAppVersion = True
                 End If
             Else
                 CheckAppVersion = False
