@@ -148,9 +148,9 @@ Public Class WebServiceTests
             f.txtConfirm.Text = "new"
             f.cmdReset.PerformClick()
             Assert.True(Web.Called("ResetPasswordWithCode"))
-            Assert.Equal({"Please enter your e-mail address to continue.", "No email address found." & vbNewLine & "Please register before you request password reset.", "Password does not match"}, d.Messages)
+            Assert.Equal({"Please enter your e-mail address to continue.", "No email address found." & vbNewLine & "Please register before you request password reset.", "Password does not match", "Your password could not be reset. Please check your details and try again."}, d.Messages)
             Assert.True(f.cmdRequestcode.Enabled)
-            Assert.False(f.cmdReset.Enabled)
+            Assert.True(f.cmdReset.Enabled)
         End Using
     End Sub
 

@@ -26,34 +26,31 @@ Public Class frmPWReset
     ''' fields are filled and both passwords match.
     ''' </summary>
     Private Sub cmdReset_Click(sender As Object, e As EventArgs) Handles cmdReset.Click
-        If txtPassword.Text = "" Or txtConfirm.Text = "" Or txtResetCode.Text = "" Then
+        If txtEmail.Text = "" Or txtPassword.Text = "" Or txtConfirm.Text = "" Or txtResetCode.Text = "" Then
             MsgBox("Please fill in all fields", MsgBoxStyle.Exclamation, "Invalid!")
             Exit Sub
         End If
             If txtPassword.Text <> txtConfirm.Text Then
                 MsgBox("Password does not match", MsgBoxStyle.Exclamation, "Invalid!")
             Else
-            ' Both buttons are disabled before the service call and stay that way unless the call
-            ' succeeds.
+            ' Both buttons are disabled before the service call and are enabled again if the call
+            ' does not succeed.
             cmdReset.Enabled = False
             cmdCancel.Enabled = False
             Dim reset As New frmMain.Validation
             Dim result As String = reset.RSPW(txtEmail.Text, txtResetCode.Text, txtPassword.Text)
-            ' Only "1" closes the form. For "-1", "-2" or any other result, both buttons stay
-            ' disabled, so the window's close box is the only way out.
+            ' Only "1" closes the form. For "-1", "-2" or any other result, both buttons are
+            ' enabled again and a message is shown.
             Select Case result
 
                 Case "1"
                     MsgBox("Your password has now been reset.", MsgBoxStyle.Information, "Success!")
                     Me.Close()
 
-                Case "-1"
-                    cmdReset.Enabled = False
-                    cmdCancel.Enabled = False
-
-                Case "-2"
-                    cmdReset.Enabled = False
-                    cmdCancel.Enabled = False
+                Case Else
+                    cmdReset.Enabled = True
+                    cmdCancel.Enabled = True
+                    MsgBox("Your password could not be reset. Please check your details and try again.", MsgBoxStyle.Exclamation, "Failed!")
             End Select
         End If
     End Sub
