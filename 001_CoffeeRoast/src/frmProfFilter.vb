@@ -88,10 +88,10 @@ Public Class frmProfFilter
                 lst.SubItems.Add(Profname)
                 lst.SubItems.Add(Profdate)
                 lst.SubItems.Add(Profrating & "min")
-                ' No cell is added for an empty temperature, so the following values move one
-                ' column left.
-                If Proftemp <> "" Then lst.SubItems.Add(frmMain.Func.Deg(CDbl(Proftemp), True, False, 2, False))
-                If ProftempDrop <> "" Then lst.SubItems.Add(frmMain.Func.Deg(CDbl(ProftempDrop), True, False, 2, False))
+                ' An empty temperature gets an empty cell, so the following values keep their
+                ' columns.
+                If Proftemp <> "" Then lst.SubItems.Add(frmMain.Func.Deg(CDbl(Proftemp), True, False, 2, False)) Else lst.SubItems.Add("")
+                If ProftempDrop <> "" Then lst.SubItems.Add(frmMain.Func.Deg(CDbl(ProftempDrop), True, False, 2, False)) Else lst.SubItems.Add("")
                 lst.SubItems.Add(Profroasttime)
 
                 lst = Nothing
