@@ -76,15 +76,15 @@ Partial Public Class frmProfileAdvance
 
             End If
 
-            ' Any positive marker value is raised to the current Y maximum, so the marker draws as
-            ' a full-height bar; zero stays at zero. The maximum is read here, before the axis is
-            ' replaced after the loop, so bar height follows the scale set in ResetGraph.
+            ' Any positive marker value is raised to the final Y maximum, so the marker draws as
+            ' a full-height bar; zero stays at zero. The maximum is read from frmProfiles, whose
+            ' value is copied to this axis after the loop, so bar height follows that final scale.
             If Temp1 > 0 Then
-                Temp1 = Graph.ChartAreas(0).AxisY.Maximum
+                Temp1 = frmProfiles.Graph.ChartAreas(0).AxisY.Maximum
             End If
 
             If Temp2 > 0 Then
-                Temp2 = Graph.ChartAreas(0).AxisY.Maximum
+                Temp2 = frmProfiles.Graph.ChartAreas(0).AxisY.Maximum
             End If
 
             Graph.Series("S1").Points.AddXY(CDbl(Timer), CDbl(Temp1))
