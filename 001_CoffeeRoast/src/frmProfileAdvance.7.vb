@@ -136,10 +136,10 @@ Partial Public Class frmProfileAdvance
         DryModeRoR = func.CalcMode(DryRoRList)
 
         ' Each label shows the mode first and the mean of the same list in brackets.
-        frmGraph.lblBeanCompare.Text = "Bean: " & func.Deg(System.Math.Round(DryModeExT, 1), True, False, 2, False) & "(" & func.Deg(System.Math.Round(DryTemp, 1), True, False, 1, False)
-        frmGraph.lblDrumCompare.Text = "Bean: " & func.Deg(System.Math.Round(DryModeBean, 1), True, False, 2, False) & "(" & func.Deg(System.Math.Round(DryBean, 1), True, False, 1, False)
-        frmGraph.lblExhtCompare.Text = "Bean: " & func.Deg(System.Math.Round(DryModeDrum, 1), True, False, 2, False) & "(" & func.Deg(System.Math.Round(DryDrum, 1), True, False, 1, False)
-        frmGraph.lblFlueCompare.Text = "Bean: " & func.Deg(System.Math.Round(DryModeRoR, 1), True, False, 2, False) & "(" & func.Deg(System.Math.Round(DryRoR, 1), True, False, 1, False)
+        frmGraph.lblBeanCompare.Text = "Bean: " & func.Deg(System.Math.Round(DryModeExT, 1), True, False, 2, False) & "(" & func.Deg(System.Math.Round(DryTemp, 1), True, False, 1, False) & ")"
+        frmGraph.lblDrumCompare.Text = "Drum: " & func.Deg(System.Math.Round(DryModeBean, 1), True, False, 2, False) & "(" & func.Deg(System.Math.Round(DryBean, 1), True, False, 1, False) & ")"
+        frmGraph.lblExhtCompare.Text = "Exhaust: " & func.Deg(System.Math.Round(DryModeDrum, 1), True, False, 2, False) & "(" & func.Deg(System.Math.Round(DryDrum, 1), True, False, 1, False) & ")"
+        frmGraph.lblFlueCompare.Text = "Flue: " & func.Deg(System.Math.Round(DryModeRoR, 1), True, False, 2, False) & "(" & func.Deg(System.Math.Round(DryRoR, 1), True, False, 1, False) & ")"
         frmGraph.HideShowAverages(False, False, True)
         frmGraph.HideShowCurrentData(False)
 
