@@ -191,17 +191,17 @@ Partial Public Class frmProfileAdvance
                 End If
             Next
         Else
-            Dim tProgress As Integer = 0
-            Dim rProgress As Boolean = False
+            Dim tProgress(lstRules.Items.Count - 1) As Integer
+            Dim rProgress(lstRules.Items.Count - 1) As Boolean
             For j = 0 To Graph.Series(graphCol).Points.Count - 1
-                tProgress = 0
                 Dim tTemp As Integer = Graph.Series(graphCol).Points(j).YValues(0)
                 For i = 0 To lstRules.Items.Count - 1
                     ' The last two characters are dropped before parsing. Text shorter than two
                     ' characters makes Substring throw, and non-numeric text makes CInt throw.
                     If tTemp >= CInt(lstRules.Items(i).SubItems(1).Text.Substring(0, lstRules.Items(i).SubItems(1).Text.Length - 2)) And tTemp <= CInt(lstRules.Items(i).SubItems(2).Text.Substring(0, lstRules.Items(i).SubItems(2).Text.Length - 2)) Then
+                        rProgress(i) = True
                         ' Column 6 holds the number of passes required before this rule applies.
-                        If tProgress >= CInt(lstRules.Items(i).SubItems(6).Text) Then
+                        If tProgress(i) >= CInt(lstRules.Items(i).SubItems(6).Text) Then
                             ' The Count checks skip empty series only. A non-empty series with
                             ' fewer points than Graph still fails on the index.
                             If GraphP.Series(gasTempCol).Points.Count > 0 Then GraphP.Series(gasTempCol).Points(j).YValues(0) = CInt(Replace(lstRules.Items(i).SubItems(3).Text, "%", ""))
@@ -211,9 +211,9 @@ Partial Public Class frmProfileAdvance
                             If GraphP.Series(attr1Col).Points.Count > 0 Then GraphP.Series(attr1Col).Points(j).YValues(0) = CInt(Replace(lstRules.Items(i).SubItems(5).Text, "%", ""))
                         End If
                     Else
-                        If Not rProgress Then
-                            rProgress = True
-                            tProgress += 1
+                        If rProgress(i) Then
+                            rProgress(i) = False
+                            tProgress(i) += 1
                         End If
                     End If
                 Next
