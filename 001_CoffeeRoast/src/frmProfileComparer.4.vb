@@ -51,7 +51,7 @@ Partial Public Class frmProfileComparer
         NewItem.SubItems.Add(_ProfNo)
         NewItem.SubItems.Add(_ProfBeanTemp & " C")
         NewItem.SubItems.Add(frmMain.Func.Deg(_ProfAirTemp, True, False, 2, False))
-        NewItem.SubItems.Add(frmMain.Func.Deg(greenWeight, True, False, 2, False)) 'green weight
+        NewItem.SubItems.Add(greenWeight) 'green weight
 
         NewItem.SubItems.Add(_CropNo)
         NewItem.SubItems.Add("")
@@ -124,42 +124,42 @@ Partial Public Class frmProfileComparer
             Dim lLen As Integer
             Dim OutaCast As Integer = 0
             Dim OutaCast2 As Integer = 0
+            Dim SourceLen As Integer = ActualLen 'Source rows spread over the blocks
 
             For i As Integer = 1 To BufferLen
-                ' The step is recomputed each block from ActualLen, which grows by one per block,
-                ' so it can rise by one partway through. Example: 101 rows (ActualLen 100) and
-                ' CurrentLen 120 give a gap of 20 and a step of 5. That gives 20 blocks of 5 rows
-                ' plus one repeat each, 120 rows in all.
+                ' Each block reads the source rows from Ceiling((i - 1) * SourceLen / BufferLen) up to
+                ' Ceiling(i * SourceLen / BufferLen), so the blocks cover rows 0 to SourceLen - 1 once
+                ' each. Example: 101 rows (ActualLen 100) and CurrentLen 120 give a gap of 20, so 20
+                ' blocks of 5 rows plus one repeat each, 120 rows in all.
                 BufferLen2 = Floor(ActualLen / BufferLen) 'Find the skip amount
-                lLen = i * BufferLen2 'Length of all the values skipped at the end of this block
-                OutaCast = (i - 1) * BufferLen2 'Values outa cast at the start of this block
+                lLen = Ceiling(i * SourceLen / BufferLen) 'End of the source rows for this block
+                OutaCast = Ceiling((i - 1) * SourceLen / BufferLen) 'First source row of this block
 
                 While OutaCast < lLen
-                    ' This is the output position over 60, not the source row. Integer / gives a
-                    ' Double in VB, so 90 becomes "1.5".
+                    ' This is the source row over 60. Integer / gives a Double in VB, so 90 becomes
+                    ' "1.5".
                     Column0 = OutaCast / 60
-                    ' OutaCast2 counts the rows added so far, so OutaCast - OutaCast2 maps the
-                    ' output position back to a source row.
-                    Column1 = LocalSet.Tables(1).Rows(OutaCast - OutaCast2).Item(0).ToString
-                    Column2 = LocalSet.Tables(1).Rows(OutaCast - OutaCast2).Item(1).ToString
-                    Column3 = LocalSet.Tables(1).Rows(OutaCast - OutaCast2).Item(2).ToString
-                    Column4 = LocalSet.Tables(1).Rows(OutaCast - OutaCast2).Item(3).ToString
+                    ' OutaCast is the source row read for this output row.
+                    Column1 = LocalSet.Tables(1).Rows(OutaCast).Item(0).ToString
+                    Column2 = LocalSet.Tables(1).Rows(OutaCast).Item(1).ToString
+                    Column3 = LocalSet.Tables(1).Rows(OutaCast).Item(2).ToString
+                    Column4 = LocalSet.Tables(1).Rows(OutaCast).Item(3).ToString
                     ' Item(4) to Item(6) are read into Column7, Column6 and Column5, and Rows.Add
                     ' lists them back as Column7, Column6, Column5, so source items 0-16 keep
                     ' their order in output Column0-16.
-                    Column6 = LocalSet.Tables(1).Rows(OutaCast - OutaCast2).Item(5).ToString
-                    Column7 = LocalSet.Tables(1).Rows(OutaCast - OutaCast2).Item(4).ToString
-                    Column5 = LocalSet.Tables(1).Rows(OutaCast - OutaCast2).Item(6).ToString
-                    Column8 = LocalSet.Tables(1).Rows(OutaCast - OutaCast2).Item(7).ToString
-                    Column9 = LocalSet.Tables(1).Rows(OutaCast - OutaCast2).Item(8).ToString
-                    Column10 = LocalSet.Tables(1).Rows(OutaCast - OutaCast2).Item(9).ToString
-                    Column11 = LocalSet.Tables(1).Rows(OutaCast - OutaCast2).Item(10).ToString
-                    Column12 = LocalSet.Tables(1).Rows(OutaCast - OutaCast2).Item(11).ToString
-                    Column13 = LocalSet.Tables(1).Rows(OutaCast - OutaCast2).Item(12).ToString
-                    Column14 = LocalSet.Tables(1).Rows(OutaCast - OutaCast2).Item(13).ToString
-                    Column15 = LocalSet.Tables(1).Rows(OutaCast - OutaCast2).Item(14).ToString
-                    Column16 = LocalSet.Tables(1).Rows(OutaCast - OutaCast2).Item(15).ToString
-                    Column17 = LocalSet.Tables(1).Rows(OutaCast - OutaCast2).Item(16).ToString
+                    Column6 = LocalSet.Tables(1).Rows(OutaCast).Item(5).ToString
+                    Column7 = LocalSet.Tables(1).Rows(OutaCast).Item(4).ToString
+                    Column5 = LocalSet.Tables(1).Rows(OutaCast).Item(6).ToString
+                    Column8 = LocalSet.Tables(1).Rows(OutaCast).Item(7).ToString
+                    Column9 = LocalSet.Tables(1).Rows(OutaCast).Item(8).ToString
+                    Column10 = LocalSet.Tables(1).Rows(OutaCast).Item(9).ToString
+                    Column11 = LocalSet.Tables(1).Rows(OutaCast).Item(10).ToString
+                    Column12 = LocalSet.Tables(1).Rows(OutaCast).Item(11).ToString
+                    Column13 = LocalSet.Tables(1).Rows(OutaCast).Item(12).ToString
+                    Column14 = LocalSet.Tables(1).Rows(OutaCast).Item(13).ToString
+                    Column15 = LocalSet.Tables(1).Rows(OutaCast).Item(14).ToString
+                    Column16 = LocalSet.Tables(1).Rows(OutaCast).Item(15).ToString
+                    Column17 = LocalSet.Tables(1).Rows(OutaCast).Item(16).ToString
                     ProfileBuffer.Rows.Add(Column0)
 
                     ProfileBuffer2.Rows.Add(Column1, Column2, Column3, Column4, Column7, Column6, Column5, Column8, Column9, Column10, Column11, Column12, Column13, Column14, Column15, Column16, Column17)
