@@ -168,14 +168,14 @@ Partial Public Class frmProfileComparer
             Dim FanPoint As New DataVisualization.Charting.DataPoint
             FanPoint.XValue = CDbl(sSec)
             FanPoint.YValues(0) = -1000
-            FanPoint.Tag = frmMain.Func.Deg(CDbl(sFan))
+            FanPoint.Tag = CDbl(sFan)
             If opFan.Checked Then FanPoint.YValues(0) = FanPoint.Tag
             GraphMixedP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19504) & ProfName).Points.Add(FanPoint)
 
             Dim DspeedPoint As New DataVisualization.Charting.DataPoint
             DspeedPoint.XValue = CDbl(sSec)
             DspeedPoint.YValues(0) = -1000
-            DspeedPoint.Tag = frmMain.Func.Deg(CDbl(sDSpeed))
+            DspeedPoint.Tag = CDbl(sDSpeed)
             If opDSpeed.Checked Then DspeedPoint.YValues(0) = DspeedPoint.Tag
             GraphMixedP.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(19536) & ProfName).Points.Add(DspeedPoint)
 
