@@ -180,6 +180,14 @@ Partial Public Class frmProfileComparer
         GraphRoR.Series.Add("Minimum")
         GraphRoR.Series.Item("Minimum").Points.AddXY(-1, -1)
 
+        GraphMixed.Series.Clear()
+        GraphMixed.Series.Add("Minimum")
+        GraphMixed.Series.Item("Minimum").Points.AddXY(-1, -1)
+
+        GraphMixedP.Series.Clear()
+        GraphMixedP.Series.Add("Minimum")
+        GraphMixedP.Series.Item("Minimum").Points.AddXY(-1, -1)
+
         ' The list is emptied after the charts so that list and charts end in step.
         LstProfiles.Items.Clear()
     End Sub
