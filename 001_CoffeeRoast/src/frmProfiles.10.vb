@@ -197,7 +197,7 @@ Partial Public Class frmProfiles
 
 
 
-            Dim sRes As MsgBoxResult = MsgBox("You Can No Longer Preheat, Enter Data Manually./n/n. Do you wish to continue loading this profile?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Continue Loading?")
+            Dim sRes As MsgBoxResult = MsgBox("You Can No Longer Preheat, Enter Data Manually." & vbCrLf & vbCrLf & ". Do you wish to continue loading this profile?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information, "Continue Loading?")
 
             If sRes = MsgBoxResult.No Then
                 Exit Sub
@@ -217,7 +217,7 @@ Partial Public Class frmProfiles
             frmMain.lblDevTR2.Text = lblDevRoast2.Text
 
 
-            frmMain.ProfLoadTemp = CInt(txtLoadTemp.Text)
+            frmMain.ProfLoadTemp = If(frmMain.tempUnit = 0, CInt(txtLoadTemp.Text), CInt(fahrenheitToCelcius(txtLoadTemp.Value, 2)))
             frmMain.UseProfLoadTemp = True
 
 
