@@ -199,9 +199,9 @@ Partial Public Class frmProfiles
         FTMode = Func.CalcMode(FT)
 
         frmGraph.lblBeanCompare.Text = "Bean: " & Func.Deg(Round(BTMode, 1), True, False, 2, False) & ", " & Func.Deg(Round(BTAvg, 1), True, False, 1, False)
-        frmGraph.lblDrumCompare.Text = "Bean: " & Func.Deg(Round(DTMode, 1), True, False, 2, False) & ", " & Func.Deg(Round(DTAvg, 1), True, False, 1, False)
-        frmGraph.lblExhtCompare.Text = "Bean: " & Func.Deg(Round(ExMode, 1), True, False, 2, False) & ", " & Func.Deg(Round(ExAvg, 1), True, False, 1, False)
-        frmGraph.lblFlueCompare.Text = "Bean: " & Func.Deg(Round(FTMode, 1), True, False, 2, False) & ", " & Func.Deg(Round(FTAvg, 1), True, False, 1, False)
+        frmGraph.lblDrumCompare.Text = "Drum: " & Func.Deg(Round(DTMode, 1), True, False, 2, False) & ", " & Func.Deg(Round(DTAvg, 1), True, False, 1, False)
+        frmGraph.lblExhtCompare.Text = "Exhaust: " & Func.Deg(Round(ExMode, 1), True, False, 2, False) & ", " & Func.Deg(Round(ExAvg, 1), True, False, 1, False)
+        frmGraph.lblFlueCompare.Text = "Flue: " & Func.Deg(Round(FTMode, 1), True, False, 2, False) & ", " & Func.Deg(Round(FTAvg, 1), True, False, 1, False)
 
         frmGraph.HideShowAverages(False, False, True)
         frmGraph.HideShowCurrentData(False)
