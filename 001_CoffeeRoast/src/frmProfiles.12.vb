@@ -209,8 +209,8 @@ Partial Public Class frmProfiles
 
         DevC2 = Math.Round(CDbl(Val(DevTime2 / numRows)) * 100, 2)
 
-        DevTime = tmpFirstEndC - tmpFirstStartC
-        DevTime2 = tmpSecondEndC - tmpSecondStartC
+        DevTime = tmpFirstEndC - tmpFirstStartC - 1
+        DevTime2 = tmpSecondEndC - tmpSecondStartC - 1
         DevCC1 = Math.Round(CDbl(Val(DevTime / numRowsC)) * 100, 2)
         DevCC2 = Math.Round(CDbl(Val(DevTime2 / numRowsC)) * 100, 2)
         If CompareGraph = False Then
@@ -229,6 +229,7 @@ Partial Public Class frmProfiles
             Else
                 lblDevTime1.Text = "Deviation: n/a"
                 lblDevCrack1.Text = "0%"
+                DevC1Report = ""
             End If
         Else
             If DevCC1 > 0 Then
@@ -267,6 +268,7 @@ Partial Public Class frmProfiles
             Else
                 lblDevTime2.Text = "Deviation: n/a"
                 lblDevCrack2.Text = "0%"
+                DevC2Report = ""
             End If
         Else
             If DevCC2 > 0 Then
@@ -331,8 +333,8 @@ Partial Public Class frmProfiles
         DevR2 = Math.Round(CDbl(Val(DevTime2 / numRows)) * 100, 2)
         ' DevTime and DevTime2 now hold the compare roast's counts. d1 and d2 still hold the main
         ' roast's.
-        DevTime = numRowsC - tmpFirstStartC
-        DevTime2 = (numRowsC - tmpSecondStartC)
+        DevTime = numRowsC - tmpFirstStartC - 1
+        DevTime2 = (numRowsC - tmpSecondStartC - 1)
 
 
         DevRC1 = Math.Round(CDbl(Val(DevTime / numRowsC)) * 100, 2)
@@ -407,7 +409,7 @@ Partial Public Class frmProfiles
 
         End If
         Dim DiffRoast2 = Math.Round(Math.Abs(DevR2 - DevRC2), 2)
-        If DiffRoast2 < 100 And Not DiffRoast2 + DevR2 = 100 And DiffRoast2 + DevRC2 < 100 Then
+        If DiffRoast2 < 100 And DiffRoast2 + DevR2 < 100 And DiffRoast2 + DevRC2 < 100 Then
             lblDevTDiffRoast2.Text = "Roast Duration Difference: " & Math.Abs(DiffRoast2) & "%"
             DevRDiff2 = DiffRoast2
         Else
