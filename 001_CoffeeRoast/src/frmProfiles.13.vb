@@ -114,7 +114,7 @@ Partial Class frmProfiles
                 z20uGooUTI = NewProfdata.Tables(1).Rows(NewProfdata.Tables(1).Rows.Count - 1)(0) * 60
             End If
             Dim size As Integer = NewProfdata.Tables(ProfTable).Rows.Count
-            ProfileCallTime = Func.ConvertToTime(size)
+            ProfileCallTime = Func.ConvertToTime(NewProfdata.Tables(1).Rows(NewProfdata.Tables(1).Rows.Count - 1)(0) * 60)
             TimeReturn = Func.Deg(NewProfdata.Tables(ProfTable).Rows(NewProfdata.Tables(1).Rows.Count - 1)(0), True, False, 0, False)
             If RetStr = True Then
                 CrackEnd = TimeReturn & vbTab & ProfileCallTime
@@ -224,14 +224,15 @@ Partial Class frmProfiles
         Me.ProfileXfer = True
         lblStatus1.Text = "Saving Updated Profile to the Roaster"
         Dim LoadTemp As Integer = 0
-        ' The roaster takes the load temperature in Celsius. Fahrenheit is converted, and Réaumur
-        ' leaves it at 0.
+        ' The roaster takes the load temperature in Celsius. Fahrenheit and the third unit
+        ' (Celsius + 273 in these forms) are converted.
         Select Case frmMain.tempUnit
             Case CDat.Temp.Celsius
                 LoadTemp = txtLoadTemp.Value
             Case CDat.Temp.farenheit
                 LoadTemp = CInt(Func.fahrenheitToCelcius(txtLoadTemp.Value, 0))
             Case CDat.Temp.reaumo
+                LoadTemp = CInt(txtLoadTemp.Value - 273)
         End Select
 
         If frmMain.isPhantom Then
