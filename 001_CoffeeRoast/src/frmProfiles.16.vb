@@ -91,12 +91,12 @@ Partial Public Class frmProfiles
             Exit Sub
         End If
         If opNotes.Checked Then
+            chkAddNote.Enabled = True
             ' The open profile's notes load with False and the comparison's notes with True. Both
             ' go onto both charts.
             loadNotesFromString(Me.NoteStr, Graph, GraphP, False, -1)
             loadNotesFromString(Me.Notestr1, Graph, GraphP, True, -1)
         Else
-            ' Checking the box again does not re-enable chkAddNote.
             chkAddNote.Enabled = False
             Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18192)).Points.Clear()
             Graph.Series(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(18080)).Points.Clear()
