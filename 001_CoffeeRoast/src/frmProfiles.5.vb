@@ -51,19 +51,17 @@ Partial Public Class frmProfiles
 
         If targetRows > DGvar Then
 
-            ' Example: last index 99 and target 120 give DG_Delta 21 and Div 4. If DG_Delta is
-            ' larger than DGvar, Div is 0 and the inner loop copies nothing.
+            ' Example: last index 99 and target 120 give DG_Delta 21 and Div 4. The source rows
+            ' are split into DG_Delta blocks whose ends are rounded up, so every row is copied.
             Dim Div As Integer = CInt(Math.Floor(DGvar / DG_Delta))
             Dim loop1, loop2 As Integer
             Dim counter = 0
             Dim counter2 = 0
             For loop1 = 1 To DG_Delta
 
-                ' This is recomputed on every pass because DGvar grows by one for each duplicated
-                ' row.
-                Div = CInt(Math.Floor(DGvar / DG_Delta))
-                loop2 = loop1 * Div
-                counter = ((loop1 - 1) * Div)
+                ' loop2 is the output position where this block ends: the block end in source
+                ' rows, rounded up, plus the rows duplicated so far.
+                loop2 = (loop1 * vOutputData.Tables("DataGridOutput").Rows.Count + DG_Delta - 1) \ DG_Delta + counter2
 
                 Do While counter < loop2
                     ' The time column is rebuilt from the output position, so counter 90 gives
@@ -102,7 +100,7 @@ Partial Public Class frmProfiles
                                       DRUMR, FAN, BLOWERR, BLOWER, DeltaDF, EVENTST)
                 DGvar = DGvar + 1
                 counter2 = counter2 + 1
-                counter = loop1 * Div
+                counter = loop2 + 1
             Next
             ' Each old table is removed before the new one is added, because a DataSet cannot hold
             ' two tables with the same name.
@@ -118,8 +116,8 @@ Partial Public Class frmProfiles
             Try
 
                 ' Rows are deleted from the end, so lower indexes never shift. Example: DGvar 99
-                ' and target 95 delete rows 99 down to 95.
-                For i = 0 To DG_Delta
+                ' and target 95 delete rows 99 down to 96.
+                For i = 0 To DG_Delta - 1
                     vOutputData.Tables("DataOutput").Rows(DGvar - i).Delete()
                     vOutputData.Tables("DataGridOutput").Rows(DGvar - i).Delete()
                 Next
