@@ -215,8 +215,8 @@ Partial Public Class frmProfiles
             ProfRules = Func.StringToRules(Profdata.Tables(My.Resources.str43961).Rows(31).Item(0).ToString)
         Else
             lblStatus1.Text = My.Resources.str55014
-            UpdateLocalProfile(True, -7, "")
-            LoadLocalProfile()
+            UpdateLocalProfile(True, ProfNumber, "")
+            LoadLocalProfile(ProfNumber)
             Exit Sub
         End If
 
@@ -225,8 +225,8 @@ Partial Public Class frmProfiles
         LoadGraph() 'Add RoR, temps et al
 
         ' Slots are shown 1-based, so combo index 0 reads as slot 1.
-        lblStatus1.Text = My.Resources.str55015 & (cmbProfiles.SelectedIndex + 1) & My.Resources.str55016
-        CurrProfile = cmbProfiles.SelectedIndex + 1 'save the current profile so we can restore it if need be      
+        lblStatus1.Text = My.Resources.str55015 & If(ProfNumber = -7, cmbProfiles.SelectedIndex + 1, ProfNumber) & My.Resources.str55016
+        CurrProfile = If(ProfNumber = -7, cmbProfiles.SelectedIndex + 1, ProfNumber) 'save the current profile so we can restore it if need be      
 
 
         If Not frmMain.FoundDevice Then
