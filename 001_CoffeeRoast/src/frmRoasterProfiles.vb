@@ -70,6 +70,8 @@ Public Class frmRoasterProfiles
                 frmMain.SendData(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40856) & Func.PadInteger(Func.LetterToInt(LstProfiles.SelectedItems(0).Text)) & Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(3994))
             End If
         Catch ex As Exception
+            frmMain.EditProfTime = False
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
