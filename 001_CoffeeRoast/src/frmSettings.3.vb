@@ -12,11 +12,10 @@ Partial Public Class frmSettings
                     ByVal Minval As Integer, _
                     ByVal Maxval As Integer) As Boolean
 
-      ' With Settings_Profiles False this branch is empty. No range or overlap check runs and no
-      ' message appears. Execution then reaches End Function without a Return, so the Boolean
-      ' result is its default, False.
+      ' With Settings_Profiles False no range or overlap check runs and no message appears. The
+      ' range is accepted and True is returned.
       If Settings_Profiles = False Then
-
+         Return True
       ElseIf Minval >= Maxval Then
          ' Equal bounds are rejected too, so 50..50 fails here and a range must span at least one
          ' unit. This test comes before the overlap checks, so IsRangeOverlapping is only ever called with
