@@ -100,13 +100,13 @@ Partial Public Class frmSettings
 	End Sub
 
 	Private Function RoR_MinutesText(ByVal y As Integer) As String
-		' Only a value of 3 gets the singular " minute". Every other integer gets " minutes", so
+		' Only a value of 1 gets the singular " minute". Every other integer gets " minutes", so
 		' the final branch is never reached.
-		If y <= 2 Then
+		If y <= 0 Then
 			Return " minutes"
-		ElseIf y = 3 Then
+		ElseIf y = 1 Then
 			Return " minute"
-		ElseIf y >= 4 Then
+		ElseIf y >= 2 Then
 			Return " minutes"
 		Else
 			Return ""
@@ -352,6 +352,7 @@ Partial Public Class frmSettings
 			' IsOk is tested here so a cancelled dialog never shows an overlap message.
 			If IsOk AndAlso IsOverlap(fromtemp, totemp, x2, x3, xFreq) Then
 				MsgBox("Rule already exists from " & x2 & Func.Deg(0, True, True, 2, False) & " to " & x3 & Func.Deg(0, True, True, 2, False), MsgBoxStyle.Exclamation, "Add Rule")
+				frm.Dispose()
 				Exit Sub
 			End If
 		Next
@@ -447,6 +448,7 @@ Partial Public Class frmSettings
 					x3 = lstRules.Items(x).SubItems(2).Text.Substring(0, lstRules.Items(x).SubItems(2).Text.Length - 2)
 					If IsOverlap(fromtemp, totemp, x2, x3, xFreq) Then
 						MsgBox("Rule already exists from " & x2 & Func.Deg(0, True, True, 2, False) & " to " & x3 & Func.Deg(0, True, True, 2, False), MsgBoxStyle.Exclamation, "Add Rule")
+						frm.Dispose()
 						Exit Sub
 					End If
 				End If
