@@ -31,7 +31,7 @@ Partial Public Class frmTempProf
         Dim ctmp As String = ""
         Select Case frmMain.tempUnit
             Case 0
-                ctmp = ChrW(8457)
+                ctmp = ChrW(8451)
                 min1.Minimum = 1
                 min2.Minimum = 1
                 min3.Minimum = 1
