@@ -133,6 +133,12 @@ Public Class frmTempSett1
         Dim lTemp As Integer, luTemp As Integer
         Dim Condition As String = ""
 
+        If Not nOk Then
+            frmNewRule.Dispose()
+            Me.TopMost = chkOnTop.Checked
+            Exit Sub
+        End If
+
         ' Test if rule exists with a Condition
         For i = 0 To lstRules.Items.Count - 1
             Condition = lstRules.Items(i).Text
@@ -145,6 +151,8 @@ Public Class frmTempSett1
             If checkRuleOverlap(nFromTemp, nToTemp, lTemp, luTemp, Condition) Then
                 MsgBox("The rule range overlaps with the existing temperature range of " & lTemp & Func.Deg(0, True, True, 2, False) & " and " & luTemp & Func.Deg(0, True, True, 2, False), _
                        MsgBoxStyle.Exclamation, "Add rule")
+                frmNewRule.Dispose()
+                Me.TopMost = chkOnTop.Checked
                 Exit Sub
             End If
         Next
@@ -177,6 +185,7 @@ Public Class frmTempSett1
 
         If lstRules.SelectedItems.Count = 0 Then
             MsgBox("No items in the list are selected.", MsgBoxStyle.Exclamation, "Edit rule")
+            Me.TopMost = chkOnTop.Checked
             Exit Sub
         End If
 
@@ -237,6 +246,8 @@ Public Class frmTempSett1
                     If checkRuleOverlap(nFromTemp, nToTemp, lTemp, luTemp, Condition) Then
                         MsgBox("The rule range overlaps with the existing temperature range of " & lTemp & Func.Deg(0, True, True, 2, False) & " and " & luTemp & Func.Deg(0, True, True, 2, False), _
                                MsgBoxStyle.Exclamation, "Add rule")
+                        frmNewRule.Dispose()
+                        Me.TopMost = chkOnTop.Checked
                         Exit Sub
                     End If
                 End If
