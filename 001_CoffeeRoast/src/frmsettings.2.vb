@@ -23,7 +23,7 @@ Partial Public Class frmSettings
                 NewDesc &= (lstDesc.Items.Item(i).ToString & ",")
             Next
         Catch
-            AppS.CupProperties = "2,2,2,2,3,3,3,3,3,5"
+            NewDesc = "2,2,2,2,3,3,3,3,3,5"
         End Try
 
         AppS.CupProperties = NewDesc
@@ -240,7 +240,7 @@ Partial Public Class frmSettings
         Dim remCount As Integer
         For n = 0 To txtEdit.Text.Length - 1
             charRemoved = txtEdit.Text.Substring(n, 1)
-            If Not txtEdit.Text.Contains(charRemoved) Then
+            If charRemoved = "," Then
                 oldString = oldString.Replace(charRemoved, String.Empty)
                 remCount = 1
             End If
