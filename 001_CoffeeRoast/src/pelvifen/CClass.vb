@@ -74,7 +74,7 @@ Public Class http_downloaderItem
             Return _downloadURL
         End Get
         Set(ByVal Value As String)
-            If InStr(Value, "http://") > 0 Then
+            If InStr(Value, "http://") > 0 OrElse InStr(Value, "https://") > 0 Then
                 Dim pres() As String = Split(Value, "/")
                 _filename = pres(UBound(pres))
                 _downloadURL = Value
