@@ -86,9 +86,9 @@ Public Class http_downloader : Inherits Component
         Dim intBytesReadTotal As Integer = Nothing
         Dim intBytesLength As Integer = Nothing
         Dim objDownloadURL As http_downloaderItem
-        Dim objWebResponse As HttpWebResponse
-        Dim strFileStream As System.IO.FileStream
-        Dim strLocalStream As System.IO.Stream
+        Dim objWebResponse As HttpWebResponse = Nothing
+        Dim strFileStream As System.IO.FileStream = Nothing
+        Dim strLocalStream As System.IO.Stream = Nothing
         Dim blnErrorFound As Boolean = False
         Dim blnAnyError As Boolean
 
@@ -96,6 +96,7 @@ Public Class http_downloader : Inherits Component
         For Each objDownloadURL In pURLlist
             Try
                 blnErrorFound = False
+                intBytesReadTotal = 0
 
                 RaiseEvent StartedFileDownload(objDownloadURL)
 
@@ -152,6 +153,10 @@ Public Class http_downloader : Inherits Component
 
                 blnErrorFound = True
                 blnAnyError = True
+            Finally
+                If strFileStream IsNot Nothing Then strFileStream.Close()
+                If strLocalStream IsNot Nothing Then strLocalStream.Close()
+                If objWebResponse IsNot Nothing Then objWebResponse.Close()
             End Try
 
             ' This runs outside the Try, so a failed delete or rename ends the whole Download with
