@@ -10,7 +10,7 @@ Public Class SelriVioTests
     Private ReadOnly Server As New FileServer
 
     Public Sub New()
-        Directory.CreateDirectory(Path.Combine(Dir, "temp"))
+        If Directory.Exists(Path.Combine(Dir, "temp")) Then Directory.Delete(Path.Combine(Dir, "temp"), True)
         File.Delete(Path.Combine(Dir, "FlexUpd.exe"))
     End Sub
 

@@ -86,6 +86,9 @@ Public Class http_downloader
             Try
                 ' Reset per file so one failure does not block the swap for later files.
                 ErrorOccured = False
+                FileWrite = Nothing
+                HttpResponse = Nothing
+                BytesDownloaded = 0
                 RaiseEvent StartedFileDownload(DownloadURLItem)
                 If m_ProgressBar IsNot Nothing Then
                     m_ProgressBar.Value = 0
@@ -97,6 +100,7 @@ Public Class http_downloader
 
                 HttpResponse = HttpRequest.GetResponse()
 
+                System.IO.Directory.CreateDirectory(GetLastFolder(DownloadURLItem.Folder) & "temp\")
                 FileWrite = New System.IO.FileStream(GetLastFolder(DownloadURLItem.Folder) & "temp\" & DownloadURLItem.Filename, System.IO.FileMode.Create)
 
                 DownloadFile = HttpRequest.GetResponse.GetResponseStream
@@ -163,6 +167,9 @@ Public Class http_downloader
                 ' Records that at least one file failed, so Download returns False even though
                 ' DownloadComplete still fires.
                 arg = 1
+            Finally
+                If FileWrite IsNot Nothing Then FileWrite.Close()
+                If HttpResponse IsNot Nothing Then HttpResponse.Close()
             End Try
             ' The old file is replaced only after a complete download. On failure or cancel the
             ' temp copy is left and any existing target stays untouched.
