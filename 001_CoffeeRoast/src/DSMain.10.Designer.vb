@@ -4,20 +4,18 @@ Partial Public Class DSMain
     Partial Public Class DTMainRow
         Inherits Global.System.Data.DataRow
         
-        Private wTsnCRaX3b As DTMainDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Property VTY6() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.VTY6Column),String)
+                    Return CType(Me(Me.tableDTMain.VTY6Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(97982), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.VTY6Column) = value
+                Me(Me.tableDTMain.VTY6Column) = value
             End Set
         End Property
         
@@ -26,13 +24,13 @@ Partial Public Class DSMain
         Public Property VTY7() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.VTY7Column),String)
+                    Return CType(Me(Me.tableDTMain.VTY7Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(98098), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.VTY7Column) = value
+                Me(Me.tableDTMain.VTY7Column) = value
             End Set
         End Property
         
@@ -41,13 +39,13 @@ Partial Public Class DSMain
         Public Property VTY8() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.VTY8Column),String)
+                    Return CType(Me(Me.tableDTMain.VTY8Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(98214), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.VTY8Column) = value
+                Me(Me.tableDTMain.VTY8Column) = value
             End Set
         End Property
         
@@ -56,13 +54,13 @@ Partial Public Class DSMain
         Public Property VTY9() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.VTY9Column),String)
+                    Return CType(Me(Me.tableDTMain.VTY9Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(98330), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.VTY9Column) = value
+                Me(Me.tableDTMain.VTY9Column) = value
             End Set
         End Property
         
@@ -71,13 +69,13 @@ Partial Public Class DSMain
         Public Property VTY10() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.VTY10Column),String)
+                    Return CType(Me(Me.tableDTMain.VTY10Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(98446), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.VTY10Column) = value
+                Me(Me.tableDTMain.VTY10Column) = value
             End Set
         End Property
         
@@ -86,13 +84,13 @@ Partial Public Class DSMain
         Public Property HD1() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.HD1Column),String)
+                    Return CType(Me(Me.tableDTMain.HD1Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(98564), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.HD1Column) = value
+                Me(Me.tableDTMain.HD1Column) = value
             End Set
         End Property
         
@@ -101,13 +99,13 @@ Partial Public Class DSMain
         Public Property HD2() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.HD2Column),String)
+                    Return CType(Me(Me.tableDTMain.HD2Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(98678), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.HD2Column) = value
+                Me(Me.tableDTMain.HD2Column) = value
             End Set
         End Property
         
@@ -116,13 +114,13 @@ Partial Public Class DSMain
         Public Property HD3() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.HD3Column),String)
+                    Return CType(Me(Me.tableDTMain.HD3Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(98792), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.HD3Column) = value
+                Me(Me.tableDTMain.HD3Column) = value
             End Set
         End Property
         
@@ -131,13 +129,13 @@ Partial Public Class DSMain
         Public Property HD4() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.HD4Column),String)
+                    Return CType(Me(Me.tableDTMain.HD4Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(98906), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.HD4Column) = value
+                Me(Me.tableDTMain.HD4Column) = value
             End Set
         End Property
         
@@ -146,13 +144,13 @@ Partial Public Class DSMain
         Public Property HD5() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.HD5Column),String)
+                    Return CType(Me(Me.tableDTMain.HD5Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(99020), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.HD5Column) = value
+                Me(Me.tableDTMain.HD5Column) = value
             End Set
         End Property
         
@@ -161,13 +159,13 @@ Partial Public Class DSMain
         Public Property HD6() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.HD6Column),String)
+                    Return CType(Me(Me.tableDTMain.HD6Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(99134), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.HD6Column) = value
+                Me(Me.tableDTMain.HD6Column) = value
             End Set
         End Property
         
@@ -176,13 +174,13 @@ Partial Public Class DSMain
         Public Property HD7() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.HD7Column),String)
+                    Return CType(Me(Me.tableDTMain.HD7Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(99248), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.HD7Column) = value
+                Me(Me.tableDTMain.HD7Column) = value
             End Set
         End Property
         
@@ -191,13 +189,13 @@ Partial Public Class DSMain
         Public Property HD8() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.HD8Column),String)
+                    Return CType(Me(Me.tableDTMain.HD8Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(99362), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.HD8Column) = value
+                Me(Me.tableDTMain.HD8Column) = value
             End Set
         End Property
         
@@ -206,13 +204,13 @@ Partial Public Class DSMain
         Public Property HD9() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.HD9Column),String)
+                    Return CType(Me(Me.tableDTMain.HD9Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(99476), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.HD9Column) = value
+                Me(Me.tableDTMain.HD9Column) = value
             End Set
         End Property
         
@@ -221,13 +219,13 @@ Partial Public Class DSMain
         Public Property HD10() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.HD10Column),String)
+                    Return CType(Me(Me.tableDTMain.HD10Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(99590), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.HD10Column) = value
+                Me(Me.tableDTMain.HD10Column) = value
             End Set
         End Property
         
@@ -236,13 +234,13 @@ Partial Public Class DSMain
         Public Property CERT1() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.CERT1Column),String)
+                    Return CType(Me(Me.tableDTMain.CERT1Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(99706), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.CERT1Column) = value
+                Me(Me.tableDTMain.CERT1Column) = value
             End Set
         End Property
         
@@ -251,13 +249,13 @@ Partial Public Class DSMain
         Public Property CERT2() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.CERT2Column),String)
+                    Return CType(Me(Me.tableDTMain.CERT2Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(99824), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.CERT2Column) = value
+                Me(Me.tableDTMain.CERT2Column) = value
             End Set
         End Property
         
@@ -266,13 +264,13 @@ Partial Public Class DSMain
         Public Property CERT3() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.CERT3Column),String)
+                    Return CType(Me(Me.tableDTMain.CERT3Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(99942), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.CERT3Column) = value
+                Me(Me.tableDTMain.CERT3Column) = value
             End Set
         End Property
         
@@ -281,13 +279,13 @@ Partial Public Class DSMain
         Public Property CERT4() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.CERT4Column),String)
+                    Return CType(Me(Me.tableDTMain.CERT4Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(100060), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.CERT4Column) = value
+                Me(Me.tableDTMain.CERT4Column) = value
             End Set
         End Property
         
@@ -296,13 +294,13 @@ Partial Public Class DSMain
         Public Property CERT5() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.CERT5Column),String)
+                    Return CType(Me(Me.tableDTMain.CERT5Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(100178), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.CERT5Column) = value
+                Me(Me.tableDTMain.CERT5Column) = value
             End Set
         End Property
         
@@ -311,13 +309,13 @@ Partial Public Class DSMain
         Public Property CERT6() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.CERT6Column),String)
+                    Return CType(Me(Me.tableDTMain.CERT6Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(100296), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.CERT6Column) = value
+                Me(Me.tableDTMain.CERT6Column) = value
             End Set
         End Property
         
@@ -326,13 +324,13 @@ Partial Public Class DSMain
         Public Property CERT7() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.CERT7Column),String)
+                    Return CType(Me(Me.tableDTMain.CERT7Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(100414), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.CERT7Column) = value
+                Me(Me.tableDTMain.CERT7Column) = value
             End Set
         End Property
         
@@ -341,13 +339,13 @@ Partial Public Class DSMain
         Public Property CERT8() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.CERT8Column),String)
+                    Return CType(Me(Me.tableDTMain.CERT8Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(100532), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.CERT8Column) = value
+                Me(Me.tableDTMain.CERT8Column) = value
             End Set
         End Property
         
@@ -356,13 +354,13 @@ Partial Public Class DSMain
         Public Property CERT9() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.CERT9Column),String)
+                    Return CType(Me(Me.tableDTMain.CERT9Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(100650), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.CERT9Column) = value
+                Me(Me.tableDTMain.CERT9Column) = value
             End Set
         End Property
         
@@ -371,13 +369,13 @@ Partial Public Class DSMain
         Public Property CERT10() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.CERT10Column),String)
+                    Return CType(Me(Me.tableDTMain.CERT10Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(100768), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.CERT10Column) = value
+                Me(Me.tableDTMain.CERT10Column) = value
             End Set
         End Property
         
@@ -386,13 +384,13 @@ Partial Public Class DSMain
         Public Property PRO1() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.PRO1Column),String)
+                    Return CType(Me(Me.tableDTMain.PRO1Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(100888), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.PRO1Column) = value
+                Me(Me.tableDTMain.PRO1Column) = value
             End Set
         End Property
         
@@ -401,13 +399,13 @@ Partial Public Class DSMain
         Public Property PRO2() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.PRO2Column),String)
+                    Return CType(Me(Me.tableDTMain.PRO2Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(101004), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.PRO2Column) = value
+                Me(Me.tableDTMain.PRO2Column) = value
             End Set
         End Property
         
@@ -416,13 +414,13 @@ Partial Public Class DSMain
         Public Property PRO3() As String
             Get
                 Try 
-                    Return CType(Me(Me.wTsnCRaX3b.PRO3Column),String)
+                    Return CType(Me(Me.tableDTMain.PRO3Column),String)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(101120), e)
                 End Try
             End Get
             Set
-                Me(Me.wTsnCRaX3b.PRO3Column) = value
+                Me(Me.tableDTMain.PRO3Column) = value
             End Set
         End Property
         
