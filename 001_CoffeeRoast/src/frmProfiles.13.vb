@@ -7,10 +7,10 @@ Partial Class frmProfiles
     ''' Set by CrackEnd, in seconds: first crack start, first crack end, second crack start, second
     ''' crack end.
     ''' </summary>
-    Private FhZuiItfqB As Integer
-    Private SB7uq91xmy As Integer
-    Private ryRuHNlf9T As Integer
-    Private z20uGooUTI As Integer
+    Private Crack1StartSeconds As Integer
+    Private Crack1EndSeconds As Integer
+    Private Crack2StartSeconds As Integer
+    Private Crack2EndSeconds As Integer
     ''' <summary>
     ''' The table of readings: bean temperature first, the crack flags in columns 6 and 7.
     ''' </summary>
@@ -72,20 +72,20 @@ Partial Class frmProfiles
                     If CrackNo = 1 Then
                         ' The first flagged row's time, in minutes, is kept in seconds as the
                         ' crack start. For example, 9.5 becomes 570.
-                        FhZuiItfqB = NewProfdata.Tables(1).Rows(i)(0) * 60
+                        Crack1StartSeconds = NewProfdata.Tables(1).Rows(i)(0) * 60
                     End If
                     If CrackNo = 2 Then
-                        ryRuHNlf9T = NewProfdata.Tables(1).Rows(i)(0) * 60
+                        Crack2StartSeconds = NewProfdata.Tables(1).Rows(i)(0) * 60
                     End If
                 End If
             Else
                 ' The crack ends at the first unflagged row after the start.
                 If FoundCrackStart = True Then
                     If CrackNo = 1 Then
-                        SB7uq91xmy = NewProfdata.Tables(1).Rows(i)(0) * 60
+                        Crack1EndSeconds = NewProfdata.Tables(1).Rows(i)(0) * 60
                     End If
                     If CrackNo = 2 Then
-                        z20uGooUTI = NewProfdata.Tables(1).Rows(i)(0) * 60
+                        Crack2EndSeconds = NewProfdata.Tables(1).Rows(i)(0) * 60
                     End If
                     ProfileCallTime = Func.ConvertToTime(NewProfdata.Tables(1).Rows(i)(0) * 60)
                     TimeReturn = Func.Deg(NewProfdata.Tables(ProfTable).Rows(i)(0), True, False, 0, False)
@@ -108,10 +108,10 @@ Partial Class frmProfiles
         Else
             ' The flag never cleared, so the end is taken from the last row.
             If CrackNo = 1 Then
-                SB7uq91xmy = NewProfdata.Tables(1).Rows(NewProfdata.Tables(1).Rows.Count - 1)(0) * 60
+                Crack1EndSeconds = NewProfdata.Tables(1).Rows(NewProfdata.Tables(1).Rows.Count - 1)(0) * 60
             End If
             If CrackNo = 2 Then
-                z20uGooUTI = NewProfdata.Tables(1).Rows(NewProfdata.Tables(1).Rows.Count - 1)(0) * 60
+                Crack2EndSeconds = NewProfdata.Tables(1).Rows(NewProfdata.Tables(1).Rows.Count - 1)(0) * 60
             End If
             Dim size As Integer = NewProfdata.Tables(ProfTable).Rows.Count
             ProfileCallTime = Func.ConvertToTime(NewProfdata.Tables(1).Rows(NewProfdata.Tables(1).Rows.Count - 1)(0) * 60)
