@@ -5,14 +5,14 @@ Partial Public Class frmProfiles
 
     Public Sub LoadCompare()
         ' When S0Kus1TlKI is set, the combo box is ignored and CompareProfile is reloaded as it
-        ' stands. Otherwise the combo index is mapped through UpWuMwisPR to a profile id.
+        ' stands. Otherwise the combo index is mapped through CompareSlots to a profile id.
         If S0Kus1TlKI = True Then
             Comparedata = ProfileData.LoadProfile(CompareProfile)
         Else
             ' With no selection this returns before anything is loaded or reset, so the current
             ' comparison stays on the charts.
             If cmbCompare.SelectedIndex < 0 Then MsgBox(modLanguages.ResourceMngr.GetString("msg_ProfileToCompare"), vbExclamation) : Exit Sub
-            Dim profileId As Integer = UpWuMwisPR.Item(cmbCompare.SelectedIndex)
+            Dim profileId As Integer = CompareSlots.Item(cmbCompare.SelectedIndex)
             Comparedata = ProfileData.LoadProfile(profileId)
             CompareProfile = profileId
         End If

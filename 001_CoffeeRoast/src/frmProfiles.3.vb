@@ -7,14 +7,14 @@ Imports CProf
 Partial Public Class frmProfiles
     Inherits System.Windows.Forms.Form
 
-    Dim UpWuMwisPR As New List(Of Integer)
+    Dim CompareSlots As New List(Of Integer)
 
     Public Sub LoadProfileNames()
         cmbProfiles.Items.Clear()
         cmbCompare.Items.Clear()
-        ' UpWuMwisPR maps a cmbCompare index to its slot number, because cmbCompare skips empty
+        ' CompareSlots maps a cmbCompare index to its slot number, because cmbCompare skips empty
         ' slots. Example: only slots 3 and 7 used gives {3, 7}.
-        UpWuMwisPR.Clear()
+        CompareSlots.Clear()
         lblStatus1.Text = "Laden der Profilnamen..."
         ' Repaint so the status text shows before the loop.
         Refresh()
@@ -32,7 +32,7 @@ Partial Public Class frmProfiles
                 cmbProfiles.Items.Add(ProfName + " (" + s(1) + ")")
 
                 cmbCompare.Items.Add(ProfName + " (" + s(1) + ")")
-                UpWuMwisPR.Add(n)
+                CompareSlots.Add(n)
 
             End If
         Next
