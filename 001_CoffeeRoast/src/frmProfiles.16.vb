@@ -22,8 +22,8 @@ Partial Public Class frmProfiles
             opDSpeed.Checked = False
             Exit Sub
         End If
-        ' Nothing is plotted or cleared while KVUutclnDl is False.
-        If KVUutclnDl = False Then Exit Sub
+        ' Nothing is plotted or cleared while GraphLoaded is False.
+        If GraphLoaded = False Then Exit Sub
         If opDSpeed.Checked = True Then
 
             ' X comes from column 0 and Y from column 16 of each row. The open profile goes to one

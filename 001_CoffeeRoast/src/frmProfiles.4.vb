@@ -196,7 +196,7 @@ Partial Public Class frmProfiles
             Me.lblTurnPoint.Text = Func.Deg(turnPointer.Temp, True, False, 0, False) & "  " & Func.ConvertToTime(turnPointer.Time)
         End If
         ' The graph is loaded: the curve options may now show and hide their series.
-        KVUutclnDl = True
+        GraphLoaded = True
     End Sub
 
 

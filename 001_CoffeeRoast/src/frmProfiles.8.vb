@@ -11,7 +11,7 @@ Partial Public Class frmProfiles
     ''' Gates every curve handler below; while it is False, toggling a curve option leaves both
     ''' charts untouched.
     ''' </summary>
-    Dim KVUutclnDl As Boolean
+    Dim GraphLoaded As Boolean
 
 #Region " Profile Data Handling "
     ''' <summary>The output the visual edit works on, saved with the profile: 0 gas, 1 fan, 2 drum speed.</summary>
@@ -105,7 +105,7 @@ Partial Public Class frmProfiles
         ' A failing row, such as a blank or non-numeric cell or a Profile table shorter than Data,
         ' is skipped silently and plotting carries on.
         On Error Resume Next
-        If Not KVUutclnDl Then Exit Sub
+        If Not GraphLoaded Then Exit Sub
         ' Points are appended without clearing first, so the series relies on the previous uncheck
         ' having emptied it; otherwise the curve would be drawn twice.
         If opBean.Checked Then
@@ -136,7 +136,7 @@ Partial Public Class frmProfiles
     End Sub
     Private Sub Checksdrum(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opDrum.CheckedChanged
         On Error Resume Next
-        If Not KVUutclnDl Then Exit Sub
+        If Not GraphLoaded Then Exit Sub
         If opDrum.Checked Then
             For i As Integer = 0 To Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
                 Dim RecX As String = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(i).Item(0).ToString()
@@ -166,7 +166,7 @@ Partial Public Class frmProfiles
     End Sub
     Private Sub Checksexht(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opExht.CheckedChanged
         On Error Resume Next
-        If Not KVUutclnDl Then Exit Sub
+        If Not GraphLoaded Then Exit Sub
         If opExht.Checked Then
             For i As Integer = 0 To Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
                 Dim RecX As String = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(i).Item(0).ToString()
@@ -194,7 +194,7 @@ Partial Public Class frmProfiles
     End Sub
     Private Sub Checksflue(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opFlue.CheckedChanged
         On Error Resume Next
-        If Not KVUutclnDl Then Exit Sub
+        If Not GraphLoaded Then Exit Sub
         If opFlue.Checked Then
             For i As Integer = 0 To Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
                 Dim RecX As String = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(i).Item(0).ToString()
@@ -226,7 +226,7 @@ Partial Public Class frmProfiles
     ''' </summary>
     Private Sub Checksgas(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opGas.CheckedChanged
         On Error Resume Next
-        If Not KVUutclnDl Then Exit Sub
+        If Not GraphLoaded Then Exit Sub
         If opGas.Checked Then
             For i As Integer = 0 To Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
                 Dim RecX As String = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(i).Item(0).ToString()
@@ -245,7 +245,7 @@ Partial Public Class frmProfiles
     End Sub
     Private Sub ChecksFan(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles opFan.CheckedChanged
         On Error Resume Next
-        If Not KVUutclnDl Then Exit Sub
+        If Not GraphLoaded Then Exit Sub
         If opFan.Checked Then
             For i As Integer = 0 To Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
                 Dim RecX As String = Profdata.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows(i).Item(0).ToString()
