@@ -55,12 +55,12 @@ Partial Public Class frmMain
             lblDevTimeCrack2.Visible = True
             CrackCount2 = 0
             CrackCountRoast2 = 0
-            ' T3bFNkLyQ8 is True only between the 2nd-crack press and its release.
-            T3bFNkLyQ8 = True
+            ' SecondCrackPressed is True only between the 2nd-crack press and its release.
+            SecondCrackPressed = True
             cmd2ndCrack.Text = "Un-Press!"
             AddtoGraphData(0, 0, 0, 0, 0, 0, 3, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000)
         Else
-            T3bFNkLyQ8 = False
+            SecondCrackPressed = False
             cmd2ndCrack.Text = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40090)
             AddtoGraphData(0, 0, 0, 0, 0, 0, 4, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000, -10000)
             cmd2ndCrack.Enabled = False
