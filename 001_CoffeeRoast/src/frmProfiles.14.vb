@@ -1,12 +1,12 @@
 Partial Public Class frmProfiles
     Inherits System.Windows.Forms.Form
 
-    Private S0Kus1TlKI As Boolean
+    Private KeepCompareProfile As Boolean
 
     Public Sub LoadCompare()
-        ' When S0Kus1TlKI is set, the combo box is ignored and CompareProfile is reloaded as it
+        ' When KeepCompareProfile is set, the combo box is ignored and CompareProfile is reloaded as it
         ' stands. Otherwise the combo index is mapped through CompareSlots to a profile id.
-        If S0Kus1TlKI = True Then
+        If KeepCompareProfile = True Then
             Comparedata = ProfileData.LoadProfile(CompareProfile)
         Else
             ' With no selection this returns before anything is loaded or reset, so the current
@@ -179,9 +179,9 @@ Partial Public Class frmProfiles
 
     Public Sub ClearCompare()
         Comparedata.Clear()
-        ' CompareProfile is kept when S0Kus1TlKI is set, because LoadCompare reloads it from
+        ' CompareProfile is kept when KeepCompareProfile is set, because LoadCompare reloads it from
         ' there.
-        If S0Kus1TlKI = False Then CompareProfile = 0
+        If KeepCompareProfile = False Then CompareProfile = 0
         Notestr1 = ""
         ResetGraph(True)
         lblDevTimeC1.Text = modLanguages.ResourceMngr.GetString("msg_Crack")
