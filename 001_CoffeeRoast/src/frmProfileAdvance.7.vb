@@ -7,19 +7,19 @@ Partial Public Class frmProfileAdvance
     ''' </summary>
     Private Sub LoadProfile()
         Dim V1, V2, V3, V4, V5, V6, V7, V8, V9, V10, V11, V12, V13, V14, V15, V16, V17, V18 As String
-        Dim DryTemp, DryBean, DryDrum, DryRoR As Double
-        Dim DryRoRList, DryBeanList, DryDrumList, DryExTList As List(Of Double)
-        Dim DryModeRoR, DryModeBean, DryModeDrum, DryModeExT As Double
+        Dim DryBean, DryDrum, DryExht, DryFlue As Double
+        Dim DryFlueList, DryDrumList, DryExhtList, DryBeanList As List(Of Double)
+        Dim DryModeFlue, DryModeDrum, DryModeExht, DryModeBean As Double
 
-        DryRoRList = New List(Of Double)
-        DryBeanList = New List(Of Double)
+        DryFlueList = New List(Of Double)
         DryDrumList = New List(Of Double)
-        DryExTList = New List(Of Double)
+        DryExhtList = New List(Of Double)
+        DryBeanList = New List(Of Double)
 
-        DryTemp = 0
-        DryRoR = 0
         DryBean = 0
+        DryFlue = 0
         DryDrum = 0
+        DryExht = 0
 
         frmMain.ResetGraph(True, False)
         For x As Integer = 0 To ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count - 1
@@ -70,23 +70,23 @@ Partial Public Class frmProfileAdvance
                 frmMain.Graph.Series("ET Temp").Points.AddXY(CDbl(V1), CDbl(V10))
             End If
             If frmMain.useDelta = False Then
-                DryTemp = DryTemp + CDbl(V10)
-                DryExTList.Add(CDbl(V10))
-                DryBean = DryBean + CDbl(V11)
-                DryBeanList.Add(CDbl(V11))
-                DryDrum = DryDrum + CDbl(V12)
-                DryDrumList.Add(CDbl(V12))
-                DryRoR = DryRoR + CDbl(V13)
-                DryRoRList.Add(CDbl(V13))
+                DryBean = DryBean + CDbl(V10)
+                DryBeanList.Add(CDbl(V10))
+                DryDrum = DryDrum + CDbl(V11)
+                DryDrumList.Add(CDbl(V11))
+                DryExht = DryExht + CDbl(V12)
+                DryExhtList.Add(CDbl(V12))
+                DryFlue = DryFlue + CDbl(V13)
+                DryFlueList.Add(CDbl(V13))
             Else
-                DryTemp = DryTemp + CDbl(V14)
-                DryExTList.Add(CDbl(V14))
-                DryBean = DryBean + CDbl(V15)
-                DryBeanList.Add(CDbl(V15))
-                DryDrum = DryDrum + CDbl(V16)
-                DryDrumList.Add(CDbl(V16))
-                DryRoR = DryRoR + CDbl(V17)
-                DryRoRList.Add(CDbl(V17))
+                DryBean = DryBean + CDbl(V14)
+                DryBeanList.Add(CDbl(V14))
+                DryDrum = DryDrum + CDbl(V15)
+                DryDrumList.Add(CDbl(V15))
+                DryExht = DryExht + CDbl(V16)
+                DryExhtList.Add(CDbl(V16))
+                DryFlue = DryFlue + CDbl(V17)
+                DryFlueList.Add(CDbl(V17))
             End If
 
 
@@ -126,20 +126,20 @@ Partial Public Class frmProfileAdvance
         ' The divisor is the Data row count. With no rows, each sum is 0 and 0/0 gives NaN.
         Dim z As Integer = ProfData.Tables(Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(33290)).Rows.Count
 
-        DryTemp = DryTemp / z
-        DryModeExT = func.CalcMode(DryExTList)
         DryBean = DryBean / z
         DryModeBean = func.CalcMode(DryBeanList)
         DryDrum = DryDrum / z
         DryModeDrum = func.CalcMode(DryDrumList)
-        DryRoR = DryRoR / z
-        DryModeRoR = func.CalcMode(DryRoRList)
+        DryExht = DryExht / z
+        DryModeExht = func.CalcMode(DryExhtList)
+        DryFlue = DryFlue / z
+        DryModeFlue = func.CalcMode(DryFlueList)
 
         ' Each label shows the mode first and the mean of the same list in brackets.
-        frmGraph.lblBeanCompare.Text = "Bean: " & func.Deg(System.Math.Round(DryModeExT, 1), True, False, 2, False) & "(" & func.Deg(System.Math.Round(DryTemp, 1), True, False, 1, False) & ")"
-        frmGraph.lblDrumCompare.Text = "Drum: " & func.Deg(System.Math.Round(DryModeBean, 1), True, False, 2, False) & "(" & func.Deg(System.Math.Round(DryBean, 1), True, False, 1, False) & ")"
-        frmGraph.lblExhtCompare.Text = "Exhaust: " & func.Deg(System.Math.Round(DryModeDrum, 1), True, False, 2, False) & "(" & func.Deg(System.Math.Round(DryDrum, 1), True, False, 1, False) & ")"
-        frmGraph.lblFlueCompare.Text = "Flue: " & func.Deg(System.Math.Round(DryModeRoR, 1), True, False, 2, False) & "(" & func.Deg(System.Math.Round(DryRoR, 1), True, False, 1, False) & ")"
+        frmGraph.lblBeanCompare.Text = "Bean: " & func.Deg(System.Math.Round(DryModeBean, 1), True, False, 2, False) & "(" & func.Deg(System.Math.Round(DryBean, 1), True, False, 1, False) & ")"
+        frmGraph.lblDrumCompare.Text = "Drum: " & func.Deg(System.Math.Round(DryModeDrum, 1), True, False, 2, False) & "(" & func.Deg(System.Math.Round(DryDrum, 1), True, False, 1, False) & ")"
+        frmGraph.lblExhtCompare.Text = "Exhaust: " & func.Deg(System.Math.Round(DryModeExht, 1), True, False, 2, False) & "(" & func.Deg(System.Math.Round(DryExht, 1), True, False, 1, False) & ")"
+        frmGraph.lblFlueCompare.Text = "Flue: " & func.Deg(System.Math.Round(DryModeFlue, 1), True, False, 2, False) & "(" & func.Deg(System.Math.Round(DryFlue, 1), True, False, 1, False) & ")"
         frmGraph.HideShowAverages(False, False, True)
         frmGraph.HideShowCurrentData(False)
 
