@@ -119,21 +119,17 @@ Partial Public Class frmProfileComparer
         Dim BufferLen As Integer = Abs(CurrentLen - ActualLen)
 
         If CurrentLen > ActualLen Then
-            Dim BufferLen2 As Integer = Floor(ActualLen / BufferLen)
 
             Dim lLen As Integer
             Dim OutaCast As Integer = 0
-            Dim OutaCast2 As Integer = 0
-            Dim SourceLen As Integer = ActualLen 'Source rows spread over the blocks
 
             For i As Integer = 1 To BufferLen
-                ' Each block reads the source rows from Ceiling((i - 1) * SourceLen / BufferLen) up to
-                ' Ceiling(i * SourceLen / BufferLen), so the blocks cover rows 0 to SourceLen - 1 once
+                ' Each block reads the source rows from Ceiling((i - 1) * ActualLen / BufferLen) up to
+                ' Ceiling(i * ActualLen / BufferLen), so the blocks cover rows 0 to ActualLen - 1 once
                 ' each. Example: 101 rows (ActualLen 100) and CurrentLen 120 give a gap of 20, so 20
                 ' blocks of 5 rows plus one repeat each, 120 rows in all.
-                BufferLen2 = Floor(ActualLen / BufferLen) 'Find the skip amount
-                lLen = Ceiling(i * SourceLen / BufferLen) 'End of the source rows for this block
-                OutaCast = Ceiling((i - 1) * SourceLen / BufferLen) 'First source row of this block
+                lLen = Ceiling(i * ActualLen / BufferLen) 'End of the source rows for this block
+                OutaCast = Ceiling((i - 1) * ActualLen / BufferLen) 'First source row of this block
 
                 While OutaCast < lLen
                     ' This is the source row over 60. Integer / gives a Double in VB, so 90 becomes
@@ -170,9 +166,6 @@ Partial Public Class frmProfileComparer
                 ProfileBuffer.Rows.Add(Column0)
                 ProfileBuffer2.Rows.Add(Column1, Column2, Column3, Column4, Column7, Column6, Column5, Column8, Column9, Column10, Column11, Column12, Column13, Column14, Column15, Column16, Column17)
 
-                ActualLen += 1
-                OutaCast2 += 1
-                OutaCast = i * BufferLen2 'Set length
             Next
 
             ' LocalSet must hold tables named "Chart" and "Values". Tables.Remove throws if either

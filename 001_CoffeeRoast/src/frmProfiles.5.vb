@@ -51,9 +51,8 @@ Partial Public Class frmProfiles
 
         If targetRows > DGvar Then
 
-            ' Example: last index 99 and target 120 give DG_Delta 21 and Div 4. The source rows
+            ' Example: last index 99 and target 120 give DG_Delta 21. The source rows
             ' are split into DG_Delta blocks whose ends are rounded up, so every row is copied.
-            Dim Div As Integer = CInt(Math.Floor(DGvar / DG_Delta))
             Dim loop1, loop2 As Integer
             Dim counter = 0
             Dim counter2 = 0
@@ -98,7 +97,6 @@ Partial Public Class frmProfiles
 
                 DGOtable.Rows.Add(TSShown, BT, ET, HEAT, BTR, ETR, RoR_ET_BT, DeltaPower, HEATR, DELTAST, DRUM,
                                       DRUMR, FAN, BLOWERR, BLOWER, DeltaDF, EVENTST)
-                DGvar = DGvar + 1
                 counter2 = counter2 + 1
                 counter = loop2 + 1
             Next
