@@ -65,7 +65,8 @@ Partial Public Class frmMain
                             RuleChangeInt = T
                         End If
                         ' binst11 is shared by all rules and is cleared whenever an enabled rule
-                        ' is out of range. So cinst11 rises once per entry into a range, not once
+                        ' is out of range, so the entry is judged by its value at the start of the
+                        ' tick (wasInRange). cinst11 rises once per entry into a range, not once
                         ' per tick.
                         If wasInRange = False Then
                             cinst11 = cinst11 + 1
