@@ -143,8 +143,6 @@ Public Class http_downloader : Inherits Component
                 Loop Until intBytesRead = 0 Or pCancel
 
                 intBytesRead = 0
-                intBytesReadTotal = 0
-                strFileStream.Close()
 
             Catch ex As Exception
                 RaiseEvent DownloadFailed(objDownloadURL, Err.Description)

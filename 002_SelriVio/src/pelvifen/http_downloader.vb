@@ -88,6 +88,7 @@ Public Class http_downloader
                 ErrorOccured = False
                 FileWrite = Nothing
                 HttpResponse = Nothing
+                ' Reset per file so the BytesReceived totals restart for each item.
                 BytesDownloaded = 0
                 RaiseEvent StartedFileDownload(DownloadURLItem)
                 If m_ProgressBar IsNot Nothing Then
@@ -152,11 +153,6 @@ Public Class http_downloader
 
                 'Reset the variables to download the next file
                 BytesRead = 0
-                ' Reset per file so the BytesReceived totals restart for each item.
-                BytesDownloaded = 0
-
-                FileWrite.Close()
-                HttpResponse.Close()
 
 
             Catch ex As Exception
