@@ -225,8 +225,8 @@ Partial Public Class frmProfiles
         LoadGraph() 'Add RoR, temps et al
 
         ' Slots are shown 1-based, so combo index 0 reads as slot 1.
-        lblStatus1.Text = My.Resources.str55015 & If(ProfNumber = -7, cmbProfiles.SelectedIndex + 1, ProfNumber) & My.Resources.str55016
         CurrProfile = If(ProfNumber = -7, cmbProfiles.SelectedIndex + 1, ProfNumber) 'save the current profile so we can restore it if need be      
+        lblStatus1.Text = My.Resources.str55015 & CurrProfile & My.Resources.str55016
 
 
         If Not frmMain.FoundDevice Then
