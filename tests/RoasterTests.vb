@@ -128,9 +128,30 @@ Public Class RoasterTests
                                                   Do While f.Count < 28 : f.Add("0") : Loop
                                                   Return String.Join(H(30106), f)
                                               End Function
+                                Dim raw = Sub(part As String)
+                                              Dim b As Byte() = Text.Encoding.ASCII.GetBytes(part)
+                                              w.Write(b, 0, b.Length) : w.Flush()
+                                          End Sub
                                 Thread.Sleep(300)
+                                Dim settle = Sub()
+                                                 Thread.Sleep(200)
+                                                 Application.DoEvents()
+                                             End Sub
+                                ' Before the roaster is known, a reply that is not its name drops what
+                                ' came before it.
+                                raw("x") : settle()
+                                send("80000000") : settle()
                                 send(H(40714) & H(30106) & "HW3.010" & H(30106) & "1.0")
                                 Until(Function() Main.FoundDevice)
+                                ' A line cut between two reads is taken once, when it is whole.
+                                Main.ShowFrmDisp = True
+                                Dim disp As frmDisp = Coffee_Roast.My.MyProject.Forms.frmDisp
+                                raw("X12" & H(3994) & "X3") : settle()
+                                send("4")
+                                Until(Function() disp.txtData.Lines.Contains("RX: X34"))
+                                Assert.DoesNotContain("RX: X3", disp.txtData.Lines)
+                                Main.ShowFrmDisp = False
+                                disp.Dispose()
                                 send(reading(100))
                                 Until(Function() Main.lblBeanTemp.Text = CDat.CFunctions.Deg(100, True, False, 0, False).ToString)
                                 send(reading(450))

@@ -49,8 +49,8 @@ Partial Public Class frmMain
             End If
 
             ' Until the roaster is identified, the buffer must begin with one of two 8-character
-            ' identification prefixes. Any other text triggers an info request, and the bytes of
-            ' this chunk are dropped.
+            ' identification prefixes. Any other text triggers an info request, and the buffer,
+            ' with any text held over from earlier chunks, is dropped.
             If Not FoundDevice Then
 
                 If rcvdStr.Substring(0, 8) = Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40714) Then
@@ -84,6 +84,7 @@ Partial Public Class frmMain
 
                     'Send command for Info
                     SendData("VER")
+                    ProcessedStr = ""
                     Exit Sub
                 End If
 
@@ -95,13 +96,13 @@ Partial Public Class frmMain
             ' buffer ended exactly on one. It is kept in ProcessedStr so that a line cut across
             ' two serial chunks is joined back together on the next call. For example,
             ' "L1<t>L2<t>L3", where <t> is the terminator, splits into three elements and L3 is
-            ' carried over.
+            ' carried over. Stopping at Count - 2 leaves it unparsed until it is complete.
             ProcessedStr = RcvdString(RcvdString.Count - 1)
             If RcvdString.Count = 0 Then
                 Exit Sub
             End If
 
-            For RcvdData As Integer = 0 To RcvdString.Count - 1
+            For RcvdData As Integer = 0 To RcvdString.Count - 2
 
                 ' Each raw line is echoed to the display form before it is parsed, including lines
                 ' that fail to parse.
@@ -677,7 +678,7 @@ Partial Public Class frmMain
                         If DoingGFD Then
                             DoingGFD = False
                             DefaultGasFan()
-                            End
+                            Exit Select
                         End If
 
                     Case Mv0Poq5Fhbi4s1BCxj.AnEZfEN2mkjrwJAjOf.chvnEBfCZS(40766)

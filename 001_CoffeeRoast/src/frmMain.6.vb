@@ -32,7 +32,7 @@ Partial Public Class frmMain
         ' prefix; any other reply cancels detection and the rest of the buffer is not parsed.
         If Not FoundDevice Then
             'Ok a command response was received from Roaster
-            If tmstr.Substring(0, 8) = "523:PRO," Then
+            If tmstr.StartsWith("523:PRO,") Then
                 Dim devstr As String() = Split(tmstr, ",", -1, CompareMethod.Binary)
                 ConnectPort(True, devstr(1), devstr(2), False, False)
                 Homebrew = False
@@ -40,7 +40,7 @@ Partial Public Class frmMain
                 AppS.RoasterType = 1
                 AppS.UpdateSettings()
 
-            ElseIf tmstr.Substring(0, 8) = "523:HBR," Then
+            ElseIf tmstr.StartsWith("523:HBR,") Then
                 Dim devstr2 As String() = Split(tmstr, ",", -1, CompareMethod.Binary)
                 ' In this branch Homebrew is set before BTDoDeviceFound runs, while the PRO branch
                 ' clears it only afterwards.
@@ -52,6 +52,7 @@ Partial Public Class frmMain
             Else
                 'We need to cancel processing of this command
                 ConnectPort(False, "", "", True, False)
+                serRec = ""
                 Exit Sub
             End If
         End If
