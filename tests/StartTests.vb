@@ -154,6 +154,16 @@ Public Class StartTests
         f.chkShow.Checked = False
         f.cmdClose.PerformClick()
         Assert.False(File.Exists(notes))
+        ' The start after a first update shows the notes and keeps the update's file as updatenew.bak.
+        File.WriteAllText(notes, "{\rtf1 New in this version}")
+        File.WriteAllText(Path.Combine(Application.StartupPath, "updatenew.exe"), "update")
+        Dim m As New frmMain
+        Assert.Equal({"frmUpdateNotes", "frmSignin", "frmFeaturesAlert"}, Start(m, "cmdClose", "cmdCancel", "cmdCancel"))
+        m.Dispose()
+        Dim kept = Path.Combine(Application.StartupPath, "updatenew.bak")
+        Assert.Equal("update", File.ReadAllText(kept))
+        File.Delete(kept)
+        File.Delete(notes)
     End Sub
 
     <Fact>

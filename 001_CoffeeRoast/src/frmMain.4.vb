@@ -93,12 +93,20 @@ Partial Public Class frmMain
         If File.Exists(Application.StartupPath & "\updatenew.exe") Then
 
             If File.Exists(Application.StartupPath & "\updateold.exe") Then
-                System.IO.File.Replace(Application.StartupPath & "\updateold.exe", Application.StartupPath & "\updateold0.bak", Application.StartupPath & "\Updates\filebackup0.bak")
+                If File.Exists(Application.StartupPath & "\updateold0.bak") Then
+                    System.IO.File.Replace(Application.StartupPath & "\updateold.exe", Application.StartupPath & "\updateold0.bak", Application.StartupPath & "\Updates\filebackup0.bak")
+                Else
+                    System.IO.File.Move(Application.StartupPath & "\updateold.exe", Application.StartupPath & "\updateold0.bak")
+                End If
                 System.IO.File.Delete(Application.StartupPath & "\updateold.exe")
             End If
 
             If File.Exists(Application.StartupPath & "\updatenew.exe") Then
-                System.IO.File.Replace(Application.StartupPath & "\updatenew.exe", Application.StartupPath & "\updatenew.bak", Application.StartupPath & "\Updates\filebackup1.bak")
+                If File.Exists(Application.StartupPath & "\updatenew.bak") Then
+                    System.IO.File.Replace(Application.StartupPath & "\updatenew.exe", Application.StartupPath & "\updatenew.bak", Application.StartupPath & "\Updates\filebackup1.bak")
+                Else
+                    System.IO.File.Move(Application.StartupPath & "\updatenew.exe", Application.StartupPath & "\updatenew.bak")
+                End If
                 System.IO.File.Delete(Application.StartupPath & "\updatenew.exe")
             End If
 
@@ -211,10 +219,9 @@ Partial Public Class frmMain
             Randomize()
             ' Gives a wait of 50 to 99 ms, because Int(Rnd() * 50) is between 0 and 49.
             Rom = Int(Rnd() * 50) + 50
-            ' Loops until the port reports no send in progress, clearing pending output before
-            ' each wait.
+            ' Loops until the port reports no send in progress, so an earlier command goes out
+            ' whole before this one.
             While SerialPort1.IsSending
-                SerialPort1.ClearOutputBuffer()
                 System.Threading.Thread.Sleep(Rom)
             End While
 
