@@ -167,13 +167,12 @@ Partial Public Class frmMain
             For cb = 0 To GraphData.Tables(0).Rows.Count - 1
                 Dim TimeCol As String = GraphData.Tables(0).Rows(cb).Item(0).ToString
                 Dim TargCol As String
-                ' The column choice is not parallel between the two sources: live data uses 8 with
-                ' useDelta and 12 without, while the profile uses 13 and 9. Changing one mapping
-                ' means checking the other.
+                ' Live data uses 12 with useDelta and 8 without, and the profile, one column
+                ' further on, 13 and 9. Changing one mapping means checking the other.
                 If useDelta = True Then
-                    TargCol = GraphData.Tables(1).Rows(cb).Item(8).ToString
-                Else
                     TargCol = GraphData.Tables(1).Rows(cb).Item(12).ToString
+                Else
+                    TargCol = GraphData.Tables(1).Rows(cb).Item(8).ToString
                 End If
 
                 If tempUnit = 0 Then
