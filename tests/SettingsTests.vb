@@ -58,6 +58,12 @@ Public Class SettingsTests
         Assert.Equal(1, Main.tempUnit)
         Assert.EndsWith("°F", Main.cmdLoadTemp.Text)
         Assert.Equal("Fahrenheit", OpenSettings().cmbTempUnit.Text)
+        ' The temperature sets take a Fahrenheit setpoint above 400.
+        Dim t As New frmTempSett
+        t.Show()
+        t.max1.Value = 500
+        t.keepOpen = False
+        t.Close()
     End Sub
 
     <Fact>

@@ -42,8 +42,8 @@ Partial Public Class frmTempSett
         Dim tempSymbol As String = ""
         ' Any unit not listed leaves tempSymbol empty, so all ten checkbox captions become blank.
         Select Case frmMain.tempUnit
-            Case cbTempUnit.FahrenheitUnit
-                tempSymbol = "ºF"
+            Case cbTempUnit.CelsiusUnit
+                tempSymbol = "ºC"
                 ' Each unit's Minimum is set before its Maximum. NumericUpDown pulls its current
                 ' Value into the new range, so switching units clamps stored setpoints instead of
                 ' converting them.
@@ -90,8 +90,8 @@ Partial Public Class frmTempSett
                 max8.Maximum = 400
                 max9.Maximum = 400
                 max10.Maximum = 400
-            Case cbTempUnit.CelsiusUnit
-                tempSymbol = "ºC"
+            Case cbTempUnit.FahrenheitUnit
+                tempSymbol = "ºF"
                 min1.Minimum = 34
                 min2.Minimum = 34
                 min3.Minimum = 34
