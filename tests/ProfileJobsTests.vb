@@ -163,6 +163,21 @@ Public Class ProfileJobsTests
         Click(a, "Save_Click")
         Assert.Equal(1, p.AdvancedEdit.Use1)
         Assert.Equal(77.0, p.GraphP.Series(RoasterTests.H(819)).Points(5).YValues(0))
+        ' Run hands the roaster the load temperature that the box holds while its text is being
+        ' edited, in Celsius when Fahrenheit is shown.
+        Dim unit = Main.tempUnit
+        CDat.CFunctions.TempUnit = 1 : Main.tempUnit = 1
+        p.txtLoadTemp.Value = 212
+        p.txtLoadTemp.Text = ""
+        Main.ProfLoadTemp = 0
+        Try
+            Using New Dialogs("No")
+                Click(a, "cmdRunProfile_Click")
+            End Using
+        Finally
+            CDat.CFunctions.TempUnit = unit : Main.tempUnit = unit
+        End Try
+        Assert.Equal(100, Main.ProfLoadTemp)
     End Sub
 
     <Fact>

@@ -2,8 +2,8 @@ Partial Public Class frmProfileAdvance
     Inherits Form
 
     Private Sub cmdRunProfile_Click(ByVal e As System.Object, ByVal o As System.EventArgs) Handles cmdRunProfile.Click
-        ' Any statement that throws is skipped and the handler carries on. A bad load temperature
-        ' or an empty graph series leaves the old frmMain value in place and still starts control.
+        ' Any statement that throws is skipped and the handler carries on. An empty graph series
+        ' leaves the old frmMain value in place and still starts control.
         On Error Resume Next
         ' Existing temperature control is cleared before any segment value is overwritten.
         frmMain.ClearTempControl()
@@ -110,13 +110,14 @@ Partial Public Class frmProfileAdvance
         frmMain.lblBatchSize.Text = frmProfiles.txtBatchSize.Value.ToString & " kg"
         frmMain.lblProfTime.Text = frmProfiles.lblProfTime.Text
 
-        frmMain.lblLoadTemp.Text = func.Deg(CDbl(frmProfiles.txtLoadTemp.Text), True, False, 2, False)
+        frmMain.lblLoadTemp.Text = func.Deg(CDbl(frmProfiles.txtLoadTemp.Value), True, False, 2, False)
         frmMain.lblDumpTemp.Text = func.Deg(CDbl(frmProfiles.numDumpTemp.Value.ToString), True, False, 2, False)
         frmMain.cmdDumpTemp.Text = func.Deg(CDbl(frmProfiles.numDumpTemp.Value.ToString), True, False, 2, False)
 
-        ' CInt rounds half to even, so a dump temperature of 212.5 gives 212 and 213.5 gives 214.
-        frmMain.TargetDumpTemp = CInt(CDbl(frmProfiles.numDumpTemp.Value.ToString))
-        frmMain.ProfDumpTemp = CInt(CDbl(frmProfiles.numDumpTemp.Value.ToString))
+        ' The main form holds Celsius, so the entries are converted from the shown unit. CInt rounds
+        ' half to even, so a dump temperature of 212.5 gives 212 and 213.5 gives 214.
+        frmMain.TargetDumpTemp = CInt(func.Deg(CDbl(frmProfiles.numDumpTemp.Value.ToString), False, False, 2, True))
+        frmMain.ProfDumpTemp = CInt(func.Deg(CDbl(frmProfiles.numDumpTemp.Value.ToString), False, False, 2, True))
         frmMain.lblRoRMode.Text = func.Deg(frmProfiles.BRoRMode, True, False, 2, False)
         frmMain.lblDevTComp1.Text = frmProfiles.lblDevCrack1.Text
         frmMain.lblDevTComp2.Text = frmProfiles.lblDevCrack2.Text
@@ -126,9 +127,8 @@ Partial Public Class frmProfileAdvance
         End If
         frmMain.FindDynamicTurnPoint(True, False)
 
-        ' CInt needs numeric text. Otherwise ProfLoadTemp keeps its previous value while
-        ' UseProfLoadTemp is still set to True.
-        frmMain.ProfLoadTemp = CInt(frmProfiles.txtLoadTemp.Text)
+        ' Value gives the number the box holds, also while its text is being edited.
+        frmMain.ProfLoadTemp = CInt(func.Deg(CDbl(frmProfiles.txtLoadTemp.Value), False, False, 2, True))
         frmMain.UseProfLoadTemp = True
         frmMain.UpdateLoadTemp()
         frmMain.CurrAutoProf = 0
